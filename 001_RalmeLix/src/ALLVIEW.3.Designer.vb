@@ -1,0 +1,4 @@
+Partial Class ALLView
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ColorPanel As Panel
+    Friend WithEvents EndDateCuttoff As Label
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents CompanyName_LB As Label
+    Friend WithEvents AddressLine_LB As Label
+    Friend WithEvents Goto_ListBox As ListBox
+    Friend WithEvents ASoftware_Name As Label
+    Friend WithEvents Scroll_Text As Label
+    Friend WithEvents _CompanyIDMssql As ComboBox
+    Friend WithEvents Label27 As Label
+    Friend WithEvents _CompanyID As TextBox
+    Friend WithEvents Label26 As Label
+    Friend WithEvents Server_Label As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents BackEnd_Version_DG As DataGridView
+    Friend WithEvents SettingToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientInformationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Temp_DTP As DateTimePicker
+    Friend WithEvents ManipulateTransactionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FullScreen_Cbx As CheckBox
+    Friend WithEvents currentCutoff As Label
+    Friend WithEvents DateCutoff As Label
+    Friend WithEvents LicenceInformationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents _Online_DB_TB As TextBox
+    Friend WithEvents Online_Label As Label
+    Friend WithEvents OnLIneCheckBox As CheckBox
+    Friend WithEvents RenewalTimer As Timer
+    Friend WithEvents New_Update_Label As Label
+    Friend WithEvents ToolTip_ALL As ToolTip
+    Friend WithEvents _LocalIP As TextBox
+    Friend WithEvents Label31 As Label
+    Friend WithEvents _PC_Name As TextBox
+    Friend WithEvents Label30 As Label
+    Friend WithEvents AddUserButton1 As Button
+    Friend WithEvents Show_ServerSetup_Btn As Button
+    Friend WithEvents LOGINToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BackupRestoreOtherToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents HSN_MenuItem3 As ToolStripMenuItem
+    Friend WithEvents FTP_Check_Btn As Button
+    Friend WithEvents downloadfile_btn As Button
+    Friend WithEvents File_Up_Btn As Button
+    Friend WithEvents TransactionReportMenuItem As ToolStripMenuItem
+    Friend WithEvents GoTo_Button As Button
+    Friend WithEvents OpeningBalanceToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents OpeningStockToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TBPLBSToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents Show_Details As Button
+    Friend WithEvents LicenceInfo_Btn As Button
+    Friend WithEvents ShowLicence_LB As Label
+    Friend WithEvents Server_Dated_LB As Label
+End Class

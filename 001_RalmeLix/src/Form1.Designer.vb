@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ColorDialog1 As ColorDialog
+    Friend WithEvents PrintDocument1 As Printing.PrintDocument
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents MenuStrip As MenuStrip
+    Friend WithEvents MasterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CustomerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VendorToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProductsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents InvMasterMenuItem As ToolStripMenuItem
+    Friend WithEvents TaxToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DiscountTaxOnProductUnitToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AccountHeadToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoginSettingToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FinalAccountingToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TBPLBSToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpeningBalanceToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpeningStockToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TransactionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents InwardToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SalesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PurchaseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StockToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents StatToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProductsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents OtherReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CustomersSummaryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VendorsSummaryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SalesVsReceiptToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PurchaseVsPaymentToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PaymentRegisterBillPayableToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReceiptRegisterBillReceivableToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DealerDistributerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SalesVsPurchaseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MouldRawMaterialReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RawMaterialVsProductionMaterialToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProductionMaterialWithConsumptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PendingReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents JobWorkReportToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents JobWorkInwardOutwardDateWiseToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents SummaryInwardOutwardToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ALLVCSummaryInwardOutwardToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents LedgerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents JournalToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VoucherToolStripMenuItem1 As ToolStripMenuItem
+End Class

@@ -1,0 +1,56 @@
+Partial Class Manufacturer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SJ_No_Next_Btn As Button
+    Friend WithEvents SJ_No_Prevs_Btn As Button
+    Friend WithEvents SJ_DG_Selected_LB As Label
+    Friend WithEvents SJ_Report_Button As Button
+    Friend WithEvents SJ_Save_Button As Button
+    Friend WithEvents SJ_Modify_Button As Button
+    Friend WithEvents SJ_New_Button As Button
+    Friend WithEvents SerialNo_Label As Label
+    Friend WithEvents SJ_No As TextBox
+    Friend WithEvents SJ_DateTimePicker As DateTimePicker
+    Friend WithEvents Label197 As Label
+    Friend WithEvents Report_Status_Btn As Panel
+    Friend WithEvents SJ_Minus_GroupBox As GroupBox
+    Friend WithEvents SJ_Minus_Panel As Panel
+    Friend WithEvents CellMa_Minus As TextBox
+    Friend WithEvents SJ_Minus_DG As DataGridView
+    Friend WithEvents SJ_Plus_GroupBox As GroupBox
+    Friend WithEvents SJ_Plus_Panel As Panel
+    Friend WithEvents CellMa_Plus As TextBox
+    Friend WithEvents SJ_Plus_DG As DataGridView
+    Friend WithEvents LoginPanel1 As Panel
+    Friend WithEvents Current_Master As Label
+    Friend WithEvents CategoryLB As Label
+    Friend WithEvents SystemNo As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents LoginPersonName As Label
+    Friend WithEvents Label41 As Label
+    Friend WithEvents LoginTime As Label
+    Friend WithEvents DCPanel1 As Panel
+    Friend WithEvents Label32 As Label
+    Friend WithEvents RM_RM_WasteQty_TB As TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents RM_RM_UOM_TB As TextBox
+    Friend WithEvents Temp_Date As DateTimePicker
+    Friend WithEvents MethodAvil_Label As Label
+    Friend WithEvents FM_DG As DataGridView
+    Friend WithEvents NewDataGridView2 As DataGridView
+    Friend WithEvents RMFM_DG As DataGridView
+    Friend WithEvents All_ProductGroupBox2 As GroupBox
+    Friend WithEvents ALL_ProductDataGridView As DataGridView
+    Friend WithEvents ALL_Search_Text As TextBox
+    Friend WithEvents Label131 As Label
+    Friend WithEvents Label132 As Label
+    Friend WithEvents CellMa2 As TextBox
+    Friend WithEvents SearchProductNameAnyPart_CB As CheckBox
+    Friend WithEvents ALL_Stk_Timer As Timer
+    Friend WithEvents ToolTip_ALL As ToolTip
+    Friend WithEvents Temp_DG As DataGridView
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Save_DC_Btn As Button
+End Class

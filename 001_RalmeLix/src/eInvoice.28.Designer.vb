@@ -1,0 +1,57 @@
+Partial Class eInvoice
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DualBackColor_CB As ComboBox
+    Friend WithEvents DualColorRow_CheckBox As CheckBox
+    Friend WithEvents Setting_Tax_GroupBox As GroupBox
+    Friend WithEvents De_RateHelp_CheckBox1 As CheckBox
+    Friend WithEvents Label32 As Label
+    Friend WithEvents De_TariffASHSN_CheckBox1 As CheckBox
+    Friend WithEvents UQC_ComboBox As ComboBox
+    Friend WithEvents GST_CheckBox As CheckBox
+    Friend WithEvents HSNBaseInvoice_CheckBox As CheckBox
+    Friend WithEvents AutosetPanel1 As Panel
+    Friend WithEvents Tran_Ref_Help_DataGridView As DataGridView
+    Friend WithEvents CustListGroupBox2 As GroupBox
+    Friend WithEvents CustomerList_Close_Button As Button
+    Friend WithEvents Cust_DataGridView_Main As DataGridView
+    Friend WithEvents Cust_DataGridView As DataGridView
+    Friend WithEvents ProductGroupBox2 As GroupBox
+    Friend WithEvents Product_Close_Button As Button
+    Friend WithEvents De_ProductDataGridView As DataGridView
+    Friend WithEvents De_Search_Text As TextBox
+    Friend WithEvents De_PlusRow_LB As Label
+    Friend WithEvents De_MinusRow_LB As Label
+    Friend WithEvents Setting_TabControl As TabControl
+    Friend WithEvents ProductPage As TabPage
+    Friend WithEvents DeItem_Set_Panel3 As Panel
+    Friend WithEvents HelpWindow As Button
+    Friend WithEvents PriorityCheckBox As CheckBox
+    Friend WithEvents De_CutofItemName_CB As ComboBox
+    Friend WithEvents Label49 As Label
+    Friend WithEvents CloseButton_De_It_Setting As Button
+    Friend WithEvents Save_Button_De_It_Setting As Button
+    Friend WithEvents De_Item_Setting_DataGridView As DataGridView
+    Friend WithEvents De_Item_Setting_ListBox As ListBox
+    Friend WithEvents De_Item_Setting_Show_BackDataGridView As DataGridView
+    Friend WithEvents De_Item_Setting_BackDataGridView As DataGridView
+    Friend WithEvents MasterItemPage As TabPage
+    Friend WithEvents MasterProductPanel1 As Panel
+    Friend WithEvents Label50 As Label
+    Friend WithEvents De_MasterItem_Setup_2ndListBox As ListBox
+    Friend WithEvents CloseButton_De_MIt As Button
+    Friend WithEvents Save_Button_De_MIt As Button
+    Friend WithEvents De_MasterItem_Setup_ListBox As ListBox
+    Friend WithEvents De_MasterItem_Setup_DG As DataGridView
+    Friend WithEvents De_MIt_DBName As DataGridViewTextBoxColumn
+    Friend WithEvents De_MIt_Display As DataGridViewTextBoxColumn
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Priorty_TB_045 As TextBox
+    Friend WithEvents Priorty_TB_044 As TextBox
+    Friend WithEvents Priorty_TB_043 As TextBox
+    Friend WithEvents Priorty_TB_042 As TextBox
+    Friend WithEvents Priorty_TB_041 As TextBox
+    Friend WithEvents Priorty_TB_022 As TextBox
+    Friend WithEvents Priorty_TB_01 As TextBox
+    Friend WithEvents Priorty_TB_13 As TextBox
+End Class
