@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Text
 
-Module EwayBillModule
+Public Module EwayBillModule
     Public Sub FirstdllMsg()
         MsgBox(" First Dll 222 Msg")
     End Sub
