@@ -262,6 +262,8 @@ Partial Public Class Book_Accounts
             Option_ComboBox1.Text = "INDIVIDUAL"
             LD_FY_Start.Text = Start_Financial_Year_Module
             LD_FY_End.Text = End_Financial_Year_Module
+            Ld_ViewDate_From.Value = CDate(Start_Financial_Year_Module)
+            Ld_ViewDate_To.Value = CDate(End_Financial_Year_Module)
 
 
             LD_ViewDate_Change()

@@ -324,7 +324,7 @@ Partial Public Class Book_Accounts
 
             QueryShowErrorMsg(DataBaseName_Module, "Delete  from  " + "md_ledger Where Uniquekey='" + MySqlHelper.EscapeString(QS_UniqueKey) + "'")
 
-            QueryShowErrorMsg(DataBaseName_Module, "Delete  from  " + "md_ledger_transaction_items Where Uniquekey='" + MySqlHelper.EscapeString(QS_UniqueKey) + "'")
+            QueryShowErrorMsg(DataBaseName_Module, "Delete  from  " + "md_Ledger_transaction_items Where Uniquekey='" + MySqlHelper.EscapeString(QS_UniqueKey) + "'")
             MsgBox("Data Cancelled")
             NewButton.PerformClick()
 

@@ -60,11 +60,14 @@ Partial Public Class Book_Accounts
             If StrComp(Trim(Jr_TypeComboBox.Text), "Bill Receivable") = 0 Or StrComp(Trim(Jr_TypeComboBox.Text), "Bill Payable") = 0 _
        Or StrComp(Jr_TypeComboBox.Text, "Voucher-Bill-Receivable") = 0 Or StrComp(Jr_TypeComboBox.Text, "Voucher-Bill-Payable") = 0 Then
 
-                For i As Integer = 0 To Jr_Pay_Save_DataGridView2.Rows.Count - 2
-                    Dated = MySqlHelper.EscapeString(Trim(Jr_Pay_Save_DataGridView2.Rows(i).Cells(Jr_Pay_S_Dated.Name).Value))
-                    Transaction_1 = MySqlHelper.EscapeString(Trim(Jr_Pay_Save_DataGridView2.Rows(i).Cells(Jr_Pay_S_Transaction.Name).Value))
+                ' The rows chosen for removal are the selected ones of the pending-bill grid, whose
+                ' pay amounts Remove_Selected_Button has just set.
+                For i As Integer = 0 To Jr_Pay_Main_DataGridView2.Rows.Count - 2
+                    If Not Jr_Pay_Main_DataGridView2.Rows(i).Selected Then Continue For
+                    Dated = MySqlHelper.EscapeString(Trim(Jr_Pay_Main_DataGridView2.Rows(i).Cells(Jr_Pay_M_Date_y_m_d.Name).Value))
+                    Transaction_1 = MySqlHelper.EscapeString(Trim(Jr_Pay_Main_DataGridView2.Rows(i).Cells(Jr_Pay_M_Transaction.Name).Value))
                     Transaction_2 = ""
-                    No_ = Val(Jr_Pay_Save_DataGridView2.Rows(i).Cells(Jr_Pay_S_No.Name).Value)
+                    No_ = Val(Jr_Pay_Main_DataGridView2.Rows(i).Cells(Jr_Pay_M_No.Name).Value)
                     A_No_ = MySqlHelper.EscapeString(JournalNo.Text)
                     A_Dated = Jr_DateTimePicker.Value.ToString("yyyy-MM-dd")
                     Location = "0"
@@ -83,9 +86,9 @@ Partial Public Class Book_Accounts
                     Cr_No_CP = "0"
                     Amount_Dr_C = "0"
                     Amount_Cr_c = "0"
-                    Amount = Val(Jr_Pay_Save_DataGridView2.Rows(i).Cells(Jr_Pay_S_PayAmount.Name).Value) * -1
+                    Amount = Val(Jr_Pay_Main_DataGridView2.Rows(i).Cells(Jr_Pay_M_PayAmt.Name).Value) * -1
                     If StrComp(Trim(Jr_TypeComboBox.Text), "Bill Receivable") = 0 Or StrComp(Jr_TypeComboBox.Text, "Voucher-Bill-Receivable") = 0 Then
-                        Amount = Val(Jr_Pay_Save_DataGridView2.Rows(i).Cells(Jr_Pay_S_PayAmount.Name).Value)
+                        Amount = Val(Jr_Pay_Main_DataGridView2.Rows(i).Cells(Jr_Pay_M_PayAmt.Name).Value)
                     End If
                     Narration = ""
                     Tran_Details = "0"

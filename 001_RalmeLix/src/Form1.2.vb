@@ -431,7 +431,7 @@ Partial Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim F4_jOB As New Job_First_Form
-        If isFormNotOpened_Multi(F4_jOB, "Report | Sales") Then
+        If isFormNotOpened_Multi(F4_jOB, "Job | Creation") Then
 
             ZFmyFormJob_First_Form = New Job_First_Form
             With ZFmyFormJob_First_Form

@@ -52,7 +52,7 @@ Partial Public Class Form1
             _host = _host_TB.Text
             _user = _user_TB.Text
             _pass = _pass_TB.Text
-            _port = _Port_TB.Text
+            _port = _port1_TB.Text
             Dim Reader5 As String = ""
 
             Try
@@ -90,7 +90,7 @@ Partial Public Class Form1
                 _host = _host_TB.Text
                 _user = _user_TB.Text
                 _pass = _pass_TB.Text
-                _port = _Port_TB.Text
+                _port = _port1_TB.Text
                 Reader5 = _Online_DB_TB.Text
                 ' Online mode replaces the whole string. It adds the database and pooling=false
                 ' and drops the charset and command timeout.
@@ -99,7 +99,7 @@ Partial Public Class Form1
 
             con = New MySqlConnection(ConValue)
 
-            Dim dconn As New OleDbConnection
+            Dim dconn As OleDbConnection
 
             Dim da As New MySqlDataAdapter
             Dim dt As New DataTable

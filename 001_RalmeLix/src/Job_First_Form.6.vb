@@ -473,7 +473,7 @@ Partial Public Class Job_First_Form
     ''' Show_Other_Setting reads rows under a key that begins with "Save_Other_Setting", the name of
     ''' the routine called here.
     ''' </summary>
-    Private Sub Save_Button_OtherMainSetting_Click(sender As Object, e As EventArgs)
+    Private Sub Save_Button_OtherMainSetting_Click(sender As Object, e As EventArgs) Handles Save_Button_OtherMainSetting.Click
         Save_Other_Setting(1)
 
     End Sub

@@ -85,8 +85,8 @@ Partial Public Class Manufacturer
             If StrComp(UCase(UserLoginName), "ADMIN") = 0 Then
                 Cancel_DC_Btn.Visible = True
             End If
-            Fill_ALL_MachineName()
-            Fill_ALL_EmployeeName()
+            Fill_Machine_Name() : Show_Machine_Lists()
+            Fill_Employee_Name() : Show_Employee_Lists()
         ElseIf StrComp("Process Vendor - Outward", Current_Master.Text) = 0 Or StrComp("Process Vendor - Inward", Current_Master.Text) = 0 Then 'Process
 
             'Process Master
@@ -120,8 +120,8 @@ Partial Public Class Manufacturer
             Fill_CustomerDATA()
             VC_Main_Panel.Visible = True
             VC_Main_Panel.BringToFront()
-            Fill_ALL_MachineName()
-            Fill_ALL_EmployeeName()
+            Fill_Machine_Name() : Show_Machine_Lists()
+            Fill_Employee_Name() : Show_Employee_Lists()
             ' The copy buttons between the minus and plus grids appear only in the inward vendor
             ' mode.
             If StrComp("Process Vendor - Inward", Current_Master.Text) = 0 Then
@@ -129,9 +129,11 @@ Partial Public Class Manufacturer
                 CopyToMinus.Visible = True
             End If
         ElseIf StrComp("Machine Create", Current_Master.Text) = 0 Then
-            Fill_ALL_MachineName()
+            Fill_Machine_Name() : Show_Machine_Lists()
+            Show_Master_GroupBox(NPM_GROUPBOX, 540, 215)
         ElseIf StrComp("Employee Creation", Current_Master.Text) = 0 Then
-            Fill_ALL_EmployeeName()
+            Fill_Employee_Name() : Show_Employee_Lists()
+            Show_Master_GroupBox(Employee_GroupBox, 560, 210)
         End If
         ' These are the five stock journal modes. The New and Save images and the journal setup
         ' apply only to them.

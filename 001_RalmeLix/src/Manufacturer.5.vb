@@ -658,6 +658,7 @@ Partial Public Class Manufacturer
     End Sub
 
     Private Sub MLS_Item_Name_TB_Enter(sender As Object, e As EventArgs) Handles MLS_Item_Name_TB.Enter
+        SJ_DG_Selected_LB.Text = MLS_Item_Name_TB.Name
 
     End Sub
 
@@ -706,6 +707,7 @@ Partial Public Class Manufacturer
 
             ' Produced quantities are only converted with Val; the plus grid has no stock check.
             dataGridView.CurrentCell.Value = Val(dataGridView.CurrentCell.Value)
+            If StrComp("Norms Conversion", Current_Master.Text) = 0 Then Norms_Expand_To_Minus()
 
         End If
 

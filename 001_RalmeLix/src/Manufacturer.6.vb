@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Imports System.Text.RegularExpressions
-Imports System.Windows.Forms.DataVisualization.Charting
+Imports Charting = System.Windows.Forms.DataVisualization.Charting
 Imports MySql.Data.MySqlClient
 
 Partial Public Class Manufacturer

@@ -81,7 +81,7 @@ Partial Public Class Manufacturer
         ' If no item rows match, the number is treated as a new entry.
         If i = 0 Then
             'Record is not existing
-            SJ_New_Button.PerformClick()
+            New_DC_Btn.PerformClick()
             Exit Sub
         End If
         ' The header is loaded after the items, so a non-null header date overrides the date taken
@@ -151,7 +151,7 @@ Partial Public Class Manufacturer
             Call SJ_No_Leave_Data()
         Else
             'New Product Order
-            SJ_New_Button.PerformClick()
+            New_DC_Btn.PerformClick()
         End If
 
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class Manufacturer
             Call SJ_No_Leave_Data()
         Else
             'New Product Order
-            SJ_New_Button.PerformClick()
+            New_DC_Btn.PerformClick()
         End If
 
     End Sub

@@ -845,7 +845,7 @@ Partial Class Manufacturer
         '
         Me.Process_ToFrom_Ven_Cbx.Enabled = False
         Me.Process_ToFrom_Ven_Cbx.FormattingEnabled = True
-        Me.Process_ToFrom_Ven_Cbx.Items.AddRange(New Object() {"Plant", "Vendor"})
+        Me.Process_ToFrom_Ven_Cbx.Items.AddRange(New Object() {"Plant-Main", "Vendor"})
         Me.Process_ToFrom_Ven_Cbx.Location = New System.Drawing.Point(140, 297)
         Me.Process_ToFrom_Ven_Cbx.MaxLength = 50
         Me.Process_ToFrom_Ven_Cbx.Name = "Process_ToFrom_Ven_Cbx"
@@ -865,7 +865,7 @@ Partial Class Manufacturer
         '
         Me.Process_At_Ven_Cbx.Enabled = False
         Me.Process_At_Ven_Cbx.FormattingEnabled = True
-        Me.Process_At_Ven_Cbx.Items.AddRange(New Object() {"Plant", "Vendor"})
+        Me.Process_At_Ven_Cbx.Items.AddRange(New Object() {"Plant-Main", "Vendor"})
         Me.Process_At_Ven_Cbx.Location = New System.Drawing.Point(139, 262)
         Me.Process_At_Ven_Cbx.MaxLength = 50
         Me.Process_At_Ven_Cbx.Name = "Process_At_Ven_Cbx"
@@ -919,12 +919,12 @@ Partial Class Manufacturer
         'VC_Mat_Manipulate_CB
         '
         Me.VC_Mat_Manipulate_CB.FormattingEnabled = True
-        Me.VC_Mat_Manipulate_CB.Items.AddRange(New Object() {"RM TO PROCESS", "PROESS TO PROCESS", "PROCESS TO RM", "PROCESS TO FG", "FG TO PROCESS"})
+        Me.VC_Mat_Manipulate_CB.Items.AddRange(New Object() {"RM TO PROCESS", "PROCESS TO PROCESS", "PROCESS TO RM", "PROCESS TO FG", "FG TO PROCESS"})
         Me.VC_Mat_Manipulate_CB.Location = New System.Drawing.Point(138, 230)
         Me.VC_Mat_Manipulate_CB.Name = "VC_Mat_Manipulate_CB"
         Me.VC_Mat_Manipulate_CB.Size = New System.Drawing.Size(231, 24)
         Me.VC_Mat_Manipulate_CB.TabIndex = 522
-        Me.VC_Mat_Manipulate_CB.Text = "PROESS TO PROCESS"
+        Me.VC_Mat_Manipulate_CB.Text = "PROCESS TO PROCESS"
         '
         'CV_Panel
         '
@@ -1294,7 +1294,7 @@ Partial Class Manufacturer
         '
         Me.Process_ToFrom_Cbx.Enabled = False
         Me.Process_ToFrom_Cbx.FormattingEnabled = True
-        Me.Process_ToFrom_Cbx.Items.AddRange(New Object() {"Plant", "Vendor"})
+        Me.Process_ToFrom_Cbx.Items.AddRange(New Object() {"Plant-Main", "Vendor"})
         Me.Process_ToFrom_Cbx.Location = New System.Drawing.Point(129, 202)
         Me.Process_ToFrom_Cbx.MaxLength = 50
         Me.Process_ToFrom_Cbx.Name = "Process_ToFrom_Cbx"
@@ -1314,7 +1314,7 @@ Partial Class Manufacturer
         '
         Me.Process_At_Cbx.Enabled = False
         Me.Process_At_Cbx.FormattingEnabled = True
-        Me.Process_At_Cbx.Items.AddRange(New Object() {"Plant", "Vendor"})
+        Me.Process_At_Cbx.Items.AddRange(New Object() {"Plant-Main", "Vendor"})
         Me.Process_At_Cbx.Location = New System.Drawing.Point(129, 168)
         Me.Process_At_Cbx.MaxLength = 50
         Me.Process_At_Cbx.Name = "Process_At_Cbx"
@@ -1343,7 +1343,7 @@ Partial Class Manufacturer
         '
         Me.Mat_Manipulate_CB.Enabled = False
         Me.Mat_Manipulate_CB.FormattingEnabled = True
-        Me.Mat_Manipulate_CB.Items.AddRange(New Object() {"RM TO PROCESS", "PROESS TO PROCESS", "PROCESS TO RM", "PROCESS TO FG", "FG TO PROCESS"})
+        Me.Mat_Manipulate_CB.Items.AddRange(New Object() {"RM TO PROCESS", "PROCESS TO PROCESS", "PROCESS TO RM", "PROCESS TO FG", "FG TO PROCESS"})
         Me.Mat_Manipulate_CB.Location = New System.Drawing.Point(129, 133)
         Me.Mat_Manipulate_CB.Name = "Mat_Manipulate_CB"
         Me.Mat_Manipulate_CB.Size = New System.Drawing.Size(231, 24)

@@ -79,7 +79,7 @@ Partial Public Class MasterItem
         TextBox5.Select(100, 100)
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ClearWay(1)
 
     End Sub
@@ -301,7 +301,6 @@ Partial Public Class MasterItem
                     ShowTax_LB.Visible = True
                     ShowTax_LB.BringToFront()
                     ShowTax_LB.Text = " CGST = " & CGST & "  SGST=" & SGST & "  IGST=" & IGST & " A_Cess=" & ACess & " Cess=" & Cess
-                    MsgBox(Val(TariffNo.Text) & " = " & Val(HsnSac_DataGridView.Rows(i).Cells(KCode.Name).Value))
                     Exit For
                 End If
 

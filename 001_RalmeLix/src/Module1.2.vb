@@ -41,8 +41,8 @@ Partial Module Module1
             RangeBorder = xlSheet2.UsedRange
 
             Dim cell As Excel.Range = CType(RangeBorder.Cells(3, 3), Excel.Range)
-            Dim border As Microsoft.Office.Interop.Excel.Borders = cell.Borders
-            border.LineStyle = Microsoft.Office.Interop.Excel.XlLineStyle.xlContinuous
+            Dim border As Global.Microsoft.Office.Interop.Excel.Borders = cell.Borders
+            border.LineStyle = Global.Microsoft.Office.Interop.Excel.XlLineStyle.xlContinuous
             border.Weight = 2.0
 
             '- EXCEL COLUMN NAME VARIABLE
@@ -98,8 +98,9 @@ Partial Module Module1
                 Next
             Next
             ' When the dialog is not confirmed, the returned value is Desktop_Direcotry itself,
-            ' and that folder path is what SaveAs receives.
+            ' and nothing is saved.
             FinalFilepath = SaveFileNameLocation_Excel(FileName)
+            If StrComp(FinalFilepath, Desktop_Direcotry) = 0 Then Exit Sub
 
             Filepath2 = FinalFilepath
             xlSheet2.SaveAs(FinalFilepath)
@@ -120,7 +121,7 @@ Partial Module Module1
             End If
             xlApp2.Quit()
 
-            AttachedFile_Module = FinalFilepath & "\" & FileName & ".xlsx"
+            AttachedFile_Module = FinalFilepath
             releaseObject(xlApp2)
             releaseObject(xlBook2)
             releaseObject(xlSheet2)
@@ -151,9 +152,9 @@ Partial Module Module1
             RangeBorder = xlSheet2.UsedRange
 
             Dim cell As Excel.Range = CType(RangeBorder.Cells(3, 3), Excel.Range)
-            Dim border As Microsoft.Office.Interop.Excel.Borders = cell.Borders
+            Dim border As Global.Microsoft.Office.Interop.Excel.Borders = cell.Borders
 
-            border.LineStyle = Microsoft.Office.Interop.Excel.XlLineStyle.xlContinuous
+            border.LineStyle = Global.Microsoft.Office.Interop.Excel.XlLineStyle.xlContinuous
             border.Weight = 1.0
 
             Dim FIRST_COL_ADDRESS As String = ""
@@ -243,6 +244,7 @@ Partial Module Module1
                 Next
             Next
             FinalFilepath = SaveFileNameLocation_Excel(FileName)
+            If StrComp(FinalFilepath, Desktop_Direcotry) = 0 Then Exit Sub
             Filepath2 = FinalFilepath
 
             xlSheet2.SaveAs(FinalFilepath)
@@ -259,7 +261,7 @@ Partial Module Module1
             End If
             xlApp2.Quit()
 
-            AttachedFile_Module = FinalFilepath & "\" & FileName & ".xlsx"
+            AttachedFile_Module = FinalFilepath
             releaseObject(xlApp2)
             releaseObject(xlBook2)
             releaseObject(xlSheet2)

@@ -290,7 +290,7 @@ Partial Module Module1
             ' The MySQL connection string names no database. ChangeDatabase selects it after the
             ' connection opens.
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;") 'Connection_DB
-            Dim cmd As New OleDb.OleDbConnection
+            Dim cmd As OleDb.OleDbConnection
             Dim sda As New MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Try
@@ -339,7 +339,7 @@ Partial Module Module1
             ' This branch uses ConValue rather than the host, user and password fields, so
             ' ConValue must already be set.
             con = New MySqlConnection(ConValue) 'Connection_DB
-            Dim cmd As New OleDb.OleDbConnection
+            Dim cmd As OleDb.OleDbConnection
             Dim sda As New MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim str As String = "SHOW COLUMNS FROM " & TableName
@@ -387,7 +387,7 @@ Partial Module Module1
         Dim DA_NAME As Object = ""
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;") 'Connection_DB
-            Dim cmd As New OleDb.OleDbConnection
+            Dim cmd As OleDb.OleDbConnection
             Dim sda As New MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Try
@@ -435,7 +435,7 @@ Partial Module Module1
     Sub Fill_Cust_FType()
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue) 'Connection_DB
-            Dim cmd As New OleDb.OleDbConnection
+            Dim cmd As OleDb.OleDbConnection
             Dim sda As New MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Server_name As String = DataBaseName_Module

@@ -27,7 +27,7 @@ Partial Module Module1
             Dim cn As OleDbConnection
             Dim adp1 As MySqlDataAdapter
             Dim dt As DataTable
-            cn = New OleDbConnection
+            cn = Nothing
             adp1 = New MySqlDataAdapter
             dt = New DataTable
             Dim db As String
@@ -141,7 +141,7 @@ Partial Module Module1
             Dim cn As OleDbConnection
             Dim adp1 As MySqlDataAdapter
             Dim dt As DataTable
-            cn = New OleDbConnection
+            cn = Nothing
             adp1 = New MySqlDataAdapter
             dt = New DataTable
             Dim db As String
@@ -208,7 +208,7 @@ Partial Module Module1
             Dim cn As OleDbConnection
             Dim adp1 As MySqlDataAdapter
             Dim dt As DataTable
-            cn = New OleDbConnection
+            cn = Nothing
             adp1 = New MySqlDataAdapter
             dt = New DataTable
             Dim db As String
@@ -310,7 +310,7 @@ Partial Module Module1
             Dim cn As OleDbConnection
             Dim adp1 As MySqlDataAdapter
             Dim dt As DataTable
-            cn = New OleDbConnection
+            cn = Nothing
             adp1 = New MySqlDataAdapter
             dt = New DataTable
             Dim db As String
@@ -406,7 +406,7 @@ Partial Module Module1
             Dim cn As OleDbConnection
             Dim adp1 As MySqlDataAdapter
             Dim dt As DataTable
-            cn = New OleDbConnection
+            cn = Nothing
             adp1 = New MySqlDataAdapter
             dt = New DataTable
             Dim db As String
@@ -471,7 +471,7 @@ Partial Module Module1
             Dim cn As OleDbConnection
             Dim adp1 As MySqlDataAdapter
             Dim dt As DataTable
-            cn = New OleDbConnection
+            cn = Nothing
             adp1 = New MySqlDataAdapter
             dt = New DataTable
             Dim db As String
@@ -536,7 +536,7 @@ Partial Module Module1
             Dim cn As OleDbConnection
             Dim adp1 As MySqlDataAdapter
             Dim dt As DataTable
-            cn = New OleDbConnection
+            cn = Nothing
             adp1 = New MySqlDataAdapter
             dt = New DataTable
             Dim db As String
@@ -612,7 +612,7 @@ Partial Module Module1
             Dim cn As OleDbConnection
             Dim adp1 As MySqlDataAdapter
             Dim dt As DataTable
-            cn = New OleDbConnection
+            cn = Nothing
             adp1 = New MySqlDataAdapter
             dt = New DataTable
             Dim db As String

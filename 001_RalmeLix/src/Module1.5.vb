@@ -17,7 +17,7 @@ Partial Module Module1
         Dim MysheetfullName As String = "EmployeeName"
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue)
-            Dim conn As OleDbConnection = New OleDbConnection
+            Dim conn As OleDbConnection = Nothing
             Dim sda As New MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim DB_Name As String
@@ -147,7 +147,7 @@ Partial Module Module1
     Public Sub FillRefresh_md_transaction_main_ALL()
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue)
-            Dim conn As OleDbConnection = New OleDbConnection
+            Dim conn As OleDbConnection = Nothing
             Dim sda As New MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim DB_Name As String

@@ -336,7 +336,7 @@ Partial Module Module1
 
         If (DBforAllNo = 0) Then
             con = New MySqlConnection(ConValue)
-            Dim DaseSourceClass As New OleDb.OleDbConnection
+            Dim DaseSourceClass As OleDb.OleDbConnection
             Dim dataAdapter As MySqlDataAdapter = New MySqlDataAdapter
             Dim sTable As DataTable = New DataTable
             Dim DataBase_Name As String = DataBaseName_Module
@@ -417,7 +417,7 @@ Partial Module Module1
 
         If (DBforAllNo = 0) Then
             con = New MySqlConnection(ConValue)
-            Dim DaseSourceClass As New OleDb.OleDbConnection
+            Dim DaseSourceClass As OleDb.OleDbConnection
             Dim dataAdapter As MySqlDataAdapter = New MySqlDataAdapter
             Dim sTable As DataTable = New DataTable
             Dim Path As String = " "
@@ -585,7 +585,7 @@ Partial Module Module1
 
         If (DBforAllNo = 0) Then
             con = New MySqlConnection(ConValue)
-            Dim DaseSourceClass As New OleDb.OleDbConnection
+            Dim DaseSourceClass As OleDb.OleDbConnection
             Dim dataAdapter As MySqlDataAdapter = New MySqlDataAdapter
             Dim sTable As DataTable = New DataTable
             Dim DataBase_Name As String = DataBaseName_Module

@@ -18,7 +18,7 @@ Partial Module Module1
         GetNewNumber_Module = 1
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue)
-            Dim Com As New OleDb.OleDbConnection
+            Dim Com As OleDb.OleDbConnection
             Dim ad As New MySqlDataAdapter
             Dim dt As System.Data.DataTable
             Dim dr As MySqlDataReader
@@ -85,7 +85,7 @@ Partial Module Module1
         Execute_While_DataReader_Module = 1
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue)
-            Dim Com As New OleDb.OleDbConnection
+            Dim Com As OleDb.OleDbConnection
             Dim ad As New MySqlDataAdapter
             Dim dt As System.Data.DataTable
             dt = New DataTable
@@ -121,7 +121,7 @@ Partial Module Module1
         ALLView.ALLDG_01.DataSource = Nothing
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            Dim Com As New OleDb.OleDbConnection
+            Dim Com As OleDb.OleDbConnection
             Dim ad As New MySqlDataAdapter
             Dim dt As System.Data.DataTable
             dt = New DataTable
@@ -169,7 +169,7 @@ Partial Module Module1
         ALLView.ALLDG_01.DataSource = Nothing
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            Dim Com As New OleDb.OleDbConnection
+            Dim Com As OleDb.OleDbConnection
             Dim ad As New MySqlDataAdapter
             Dim dt As System.Data.DataTable
             dt = New DataTable
@@ -214,7 +214,7 @@ Partial Module Module1
         Dim value As Integer = 1
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            Dim Com As New OleDb.OleDbConnection
+            Dim Com As OleDb.OleDbConnection
             Dim ad As New MySqlDataAdapter
             Dim dt As System.Data.DataTable
             dt = New DataTable
@@ -261,7 +261,7 @@ Partial Module Module1
         Dim value As Integer = 1
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            Dim Com As New OleDb.OleDbConnection
+            Dim Com As OleDb.OleDbConnection
             Dim ad As New MySqlDataAdapter
             Dim dt As System.Data.DataTable
             dt = New DataTable
@@ -272,7 +272,7 @@ Partial Module Module1
                     ad = New MySqlDataAdapter(QuerryText, con)
                     ad.Fill(dt)
                     If way = 1 Then
-                        ALLView.BG_ALLDG_01.DataSource = dt
+                        BG_ALLDG_01_table = dt
                     End If
                 End If
             Catch myerror As Exception
@@ -286,7 +286,7 @@ Partial Module Module1
                 Dim dt As New DataTable()
                 ad.Fill(dt)
                 If way = 1 Then
-                    ALLView.BG_ALLDG_01.DataSource = dt
+                    BG_ALLDG_01_table = dt
                 End If
 
                 SqlConn.Close()
@@ -294,12 +294,13 @@ Partial Module Module1
                 value = 0
             End Try
         End If
-        BG_ALLDG_01_table = New DataTable("Table")
+        ' Runs on the background worker's thread, so the result goes to the table, not to a form.
+        If value = 0 Then BG_ALLDG_01_table = New DataTable("Table")
     End Sub
     Public Sub OnlineCallaVio_Execute_Querry_With_Error(ByVal DataBaseName As String, ByVal QuerryText As String, ByVal way As Integer)
         Dim value As Integer = 1
         con = New MySqlConnection("Port=" & _port & ";Server=" & EDGE_ONLINE_host & ";User Id=" & EDGE_ONLINE_user & ";Password=" & EDGE_ONLINE_pass & ";Character Set=utf8;")
-        Dim Com As New OleDb.OleDbConnection
+        Dim Com As OleDb.OleDbConnection
         Dim ad As New MySqlDataAdapter
         Dim dt As System.Data.DataTable
         dt = New DataTable
@@ -329,7 +330,7 @@ Partial Module Module1
         Dim querry As String
         querry = "UPDATE " & LCase(TableName) & " SET " & VVariable & " " & VVQuerry
         con = New MySqlConnection("Port=" & _port & ";Server=" & EDGE_ONLINE_host & ";User Id=" & EDGE_ONLINE_user & ";Password=" & EDGE_ONLINE_pass & ";Character Set=utf8;")
-        Dim Com As New OleDb.OleDbConnection
+        Dim Com As OleDb.OleDbConnection
         Dim ad As New MySqlDataAdapter
         Dim dt As System.Data.DataTable
         dt = New DataTable
@@ -355,7 +356,7 @@ Partial Module Module1
 
         OnlineCallaVio_QueryShowNoPrompt = 0
         con = New MySqlConnection("Port=" & _port & ";Server=" & EDGE_ONLINE_host & ";User Id=" & EDGE_ONLINE_user & ";Password=" & EDGE_ONLINE_pass & ";Character Set=utf8;")
-        Dim Com As New OleDb.OleDbConnection
+        Dim Com As OleDb.OleDbConnection
         Dim ad As New MySqlDataAdapter
         Dim dt As System.Data.DataTable
         dt = New DataTable
@@ -388,7 +389,7 @@ Partial Module Module1
         Dim Password_Value As Object = Now
 
         con = New MySqlConnection("Server=" & _hostOnline & ";User Id=" & _userOnline & ";Password=" & _passOnline & ";")
-        Dim Com As New OleDb.OleDbConnection
+        Dim Com As OleDb.OleDbConnection
         Dim ad As New MySqlDataAdapter
         Dim dt As System.Data.DataTable
         Dim Cust_Querry = " "

@@ -91,7 +91,7 @@ Partial Module Module1
         Dim i As Integer = 0
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue)
-            Dim sdaa As New OleDbConnection()
+            Dim sdaa As OleDbConnection
             Dim adapter As New MySqlDataAdapter()
             Dim dts As New DataTable()
             Try
@@ -110,7 +110,6 @@ Partial Module Module1
             con.Close()
         ElseIf DBforAllNo = 10 Then
 
-            MsgBox(Qauerry)
             Try
                 SqlConn = New SqlConnection("Data Source=" & _host & "; Initial Catalog=" & DataBaseName & "; User ID=" & _user & "; Password=" & _pass & ";")
                 Dim adp As New SqlDataAdapter(Qauerry, SqlConn)
@@ -188,7 +187,7 @@ Partial Module Module1
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
 
-            Dim sdaa As New OleDbConnection()
+            Dim sdaa As OleDbConnection
             Dim adapter As New MySqlDataAdapter()
             Dim dts As New DataTable()
             Try
@@ -223,7 +222,7 @@ Partial Module Module1
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
 
-            Dim sdaa As New OleDbConnection()
+            Dim sdaa As OleDbConnection
             Dim adapter As New MySqlDataAdapter()
             Dim dts As New DataTable()
             Try
@@ -258,7 +257,7 @@ Partial Module Module1
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
 
-            Dim sdaa As New OleDbConnection()
+            Dim sdaa As OleDbConnection
             Dim adapter As New MySqlDataAdapter()
             Dim dts As New DataTable()
             Try
@@ -297,7 +296,7 @@ Partial Module Module1
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
 
-            Dim sdaa As New OleDbConnection()
+            Dim sdaa As OleDbConnection
             Dim adapter As New MySqlDataAdapter()
             Dim dts As New DataTable()
             Try
@@ -364,7 +363,7 @@ Partial Module Module1
 
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue)
-            Dim sdaa As New OleDbConnection()
+            Dim sdaa As OleDbConnection
             Dim adapter As New MySqlDataAdapter()
             Dim dts As New DataTable()
             Dim i As Integer = 0

@@ -282,7 +282,7 @@ Partial Module Module1
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue)
             Dim sdr As MySqlDataReader
-            Dim ocon As New System.Data.OleDb.OleDbConnection
+            Dim ocon As System.Data.OleDb.OleDbConnection
             Dim oAdp As New MySql.Data.MySqlClient.MySqlDataAdapter
             Dim oDt As New System.Data.DataTable
             Try
@@ -365,7 +365,7 @@ Partial Module Module1
         Table_Available = 1
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            Dim ocon As New System.Data.OleDb.OleDbConnection
+            Dim ocon As System.Data.OleDb.OleDbConnection
             Dim oAdp As New MySql.Data.MySqlClient.MySqlDataAdapter
             Dim oDt As New System.Data.DataTable
             TableName = " Select * from  " & QuerryText & " "

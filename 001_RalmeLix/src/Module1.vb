@@ -21,7 +21,7 @@ Imports Newtonsoft.Json.Linq
 Partial Module Module1
 
     Public Root_Directory As String
-    Public Desktop_Direcotry As String
+    Public Desktop_Direcotry As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
     Public Data_Direcotry As String
     Public Download_Direcotry As String
     Public MachineName As String
@@ -109,7 +109,7 @@ Partial Module Module1
     Public _user As String = "root"
     Public _pass As String = "YOUR_DB_PASSWORD"
     Public _port As String = "3306"
-    Public _WebLocation As String = "!!!-EXAMPLENET-example_edge=203.0.113.10=example_user=YOUR_WEB_PASSWORD=example_SMS=example_main_!!!"
+    Public _WebLocation As String = "!!!-EXAMPLENET-example_edge=" & Global.System.Configuration.ConfigurationManager.AppSettings("CallavioHost") & "=example_user=YOUR_WEB_PASSWORD=example_SMS=example_main_!!!"
     Public _AltWebLocation As String = ""
     Public _CurrentDate As String = ""
     Public _CPUID As String = ""
@@ -273,7 +273,7 @@ Partial Module Module1
         ' Replaces the shared module connection rather than a local one, and names no database;
         ' ChangeDatabase picks it after opening.
         con = New MySqlConnection("Server=" + _hostOnline + ";User Id=" + _userOnline + ";Password=" + _passOnline + ";")
-        Dim ConDatabase As New OleDbConnection
+        Dim ConDatabase As OleDbConnection
         Dim da As New MySqlDataAdapter
         Dim dt As DataTable = New DataTable()
         Dim QS As String = " "

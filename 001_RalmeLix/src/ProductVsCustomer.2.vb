@@ -44,7 +44,7 @@ Partial Public Class ProductVsCustomer
         FileName = FileName & RP_From_DateTimePicker.Value.ToString("dd-MM-yy") & " To " & RP_To_DateTimePicker.Value.ToString("dd-MM-yy")
         DK_DATAGRIDVIEW_TO_XML_EXCEL(GenExcelDG, FileName)
     End Sub
-    Private Sub Help_Pv_Btn_Click(sender As Object, e As EventArgs)
+    Private Sub Help_Pv_Btn_Click(sender As Object, e As EventArgs) Handles Help_Pv_Btn.Click
         Dim TitleText As String = ""
         MessageBox.Show(Help_RichTextBox.Text, "Help Product Vs Customer", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub

@@ -21,6 +21,7 @@ Partial Public Class Report
 
         Tran_TypeTakeHere = Trim(emd_transaction_main_Module)
         PRSetting_DG.Rows.Clear()
+        PRSetting_LBox.Items.Clear()
         PRSetting_Dated_CB.Items.Clear()
 
         Third_Option_Main_TB.Items.Clear()
@@ -184,7 +185,7 @@ Partial Public Class Report
         End If
     End Sub
 
-    Private Sub RP_GridViewButton_Click(sender As Object, e As EventArgs)
+    Private Sub RP_GridViewButton_Click(sender As Object, e As EventArgs) Handles RP_GridViewButton.Click
 
         If StrComp("Report | Sales", Current_Master.Text) = 0 Or
                 StrComp("Report | Purchase", Current_Master.Text) = 0 Or
@@ -214,7 +215,13 @@ Partial Public Class Report
 
 
             ElseIf StrComp(RP_Report_Select_ComboBox.Text, "GST Report") = 0 Then
-
+                RP_ViewReport_Transaction(" * ", 111)
+                Show_GST_Main_View(1)
+                Prepare_forGSTR1_Report(1)
+                RP_ViewReport_Transaction(" * ", 222)
+                Show_GST_Main_View(2)
+                Prepare_forGSTR2_Report(2)
+                TabControl1.SelectedTab = TabPage3
             End If
 
         ElseIf StrComp("Report | Products", Current_Master.Text) = 0 Then
@@ -260,7 +267,7 @@ Partial Public Class Report
             RP_ViewReport_Transaction(" * ", 222)
             Show_GST_Main_View(2)
             Prepare_forGSTR2_Report(2)
-            GSTr1_GroupBox8.Visible = False
+            GSTr1_GroupBox8.Visible = GSTR1_Main_DG.RowCount > 1
             If GSTr1_GroupBox8.Visible Then
                 GSTr1_GroupBox8.BringToFront()
                 GSTr1_GroupBox8.Visible = True
@@ -329,7 +336,7 @@ Partial Public Class Report
 
 
 #Region "Changed Font Size Function"
-    Private Sub FontSizeComboBox_Leave(sender As Object, e As EventArgs)
+    Private Sub FontSizeComboBox_Leave(sender As Object, e As EventArgs) Handles FontSizeComboBox.Leave
         If Val(FontSizeComboBox.Text) > 6 Then
         Else
             FontSizeComboBox.Text = 10
@@ -337,7 +344,7 @@ Partial Public Class Report
         ChangeDGFontSize()
     End Sub
 
-    Private Sub FontSizeComboBox_TextChanged(sender As Object, e As EventArgs)
+    Private Sub FontSizeComboBox_TextChanged(sender As Object, e As EventArgs) Handles FontSizeComboBox.TextChanged
         ChangeDGFontSize()
     End Sub
 

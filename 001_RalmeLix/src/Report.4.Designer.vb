@@ -124,7 +124,7 @@ Partial Class Report
         'PRS_Group_CheckedListBox
         '
         Me.PRS_Group_CheckedListBox.FormattingEnabled = True
-        Me.PRS_Group_CheckedListBox.Items.AddRange(New Object() {"Customer / Vendor", "Products", "GST%", "Stock", "Quantity", "Trans-No-Dt", "SerialNo", "HSN"})
+        Me.PRS_Group_CheckedListBox.Items.AddRange(New Object() {"Customer / Vendor", "Products", "GST%", "Quantity", "Stock", "Trans-No-Dt", "SerialNo", "HSN"})
         Me.PRS_Group_CheckedListBox.Location = New System.Drawing.Point(7, 15)
         Me.PRS_Group_CheckedListBox.Name = "PRS_Group_CheckedListBox"
         Me.PRS_Group_CheckedListBox.Size = New System.Drawing.Size(174, 79)

@@ -51,7 +51,7 @@ Partial Public Class Report
     End Sub
 
 
-    Private Sub RP_Exp_XLSX_Click(sender As Object, e As EventArgs)
+    Private Sub RP_Exp_XLSX_Click(sender As Object, e As EventArgs) Handles RP_Exp_XLSX.Click
         AttachedFile_Module = ""
         Dim File_Name_Prefix As String = "Sales "
         ' Export runs only when the header label equals one of these titles. Any other label text
@@ -85,7 +85,7 @@ Partial Public Class Report
         Call DK_DATAGRIDVIEW_TO_XML_EXCEL(GenExcelDG, FileName)
     End Sub
 
-    Private Sub RP_GraphButton_Click(sender As Object, e As EventArgs)
+    Private Sub RP_GraphButton_Click(sender As Object, e As EventArgs) Handles RP_GraphButton.Click
 
         Chart1.ChartAreas(0).AxisY.StripLines.Add(New DataVisualization.Charting.StripLine())
         Chart1.ChartAreas(0).AxisY.StripLines(0).BackColor = Color.FromArgb(80, 252, 180, 65)

@@ -256,14 +256,14 @@ Partial Public Class Report
             End If
         End If
     End Sub
-    Private Sub PRSetting_DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub PRSetting_DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles PRSetting_DG.CellContentClick
 
     End Sub
     ''' <summary>
     ''' Errors raised while formatting or displaying a cell, such as a stored format that is not in
     ''' the combo list, are swallowed. Errors from any other context still throw.
     ''' </summary>
-    Private Sub PRSetting_DG_DataError(sender As Object, e As DataGridViewDataErrorEventArgs)
+    Private Sub PRSetting_DG_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles PRSetting_DG.DataError
         If e.Context.ToString.Contains("Formatting") Or e.Context.ToString.Contains("Display") Then
             e.ThrowException = False
         End If

@@ -229,9 +229,8 @@ Partial Public Class eInvoice
                         ' shows only the charge name.
                         TaxPer1 = 0
                         TaxColumnName = ""
-                        De_SplitTax_ListBox.Items.Add(TaxName1 & "-" & TaxPer1)
                         K2 = De_SplitTax_ListBox.FindStringExact(TaxName1 & "-" & TaxPer1)
-                        De_SplitTax__DataGridView.Rows.Add(1)
+                        If K2 = -1 Then De_SplitTax_ListBox.Items.Add(TaxName1 & "-" & TaxPer1) : K2 = De_SplitTax_ListBox.FindStringExact(TaxName1 & "-" & TaxPer1) : De_SplitTax__DataGridView.Rows.Add(1)
                         If K2 <> -1 Then
                             De_SplitTax__DataGridView.Rows(K2).Cells(De_Split_Tax_AcNo.Name).Value = Val(Total_Main_DG.Rows(RowNo).Cells(TG_AcNo.Name).Value)
                             De_SplitTax__DataGridView.Rows(K2).Cells(De_Split_Tax_TaxName.Name).Value = TaxName1
@@ -331,7 +330,7 @@ Partial Public Class eInvoice
                 TaxName1 = Tax5ComboBox.Text
                 TaxPer1 = Val(De_Item_Main_Generator_DG.Rows(X).Cells("Tax5_Per").Value)
 
-                TaxColumnName = TaxName_4.Text
+                TaxColumnName = TaxName_5.Text
 
                 K2 = De_SplitTax_ListBox.FindStringExact(TaxName1 & "-" & TaxPer1)
 

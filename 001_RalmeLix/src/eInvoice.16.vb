@@ -39,7 +39,7 @@ Partial Public Class eInvoice
         Dim Pdf_H As Double = XUnit.FromPresentation(100)
         ' This is the fallback font. Any font style text not listed in the chains below keeps
         ' whichever font was built last, starting with this one.
-        Dim arialprn As XFont = New XFont("Verdana", 10, XFontStyle.Bold)
+        Dim arialprn As XFont = New XFont("Verdana", 10, XFontStyleEx.Bold)
         Dim TextRect As XRect = New XRect(10, 10, Pdf_W, Pdf_H)
         Dim ik As Integer = 4
         Dim FlagBreak As Integer = 0
@@ -164,7 +164,7 @@ Partial Public Class eInvoice
         Triplicate_Done = 0
         Transporter_Done = 0
         Extra_Done = 0
-        Dim WaterMark_Font As XFont = New XFont("Verdana", 50, XFontStyle.Bold)
+        Dim WaterMark_Font As XFont = New XFont("Verdana", 50, XFontStyleEx.Bold)
         Dim WM_Angle As Integer = -60
         Dim WM_Y As Integer = 250
         Dim WM_X As Integer = -350
@@ -306,21 +306,21 @@ Partial Public Class eInvoice
                                 ' A style that matches none of these keeps the font left from
                                 ' the previous column.
                                 If StrComp(De_Itm_Pr_DataGridView.Rows(j).Cells(De_Itm_Pr_FontStyle.Name).Value, "Regular") = 0 Then
-                                    arialprn = New XFont(FontName, Fontsize, XFontStyle.Regular)
+                                    arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Regular)
                                 ElseIf StrComp(De_Itm_Pr_DataGridView.Rows(j).Cells(De_Itm_Pr_FontStyle.Name).Value, "Bold") = 0 Then
-                                    arialprn = New XFont(FontName, Fontsize, XFontStyle.Bold)
+                                    arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Bold)
                                 ElseIf StrComp(De_Itm_Pr_DataGridView.Rows(j).Cells(De_Itm_Pr_FontStyle.Name).Value, "Italic") = 0 Then
-                                    arialprn = New XFont(FontName, Fontsize, XFontStyle.Italic)
+                                    arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Italic)
                                 ElseIf StrComp(De_Itm_Pr_DataGridView.Rows(j).Cells(De_Itm_Pr_FontStyle.Name).Value, "Strikeout") = 0 Then
-                                    arialprn = New XFont(FontName, Fontsize, XFontStyle.Strikeout)
+                                    arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Strikeout)
                                 ElseIf StrComp(De_Itm_Pr_DataGridView.Rows(j).Cells(De_Itm_Pr_FontStyle.Name).Value, "Underline") = 0 Then
-                                    arialprn = New XFont(FontName, Fontsize, XFontStyle.Underline)
+                                    arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Underline)
                                 End If
                                 ' Item codes starting with "BOLD" print bold in every column
                                 ' when BOLDITEM is ticked. This comes after the style chain so
                                 ' that it overrides it.
                                 If StrComp(Mid(De_Item_Main_Generator_DG.Rows((X_Row)).Cells("ItemCode").Value, 1, 4), "BOLD") = 0 And BOLDITEM_CheckBox.Checked = True Then
-                                    arialprn = New XFont(FontName, Fontsize, XFontStyle.Bold)
+                                    arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Bold)
                                 End If
                                 textBrush = New SolidBrush(ColorTranslator.FromHtml(Rect_Font_Color))
                                 drawPen = New Pen(ColorTranslator.FromHtml(Rect_Font_Color))
@@ -746,21 +746,21 @@ Partial Public Class eInvoice
                             ' "Regular-Underline" gives plain underline. Styles outside this
                             ' list keep the previous element's font.
                             If StrComp(.Rows(j).Cells(De_Print_M_DG_FontStyle.Name).Value, "Regular") = 0 Then
-                                arialprn = New XFont(FontName, Fontsize, XFontStyle.Regular)
+                                arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Regular)
                             ElseIf StrComp(.Rows(j).Cells(De_Print_M_DG_FontStyle.Name).Value, "Bold") = 0 Then
-                                arialprn = New XFont(FontName, Fontsize, XFontStyle.Bold)
+                                arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Bold)
                             ElseIf StrComp(.Rows(j).Cells(De_Print_M_DG_FontStyle.Name).Value, "Italic") = 0 Then
-                                arialprn = New XFont(FontName, Fontsize, XFontStyle.Italic)
+                                arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Italic)
                             ElseIf StrComp(.Rows(j).Cells(De_Print_M_DG_FontStyle.Name).Value, "Strikeout") = 0 Then
-                                arialprn = New XFont(FontName, Fontsize, XFontStyle.Strikeout)
+                                arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Strikeout)
                             ElseIf StrComp(.Rows(j).Cells(De_Print_M_DG_FontStyle.Name).Value, "Underline") = 0 Then
-                                arialprn = New XFont(FontName, Fontsize, XFontStyle.Underline)
+                                arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Underline)
                             ElseIf StrComp(.Rows(j).Cells(De_Print_M_DG_FontStyle.Name).Value, "Regular-Underline") = 0 Then
-                                arialprn = New XFont(FontName, Fontsize, XFontStyle.Underline)
+                                arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Underline)
                             ElseIf StrComp(.Rows(j).Cells(De_Print_M_DG_FontStyle.Name).Value, "Bold-Underline") = 0 Then
-                                arialprn = New XFont(FontName, Fontsize, XFontStyle.Bold Or XFontStyle.Underline)
+                                arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Bold Or XFontStyleEx.Underline)
                             ElseIf StrComp(.Rows(j).Cells(De_Print_M_DG_FontStyle.Name).Value, "Italic-Underline") = 0 Then
-                                arialprn = New XFont(FontName, Fontsize, XFontStyle.Italic Or XFontStyle.Underline)
+                                arialprn = New XFont(FontName, Fontsize, XFontStyleEx.Italic Or XFontStyleEx.Underline)
                             End If
                             tf.Alignment = XParagraphAlignment.Justify
                             If StrComp(.Rows(j).Cells(De_Print_M_DG_Alignment.Name).Value, "Center") = 0 Then
@@ -1592,12 +1592,11 @@ Partial Public Class eInvoice
         cntmyFolder = App_PrintOut_FileLocation_DSC + "\" + cntmyFile
         DKCreateFolder(cntmyFolder)
 
-        ' The file name is built from the screen title with "Transaction-" replaced by the
-        ' database name, plus the document number. Backslashes are removed, "/" becomes "_"
-        ' and spaces are dropped. "Transaction-Sales Invoice" with database DB1 and number
-        ' SI/0042 gives "DB1_SalesInvoice_SI_0042.pdf", and the signed name ends in
-        ' "_DSC.pdf".
-        Dim BaseFileName As String = (Current_Master.Text.Replace("Transaction-", DataBaseName_Module + "_")) + "_" + PPTrn_TextBox.Text
+        ' The file name is built from the screen title without "Transaction-", plus the
+        ' document number, as Check_print_file_exist looks for it. Backslashes are removed, "/"
+        ' becomes "_" and spaces are dropped. "Transaction-Sales Invoice" with number SI/0042
+        ' gives "SalesInvoice_SI_0042.pdf", and the signed name ends in "_DSC.pdf".
+        Dim BaseFileName As String = (Current_Master.Text.Replace("Transaction-", "")) + "_" + PPTrn_TextBox.Text
         Dim cntthisPDFOutFIleDSC_Name As String = BaseFileName.Replace("\", "").Replace("/", "_").Replace(" ", "") + "_DSC.pdf"
         BaseFileName = "\" + BaseFileName.Replace("\", "").Replace("/", "_").Replace(" ", "") + ".pdf"
 

@@ -132,7 +132,7 @@ Partial Public Class eInvoice
         ' each way, so it sits centred where the diagonals cross.
         gfx.DrawEllipse(pen, 3 * page.Width.Point / 10, 3 * page.Height.Point / 10, 2 * page.Width.Point / 5, 2 * page.Height.Point / 5)
 
-        Dim font As XFont = New XFont("Verdana", 10, XFontStyle.Bold)
+        Dim font As XFont = New XFont("Verdana", 10, XFontStyleEx.Bold)
         Dim ContentWidth As Double
 
         ' Presentation units are 1/96 inch, so 780 becomes 780 × 72 / 96 = 585 points. The 300 and

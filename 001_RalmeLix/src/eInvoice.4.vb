@@ -1,7 +1,6 @@
 Partial Public Class eInvoice
     Inherits System.Windows.Forms.Form
 
-    Private GRow As Integer
 
     ''' <summary>
     ''' Sets one item's rates from its tax code. An IGST_SALE of 0 gives central and state rates, 1

@@ -37,7 +37,6 @@ Partial Public Class eInvoice
             Catch ex As Exception
                 MsgBox("Price Fix Error - Open Coloumn -" & CurrentRateColName)
             End Try
-            MsgBox(111111)
             Try
                 ' Val gives 0 for blank or non-numeric text, so those quantities also become 1.
                 If Val(De_Item_Main_Generator_DG.Rows(GRow).Cells("Quantity").Value) = 0 Then
@@ -207,11 +206,11 @@ Partial Public Class eInvoice
             If ST_GST_Variable_RB.Checked = True And GST_CheckBox.Checked Then
                 Dim State_I As Integer = 0
 
-                ' Any text other than "Inter State" leaves State_I at 0 and follows the
+                ' Any text other than "Inter State Code" leaves State_I at 0 and follows the
                 ' intra-state path.
-                If StrComp(InterStateorLocal_TB.Text, "Intra State") = 0 Then
+                If StrComp(InterStateorLocal_TB.Text, "Intra State Code") = 0 Then
 
-                ElseIf StrComp(InterStateorLocal_TB.Text, "Inter State") = 0 Then
+                ElseIf StrComp(InterStateorLocal_TB.Text, "Inter State Code") = 0 Then
                     State_I = 1
                 End If
                 Dim NewHSN As String = De_Item_Main_Generator_DG.Rows(GRow).Cells("HSN").Value

@@ -84,7 +84,7 @@ Partial Public Class eInvoice
             SubParameter_Menu_Master = "  Uniquekey='Print_01_Setting|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
         End If
         Parameter_Menu_Master = "SELECT " & FeildtoShow_Menu_Master & "    FROM " & Table_Menu_Master & "   Where " & SubParameter_Menu_Master
-        Dim msgg As String = Execute_Querry_With_Error(DataBaseName_Module, Parameter_Menu_Master & Sub_Condition_Menu_Master, 1)
+        Execute_Querry_With_Error(DataBaseName_Module, Parameter_Menu_Master & Sub_Condition_Menu_Master, 1)
         All_Set_DataGridView.DataSource = ALLDG_01_table
         DATAGRIDVIEW_TO_EXCEL(All_Set_DataGridView)
     End Sub
@@ -168,7 +168,7 @@ Partial Public Class eInvoice
 
         SQlQuerycomp = "INSERT INTO " & LCase(CompTable) & " (" & field & ") VALUES " & value & ""
 
-        Dim msgg As String = QueryShowErrorMsg(CompDBname, SQlQuerycomp)
+        QueryShowErrorMsg(CompDBname, SQlQuerycomp)
         MsgBox(" Saved  send one " & Uniquekey)
         Exit Sub
     End Sub

@@ -429,7 +429,7 @@ Partial Public Class MainForm
                 ' The generator gets one argument string holding both the output file name and the
                 ' text, separated by "  |  ".
                 strParam = "FileName=" & "Q" & FileName & ".png" & "  |  " & "QrWords=" & TEXTSTRING
-                Process.Start(My.Computer.FileSystem.CurrentDirectory & "\QrArguGen.exe", strParam)
+                Process.Start(My.Computer.FileSystem.CurrentDirectory & "\QrArguGen.exe", strParam).WaitForExit()
 
                 ' This path must match the name given to the generator. For example, FileName
                 ' "INV1" is read back from QRCode_File\QINV1.png.

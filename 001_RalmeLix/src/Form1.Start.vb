@@ -1,0 +1,359 @@
+Imports System.IO
+Imports MySql.Data.MySqlClient
+
+' Form1's start-up (in the order the code needs it) and the members its callers use.
+Partial Public Class Form1
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Icon = My.Forms.SplashScreen1.Icon
+        If Start_Database() = 0 Then
+            ' No server: the window stays open on the connection panel so the settings can be fixed.
+            ServerSettingPanel.Visible = True
+            ServerSettingPanel.BringToFront()
+            Exit Sub
+        End If
+        ' Demo licence: stops the program once the cut-off date has passed.
+        If Check_Demo() = 0 Then
+            Execute_Close()
+            Exit Sub
+        End If
+        If LoginForm1.ShowDialog() <> DialogResult.OK Then
+            Execute_Close()
+            Exit Sub
+        End If
+        Start_Session()
+        RenewalTimer.Enabled = True
+        AutoBackupTimer.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Folders, saved settings, connection, database, tables and seed rows. Returns 1 when the
+    ''' database is ready, 0 when the server can't be reached.
+    ''' </summary>
+    Public Function Start_Database() As Integer
+        Start_Folders()
+        If Host_DB_File_Read() = 0 Then
+            ' First start: the defaults go into the boxes and are saved (with the demo expiry).
+            _host_TB.Text = _host : _user_TB.Text = _user : _pass_TB.Text = _pass : _port1_TB.Text = _port
+            _ClientID.Text = ClientID_Module : _CompanyID.Text = CompanyID_Module : _Online_DB_TB.Text = _Online_DB
+            DBforAllNo = 0
+            File_Host_Write(3)
+        End If
+        Show_Licence_Labels()
+
+        Dim NewDatabase As Boolean = Not Database_Exists()
+        ' Prompt 2: test only; Prompt 0 also creates the database.
+        If CheckToConnect(If(NewDatabase, 0, 2)) = 0 Then Return 0
+        If NewDatabase Or Table_Available(DataBaseName_Module, "einv_main") = 0 Then
+            Create_Tables()
+        End If
+        Fill_AccountHeads()
+        Seed_Transaction_Main()
+        Seed_Company()
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' After login: financial year, company, menus, colours and the ALLView preload.
+    ''' </summary>
+    Public Sub Start_Session()
+        De_OT_FinancialYear.Items.Clear()
+        For Y As Integer = ListStartFinancialYear To Today.Year
+            De_OT_FinancialYear.Items.Add(Y & "-" & (Y + 1))
+        Next
+        FinancialYearforAll.Text = GetFinancialYear(Today)
+        De_OT_FinancialYear.Text = FinancialYearforAll.Text
+        Show_Company_Information()
+        Show_Branches_Information()
+        LoginPersonName.Text = UserLoginName : CategoryLB.Text = UserCategory
+        LoginTime.Text = UserLoginTime.ToString("HH:mm") : DB_Label.Text = DataBaseName_Module
+        SystemNo.Text = UserLoginSystemNo : Location_LB.Text = Location_Module
+        Server_Label.Text = _host
+        TransactionToolStripMenuItem.DropDownItems.Clear()
+        Fill_App_Details()
+        ADDIteminGotListbox()
+        Menu_Refresh_DefaultColor()
+        MainFormColor_ComboBox.Text = "Default-Main"
+        Show_Main_Page_BG_Color()
+        ' ALLView preload: the hidden lists and grids the other forms read.
+        FillRefresh_CustomerDG()
+        FillRefresh_VendorDG()
+        FillRefresh_ProductDG()
+        Fill_Cust_FType()
+        Fill_Vend_FType()
+        Fill_Tran_Main_Col()
+        Fill_Tran_Item_Col()
+        LoadAccountNoandAccountName()
+        Get_Server_Details_Module()
+    End Sub
+
+    Public Sub Start_Folders()
+        Root_Directory = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\RalmeLix AppData"
+        ImageFileLocation = Root_Directory & "\Images\"
+        App_ImageFileLocation = Root_Directory & "\App_Images\"
+        App_PrintOut_FileLocation = Root_Directory & "\PrintOut_File"
+        App_PrintOut_FileLocation_Preview = Root_Directory & "\PrintOut_File_Preview"
+        App_PrintOut_FileLocation_DSC = Root_Directory & "\PrintOut_File_DSC"
+        App_PrintOut_FileLocation_Print = Root_Directory & "\PrintOut_File_Print"
+        For Each Folder As String In {Root_Directory, ImageFileLocation, App_ImageFileLocation, App_PrintOut_FileLocation, App_PrintOut_FileLocation_Preview, App_PrintOut_FileLocation_DSC, App_PrintOut_FileLocation_Print}
+            DKCreateFolder(Folder)
+        Next
+        ' The button images shipped beside the program go where ImageFileLocation points.
+        Dim Shipped As String = Application.StartupPath & "\Images"
+        If Directory.Exists(Shipped) Then
+            For Each Img As String In Directory.GetFiles(Shipped)
+                Dim Target As String = ImageFileLocation & Path.GetFileName(Img)
+                If Not File.Exists(Target) Then File.Copy(Img, Target)
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads Host_DB_File.txt as File_Host_Write writes it: 23 fields joined by "|-|". Returns 0
+    ''' when there is no file.
+    ''' </summary>
+    Public Function Host_DB_File_Read() As Integer
+        Dim pth As String = Root_Directory & "\Host_DB_File.txt"
+        If Not File.Exists(pth) Then Return 0
+        Dim state As String = passwordDecrypt(File.ReadAllText(pth), "<ENCRYPTION_PASSWORD>")
+        Dim F() As String = state.Split(New String() {"|-|"}, StringSplitOptions.None)
+        If F.Length < 23 Then Return 0
+        _SoftwareName = F(0) : _LicenceNo = F(1) : _LicenceExpiry = F(2) : _ServerConnect = F(3)
+        _host = F(4) : _user = F(5) : _pass = F(6) : _port = F(7) : _WebLocation = F(8) : _AltWebLocation = F(9)
+        ClientID_Module = Val(F(10)) : CompanyID_Module = Val(F(11)) : _RenewalKey = F(12) : _RenewalType = F(13)
+        _CurrentDate = F(14) : _CPUID = F(15) : _MBSlNo = F(16)
+        _Extra01 = F(17) : _Extra02 = F(18) : _Extra03 = F(19) : _Extra04 = F(20) : _Extra05 = F(21) : _Online_DB = F(22)
+        If StrComp(_ServerConnect, "SQL") = 0 Then
+            DBforAllNo = 10
+            Host_CB.Text = _host : User_CB.Text = _user : Password_TB.Text = _pass : Port_TB.Text = _port
+            _ClientIDMssql.Text = ClientID_Module : _CompanyIDMssql.Text = CompanyID_Module : Database_CB.Text = _Online_DB
+        Else
+            DBforAllNo = 0
+        End If
+        _host_TB.Text = _host : _user_TB.Text = _user : _pass_TB.Text = _pass : _port1_TB.Text = _port
+        _ClientID.Text = ClientID_Module : _CompanyID.Text = CompanyID_Module : _Online_DB_TB.Text = _Online_DB
+        DB_No_TB.Text = DBforAllNo
+        Return 1
+    End Function
+
+    ''' <summary>True when DataBaseName_Module already exists on the server in the text boxes.</summary>
+    Private Function Database_Exists() As Boolean
+        If DBforAllNo <> 0 Then Return True
+        Try
+            Using C As New MySqlConnection("Port=" & _port1_TB.Text & ";Server=" & _host_TB.Text & ";User Id=" & _user_TB.Text & ";Password=" & _pass_TB.Text & ";Character Set=utf8;")
+                C.Open()
+                Using Q As New MySqlCommand("SHOW DATABASES LIKE @db", C)
+                    Q.Parameters.AddWithValue("@db", DataBaseName_Module)
+                    Return Q.ExecuteScalar() IsNot Nothing
+                End Using
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>Every table the program reads: Start_update's list and the cases it never runs.</summary>
+    Public Sub Create_Tables()
+        For Each WayNo As Integer In {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 14, 42, 43, 44, 45, 342, 343, 3431, 1515, 1000011, 1000012, 8680, 8681, 8682, 8683}
+            UpdateDatabase(WayNo)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The Transaction menu rows (dm_transaction_main) for the document types eInvoice handles,
+    ''' when the client has none yet.
+    ''' </summary>
+    Public Sub Seed_Transaction_Main()
+        Dim Docs() As String = {"Quotation", "Offer", "Proforma Invoice", "DC-Out-Vendor", "DC-IN-Vendor", "DC-Out-Customer", "DC-IN-Customer", "Purchase Order", "Purchase Invoice", "Purchase Return", "Sales Order", "Sales Invoice", "Sales Return"}
+        Using C As New MySqlConnection(ConValue)
+            C.Open()
+            C.ChangeDatabase(DataBaseName_Module)
+            Using Q As New MySqlCommand("SELECT COUNT(*) FROM dm_transaction_main WHERE clientID=@c", C)
+                Q.Parameters.AddWithValue("@c", ClientID_Module)
+                If Val(Q.ExecuteScalar()) > 0 Then Exit Sub
+            End Using
+            For I As Integer = 0 To Docs.Length - 1
+                Dim D As String = Docs(I)
+                Using Q As New MySqlCommand("INSERT INTO dm_transaction_main (IDNo, Title, Document, Stock_Validated, To_From, LedgerPosting, Document_Type, SortRowNo, UniqueKey, clientID) VALUES (@id, @t, @t, @s, @tf, @lp, @t, @id, @u, @c)", C)
+                    Q.Parameters.AddWithValue("@id", I + 1)
+                    Q.Parameters.AddWithValue("@t", D)
+                    ' Stock moves out on sales and outward challans, in on purchases and returns.
+                    Q.Parameters.AddWithValue("@s", If(D.Contains("Out") Or D.StartsWith("Sales Invoice") Or D = "Purchase Return", "Out", If(D.Contains("IN") Or D = "Purchase Invoice" Or D = "Sales Return", "In", "None")))
+                    Q.Parameters.AddWithValue("@tf", If(D.Contains("Vendor") Or D.StartsWith("Purchase"), "Vendor", "Customer"))
+                    Q.Parameters.AddWithValue("@lp", If(D.EndsWith("Invoice") And D <> "Proforma Invoice" Or D.EndsWith("Return"), "Yes", "LedgerPosting_LB"))
+                    Q.Parameters.AddWithValue("@u", ClientID_Module & "|-|" & D)
+                    Q.Parameters.AddWithValue("@c", ClientID_Module)
+                    Q.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>The company row Show_Company_Information reads, when the company has none yet.</summary>
+    Public Sub Seed_Company()
+        Dim Key As String = "Company_Information" & "|-|" & CompanyID_Module & "|-|" & ClientID_Module
+        Using C As New MySqlConnection(ConValue)
+            C.Open()
+            C.ChangeDatabase(DataBaseName_Module)
+            Using Q As New MySqlCommand("SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey=@k", C)
+                Q.Parameters.AddWithValue("@k", Key)
+                If Val(Q.ExecuteScalar()) > 0 Then Exit Sub
+            End Using
+            Using Q As New MySqlCommand("INSERT INTO invdm_setting01 (FStr01, FStr02, FStr14, FStr15, UniqueKey, ClientID) VALUES ('Company_information_Main', @n, @s, 'IN', @k, @c)", C)
+                Q.Parameters.AddWithValue("@n", "Company " & CompanyID_Module)
+                Q.Parameters.AddWithValue("@s", State_Code_Module)
+                Q.Parameters.AddWithValue("@k", Key)
+                Q.Parameters.AddWithValue("@c", ClientID_Module)
+                Q.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Licence labels from the saved settings; DateCutoff (yyyyMMdd) is what Check_Demo records.</summary>
+    Private Sub Show_Licence_Labels()
+        LicenseNo.Text = _LicenceNo
+        Renewal_LicenceNo_LB.Text = _RenewalKey
+        RenewalTB.Text = _RenewalType
+        PackageName_LB.Text = _SoftwareName
+        ClientID1.Text = ClientID_Module
+        CompanyIDforAll.Text = CompanyID_Module
+        EndDateCuttoff.Text = _LicenceExpiry
+        DateCutoff.Text = CDate(_LicenceExpiry).ToString("yyyyMMdd")
+        currentCutoff.Text = Today.ToString("yyyyMMdd")
+        DirAll.Text = Root_Directory
+        _PC_Name.Text = Environment.MachineName
+        For Each A As System.Net.IPAddress In System.Net.Dns.GetHostAddresses(Environment.MachineName)
+            If A.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork Then _LocalIP.Text = A.ToString : Exit For
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' After a colour cell changes: the theme becomes "User Defined", each row keeps its client
+    ''' and company, its area cell shows the colour, and MenuColor_FSTR_Text holds the values.
+    ''' </summary>
+    Private Sub Menu_Color_Construct()
+        Dim FSTR As String = ""
+        MainFormColor_ComboBox.Text = "User Defined"
+        For i As Integer = 0 To MenuColor_DG.Rows.Count - 1
+            With MenuColor_DG.Rows(i)
+                Dim r1 As Integer = Val(.Cells(BG_AREA_R.Name).Value), g1 As Integer = Val(.Cells(BG_AREA_Green.Name).Value), b1 As Integer = Val(.Cells(BG_AREA_Yellow.Name).Value)
+                .Cells(BG_AREA_DEF_USER_DEF.Name).Value = MainFormColor_ComboBox.Text
+                .Cells(BG_AREA_CLIENT_ID.Name).Value = ClientID_Module
+                .Cells(BG_AREA_COMPANY_ID.Name).Value = CompanyID_Module
+                .Cells(BG_AREA_.Name).Style.BackColor = Color.FromArgb(r1, g1, b1)
+                FSTR = FSTR & .Cells(BG_AREA_.Name).Value & "|-|" & r1 & "|-|" & g1 & "|-|" & b1 & "|\n|"
+            End With
+        Next
+        MenuColor_FSTR_Text.Text = FSTR
+    End Sub
+
+    Public Sub Trialbalance_PandL_BalanceSheet()
+        ZAccountBook = New Book_Accounts
+        With ZAccountBook
+            .Text = "Trial Balance | " & Financial_Year_Module & " | " & CompanyName_LB.Text
+            If isFormNotOpened_Multi(ZAccountBook, .Text) Then
+                .Current_Master.Text = "Trial Balance"
+                .BringToFront()
+                .WindowState = FormWindowState.Maximized
+                ' Only TabPage3 (trial balance, P&L, balance sheet) is left.
+                Keep_Pages(.TabControl1, {.TabPage1, .TabPage2, .TabPage3, .TabPage4, .TabPage5, .TabPage6, .TabPage7, .TabPage8, .TabPage9, .TabPage10}, 3)
+                .TabPage3.BackColor = Color.Honeydew
+                .Show()
+            End If
+        End With
+    End Sub
+
+    ''' <summary>Book_Accounts with one page left (account heads 2, opening balance 5).</summary>
+    Private Sub Book_Accounts_Page_Open(ByVal WindowName As String, ByVal PageNo As Integer)
+        ZAccountBook = New Book_Accounts
+        With ZAccountBook
+            .Text = WindowName & " | " & Financial_Year_Module & " | " & CompanyName_LB.Text
+            If isFormNotOpened_Multi(ZAccountBook, .Text) Then
+                .Current_Master.Text = WindowName
+                .BringToFront()
+                .WindowState = FormWindowState.Maximized
+                Dim Pages() As TabPage = {.TabPage1, .TabPage2, .TabPage3, .TabPage4, .TabPage5, .TabPage6, .TabPage7, .TabPage8, .TabPage9, .TabPage10}
+                Keep_Pages(.TabControl1, Pages, PageNo)
+                Pages(PageNo - 1).BackColor = Color.Honeydew
+                .Show()
+            End If
+        End With
+    End Sub
+
+    ''' <summary>Removes every page but the kept ones and hides the tab headers, as VoucherFormWindow does.</summary>
+    Private Sub Keep_Pages(ByVal TC As TabControl, ByVal Pages() As TabPage, ByVal ParamArray Keep() As Integer)
+        For i As Integer = 0 To Pages.Length - 1
+            If Array.IndexOf(Keep, i + 1) < 0 Then TC.TabPages.Remove(Pages(i))
+        Next
+        TC.Dock = DockStyle.Fill
+        If Keep.Length = 1 Then
+            TC.ItemSize = New Size(0, 1)
+            TC.SizeMode = TabSizeMode.Fixed
+        End If
+        TC.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Report in one of the modes Report.2.vb compares Current_Master with; the combo gets the
+    ''' report kinds that mode offers.
+    ''' </summary>
+    Private Sub Report_Open(ByVal CurrentMaster As String, ByVal Kinds() As String, ByVal ParamArray Keep() As Integer)
+        ZFmyFormReport = New Report
+        With ZFmyFormReport
+            .Text = CurrentMaster & " | " & Financial_Year_Module & " | " & CompanyName_LB.Text
+            If isFormNotOpened_Multi(ZFmyFormReport, .Text) Then
+                .Current_Master.Text = CurrentMaster
+                .RP_Report_Select_ComboBox.Items.Clear()
+                .RP_Report_Select_ComboBox.Items.AddRange(Kinds)
+                .RP_Report_Select_ComboBox.Text = Kinds(0)
+                .BringToFront()
+                .WindowState = FormWindowState.Maximized
+                Keep_Pages(.TabControl1, {.TabPage1, .TabPage2, .TabPage3, .TabPage4, .TabPage5, .TabPage6, .TabPage7, .TabPage8, .TabPage9, .TabPage10, .TabPage11, .TabPage12, .TabPage13, .TabPage14, .TabPage15}, Keep)
+                .BackColor = Color.Aquamarine
+                .Show()
+            End If
+        End With
+    End Sub
+
+    ''' <summary>Manufacturer in one of the modes Manufacturer_Load picks by Current_Master.</summary>
+    Private Sub Manufacturer_Open(ByVal CurrentMaster As String, ByVal PageNo As Integer)
+        ZFmyFormManufacturer = New Manufacturer
+        With ZFmyFormManufacturer
+            .Text = CurrentMaster & " | " & Financial_Year_Module & " | " & CompanyName_LB.Text
+            If isFormNotOpened_Multi(ZFmyFormManufacturer, .Text) Then
+                .Current_Master.Text = CurrentMaster
+                .BringToFront()
+                .WindowState = FormWindowState.Maximized
+                Keep_Pages(.TabControl1, {.TabPage1, .TabPage2, .TabPage3, .TabPage4, .TabPage5, .TabPage6, .TabPage7, .TabPage8, .TabPage9, .TabPage10, .TabPage11, .TabPage12, .TabPage13, .TabPage14, .TabPage15}, PageNo)
+                .BackColor = Color.Honeydew
+                .Show()
+            End If
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' The Go To list: the transaction titles of the Transaction menu, then the vouchers by the
+    ''' names Book_Accounts' drill-down looks up ("Voucher-Cash-Payment" → "Cash Payment").
+    ''' </summary>
+    Public Sub ADDIteminGotListbox()
+        Goto_ListBox.Items.Clear()
+        For Each T As Object In ALLView.Transaction_Menu_Lbx.Items
+            Goto_ListBox.Items.Add(T.ToString)
+        Next
+        For Each V As String In {"Cash Payment", "Cash Receipt", "Bank Payment", "Bank Receipt", "Bill Receivable", "Bill Payable", "Contra", "Journal"}
+            Goto_ListBox.Items.Add(V)
+        Next
+    End Sub
+
+    ''' <summary>Opens what a Go To entry names: a voucher window or a transaction window.</summary>
+    Public Sub SelectdListedMenu(ByVal IndexNo As Integer, ByVal MenuName As String)
+        ListMenuItemSelected = IndexNo
+        If ALLView.Transaction_Menu_Lbx.FindStringExact(MenuName) >= 0 Then
+            MenuStripCall_Transaction_Main(MenuName)
+        ElseIf IndexNo >= 0 Then
+            Dim Voucher As String = "Voucher-" & MenuName.Replace(" ", "-")
+            VoucherFormWindow(Voucher, Voucher, Color.Honeydew)
+        End If
+        Goto_ListBox.Visible = False
+    End Sub
+End Class
