@@ -245,7 +245,7 @@ Partial Public Class Book_Accounts
     Private Sub Show_HeadList(ByVal Box As TextBox)
         HeadPickFor = Box
         Dim V As DataView = TryCast(HeadList2_DG2.DataSource, DataView)
-        If V Is Nothing Then Exit Sub
+        If V Is Nothing OrElse Not V.Table.Columns.Contains("ACID") Then Exit Sub
         Dim Name As String = Trim(Box.Text).Replace("'", "''")
         V.RowFilter = IIf(Box Is AH_MainHead_Name_TB, "ACID % 10000 = 0", "ACID % 100 = 0 and ACID % 10000 <> 0") & IIf(Len(Name) > 0, " and Account_Head like '%" & Name & "%'", "")
         HeadList2_DG2.Parent = Box.Parent
@@ -625,7 +625,11 @@ Partial Public Class Book_Accounts
         Next
         Month_DG.Rows.Add("Total", Format(DrT, "0.00"), Format(CrT, "0.00"), Format(Math.Abs(Bal), "0.00"), IIf(Bal >= 0, "Dr", "Cr"), "")
         MDrill_List.Items.Add(0)
-        DK_ChartNew()
+        Try
+            DK_ChartNew()
+        Catch ex As Exception
+            ' No chart series where the charting library lacks them (Mono); the month grid still shows.
+        End Try
         DrillMain_GB.Visible = True
         DrillMain_GB.BringToFront()
     End Sub

@@ -906,7 +906,7 @@ Partial Class Book_Accounts
         Place(Me.TabPage11, Me.HeadList2_DG2, "HeadList2_DG2", "", 215, 65, 400, 250)
         Me.HeadList2_DG2.Visible = False
         Place(Me.TabPage11, Me.AH_DataGridView1, "AH_DataGridView1", "", 10, 330, 600, 280)
-        Place(Me.TabPage11, Me.HeadList_DG, "HeadList_DG", "", 620, 10, 450, 600)
+        Place(Me.TabPage11, Me.HeadList_DG, "HeadList_DG", "", 660, 10, 450, 600)
         Place(Me.TabPage12, Me.Label4, "Label4", "Account Head", 10, 10, 120, 20)
         Place(Me.TabPage12, Me.AH_SubAccountHead_No_TB, "AH_SubAccountHead_No_TB", "", 130, 10, 80, 23)
         Me.AH_SubAccountHead_No_TB.ReadOnly = True
@@ -1318,10 +1318,14 @@ Partial Class Book_Accounts
         For Each C As System.Windows.Forms.DataGridViewColumn In Me.Jr_Journal_DataGridView.Columns
             C.ReadOnly = Not (C Is Me.Jr_AmtCrDr Or C Is Me.Jr_DGMain_Narration)
         Next
-        Me.Chart1.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
-        Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Dr"))
-        Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Cr"))
-        Me.Chart1.Titles.Add(New System.Windows.Forms.DataVisualization.Charting.Title("", System.Windows.Forms.DataVisualization.Charting.Docking.Top) With {.Name = "Title1"})
+        ' Mono's charting library leaves these collections unimplemented; there the chart stays empty.
+        Try
+            Me.Chart1.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+            Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Dr"))
+            Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Cr"))
+            Me.Chart1.Titles.Add(New System.Windows.Forms.DataVisualization.Charting.Title("", System.Windows.Forms.DataVisualization.Charting.Docking.Top) With {.Name = "Title1"})
+        Catch ex As NotImplementedException
+        End Try
         Me.Drill_Timer.Interval = 1000
         Me.KeyPreview = True
         Me.ClientSize = New System.Drawing.Size(1280, 730)

@@ -7,6 +7,14 @@ Partial Public Class Book_Accounts
 
     Const OB_Master As String = "Opening Balance"
 
+    ''' <summary>Module1's image folder with this system's separator: New Bitmap(path) goes to
+    ''' GDI+ unmapped, so the Windows "\" fails under Mono.</summary>
+    Private Shared ReadOnly Property ImageFileLocation As String
+        Get
+            Return Module1.ImageFileLocation.Replace("\"c, IO.Path.DirectorySeparatorChar)
+        End Get
+    End Property
+
     ''' <summary>
     ''' Runs one statement with its values as parameters ("@name", value, ...). A SELECT returns
     ''' its rows; anything else returns an empty table. An error is shown and gives an empty table.
@@ -65,7 +73,7 @@ Partial Public Class Book_Accounts
         AH_DataGridView1.DataSource = Heads
         ' Codes ending in 00 are main heads (x0000) and account heads (xx x00); HeadList2_DG2 offers them.
         Dim Groups As New DataView(Heads.Copy)
-        Groups.RowFilter = "ACID % 100 = 0"
+        If Heads.Columns.Contains("ACID") Then Groups.RowFilter = "ACID % 100 = 0"
         HeadList2_DG2.DataSource = Groups
         FillDatagrid_2()
     End Sub
@@ -102,9 +110,9 @@ Partial Public Class Book_Accounts
     Private Sub Save_JournalMain()
         Dim Key As String = Journal_UniqueKey()
         BA_Query("Delete from einv_main Where Uniquekey=@k", "@k", Key)
-        BA_Query("Insert into einv_main (Dated, Transaction_1, No_, Code, Name, OTNo_1, Otdate_1, OTNo_2, Total_Amount, Companyid, Financial_Year, Uniquekey, Clientid) " &
-                 "Values (@d, @t, @n, @code, @name, @o1, @od1, @o2, @amt, @co, @fy, @k, @cl)",
-                 "@d", Jr_DateTimePicker.Value.Date, "@t", Current_Master.Text, "@n", Val(JournalNo.Text), "@code", Jr_VC_Code_LB.Text,
+        BA_Query("Insert into einv_main (Dated, Transaction_1, No_, Name, OTNo_1, Otdate_1, OTNo_2, Total_Amount, Companyid, Financial_Year, Uniquekey, Clientid) " &
+                 "Values (@d, @t, @n, @name, @o1, @od1, @o2, @amt, @co, @fy, @k, @cl)",
+                 "@d", Jr_DateTimePicker.Value.Date, "@t", Current_Master.Text, "@n", Val(JournalNo.Text),
                  "@name", Jr_TypeComboBox.Text, "@o1", Jr_ChqNo_TB.Text, "@od1", Chq_DateTimePicker2.Value.Date, "@o2", Jr_DetailsComboBox3.Text,
                  "@amt", Val(Jr_DebitTotal_LB.Text), "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@k", Key, "@cl", ClientID_Module)
     End Sub

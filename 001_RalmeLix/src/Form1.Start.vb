@@ -199,9 +199,27 @@ Partial Public Class Form1
                 Q.Parameters.AddWithValue("@k", Key)
                 If Val(Q.ExecuteScalar()) > 0 Then Exit Sub
             End Using
-            Using Q As New MySqlCommand("INSERT INTO invdm_setting01 (FStr01, FStr02, FStr14, FStr15, UniqueKey, ClientID) VALUES ('Company_information_Main', @n, @s, 'IN', @k, @c)", C)
-                Q.Parameters.AddWithValue("@n", "Company " & CompanyID_Module)
-                Q.Parameters.AddWithValue("@s", State_Code_Module)
+            ' Show_Company_Information reads every column (as String or Val): none may be NULL. Its
+            ' columns: FStr02 name, FStr14 state, FStr15 state code, FStr16 country code.
+            Dim Cols As New List(Of String)
+            For i As Integer = 1 To 30
+                Cols.Add("FStr" & i.ToString("00"))
+            Next
+            Cols.AddRange({"SLNo1", "SLNo2", "FStrText", "Transaction_FStr"})
+            Dim Nums() As String = {"Int01", "Int02", "Int03", "Int04", "Int05", "Dec01", "Dec02", "Dec03", "Dec04", "Dec05"}
+            Using Q As New MySqlCommand("INSERT INTO invdm_setting01 (" & String.Join(", ", Cols) & ", " & String.Join(", ", Nums) & ", UniqueKey, ClientID) VALUES (@" & String.Join(", @", Cols) & ", @" & String.Join(", @", Nums) & ", @k, @c)", C)
+                For Each Col As String In Cols
+                    Q.Parameters.AddWithValue("@" & Col, "")
+                Next
+                For Each Col As String In Nums
+                    Q.Parameters.AddWithValue("@" & Col, 0)
+                Next
+                Dim St As Integer = ALLView.State_Code_ListBox.FindStringExact(State_Code_Module.ToString("00"))
+                Q.Parameters("@FStr01").Value = "Company_information_Main"
+                Q.Parameters("@FStr02").Value = "Company " & CompanyID_Module
+                If St >= 0 Then Q.Parameters("@FStr14").Value = ALLView.State_Name_ListBox.Items(St).ToString
+                Q.Parameters("@FStr15").Value = State_Code_Module.ToString("00")
+                Q.Parameters("@FStr16").Value = "IN"
                 Q.Parameters.AddWithValue("@k", Key)
                 Q.Parameters.AddWithValue("@c", ClientID_Module)
                 Q.ExecuteNonQuery()

@@ -4,7 +4,10 @@ Partial Public Class Manufacturer
 #Region "Machines and employees"
     ''' <summary>Shows a master group box (machine or employee creation) over the form, large enough for its fields.</summary>
     Private Sub Show_Master_GroupBox(ByVal GB As GroupBox, ByVal W As Integer, ByVal H As Integer)
-        TabControl1.Visible = False
+        ' The journal pages and lists the other modes use are not wanted here.
+        For Each C As Control In Me.Controls
+            C.Visible = False
+        Next
         GB.Location = New Point(20, 20)
         GB.Size = New Size(W, H)
         GB.Visible = True

@@ -58,6 +58,12 @@ Partial Class MasterCustomerVendor
         Me.Curency = New System.Windows.Forms.ComboBox()
         Me.Category_CB_LB = New System.Windows.Forms.Label()
         Me.Category_CB = New System.Windows.Forms.ComboBox()
+        Me.Mobile_No_TB_LB = New System.Windows.Forms.Label()
+        Me.Mobile_No_TB = New System.Windows.Forms.TextBox()
+        Me.eMail_ID_TB_LB = New System.Windows.Forms.Label()
+        Me.eMail_ID_TB = New System.Windows.Forms.TextBox()
+        Me.Shipping_Address_TB_LB = New System.Windows.Forms.Label()
+        Me.Shipping_Address_TB = New System.Windows.Forms.TextBox()
         Me.New_Button = New System.Windows.Forms.Button()
         Me.Save_Button = New System.Windows.Forms.Button()
         Me.CV_DataGridView = New System.Windows.Forms.DataGridView()
@@ -282,6 +288,45 @@ Partial Class MasterCustomerVendor
         Me.Category_CB.Location = New System.Drawing.Point(125, 335)
         Me.Category_CB.Name = "Category_CB"
         Me.Category_CB.Size = New System.Drawing.Size(330, 22)
+        '
+        'Mobile_No_TB_LB
+        '
+        Me.Mobile_No_TB_LB.Location = New System.Drawing.Point(10, 367)
+        Me.Mobile_No_TB_LB.Name = "Mobile_No_TB_LB"
+        Me.Mobile_No_TB_LB.Size = New System.Drawing.Size(110, 22)
+        Me.Mobile_No_TB_LB.Text = "Mobile No"
+        '
+        'Mobile_No_TB
+        '
+        Me.Mobile_No_TB.Location = New System.Drawing.Point(125, 367)
+        Me.Mobile_No_TB.Name = "Mobile_No_TB"
+        Me.Mobile_No_TB.Size = New System.Drawing.Size(330, 22)
+        '
+        'eMail_ID_TB_LB
+        '
+        Me.eMail_ID_TB_LB.Location = New System.Drawing.Point(10, 399)
+        Me.eMail_ID_TB_LB.Name = "eMail_ID_TB_LB"
+        Me.eMail_ID_TB_LB.Size = New System.Drawing.Size(110, 22)
+        Me.eMail_ID_TB_LB.Text = "eMail ID"
+        '
+        'eMail_ID_TB
+        '
+        Me.eMail_ID_TB.Location = New System.Drawing.Point(125, 399)
+        Me.eMail_ID_TB.Name = "eMail_ID_TB"
+        Me.eMail_ID_TB.Size = New System.Drawing.Size(330, 22)
+        '
+        'Shipping_Address_TB_LB
+        '
+        Me.Shipping_Address_TB_LB.Location = New System.Drawing.Point(10, 431)
+        Me.Shipping_Address_TB_LB.Name = "Shipping_Address_TB_LB"
+        Me.Shipping_Address_TB_LB.Size = New System.Drawing.Size(110, 22)
+        Me.Shipping_Address_TB_LB.Text = "Shipping Address"
+        '
+        'Shipping_Address_TB
+        '
+        Me.Shipping_Address_TB.Location = New System.Drawing.Point(125, 431)
+        Me.Shipping_Address_TB.Name = "Shipping_Address_TB"
+        Me.Shipping_Address_TB.Size = New System.Drawing.Size(330, 22)
         Me.Address_TB.Multiline = True
         Me.ID_TB.ReadOnly = True
         Me.Category_CB.Items.AddRange(New Object() {"Main"})
@@ -289,14 +334,14 @@ Partial Class MasterCustomerVendor
         '
         'New_Button
         '
-        Me.New_Button.Location = New System.Drawing.Point(125, 377)
+        Me.New_Button.Location = New System.Drawing.Point(125, 473)
         Me.New_Button.Name = "New_Button"
         Me.New_Button.Size = New System.Drawing.Size(100, 28)
         Me.New_Button.Text = "New"
         '
         'Save_Button
         '
-        Me.Save_Button.Location = New System.Drawing.Point(235, 377)
+        Me.Save_Button.Location = New System.Drawing.Point(235, 473)
         Me.Save_Button.Name = "Save_Button"
         Me.Save_Button.Size = New System.Drawing.Size(100, 28)
         Me.Save_Button.Text = "Save"
@@ -312,11 +357,11 @@ Partial Class MasterCustomerVendor
         Me.CV_DataGridView.ReadOnly = True
         Me.CV_DataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.CV_DataGridView.Size = New System.Drawing.Size(500, 420)
-        Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.ID_TB_LB, Me.ID_TB, Me.Name_TB_LB, Me.Name_TB, Me.GSTIN_TB_LB, Me.GSTIN_TB, Me.Address_TB_LB, Me.Address_TB, Me.City_TB_LB, Me.City_TB, Me.Zip_Code_TB_LB, Me.Zip_Code_TB, Me.StateTB_LB, Me.StateTB, Me.State_Code_LB, Me.State_Code, Me.CountryTB_LB, Me.CountryTB, Me.Curency_LB, Me.Curency, Me.Category_CB_LB, Me.Category_CB, Me.New_Button, Me.Save_Button, Me.CV_DataGridView})
+        Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.ID_TB_LB, Me.ID_TB, Me.Name_TB_LB, Me.Name_TB, Me.GSTIN_TB_LB, Me.GSTIN_TB, Me.Address_TB_LB, Me.Address_TB, Me.City_TB_LB, Me.City_TB, Me.Zip_Code_TB_LB, Me.Zip_Code_TB, Me.StateTB_LB, Me.StateTB, Me.State_Code_LB, Me.State_Code, Me.CountryTB_LB, Me.CountryTB, Me.Curency_LB, Me.Curency, Me.Category_CB_LB, Me.Category_CB, Me.Mobile_No_TB_LB, Me.Mobile_No_TB, Me.eMail_ID_TB_LB, Me.eMail_ID_TB, Me.Shipping_Address_TB_LB, Me.Shipping_Address_TB, Me.New_Button, Me.Save_Button, Me.CV_DataGridView})
         '
         'MasterCustomerVendor
         '
-        Me.ClientSize = New System.Drawing.Size(1000, 520)
+        Me.ClientSize = New System.Drawing.Size(1000, 560)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Current_Master)
         Me.Name = "MasterCustomerVendor"
@@ -365,6 +410,12 @@ Partial Class MasterCustomerVendor
     Friend WithEvents Curency As System.Windows.Forms.ComboBox
     Friend WithEvents Category_CB_LB As System.Windows.Forms.Label
     Friend WithEvents Category_CB As System.Windows.Forms.ComboBox
+    Friend WithEvents Mobile_No_TB_LB As System.Windows.Forms.Label
+    Friend WithEvents Mobile_No_TB As System.Windows.Forms.TextBox
+    Friend WithEvents eMail_ID_TB_LB As System.Windows.Forms.Label
+    Friend WithEvents eMail_ID_TB As System.Windows.Forms.TextBox
+    Friend WithEvents Shipping_Address_TB_LB As System.Windows.Forms.Label
+    Friend WithEvents Shipping_Address_TB As System.Windows.Forms.TextBox
     Friend WithEvents New_Button As System.Windows.Forms.Button
     Friend WithEvents Save_Button As System.Windows.Forms.Button
     Friend WithEvents CV_DataGridView As System.Windows.Forms.DataGridView

@@ -77,6 +77,9 @@ Public Class MasterCustomerVendor
         Address_TB.Text = ""
         City_TB.Text = ""
         Zip_Code_TB.Text = ""
+        Mobile_No_TB.Text = ""
+        eMail_ID_TB.Text = ""
+        Shipping_Address_TB.Text = ""
         StateTB.Text = CompanyState_Module
         State_Code.Text = CompanyFromStateCode_Module
         CountryTB.Text = "India"
@@ -100,6 +103,9 @@ Public Class MasterCustomerVendor
             Address_TB.Text = .Cells("Address").Value.ToString
             City_TB.Text = .Cells("City").Value.ToString
             Zip_Code_TB.Text = .Cells("Zip_Code").Value.ToString
+            Mobile_No_TB.Text = .Cells("Mobile_No").Value.ToString
+            eMail_ID_TB.Text = .Cells("eMail_ID").Value.ToString
+            Shipping_Address_TB.Text = .Cells("Shipping_Address").Value.ToString
             StateTB.Text = .Cells("State").Value.ToString
             State_Code.Text = .Cells("State_Code").Value.ToString
             CountryTB.Text = .Cells("Country").Value.ToString
@@ -153,11 +159,12 @@ Public Class MasterCustomerVendor
                 Cmd.CommandText = "SELECT MAX(IDNO) FROM " & Table & " WHERE ClientID=@ClientID"
                 IDNO = Val(Cmd.ExecuteScalar().ToString) + 1
                 ID_TB.Text = If(IsVendor(), "V", "C") & IDNO
-                Cmd.CommandText = "INSERT INTO " & Table & " (ID, IDNO, " & NameCol & ", Tax_No2, Address, City, Zip_Code, State, State_Code, Country, Currency, Category, UniqueKey, ClientID)" &
-                    " VALUES (@ID, @IDNO, @Name, @Tax_No2, @Address, @City, @Zip_Code, @State, @State_Code, @Country, @Currency, @Category, @UniqueKey, @ClientID)"
+                Cmd.CommandText = "INSERT INTO " & Table & " (ID, IDNO, " & NameCol & ", Tax_No2, Address, City, Zip_Code, Mobile_No, eMail_ID, Shipping_Address, State, State_Code, Country, Currency, Category, UniqueKey, ClientID)" &
+                    " VALUES (@ID, @IDNO, @Name, @Tax_No2, @Address, @City, @Zip_Code, @Mobile_No, @eMail_ID, @Shipping_Address, @State, @State_Code, @Country, @Currency, @Category, @UniqueKey, @ClientID)"
             Else
                 IDNO = Val(Mid(ID_TB.Text, 2))
-                Cmd.CommandText = "UPDATE " & Table & " SET " & NameCol & "=@Name, Tax_No2=@Tax_No2, Address=@Address, City=@City, Zip_Code=@Zip_Code, State=@State," &
+                Cmd.CommandText = "UPDATE " & Table & " SET " & NameCol & "=@Name, Tax_No2=@Tax_No2, Address=@Address, City=@City, Zip_Code=@Zip_Code, Mobile_No=@Mobile_No," &
+                    " eMail_ID=@eMail_ID, Shipping_Address=@Shipping_Address, State=@State," &
                     " State_Code=@State_Code, Country=@Country, Currency=@Currency, Category=@Category, UniqueKey=@UniqueKey WHERE UniqueKey=@OldKey"
                 AddParam(Cmd, "@OldKey", Picked_UniqueKey)
             End If
@@ -169,6 +176,9 @@ Public Class MasterCustomerVendor
             AddParam(Cmd, "@Address", Trim(Address_TB.Text))
             AddParam(Cmd, "@City", Trim(City_TB.Text))
             AddParam(Cmd, "@Zip_Code", Trim(Zip_Code_TB.Text))
+            AddParam(Cmd, "@Mobile_No", Trim(Mobile_No_TB.Text))
+            AddParam(Cmd, "@eMail_ID", Trim(eMail_ID_TB.Text))
+            AddParam(Cmd, "@Shipping_Address", Trim(Shipping_Address_TB.Text))
             AddParam(Cmd, "@State", Trim(StateTB.Text))
             AddParam(Cmd, "@State_Code", Trim(State_Code.Text))
             AddParam(Cmd, "@Country", Trim(CountryTB.Text))

@@ -27,7 +27,7 @@ Partial Public Class Report
         Third_Option_Main_TB.Items.Clear()
 
         With PRSetting_DG
-            For X = DG_COLUMN To MDGV0001_DataGridView.Rows.Count - 2
+            For X As Integer = DG_COLUMN To MDGV0001_DataGridView.Rows.Count - 2
                 .Rows.Add(1)
                 .Rows(DG_Line).Cells(RPS_TableName.Name).Value = Tran_TypeTakeHere.Replace("md_transaction_", "")
                 .Rows(DG_Line).Cells(RPS_FieldName.Name).Value = MDGV0001_DataGridView.Rows(X).Cells("Field").Value
@@ -179,7 +179,7 @@ Partial Public Class Report
                 .Columns(3).Width = 350
             End With
             CV_ListforAll_Tab.Items.Clear()
-            For X = 0 To Cust_DataGridView.RowCount - 2
+            For X As Integer = 0 To Cust_DataGridView.RowCount - 2
                 CV_ListforAll_Tab.Items.Add(Cust_DataGridView.Rows(X).Cells("ID").Value)
             Next
         End If
@@ -352,16 +352,16 @@ Partial Public Class Report
         Try
             If Val(FontSizeComboBox.Text) > 6 Then
                 Dim G As New Font(FontNameComboBox.Text, Val(FontSizeComboBox.Text))
-                For X = 0 To CUPR_DG_View.ColumnCount - 1
+                For X As Integer = 0 To CUPR_DG_View.ColumnCount - 1
                     CUPR_DG_View.Columns(X).DefaultCellStyle.Font = G
                 Next
-                For X = 0 To PR_DG_View.ColumnCount - 1
+                For X As Integer = 0 To PR_DG_View.ColumnCount - 1
                     PR_DG_View.Columns(X).DefaultCellStyle.Font = G
                 Next
             End If
             If Val(CSDG_Font_CoBox.Text) > 6 Then
                 Dim G As New Font(CSDG_FontName_CoBox.Text, Val(CSDG_Font_CoBox.Text))
-                For X = 0 To CUPR_DG_CustView.ColumnCount - 1
+                For X As Integer = 0 To CUPR_DG_CustView.ColumnCount - 1
                     CUPR_DG_CustView.Columns(X).DefaultCellStyle.Font = G
                 Next
 

@@ -160,7 +160,7 @@ Partial Public Class Report
     Private Sub Product_ReportPrepare_Items()
         Dim Item_T As String = Trim(emd_transaction_items_Module)
         With PRSetting_DG
-            For X = 0 To Itm_MDGV0001_DataGridView.Rows.Count - 2
+            For X As Integer = 0 To Itm_MDGV0001_DataGridView.Rows.Count - 2
                 Dim L As Integer = .Rows.Add(1)
                 .Rows(L).Cells(RPS_TableName.Name).Value = Item_T
                 .Rows(L).Cells(RPS_FieldName.Name).Value = Itm_MDGV0001_DataGridView.Rows(X).Cells("Field").Value
@@ -211,7 +211,7 @@ Partial Public Class Report
         Dim Item_T As String = Trim(emd_transaction_items_Module)
         Dim Defaults() As String = {"Dated", "No_", "CV_Name", "ItemCode", "ItemName", "Hsn_Code", "Quantity", "Unit", "Price", "Total_Amount", "Gst_Rate", "Total_Tax", "Total_Item_Value"}
         NRPT_ItemSetting_Data_DG.Rows.Clear()
-        For X = 0 To Itm_MDGV0001_DataGridView.Rows.Count - 2
+        For X As Integer = 0 To Itm_MDGV0001_DataGridView.Rows.Count - 2
             Dim F As String = Itm_MDGV0001_DataGridView.Rows(X).Cells("Field").Value.ToString
             Dim L As Integer = NRPT_ItemSetting_Data_DG.Rows.Add(1)
             NRPT_ItemSetting_Data_DG.Rows(L).Cells(NRD_Data.Name).Value = Item_T & "." & F

@@ -21,7 +21,7 @@ Partial Public Class eInvoice
                         If MsgResult = vbYes Then
                             Dim Y As Integer = 0
                             If My.Computer.Network.IsAvailable Then
-                                If My.Computer.Network.Ping("www.Google.com") Then
+                                If My.Computer.Network.Ping(Gsp_Host("www.Google.com")) Then
                                     Y = 1
                                 Else
                                     MsgBox("\\ Computer is not connected with Internet //")

@@ -147,8 +147,8 @@ Partial Public Class eInvoice
     End Sub
 
     Private Sub ModifyButton_Click(sender As Object, e As EventArgs) Handles ModifyButton.Click
-
-
+        ' A reopened document is saved again only after Modify.
+        SaveButton.Enabled = True
     End Sub
 
     ''' <summary>
@@ -240,7 +240,6 @@ Partial Public Class eInvoice
         Eway_VehicleNo_DG.Visible = False
         GST_Irn_Timer.Enabled = False
 
-        GST_QrCode_Picture.ImageLocation = ImageFileLocation & "GST_E_Invoice.png"
         Buyer_VC_Code.Text = ""
         Ship_VC_Code.Text = ""
         Despatch_VC_Code.Text = ""

@@ -258,18 +258,18 @@ Partial Public Class eInvoice
         End Try
         If Row_Table.Rows.Count = 0 Then Return 1
         With Row_Table.Rows(0)
-            If Len(Trim(.Item("EwbNo") & "")) <= 5 Then Return 1
-            EsayBillNo_LB.Text = Trim(.Item("EwbNo") & "")
-            EsayBillDt_LB.Text = Trim(.Item("EwbDt") & "")
-            EsayBillValidDt_LB.Text = Trim(.Item("EwbValidTill") & "")
-            EsayBill_URL_RT.Text = Trim(.Item("EWayPdf") & "")
-            EsayBillCancelDt_LB.Text = Trim(.Item("CancelDate_Waybill") & "")
+            If Len(Trim(Convert.ToString(.Item("EwbNo")))) <= 5 Then Return 1
+            EsayBillNo_LB.Text = Trim(Convert.ToString(.Item("EwbNo")))
+            EsayBillDt_LB.Text = Trim(Convert.ToString(.Item("EwbDt")))
+            EsayBillValidDt_LB.Text = Trim(Convert.ToString(.Item("EwbValidTill")))
+            EsayBill_URL_RT.Text = Trim(Convert.ToString(.Item("EWayPdf")))
+            EsayBillCancelDt_LB.Text = Trim(Convert.ToString(.Item("CancelDate_Waybill")))
         End With
         Return 0
     End Function
 
     Private Function Gsp_Cell(ByVal Row As DataGridViewRow, ByVal ColumnName As String) As String
-        If Row.DataGridView.Columns.Contains(ColumnName) Then Return Trim(Row.Cells(ColumnName).Value & "")
+        If Row.DataGridView.Columns.Contains(ColumnName) Then Return Trim(Convert.ToString(Row.Cells(ColumnName).Value))
         Return ""
     End Function
 
@@ -369,7 +369,7 @@ Partial Public Class eInvoice
             If Row.IsNewRow Then Continue For
             Dim Item As New JObject
             For Each Col As DataGridViewColumn In EwayBill_Main_DG.Columns
-                Item(Col.Name.Replace("EWD_", "")) = Trim(Row.Cells(Col.Index).Value & "")
+                Item(Col.Name.Replace("EWD_", "")) = Trim(Convert.ToString(Row.Cells(Col.Index).Value))
             Next
             Items.Add(Item)
         Next

@@ -63,7 +63,8 @@ Partial Public Class eInvoice
     Private Sub ButtonImage()
         For Each P In {New With {.B = CType(NewButton, Button), .F = "NewButton.png"}, New With {.B = CType(SaveButton, Button), .F = "SaveButton.png"}, New With {.B = CType(PrintButton, Button), .F = "PrintButton.png"}, New With {.B = CType(PrintPreviewButton, Button), .F = "PreviewButton.png"}, New With {.B = CType(De_ControlButton, Button), .F = "PrintOutSetting.png"}}
             If Len(ImageFileLocation) > 0 AndAlso IO.File.Exists(ImageFileLocation & P.F) AndAlso P.B.Width > 20 And P.B.Height > 20 Then
-                Using bm As New Bitmap(ImageFileLocation & P.F)
+                ' Read through a stream: the Windows-style path is mapped for managed file access only.
+                Using fs As IO.FileStream = IO.File.OpenRead(ImageFileLocation & P.F), bm As New Bitmap(fs)
                     P.B.Image = New Bitmap(bm, P.B.Width - 20, P.B.Height - 20)
                 End Using
             End If

@@ -107,6 +107,8 @@ Partial Public Class eInvoice
         End If
         ActivateADD01 = 0
         CustListGroupBox2.Visible = False
+        ' A new document can be saved once its party is chosen; a reopened one after Modify.
+        If ModifyButton.Enabled = False Then SaveButton.Enabled = True
         De_Calculate()
     End Sub
 
@@ -283,7 +285,7 @@ Partial Public Class eInvoice
     End Sub
 
     ' ---- dragging the floating boxes ----
-    Private Sub Floating_MouseDown(sender As Object, e As MouseEventArgs) Handles ProductGroupBox2.MouseDown, EwayInvoice_Panel.MouseDown, Other_Reference_GBx.MouseDown, TM_GroupBox.MouseDown
+    Private Sub Floating_MouseDown(sender As Object, e As MouseEventArgs) Handles ProductGroupBox2.MouseDown, EwayInvoice_Panel.MouseDown, Other_Reference_GBx.MouseDown, TM_GroupBox.MouseDown, Setting_TabControl.MouseDown
         allowCoolMove = True
         myCoolPoint = New Point(e.X, e.Y)
         Me.Cursor = Cursors.SizeAll

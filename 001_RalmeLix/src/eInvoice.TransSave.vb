@@ -58,8 +58,42 @@ Partial Public Class eInvoice
         Trans_Exec("Delete from " & MainT & " Where Uniquekey=@p0", Key)
         Trans_Exec("Delete from " & ItemT & " Where Uniquekey=@p0", Key)
         Save_All_Ledger_Remove_If_Available()
-        Dim MC = Trans_TableColumns(MainT)
         Dim N As New List(Of String), V As New List(Of Object)
+        Trans_MainValues(Key, N, V)
+        Dim Dt As String = De_Dated.Value.ToString("yyyy-MM-dd")
+        Trans_Insert(MainT, N, V)
+
+        Dim IC = Trans_TableColumns(ItemT)
+        Dim Lines As Integer = 0
+        For Each R As DataGridViewRow In De_Item_Main_Generator_DG.Rows
+            If R.IsNewRow OrElse (Cs(ItemCellObj(R.Index, "ItemCode")) = "" And ItemVal(R.Index, "Quantity") = 0) Then Continue For
+            Dim IN2 As New List(Of String), IV As New List(Of Object)
+            For Each C As DataGridViewColumn In De_Item_Main_Generator_DG.Columns
+                If Cs(R.Cells(C.Index).Value) <> "" Then Trans_Put(IC, IN2, IV, C.Name, R.Cells(C.Index).Value)
+            Next
+            For Each H In {"Dated", "A_Dated", "Document_Date"}
+                Trans_Put(IC, IN2, IV, H, Dt)
+            Next
+            Trans_Put(IC, IN2, IV, "Transaction_1", Current_Master.Text) : Trans_Put(IC, IN2, IV, "Transaction_2", App_Document_ComboBox.Text)
+            Trans_Put(IC, IN2, IV, "No_", Val(De_No.Text)) : Trans_Put(IC, IN2, IV, "A_No_", PPTrn_TextBox.Text)
+            Trans_Put(IC, IN2, IV, "Supply_Type", Trn_SupplyType_Cbx.Text) : Trans_Put(IC, IN2, IV, "Document_Type", DocumentType_CB.Text)
+            Trans_Put(IC, IN2, IV, "Document_Number", PPTrn_TextBox.Text) : Trans_Put(IC, IN2, IV, "Co_gstin", CompanyAddressGSTNO_Module)
+            Trans_Put(IC, IN2, IV, "CV_Code", Cust_ID.Text) : Trans_Put(IC, IN2, IV, "CV_gstin", J_GSTNo.Text) : Trans_Put(IC, IN2, IV, "CV_Name", De_Name_TB.Text)
+            Trans_Put(IC, IN2, IV, "CompanyID", CompanyID_Module) : Trans_Put(IC, IN2, IV, "Financial_Year", Financial_Year_Module)
+            Trans_Put(IC, IN2, IV, "Clientid", ClientID_Module) : Trans_Put(IC, IN2, IV, "UniqueKey", Key)
+            Trans_Insert(ItemT, IN2, IV)
+            Lines += 1
+        Next
+        If De_LedgerPosting_Yes_RadioButton.Checked Then Save_Ledger_Postings(Key)
+        NewNoLB.Text = NewNoGet(Current_Master.Text, 1)
+        ModifyButton.Enabled = True
+        SaveButton.Enabled = False
+        If Way = 3 Then PrintPreview_PDF_Execute(2)
+    End Sub
+
+    ''' <summary>The einv_main column values of the document as it stands on the form.</summary>
+    Private Sub Trans_MainValues(ByVal Key As String, ByVal N As List(Of String), ByVal V As List(Of Object))
+        Dim MC = Trans_TableColumns(Trim(Trans_md_transaction_main_Form))
         Dim P = Sub(Name As String, Value As Object) Trans_Put(MC, N, V, Name, Value)
         Dim Dt As String = De_Dated.Value.ToString("yyyy-MM-dd")
         P("Dated", Dt) : P("Transaction_1", Current_Master.Text) : P("Transaction_2", App_Document_ComboBox.Text)
@@ -107,33 +141,6 @@ Partial Public Class eInvoice
         P("Add_Total", T0.Cells(De_Tot_GA_Add.Name).Value) : P("Net_Total", T0.Cells(De_Tot_Gross_Total.Name).Value)
         P("value_details_total_invoice_value_MA", T0.Cells(De_Tot_Gross_Total.Name).Value) : P("value_details_round_off_amount", T0.Cells(De_Tot_Rounded.Name).Value)
         P("Companyid", CompanyID_Module) : P("Financial_Year", Financial_Year_Module) : P("Uniquekey", Key) : P("Clientid", ClientID_Module)
-        Trans_Insert(MainT, N, V)
-
-        Dim IC = Trans_TableColumns(ItemT)
-        Dim Lines As Integer = 0
-        For Each R As DataGridViewRow In De_Item_Main_Generator_DG.Rows
-            If R.IsNewRow OrElse (Cs(ItemCellObj(R.Index, "ItemCode")) = "" And ItemVal(R.Index, "Quantity") = 0) Then Continue For
-            Dim IN2 As New List(Of String), IV As New List(Of Object)
-            For Each C As DataGridViewColumn In De_Item_Main_Generator_DG.Columns
-                If Cs(R.Cells(C.Index).Value) <> "" Then Trans_Put(IC, IN2, IV, C.Name, R.Cells(C.Index).Value)
-            Next
-            For Each H In {"Dated", "A_Dated", "Document_Date"}
-                Trans_Put(IC, IN2, IV, H, Dt)
-            Next
-            Trans_Put(IC, IN2, IV, "Transaction_1", Current_Master.Text) : Trans_Put(IC, IN2, IV, "Transaction_2", App_Document_ComboBox.Text)
-            Trans_Put(IC, IN2, IV, "No_", Val(De_No.Text)) : Trans_Put(IC, IN2, IV, "A_No_", PPTrn_TextBox.Text)
-            Trans_Put(IC, IN2, IV, "Supply_Type", Trn_SupplyType_Cbx.Text) : Trans_Put(IC, IN2, IV, "Document_Type", DocumentType_CB.Text)
-            Trans_Put(IC, IN2, IV, "Document_Number", PPTrn_TextBox.Text) : Trans_Put(IC, IN2, IV, "Co_gstin", CompanyAddressGSTNO_Module)
-            Trans_Put(IC, IN2, IV, "CV_Code", Cust_ID.Text) : Trans_Put(IC, IN2, IV, "CV_gstin", J_GSTNo.Text) : Trans_Put(IC, IN2, IV, "CV_Name", De_Name_TB.Text)
-            Trans_Put(IC, IN2, IV, "CompanyID", CompanyID_Module) : Trans_Put(IC, IN2, IV, "Financial_Year", Financial_Year_Module)
-            Trans_Put(IC, IN2, IV, "Clientid", ClientID_Module) : Trans_Put(IC, IN2, IV, "UniqueKey", Key)
-            Trans_Insert(ItemT, IN2, IV)
-            Lines += 1
-        Next
-        If De_LedgerPosting_Yes_RadioButton.Checked Then Save_Ledger_Postings(Key)
-        NewNoLB.Text = NewNoGet(Current_Master.Text, 1)
-        ModifyButton.Enabled = True
-        If Way = 3 Then PrintPreview_PDF_Execute(2)
     End Sub
 
     ''' <summary>
@@ -167,9 +174,9 @@ Partial Public Class eInvoice
         Dim SalesAc As String = ""
         If Val(RNo_04.Text) >= 0 And Val(RNo_04.Text) < Total_Main_DG.Rows.Count Then SalesAc = Cs(Total_Main_DG.Rows(CInt(Val(RNo_04.Text))).Cells(TG_AcNo.Name).Value)
         Post(SalesAc, Current_Master.Text.Replace("Transaction-", ""), Val(CStr(T0.Cells(De_Tot_Total_Amount.Name).Value)), Not PartyDr)
-        Dim Acc = Function(Cb As Control, Nm As Control, Def As String) If(Val(Cb.Text) > 100, Cb.Text, "0") & "|" & If(Len(Trim(Nm.Text)) > 0, Nm.Text, Def)
-        For Each A In {New With {.K = Acc(Tax01CB, Tax01ComboBox, "CGST"), .C = De_Tot_Cgst}, New With {.K = Acc(Tax02CB, Tax02ComboBox, "SGST"), .C = De_Tot_Sgst}, New With {.K = Acc(Tax03CB, Tax03ComboBox, "IGST"), .C = De_Tot_Igst}, New With {.K = Acc(Tax04CB, Tax04ComboBox, "CESS"), .C = De_Tot_Cess}, New With {.K = Acc(Tax05CB, Tax05ComboBox, "State Cess"), .C = De_Tot_ACess},
-                New With {.K = Acc(Tax1CB, Tax1ComboBox, "Tax1"), .C = De_Tot_Tax1}, New With {.K = Acc(Tax2CB, Tax2ComboBox, "Tax2"), .C = De_Tot_Tax2}, New With {.K = Acc(Tax3CB, Tax3ComboBox, "Tax3"), .C = De_Tot_Tax3}, New With {.K = Acc(Tax4CB, Tax4ComboBox, "Tax4"), .C = De_Tot_Tax4}, New With {.K = Acc(Tax5CB, Tax5ComboBox, "Tax5"), .C = De_Tot_Tax5}, New With {.K = "11750|TCS", .C = De_Tot_TCS}}
+        Dim AccOf = Function(Cb As Control, Nm As Control, Def As String) If(Val(Cb.Text) > 100, Cb.Text, "0") & "|" & If(Len(Trim(Nm.Text)) > 0, Nm.Text, Def)
+        For Each A In {New With {.K = AccOf(Tax01CB, Tax01ComboBox, "CGST"), .C = De_Tot_Cgst}, New With {.K = AccOf(Tax02CB, Tax02ComboBox, "SGST"), .C = De_Tot_Sgst}, New With {.K = AccOf(Tax03CB, Tax03ComboBox, "IGST"), .C = De_Tot_Igst}, New With {.K = AccOf(Tax04CB, Tax04ComboBox, "CESS"), .C = De_Tot_Cess}, New With {.K = AccOf(Tax05CB, Tax05ComboBox, "State Cess"), .C = De_Tot_ACess},
+                New With {.K = AccOf(Tax1CB, Tax1ComboBox, "Tax1"), .C = De_Tot_Tax1}, New With {.K = AccOf(Tax2CB, Tax2ComboBox, "Tax2"), .C = De_Tot_Tax2}, New With {.K = AccOf(Tax3CB, Tax3ComboBox, "Tax3"), .C = De_Tot_Tax3}, New With {.K = AccOf(Tax4CB, Tax4ComboBox, "Tax4"), .C = De_Tot_Tax4}, New With {.K = AccOf(Tax5CB, Tax5ComboBox, "Tax5"), .C = De_Tot_Tax5}, New With {.K = "11750|TCS", .C = De_Tot_TCS}}
             Post(A.K.Split("|"c)(0), A.K.Split("|"c)(1), Val(CStr(T0.Cells(A.C.Name).Value)), Not PartyDr)
         Next
         ' Non-advalorem cess and the charges after tax, each to the account of its totals line.
@@ -200,17 +207,24 @@ Partial Public Class eInvoice
     ''' <summary>
     ''' Builds the PDF of the document (Way 1 preview copy with the watermark under Preview,
     ''' Way 2 the print copy under Print) through Print_PDF_Document, into
-    ''' Root_Directory\PrintOut_File\..., which defaults to the program folder.
+    ''' Root_Directory\PrintOut_File\Preview or \Print (Root_Directory defaults to the program folder).
     ''' </summary>
     Private Sub PrintPreview_PDF_Execute(ByVal Way As Integer)
         If Len(Root_Directory) = 0 Then Root_Directory = Environment.CurrentDirectory
-        If Len(App_PrintOut_FileLocation_Print) = 0 Then App_PrintOut_FileLocation_Print = Root_Directory & "\PrintOut_File\Print"
-        If Len(App_PrintOut_FileLocation_Preview) = 0 Then App_PrintOut_FileLocation_Preview = Root_Directory & "\PrintOut_File\Preview"
-        If Len(App_PrintOut_FileLocation_DSC) = 0 Then App_PrintOut_FileLocation_DSC = Root_Directory & "\PrintOut_File\DSC"
+        If Len(App_PrintOut_FileLocation_DSC) = 0 Then App_PrintOut_FileLocation_DSC = Root_Directory & "\PrintOut_File_DSC"
         Trans_FontSetup()
         PPTrn_TextBox.Text = Trans_DocNumberText()
         PrintOut_File_Location_Tran = If(Way = 1, "\Preview", "\Print")
-        PrintOut_File_Location_TranLocation = If(Way = 1, App_PrintOut_FileLocation_Preview, App_PrintOut_FileLocation_Print)
+        ' Print_PDF_Document saves under Root_Directory\PrintOut_File + this part and makes the
+        ' month folder under TranLocation, so both name the same folder.
+        PrintOut_File_Location_TranLocation = Root_Directory & "\PrintOut_File" & PrintOut_File_Location_Tran
+        ' The print reads the document's einv_main values from row 0 of Transaction_Main_DG.
+        Dim N As New List(Of String), V As New List(Of Object)
+        Trans_MainValues(Trans_UniqueKey(), N, V)
+        If Transaction_Main_DG.Rows.Count = 0 Then Transaction_Main_DG.Rows.Add(1)
+        For i As Integer = 0 To N.Count - 1
+            If Transaction_Main_DG.Columns.Contains(N(i)) Then Transaction_Main_DG.Rows(0).Cells(N(i)).Value = If(TypeOf V(i) Is Date, CDate(V(i)).ToString("dd/MM/yyyy"), V(i))
+        Next
         PrintPageNo = 0 : PrintMaxPage = 1 : AutoSlNo = 0
         PrintTotalRow = De_Item_Main_Generator_DG.Rows.Count - 2
         Print_PDF_Document(Way)

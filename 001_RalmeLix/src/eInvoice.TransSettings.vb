@@ -106,6 +106,15 @@ Partial Public Class eInvoice
     Private Sub ShowDe_Main_BEnd_DatabaseNewSave()
         Dim K As String = SettingKey(Trans_md_transaction_main_Form)
         Dim B As DataGridView = De_Main_BEnd_DataGridView
+        ' Transaction_Main_DG holds the document's einv_main values for printing, one column per
+        ' einv_main column in the order of De_Main_BEnd_ListBox (the print looks names up there).
+        If Transaction_Main_DG.Columns.Count = 0 Then
+            De_Main_BEnd_ListBox.Items.Clear()
+            For Each R As DataRow In Trans_Read("SHOW COLUMNS FROM " & Trim(Trans_md_transaction_main_Form)).Rows
+                Transaction_Main_DG.Columns.Add(Cs(R("Field")), Cs(R("Field")))
+                De_Main_BEnd_ListBox.Items.Add(Cs(R("Field")))
+            Next
+        End If
         B.AllowUserToAddRows = False
         B.Rows.Clear()
         For Each R As DataRow In SettingRows(K).Rows

@@ -48,7 +48,10 @@ Partial Public Class MainForm
     End Function
 
     Private Function Doc_Connection() As MySqlConnection
-        Return New MySqlConnection("Server=" & Arg_Fields(5) & ";Port=" & Arg_Fields(7) & ";User Id=" & Arg_Fields(8) & ";Password=" & Arg_Fields(6) & ";Database=" & Arg_Fields(4) & ";Character Set=utf8;")
+        Dim Cn As New MySqlConnection("Port=" & Arg_Fields(7) & ";Server=" & Arg_Fields(5) & ";User Id=" & Arg_Fields(8) & ";Password=" & Arg_Fields(6) & ";Character Set=utf8;")
+        Cn.Open()
+        Cn.ChangeDatabase(Arg_Fields(4))
+        Return Cn
     End Function
 
     ''' <summary>
@@ -78,6 +81,7 @@ Partial Public Class MainForm
             Execute_E_Invoice = Show_And_Store_Reply(EI_Send_Details_RT.Text)
         Catch ex As Exception
             Error_Text_RT.Text = ex.Message
+            Console.Error.WriteLine(ex.ToString())
         End Try
     End Function
 
@@ -103,7 +107,7 @@ Partial Public Class MainForm
             If Db_Name.StartsWith("seller_") Then Db_Name = "Co_" & Db_Name.Substring(7)
             If Db_Name.StartsWith("buy_") Then Db_Name = "CV_" & Db_Name.Substring(4)
             If Db_Name = "CV_legal_name" Then Db_Name = "CV_Name"
-            If Main_Table.Columns.Contains(Db_Name) Then Main_DG.Rows(0).Cells(Col.Index).Value = Trim(Main_Table.Rows(0).Item(Db_Name) & "")
+            If Main_Table.Columns.Contains(Db_Name) Then Main_DG.Rows(0).Cells(Col.Index).Value = Trim(Convert.ToString(Main_Table.Rows(0).Item(Db_Name)))
         Next
         With Main_DG.Rows(0)
             .Cells("transction_supply_type").Value = Td_supply_type
@@ -118,10 +122,10 @@ Partial Public Class MainForm
                 Dim Db_Name As String = Col.Name.Replace("item_list_", "")
                 If Db_Name = "unit_Ma" Then Db_Name = "Unit"
                 If Db_Name = "unit_price" Then Db_Name = "Price"
-                If Item_Table.Columns.Contains(Db_Name) Then Item_DG.Rows(R).Cells(Col.Index).Value = Trim(Item_Row.Item(Db_Name) & "")
+                If Item_Table.Columns.Contains(Db_Name) Then Item_DG.Rows(R).Cells(Col.Index).Value = Trim(Convert.ToString(Item_Row.Item(Db_Name)))
             Next
-            If Len(Trim(Item_DG.Rows(R).Cells("item_list_item_serial_number").Value & "")) = 0 Then Item_DG.Rows(R).Cells("item_list_item_serial_number").Value = R + 1
-            Batch_DG.Rows.Add(Trim(Item_Row.Item("BatchNo") & ""), Trim(Item_Row.Item("expiry_date") & ""), Trim(Item_Row.Item("warranty_date") & ""))
+            If Len(Trim(Convert.ToString(Item_DG.Rows(R).Cells("item_list_item_serial_number").Value))) = 0 Then Item_DG.Rows(R).Cells("item_list_item_serial_number").Value = R + 1
+            Batch_DG.Rows.Add(Trim(Convert.ToString(Item_Row.Item("BatchNo"))), Trim(Convert.ToString(Item_Row.Item("expiry_date"))), Trim(Convert.ToString(Item_Row.Item("warranty_date"))))
         Next
         Return 1
     End Function
@@ -146,7 +150,7 @@ Partial Public Class MainForm
         For B As Integer = 0 To Blocks.GetUpperBound(0)
             Dim Block As New JObject, Filled As Boolean = False
             For Each Name As String In Blocks(B, 1)
-                Dim Value As String = Trim(Main_DG.Rows(0).Cells(Name).Value & "")
+                Dim Value As String = Trim(Convert.ToString(Main_DG.Rows(0).Cells(Name).Value))
                 Block(Name.Substring(Len(Blocks(B, 2))).Replace("_MA", "")) = Value
                 If Len(Value) > 0 And Value <> "0" Then Filled = True
             Next
@@ -157,11 +161,11 @@ Partial Public Class MainForm
             If Item_DG.Rows(R).IsNewRow Then Continue For
             Dim Item As New JObject
             For Each Name As String In item_list
-                Item(Name.Replace("item_list_", "").Replace("unit_Ma", "unit").Replace("StateCesRt", "state_cess_rate").Replace("CesRt", "cess_rate")) = Trim(Item_DG.Rows(R).Cells(Name).Value & "")
+                Item(Name.Replace("item_list_", "").Replace("unit_Ma", "unit").Replace("StateCesRt", "state_cess_rate").Replace("CesRt", "cess_rate")) = Trim(Convert.ToString(Item_DG.Rows(R).Cells(Name).Value))
             Next
             Dim Batch As New JObject
             For Each Name As String In batch_details
-                Batch(Name.Replace("batch_", "")) = Trim(Batch_DG.Rows(R).Cells(Name).Value & "")
+                Batch(Name.Replace("batch_", "")) = Trim(Convert.ToString(Batch_DG.Rows(R).Cells(Name).Value))
             Next
             Item("batch_details") = Batch
             Items.Add(Item)
@@ -200,14 +204,13 @@ Partial Public Class MainForm
             Return 0
         End If
         Using Cn As MySqlConnection = Doc_Connection()
-            Cn.Open()
             Dim Cmd As New MySqlCommand("INSERT INTO gst_e_invewb (UniqueKey, TUniqueKey, ClientID, GSP, SandBox_Or_Production, supply_type, document_type, GSTNo, InvNo, AckNo, AckD, Irn, SignedInvoice, SignedQRCode, status, requestId, EwbNo, EwbDt, EwbValidTill, QRCodeUrl, EinvoicePdf, Json_File, Error_Text, Way_Program) " &
                 "VALUES (@Key, @TKey, @Client, 'MastersIndia', @Mode, @Supply, @DocType, @Gstin, @InvNo, @AckNo, @AckDt, @Irn, @SignedInvoice, @SignedQRCode, @Status, @RequestId, @EwbNo, @EwbDt, @EwbValid, @QrUrl, @Pdf, @Json, @Error, 'E-Invoice') " &
                 "ON DUPLICATE KEY UPDATE AckNo=@AckNo, AckD=@AckDt, Irn=@Irn, SignedInvoice=@SignedInvoice, SignedQRCode=@SignedQRCode, status=@Status, requestId=@RequestId, EwbNo=@EwbNo, EwbDt=@EwbDt, EwbValidTill=@EwbValid, QRCodeUrl=@QrUrl, EinvoicePdf=@Pdf, Json_File=@Json, Error_Text=@Error", Cn)
             With Cmd.Parameters
                 .AddWithValue("@Key", TransactionUnique) : .AddWithValue("@TKey", Arg_Fields(11)) : .AddWithValue("@Client", Val(Arg_Fields(9)))
                 .AddWithValue("@Mode", Arg_Fields(1)) : .AddWithValue("@Supply", Td_supply_type) : .AddWithValue("@DocType", Td_document_type)
-                .AddWithValue("@Gstin", Main_DG.Rows(0).Cells("buy_gstin").Value & "") : .AddWithValue("@InvNo", Main_DG.Rows(0).Cells("document_document_number").Value & "")
+                .AddWithValue("@Gstin", Convert.ToString(Main_DG.Rows(0).Cells("buy_gstin").Value)) : .AddWithValue("@InvNo", Convert.ToString(Main_DG.Rows(0).Cells("document_document_number").Value))
                 .AddWithValue("@AckNo", AckNo_TB.Text) : .AddWithValue("@AckDt", AckDt_TB.Text) : .AddWithValue("@Irn", Irn_RT.Text)
                 .AddWithValue("@SignedInvoice", SignedInvoice_RT.Text) : .AddWithValue("@SignedQRCode", SignedQRCode_RT.Text) : .AddWithValue("@Status", Status_TB.Text)
                 .AddWithValue("@RequestId", requestId_TB.Text) : .AddWithValue("@EwbNo", EwbNo_TB.Text) : .AddWithValue("@EwbDt", EwbDt_TB.Text)

@@ -251,6 +251,8 @@ Public Module GspProvider
 
     Private Function Check_Transport(Mode As String, Vehicle As String, Transporter_Id As String, Km As Double) As String
         If Km < 1 Or Km > 4000 Then Return "Invalid distance"
+        Dim Mode_Names As String() = {"ROAD", "RAIL", "AIR", "SHIP"}
+        If Array.IndexOf(Mode_Names, Mode.ToUpper()) >= 0 Then Mode = CStr(Array.IndexOf(Mode_Names, Mode.ToUpper()) + 1)
         If Len(Vehicle) = 0 And Not Gstin_Ok(Transporter_Id) Then Return "Vehicle number or transporter id is required"
         If Len(Vehicle) > 0 And Not Regex.IsMatch(Vehicle.ToUpper(), "^[A-Z]{2}[0-9A-Z]{1,4}[0-9]{3,4}$") Then Return "Invalid vehicle number " & Vehicle
         If Len(Vehicle) > 0 And Not {"1", "2", "3", "4"}.Contains(Mode) Then Return "Invalid transportation mode"

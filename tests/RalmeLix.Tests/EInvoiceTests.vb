@@ -1,0 +1,209 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports RalmeLix
+Imports Xunit
+
+''' <summary>
+''' Transactions in eInvoice, opened as Form1's Transaction menu opens them
+''' (MenuStripCall_Transaction_Main), against a database of these tests' own.
+''' Company state 33; customer C1 is in state 33 (CGST + SGST), C2 in state 29 (IGST);
+''' both items have HSN 8471 at 18 %.
+''' </summary>
+Public Class EInvoiceTests
+    Implements IDisposable
+
+    Private Const Db As String = "h4_einv_tests"
+    Private Shared Prepared As Boolean = False
+    Private ReadOnly Closer As New Timer With {.Interval = 200}
+
+    Public Sub New()
+        ' Message boxes are modal: close each one as it appears so a job runs through.
+        AddHandler Closer.Tick, Sub()
+                                    For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If M.GetType().Name = "MessageBoxForm" Then M.Close()
+                                    Next
+                                End Sub
+        Closer.Start()
+        If Prepared Then Exit Sub
+        DataBaseName_Module = Db
+        ClientID_Module = 10 : CompanyID_Module = 1
+        ' As Form1 sets it: the financial year of today, which also fixes the year's last date.
+        Financial_Year_Module = Global.RalmeLix.My.MyProject.Forms.Form1.GetFinancialYear(Today) : CompanyFromStateCode_Module = "33"
+        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";")
+            con.Open()
+            Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db & "; CREATE DATABASE " & Db, con).ExecuteNonQuery()
+        End Using
+        For Each WayNo In {2, 14, 44, 342, 343}
+            UpdateDatabase(WayNo)
+        Next
+        Global.RalmeLix.My.MyProject.Forms.Form1.Start_Folders()
+        ' The QR placeholder picture comes from the program's Images folder.
+        Dim Dir As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until Dir Is Nothing OrElse IO.Directory.Exists(IO.Path.Combine(Dir.FullName, "001_RalmeLix"))
+            Dir = Dir.Parent
+        Loop
+        ImageFileLocation = IO.Path.Combine(Dir.FullName, "001_RalmeLix", "src", "Images") & IO.Path.DirectorySeparatorChar
+        Dim Cust As New DataTable()
+        For Each C In {"ID", "Customer_Name", "Tax_No2", "State", "State_Code", "City", "Zip_Code", "Address", "Category"}
+            Cust.Columns.Add(C)
+        Next
+        Cust.Rows.Add("C1", "Anna Traders", "33AAAAA1111A1Z1", "Tamil Nadu", "33", "Chennai", "600001", "1 Main Road", "Main")
+        Cust.Rows.Add("C2", "Bala Stores", "29BBBBB2222B1Z2", "Karnataka", "29", "Bengaluru", "560001", "2 Park Road", "Main")
+        AV.Cust_DataGridView.DataSource = Cust
+        Dim Item As New DataTable()
+        For Each C In {"ItemCode", "ItemName", "TariffNo", "HSN_Ref", "Field3", "MRP", "SPrice01"}
+            Item.Columns.Add(C)
+        Next
+        Item.Rows.Add("IT001", "Keyboard", "8471", "1", "NOS", "500", "400")
+        Item.Rows.Add("IT002", "Mouse", "8471", "1", "NOS", "300", "250")
+        AV.Item_DataGridView.DataSource = Item
+        With AV
+            For Each C In {.HSN_Code, .HSN_Tax1, .HSN_Tax2, .HSN_Tax3, .HSN_Tax4, .HSN_Tax5, .HSN_RefNo}
+                If Not .HSNDataGridView.Columns.Contains("D_" & C.Name) Then .HSNDataGridView.Columns.Add("D_" & C.Name, C.Name)
+            Next
+            Dim R As Integer = .HSNDataGridView.Rows.Add()
+            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_Code.Name).Value = "8471"
+            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_Tax1.Name).Value = "9"
+            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_Tax2.Name).Value = "9"
+            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_Tax3.Name).Value = "18"
+            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_RefNo.Name).Value = "1"
+            .HSN_ListBox.Items.Add("8471-1")
+        End With
+        Prepared = True
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf F Is eInvoice Then F.Close()
+        Next
+        Closer.Stop()
+    End Sub
+
+    Private Shared ReadOnly Property AV As ALLView
+        Get
+            Return Global.RalmeLix.My.MyProject.Forms.ALLView
+        End Get
+    End Property
+
+    Private Shared Function Open(ByVal Title As String) As eInvoice
+        MenuStripCall_Transaction_Main(Title)
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of eInvoice)().Last()
+    End Function
+
+    Private Shared Function Run(ByVal F As eInvoice, ByVal Name As String, ParamArray Args() As Object) As Object
+        Return GetType(eInvoice).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, Args)
+    End Function
+
+    Private Shared Function Scalar(ByVal Sql As String) As Double
+        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Database=" & Db)
+            con.Open()
+            Return Val(New MySqlCommand(Sql, con).ExecuteScalar() & "")
+        End Using
+    End Function
+
+    Private Shared Function Total(ByVal F As eInvoice, ByVal Col As DataGridViewColumn) As Double
+        Return Val(F.De_Total_DataGridView4.Rows(0).Cells(Col.Name).Value & "")
+    End Function
+
+    ''' <summary>Picks the customer by typing its name and Enter, then each item from the product list with its quantity and price.</summary>
+    Private Shared Sub Fill(ByVal F As eInvoice, ByVal Customer As String, ParamArray Lines() As Double)
+        F.De_Name_TB.Focus()
+        F.De_Name_TB.Text = Customer
+        Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
+        For L As Integer = 0 To Lines.Length \ 3 - 1
+            Dim G As DataGridView = F.De_Item_Main_Generator_DG
+            G.CurrentCell = G.Rows(G.Rows.Count - 1).Cells("ItemCode")
+            F.De_ProductDataGridView.CurrentCell = F.De_ProductDataGridView.Rows(CInt(Lines(L * 3))).Cells("ItemCode")
+            Run(F, "De_ProductDataGridView_KeyDown", F.De_ProductDataGridView, New KeyEventArgs(Keys.Enter))
+            Dim R As Integer = G.CurrentCell.RowIndex
+            G.Rows(R).Cells("Quantity").Value = Lines(L * 3 + 1)
+            G.Rows(R).Cells("Price").Value = Lines(L * 3 + 2)
+            Run(F, "De_Item_Main_Generator_DG_CellEndEdit", G, New DataGridViewCellEventArgs(G.Columns("Price").Index, R))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Sales_with_two_lines_is_saved_to_main_items_and_ledger()
+        Dim F = Open("Sales")
+        F.De_LedgerPosting_Yes_RadioButton.Checked = True
+        Dim No As Integer = CInt(Val(F.De_No.Text))
+        Fill(F, "Anna Traders", 0, 2, 100.2, 1, 1, 50)
+        F.SaveButton.PerformClick()
+        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No
+        ' 2 x 100.20 + 50 = 250.40, CGST and SGST 22.54 each: 295.48, rounded to 295.
+        Assert.Equal(295.0, Scalar("SELECT Net_Total FROM einv_main WHERE Uniquekey='" & Key & "'"))
+        Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM einv_main WHERE CV_Name='Anna Traders' AND CV_Code='C1' AND Uniquekey='" & Key & "'"))
+        Assert.Equal(2.0, Scalar("SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Key & "'"))
+        Assert.Equal(22.54, Scalar("SELECT SUM(Cgst_Amount) FROM einv_items WHERE UniqueKey='" & Key & "'"))
+        ' The customer's account (C1 -> 2011) is debited the rounded total; debits equal credits.
+        Assert.Equal(295.0, Scalar("SELECT Amount_Dr FROM md_ledger WHERE Dr_No_CP=2011 AND UniqueKey='" & Key & "'"))
+        Assert.Equal(Math.Round(Scalar("SELECT SUM(Amount_Dr) FROM md_ledger WHERE UniqueKey='" & Key & "'"), 2), Math.Round(Scalar("SELECT SUM(Amount_Cr) FROM md_ledger WHERE UniqueKey='" & Key & "'"), 2))
+        Assert.Equal(CDbl(No + 1), CDbl(F.NewNoGet("Transaction-Sales", 1)))
+    End Sub
+
+    <Fact>
+    Public Sub Saved_number_reopens_with_its_lines_and_totals()
+        Dim F = Open("Sales")
+        Dim No As Integer = CInt(Val(F.De_No.Text))
+        Fill(F, "Anna Traders", 1, 3, 10)
+        F.SaveButton.PerformClick()
+        F.NewButton.PerformClick()
+        Assert.Equal(0.0, Total(F, F.De_Tot_Gross_Total))
+        F.De_No.Text = CStr(No)
+        Run(F, "De_No_Leave", F.De_No, EventArgs.Empty)
+        Assert.Equal("Anna Traders", F.De_Name_TB.Text)
+        Assert.Equal("IT002", F.De_Item_Main_Generator_DG.Rows(0).Cells("ItemCode").Value & "")
+        Assert.Equal(35.0, Total(F, F.De_Tot_Gross_Total))
+    End Sub
+
+    <Fact>
+    Public Sub Inter_state_customer_pays_IGST_and_intra_state_CGST_SGST()
+        Dim F = Open("Sales")
+        Fill(F, "Bala Stores", 0, 1, 1000)
+        Assert.Equal("Inter State Code", F.InterStateorLocal_TB.Text)
+        Assert.Equal(180.0, Total(F, F.De_Tot_Igst))
+        Assert.Equal(0.0, Total(F, F.De_Tot_Cgst))
+        F.De_Name_TB.Text = "Anna Traders"
+        Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
+        Assert.Equal(90.0, Total(F, F.De_Tot_Cgst))
+        Assert.Equal(90.0, Total(F, F.De_Tot_Sgst))
+        Assert.Equal(0.0, Total(F, F.De_Tot_Igst))
+        Assert.Equal(1180.0, Total(F, F.De_Tot_Gross_Total))
+    End Sub
+
+    <Fact>
+    Public Sub Print_preview_writes_the_pdf()
+        Dim F = Open("Sales")
+        Fill(F, "Anna Traders", 0, 1, 400)
+        F.PrintPreviewButton.PerformClick()
+        Assert.True(IO.File.Exists(F.FileName_LB.Text.Replace("\", IO.Path.DirectorySeparatorChar)), F.FileName_LB.Text)
+        Assert.StartsWith("%PDF", IO.File.ReadAllText(F.FileName_LB.Text.Replace("\", IO.Path.DirectorySeparatorChar)).Substring(0, 4))
+    End Sub
+
+    <Fact>
+    Public Sub Other_main_setting_saved_shows_on_the_next_window()
+        Dim F = Open("Purchase")
+        F.De_Prn_Duplicate.Checked = True
+        F.Gross_With_Decimal_Cbx.Checked = True
+        Run(F, "Save_Button_OtherMainSetting_Click", F.Save_Button_OtherMainSetting, EventArgs.Empty)
+        F.Close()
+        Dim G = Open("Purchase")
+        Assert.True(G.De_Prn_Duplicate.Checked)
+        Assert.True(G.Gross_With_Decimal_Cbx.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub Rounding_goes_to_the_nearest_rupee_unless_decimals_are_kept()
+        Dim F = Open("Sales")
+        Fill(F, "Anna Traders", 0, 1, 84.7)
+        ' 84.70 + 7.62 + 7.62 GST = 99.94
+        Assert.Equal(100.0, Total(F, F.De_Tot_Gross_Total))
+        Assert.Equal(0.06, Total(F, F.De_Tot_Rounded))
+        F.Gross_With_Decimal_Cbx.Checked = True
+        Run(F, "De_Calculate")
+        Assert.Equal(99.94, Total(F, F.De_Tot_Gross_Total))
+    End Sub
+
+End Class

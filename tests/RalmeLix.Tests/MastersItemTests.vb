@@ -1,0 +1,147 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports RalmeLix
+Imports Xunit
+
+' Product master (MasterItem), its tax display for an HSN, and the xlsx export through the Excel
+' stand-in. They run against MariaDB on this machine in a database of their own.
+Public Class MastersItemTests
+
+    Private Const TestDb As String = "h3_masters_test"
+
+    Private Shared Sub UseTestDatabase()
+        DataBaseName_Module = TestDb
+        Using Conn As New MySqlConnection(ConValue)
+            Conn.Open()
+            Call New MySqlCommand("DROP DATABASE IF EXISTS " & TestDb, Conn).ExecuteNonQuery()
+        End Using
+        UpdateDatabase(0)
+        UpdateDatabase(2)
+        UpdateDatabase(6)
+        Using Conn As New MySqlConnection(ConValue)
+            Conn.Open()
+            Conn.ChangeDatabase(TestDb)
+            Dim Cmd As New MySqlCommand("INSERT INTO dm_setting01 (FStr03,FStr05,Dec01,Dec02,Dec03,FStrText,UniqueKey,ClientID) VALUES ('8471','0',9,9,18,'8471',@K,@C)", Conn)
+            Cmd.Parameters.AddWithValue("@K", "HSN_Item_Setup|-|Master-Tax|-|" & ClientID_Module)
+            Cmd.Parameters.AddWithValue("@C", ClientID_Module)
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>Answers every dialog the program opens (message boxes, the save dialog) with its
+    ''' accept / Yes / OK button, as a user would, while the test's own forms stay.</summary>
+    Private Shared Function AutoAnswer(ParamArray Keep() As Form) As Timer
+        Dim T As New Timer With {.Interval = 200}
+        AddHandler T.Tick, Sub()
+                               For Each F As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                   If Keep.Contains(F) OrElse Not F.Modal Then Continue For
+                                   Dim B = TryCast(F.AcceptButton, Button)
+                                   If B Is Nothing Then B = AllButtons(F).FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
+                                   If B IsNot Nothing Then B.PerformClick()
+                               Next
+                           End Sub
+        T.Start()
+        Return T
+    End Function
+
+    Private Shared Iterator Function AllButtons(C As Control) As IEnumerable(Of Button)
+        For Each X As Control In C.Controls
+            If TypeOf X Is Button Then Yield DirectCast(X, Button)
+            For Each Y In AllButtons(X) : Yield Y : Next
+        Next
+    End Function
+
+    Private Shared ReadOnly Property AV As ALLView
+        Get
+            Return Global.RalmeLix.My.MyProject.Forms.ALLView
+        End Get
+    End Property
+
+    Private Shared Function OpenProductMaster() As MasterItem
+        Dim F As New MasterItem
+        F.TabControl1.TabPages.Remove(F.TabPage6)
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    <Fact>
+    Public Sub Product_IsSaved_Listed_AndDeleted()
+        UseTestDatabase()
+        Dim F = OpenProductMaster()
+        Dim T = AutoAnswer(F)
+        F.TextBox8.Text = "H3P1"
+        F.TextBox5.Text = "Laptop 14"
+        F.Field_3_TB.Text = "NOS"
+        F.TariffNo.Text = "8471"
+        F.TextBox12.Text = "55000"
+        F.OpenStock_TB.Text = "4"
+        F.Button1.PerformClick()
+        Dim Row = AV.ListItemCode.FindStringExact("H3P1")
+        Assert.NotEqual(-1, Row)
+        Dim Saved = TryCast(AV.Item_DataGridView.DataSource, DataTable).Select("ItemCode='H3P1'")(0)
+        Assert.Equal("Laptop 14", Saved("ItemName"))
+        Assert.Equal("8471", Saved("TariffNo"))
+        Assert.Equal(55000.0, CDbl(Saved("MRP")))
+        Assert.Equal(4.0, CDbl(Saved("Stock")))
+        F.TextBox8.Text = "H3P1"
+        F.Delete_Btn.PerformClick()
+        Assert.Equal(-1, AV.ListItemCode.FindStringExact("H3P1"))
+        T.Stop()
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Product_WithoutCode_IsNotSaved()
+        UseTestDatabase()
+        Dim F = OpenProductMaster()
+        Dim T = AutoAnswer(F)
+        F.TextBox8.Text = ""
+        F.TextBox5.Text = "No code"
+        F.Button1.PerformClick()
+        Assert.Equal(0, TryCast(AV.Item_DataGridView.DataSource, DataTable).Rows.Count)
+        T.Stop()
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Tariff_ShowsItsHsnTax()
+        UseTestDatabase()
+        Dim F = OpenProductMaster()
+        F.TariffNo.SelectedIndex = F.TariffNo.FindStringExact("8471")
+        Assert.Contains("CGST = 9  SGST=9  IGST=18", F.ShowTax_LB.Text)
+        Assert.Equal("18", F.MM_IGST.Text)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Grid_IsExportedToXlsx_AndReadBack()
+        Dim Dir = Path.Combine(Path.GetTempPath(), "h3_export")
+        IO.Directory.CreateDirectory(Dir)
+        Dim Host As New Form
+        Dim G As New DataGridView
+        Host.Controls.Add(G)
+        G.Columns.Add("Code", "Code")
+        G.Columns.Add("Amount", "Amount")
+        G.Rows.Add("A1", "1,234.50")
+        G.Rows.Add("B2", "7")
+        Host.Show()
+        Desktop_Direcotry = Dir
+        AttachedFile_Module = "1"
+        Dim T = AutoAnswer(Host)
+        DK_DATAGRIDVIEW_TO_XML_EXCEL(G, "h3grid")
+        T.Stop()
+        Assert.True(File.Exists(AttachedFile_Module), AttachedFile_Module)
+        Dim Book = New Global.Microsoft.Office.Interop.Excel.Application().Workbooks.Open(AttachedFile_Module)
+        Dim Sheet As Global.Microsoft.Office.Interop.Excel.Worksheet = Book.Sheets(1)
+        Assert.Equal("Code", Sheet.Cells(1, 1).Value)
+        Assert.Equal("Amount", Sheet.Cells(1, 2).Value)
+        Assert.Equal("A1", Sheet.Cells(2, 1).Value)
+        Assert.Equal(1234.5, CDbl(Sheet.Cells(2, 2).Value))
+        Assert.Equal(7.0, CDbl(Sheet.Cells(3, 2).Value))
+        Book.Close()
+        Host.Close()
+    End Sub
+
+End Class

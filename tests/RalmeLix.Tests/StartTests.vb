@@ -1,0 +1,133 @@
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports RalmeLix
+Imports Xunit
+
+''' <summary>
+''' The start-up through Form1's own code (the default instance the modules use), against a
+''' database of these tests' own on this machine's MariaDB.
+''' </summary>
+<Collection("Form1 start")>
+Public Class StartTests
+    Implements IDisposable
+
+    Private Const Db As String = "h1_start_tests"
+    Private Shared Started As Integer = -1
+    Private ReadOnly Closer As New Timer With {.Interval = 200}
+
+    Private Shared ReadOnly Property F As Form1
+        Get
+            Return Global.RalmeLix.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    Public Sub New()
+        ' Message boxes are modal: close each one as it appears.
+        AddHandler Closer.Tick, Sub()
+                                    For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If M.GetType().Name = "MessageBoxForm" Then M.Close()
+                                    Next
+                                End Sub
+        Closer.Start()
+        If Started >= 0 Then Exit Sub
+        DataBaseName_Module = Db
+        ClientID_Module = 10 : CompanyID_Module = 1
+        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";")
+            con.Open()
+            Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db, con).ExecuteNonQuery()
+        End Using
+        Started = F.Start_Database()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Closer.Stop()
+    End Sub
+
+    Private Shared Function Scalar(ByVal Sql As String) As Double
+        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Database=" & Db)
+            con.Open()
+            Return Val(New MySqlCommand(Sql, con).ExecuteScalar() & "")
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Fresh_start_creates_database_tables_and_seed_rows()
+        Assert.Equal(1, Started)
+        For Each T In {"einv_main", "einv_items", "gst_e_invewb", "md_manufacturer_items", "md_manufacturer_main", "md_ledger_transaction_items", "dm_setting01", "invdm_setting01"}
+            Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM information_schema.tables WHERE table_schema='" & Db & "' AND table_name='" & T & "'"))
+        Next
+        Assert.Equal(13.0, Scalar("SELECT COUNT(*) FROM dm_transaction_main WHERE clientID=10"))
+        Assert.True(Scalar("SELECT COUNT(*) FROM dm_accountheads WHERE ClientID=10") > 0)
+        Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey='Company_Information|-|1|-|10'"))
+    End Sub
+
+    <Fact>
+    Public Sub Second_start_finds_the_database_and_adds_no_rows()
+        Dim Heads As Double = Scalar("SELECT COUNT(*) FROM dm_accountheads")
+        Assert.Equal(1, F.Start_Database())
+        Assert.False(F.IsDisposed)
+        Assert.Equal(13.0, Scalar("SELECT COUNT(*) FROM dm_transaction_main"))
+        Assert.Equal(Heads, Scalar("SELECT COUNT(*) FROM dm_accountheads"))
+    End Sub
+
+    <Fact>
+    Public Sub Saved_settings_are_read_back_as_written()
+        F._host_TB.Text = _host : F._user_TB.Text = _user : F._pass_TB.Text = _pass : F._port1_TB.Text = _port
+        F._ClientID.Text = "10" : F._CompanyID.Text = "1"
+        DBforAllNo = 0
+        F.File_Host_Write(3)
+        _host = "" : _port = "" : ClientID_Module = 0
+        Assert.Equal(1, F.Host_DB_File_Read())
+        Assert.Equal(F._host_TB.Text, _host)
+        Assert.Equal("3306", _port)
+        Assert.Equal(10.0, ClientID_Module)
+        Assert.Equal(0, DBforAllNo)
+    End Sub
+
+    <Fact>
+    Public Sub Financial_year_change_sets_the_year_and_its_dates()
+        F.FinancialYearforAll.Text = "2024-2025"
+        F.De_OT_FinancialYear.Items.Add("2023-2024")
+        F.De_OT_FinancialYear.Text = "2023-2024"
+        F.ChangeFYButton.PerformClick()
+        Assert.Equal("2023-2024", Financial_Year_Module)
+        Assert.Equal("2023-04-01", Start_Financial_Year_Module)
+        Assert.Equal("2024-03-31", End_Financial_Year_Module)
+        Assert.Contains("2023-2024", F.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Menu_colour_is_saved_and_loaded_back()
+        F.MenuColor_Default_Refresh_Button.PerformClick()
+        F.MenuColor_DG.Rows(0).Cells("BG_AREA_R").Value = 120
+        F.SaveDFaultCompanyIDButton2.PerformClick()
+        Assert.Equal(120.0, Scalar("SELECT Int01 FROM dm_setting01 WHERE UniqueKey='MenuColor_Setup|-|BackGround|-|10|-|1'"))
+        F.MenuColor_Default_Refresh_Button.PerformClick()
+        F.Show_Main_Page_BG_Color()
+        Assert.Equal(120.0, Val(F.MenuColor_DG.Rows(0).Cells("BG_AREA_R").Value))
+    End Sub
+
+    <Fact>
+    Public Sub Demo_check_refuses_once_the_cut_off_has_passed()
+        ' The demo record Check_Demo reads: the cut-off date among the values at a drive's root.
+        Dim Record As String = IO.DriveInfo.GetDrives()(0).ToString & "tskirt.sys"
+        Dim Kept As Byte() = If(IO.File.Exists(Record), IO.File.ReadAllBytes(Record), Nothing)
+        Try
+            _LicenceNo = "Demo"
+            F.DateCutoff.Text = "20000101"
+            Using W As New IO.BinaryWriter(IO.File.Open(Record, IO.FileMode.Create))
+                For Each V As Integer In {1, 4, 6, 7, 11, 55, 20000101, 23, 266, 44, 82, 93}
+                    W.Write(V)
+                Next
+            End Using
+            Assert.Equal(0, Check_Demo())
+            F.DateCutoff.Text = Today.AddMonths(1).ToString("yyyyMMdd")
+            Using W As New IO.BinaryWriter(IO.File.Open(Record, IO.FileMode.Create))
+                W.Write(CInt(Today.AddMonths(1).ToString("yyyyMMdd")))
+            End Using
+            Assert.Equal(1, Check_Demo())
+        Finally
+            If Kept Is Nothing Then IO.File.Delete(Record) Else IO.File.WriteAllBytes(Record, Kept)
+        End Try
+    End Sub
+End Class
