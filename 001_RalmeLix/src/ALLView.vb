@@ -44,7 +44,7 @@ Partial Public Class ALLView
 
         BackGround_Execute_Querry_With_Error(DataBaseName_Module, SearchQuery, 1)
 
-        BG_DG.DataSource = BG_ALLDG_01_table
+        ' The worker thread reads the result table itself; the grid belongs to the UI thread.
         Dim Query = ""
         Dim MainTableName$ = ""
         Dim ItemCode$ = ""
@@ -53,14 +53,14 @@ Partial Public Class ALLView
         Query = ""
 
 
-        For i = 0 To BG_DG.Rows.Count - 2
+        For i = 0 To BG_ALLDG_01_table.Rows.Count - 1
             ' SUM gives NULL when every Stock value for an item is NULL. Those items get no update
             ' and keep their stored stock.
-            If IsDBNull(BG_DG.Rows(i).Cells("Stock").Value) Then
+            If IsDBNull(BG_ALLDG_01_table.Rows(i)("Stock")) Then
             Else
-                ItemCode = Trim(BG_DG.Rows(i).Cells("ItemCode").Value)
+                ItemCode = Trim(BG_ALLDG_01_table.Rows(i)("ItemCode"))
 
-                Stock = Val(BG_DG.Rows(i).Cells("Stock").Value)
+                Stock = Val(BG_ALLDG_01_table.Rows(i)("Stock"))
                 ' The statements are joined with ";" and sent as one batch below. Stock is written
                 ' as a quoted text value.
                 Query = Query & " Update " & MainTableName & "  Set Stock = '" & Stock & "' WHERE ItemCode ='" & MySqlHelper.EscapeString(ItemCode) & "';"
@@ -71,7 +71,6 @@ Partial Public Class ALLView
         If Len(Query) > 0 Then
             Execute_Querry_With_Error(DataBaseName_Module, Query, 1)
         End If
-        FillRefresh_ProductDG()
         ' RunWorkerCompleted also increments this counter, so one full run raises it by two.
         ProductData_Change_Module = ProductData_Change_Module + 1
 
@@ -110,11 +109,12 @@ Partial Public Class ALLView
         If Len(Query) > 0 Then
             Execute_Querry_With_Error(DataBaseName_Module, Query, 1)
         End If
-        MsgBox(22233333222222)
 
     End Sub
 
     Sub PubBackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles PubBackgroundWorker1.RunWorkerCompleted
+        ' Back on the UI thread: the product grid shows the new stock.
+        FillRefresh_ProductDG()
 
         ProductData_Change_Module = ProductData_Change_Module + 1
 

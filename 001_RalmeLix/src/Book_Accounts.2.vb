@@ -12,8 +12,8 @@ Partial Public Class Book_Accounts
     Dim ledgerviewOffTextChange As Integer = 0
     Dim Openingbalanceavailable As Integer = 0
     ''' <summary>
-    ''' This is read once at construction, so later changes to MainAccount_head_Change_Module are
-    ''' not seen here.
+    ''' MainAccount_head_Change_Module as the account list was last loaded; when the module's count
+    ''' has moved on (a head saved in any window), the list is loaded again.
     ''' </summary>
     Dim MainAccount_head_Change As String = CStr(MainAccount_head_Change_Module)
     Dim drrow As Integer = 0

@@ -12,7 +12,7 @@ Partial Public Class Book_Accounts
     ''' <summary>Shows the accounts whose name holds Text under the box that asks for them.</summary>
     Private Sub Filter_AccountList(ByVal Box As TextBox)
         PickFor = Box
-        If ListAccount_DG.Rows.Count = 0 Then LoadMainAccountData()
+        If ListAccount_DG.Rows.Count = 0 Or MainAccount_head_Change <> CStr(MainAccount_head_Change_Module) Then LoadMainAccountData()
         ListAccount_DG.CurrentCell = Nothing
         Dim First As Integer = -1
         For Each R As DataGridViewRow In ListAccount_DG.Rows
@@ -153,7 +153,7 @@ Partial Public Class Book_Accounts
         Return IIf(Val(Jr_DebitTotal_LB.Text) > Val(Jr_CreditTotal_LB.Text), "Cr", "Dr")
     End Function
 
-    Private Sub Jr_Journal_DataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles Jr_Journal_DataGridView.CellEnter
+    Private Sub Jr_Journal_DataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles Jr_Journal_DataGridView.CellEnter, Jr_Journal_DataGridView.CellClick
         With Jr_Journal_DataGridView
             If .CurrentCell Is Nothing OrElse .Rows(e.RowIndex).IsNewRow Then Exit Sub
             If StrComp(.Columns(e.ColumnIndex).Name, Jr_DGMain_ACName.Name) = 0 And Not CellMa.Visible Then
@@ -393,7 +393,7 @@ Partial Public Class Book_Accounts
         Else
             BA_Query("Insert into dm_accountheads (ACID, Account_Head, ClientID) Values (@a, @n, @c)", "@a", ACID, "@n", Trim(HeadName), "@c", ClientID_Module)
         End If
-        MainAccount_head_Change_Module = 1
+        MainAccount_head_Change_Module += 1 ' every open window reloads its account list on next use
         FillDatagrid()
         LoadMainAccountData()
         MsgBox("Account Saved : " & ACID & " " & Trim(HeadName))
@@ -484,7 +484,7 @@ Partial Public Class Book_Accounts
     End Sub
 
     Private Sub Ld_XlsxButton2_Click(sender As Object, e As EventArgs) Handles Ld_XlsxButton2.Click
-        DK_DATAGRIDVIEW_TO_XML_EXCEL(Ld_MainDataGridView, "Ledger " & LedgerName_LB.Text & " " & Financial_Year_Module)
+        DK_DATAGRIDVIEW_TO_XML_EXCEL(Ld_MainDataGridView, ("Ledger " & LedgerName_LB.Text & " " & Financial_Year_Module).Replace("/", "-")) ' "A/c" is no file name
     End Sub
 
     ''' <summary>Writes a grid as an HTML table to App_PrintOut_FileLocation and shows it in Print_Report_Form under Title.</summary>
@@ -673,7 +673,7 @@ Partial Public Class Book_Accounts
 #End Region
 
 #Region "OPENING BALANCE"
-    Private Sub OB_MainDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles OB_MainDataGridView.CellEnter
+    Private Sub OB_MainDataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles OB_MainDataGridView.CellEnter, OB_MainDataGridView.CellClick
         If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 And Len(Trim("" & OB_MainDataGridView.Rows(e.RowIndex).Cells(0).Value)) = 0 And Not CellMa2.Visible Then
             Overlay_Cell(OB_MainDataGridView, CellMa2)

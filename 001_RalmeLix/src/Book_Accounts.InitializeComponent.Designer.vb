@@ -999,6 +999,7 @@ Partial Class Book_Accounts
         Place(Me.Jr_JournalPanel2, Me.Jr_DebitTotal_LB, "Jr_DebitTotal_LB", "0", 560, 385, 120, 22)
         Place(Me.Jr_JournalPanel2, Me.Jr_CreditTotal_LB, "Jr_CreditTotal_LB", "0", 690, 385, 120, 22)
         Place(Me.Jr_JournalPanel2, Me.Jr_JustTotal_LB, "Jr_JustTotal_LB", "Total", 820, 385, 120, 22)
+        Me.Jr_JustTotal_LB.ForeColor = System.Drawing.Color.White
         Place(Me.Jr_Pay_Panel5, Me.Label15, "Label15", "Amount", 10, 10, 60, 20)
         Place(Me.Jr_Pay_Panel5, Me.Jr_BaseValue_LB, "Jr_BaseValue_LB", "0", 75, 10, 100, 20)
         Place(Me.Jr_Pay_Panel5, Me.Label16, "Label16", "Balance", 185, 10, 60, 20)
@@ -1318,14 +1319,10 @@ Partial Class Book_Accounts
         For Each C As System.Windows.Forms.DataGridViewColumn In Me.Jr_Journal_DataGridView.Columns
             C.ReadOnly = Not (C Is Me.Jr_AmtCrDr Or C Is Me.Jr_DGMain_Narration)
         Next
-        ' Mono's charting library leaves these collections unimplemented; there the chart stays empty.
-        Try
-            Me.Chart1.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
-            Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Dr"))
-            Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Cr"))
-            Me.Chart1.Titles.Add(New System.Windows.Forms.DataVisualization.Charting.Title("", System.Windows.Forms.DataVisualization.Charting.Docking.Top) With {.Name = "Title1"})
-        Catch ex As NotImplementedException
-        End Try
+        Me.Chart1.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Dr"))
+        Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Cr"))
+        Me.Chart1.Titles.Add(New System.Windows.Forms.DataVisualization.Charting.Title("", System.Windows.Forms.DataVisualization.Charting.Docking.Top) With {.Name = "Title1"})
         Me.Drill_Timer.Interval = 1000
         Me.KeyPreview = True
         Me.ClientSize = New System.Drawing.Size(1280, 730)

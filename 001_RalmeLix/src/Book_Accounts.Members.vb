@@ -7,14 +7,6 @@ Partial Public Class Book_Accounts
 
     Const OB_Master As String = "Opening Balance"
 
-    ''' <summary>Module1's image folder with this system's separator: New Bitmap(path) goes to
-    ''' GDI+ unmapped, so the Windows "\" fails under Mono.</summary>
-    Private Shared ReadOnly Property ImageFileLocation As String
-        Get
-            Return Module1.ImageFileLocation.Replace("\"c, IO.Path.DirectorySeparatorChar)
-        End Get
-    End Property
-
     ''' <summary>
     ''' Runs one statement with its values as parameters ("@name", value, ...). A SELECT returns
     ''' its rows; anything else returns an empty table. An error is shown and gives an empty table.
@@ -56,6 +48,7 @@ Partial Public Class Book_Accounts
     ''' </summary>
     Private Sub LoadMainAccountData()
         ALL_Account_No_Name_Ref()
+        MainAccount_head_Change = CStr(MainAccount_head_Change_Module)
         ListAccount_DG.Rows.Clear()
         Ld_Ledger_ListBox.Items.Clear()
         With ALLView.ListAccount_DG
@@ -170,7 +163,7 @@ Partial Public Class Book_Accounts
         For i As Integer = 0 To Jr_Pay_Main_DataGridView2.Rows.Count - 2
             With Jr_Pay_Main_DataGridView2.Rows(i)
                 If Val(.Cells(Jr_Pay_M_PayAmt.Name).Value) = 0 Then Continue For
-                Dim Party As Double = Val(.Cells(Jr_Pay_Details.Name).Value)
+                Dim Party As Double = Val(Split(Trim("" & .Cells(Jr_Pay_Details.Name).Value) & " ", " ")(0)) ' "No Name": the number only
                 If Party = 0 Then Party = Val(Jr_VC_Code_LB.Text)
                 BA_Query("Insert into md_ledger (Dated, Transaction_1, No_, A_No_, A_Dated, DRCR, DR_ID, Dr_No, Dr_No_CP, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Amount, Tran_Details, Tran_Dated, Unique_PayRec, CompanyID, Financial_Year, UniqueKey, ClientID) " &
                          "Values (@d, @t, @n, @a, @ad, 'BB', @id, @drno, @cp, 'Jr', 'Jr', 0, 0, @amt, @det, @td, @pr, @co, @fy, @k, @cl)",
@@ -243,7 +236,7 @@ Partial Public Class Book_Accounts
         Next
         If Names.Count = 0 Then Names.Add("@p0") : Params.AddRange({"@p0", PartyNo})
         Dim Where As String = " Where ClientID=@c and CompanyID=@co and Dr_No_CP in (" & String.Join(",", Names) & ")"
-        Dim Bills As DataTable = BA_Query("Select Dr_No_CP, Transaction_1, No_, Dated, Financial_Year, sum(" & IIf(Receivable, "Amount_Dr", "Amount_Cr") & ") as BillAmt from md_ledger" & Where &
+        Dim Bills As DataTable = BA_Query("Select Dr_No_CP, Transaction_1, No_, Dated, Financial_Year, sum(" & If(Receivable, "Amount_Dr", "Amount_Cr") & ") as BillAmt from md_ledger" & Where &
                                           " and DRCR<>'BB' and Transaction_1 not like 'Voucher-%' and Dated between @f and @t Group by Dr_No_CP, Transaction_1, No_, Dated, Financial_Year Order by Dated, No_", Params.ToArray)
         Dim Paid As DataTable = BA_Query("Select Dr_No_CP, Transaction_1, No_, Dated, sum(abs(Amount)) as PaidAmt from md_ledger" & Where & " and DRCR='BB' Group by Dr_No_CP, Transaction_1, No_, Dated", Params.ToArray)
         Dim Result As New DataTable
@@ -414,6 +407,8 @@ Partial Public Class Book_Accounts
                 OB_MainDataGridView.Rows.Add(.Cells(Ld_Name.Name).Value, .Cells(Ld_AccountNo.Name).Value, OB_ControlNo(.Cells(Ld_AccountNo.Name).Value, .Cells(Ld_Ledger.Name).Value), Dr, Cr)
             End With
         Next
+        CellMa2.Visible = False ' rows added at load must not leave the account picker open
+        ListAccount_DG.Visible = False
         Calculate_OB_Diff()
     End Sub
 

@@ -14,6 +14,8 @@ Public Class EdgeLicence
     End Sub
 
     Private Sub EdgeLicence_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Way 1 fills the database lists (DB_DGV, DB_Dirctory_DB) of the default instance.
+        Show_Database(1)
         ' Module1 writes its results into the default instance; a window opened from Form1 is a
         ' new instance, so it shows what the default instance holds.
         If Me IsNot My.Forms.EdgeLicence Then

@@ -386,6 +386,7 @@ Partial Public Class Form1
         If isFormNotOpened(newitemmasterform) Then
             ZFmyForm1P = New MasterItem
             ZFmyForm1P.Text = "Master-Product | " & Financial_Year_Module & " | " & CompanyName_LB.Text
+            ZFmyForm1P.Current_Master.Text = "Master-Product"
             ZFmyForm1P.BringToFront()
             ZFmyForm1P.WindowState = FormWindowState.Maximized
             ' TabPage1 to TabPage5 stay. The headers are not hidden here, so the user can switch

@@ -247,6 +247,78 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub AutoBackupTimer_Tick(sender As Object, e As EventArgs) Handles AutoBackupTimer.Tick
+        ' AutoBackupModule switches the automatic backup on; AutoTimerBackup_Module counts the
+        ' minutes, and every hour the database is dumped into Root_Directory\Backup.
+        If Not AutoBackupModule Or DBforAllNo <> 0 Then Exit Sub
+        AutoTimerBackup_Module = AutoTimerBackup_Module + 1
+        If AutoTimerBackup_Module < 60 Then Exit Sub
+        AutoTimerBackup_Module = 0
+        Dim Folder As String = IO.Path.Combine(Root_Directory, "Backup")
+        DKCreateFolder(Folder)
+        Dim Target As String = IO.Path.Combine(Folder, DataBaseName_Module & "_" & Now.ToString("yyyyMMdd_HHmm") & ".sql")
+        Dim P As New ProcessStartInfo("mysqldump", "--host=" & _host & " --port=" & _port & " --user=" & _user & " --result-file=""" & Target & """ " & DataBaseName_Module)
+        P.EnvironmentVariables("MYSQL_PWD") = _pass
+        P.UseShellExecute = False
+        P.CreateNoWindow = True
+        Try
+            Process.Start(P)
+        Catch ex As Exception
+            ErrorTextbox.Text = Now & vbCrLf & ex.Message & vbCrLf & ErrorTextbox.Text
+        End Try
+    End Sub
+
+    ' ---- FTP: the server is the app setting "FtpServer" (stubs/FtpServer stands in on this machine)
+    Private Function Ftp_Request(ByVal FileName As String, ByVal Method As String) As Net.FtpWebRequest
+        Dim Settings = System.Configuration.ConfigurationManager.AppSettings
+        If Len(Settings("FtpServer")) = 0 Then Throw New InvalidOperationException("No FTP server is set (app setting FtpServer).")
+        Dim R As Net.FtpWebRequest = CType(Net.WebRequest.Create(Settings("FtpServer").TrimEnd("/"c) & "/" & FileName), Net.FtpWebRequest)
+        R.Method = Method
+        R.UsePassive = True
+        R.Credentials = New Net.NetworkCredential(If(Settings("FtpUser"), "anonymous"), If(Settings("FtpPassword"), ""))
+        Return R
+    End Function
+    Private Sub FTP_Check_Btn_Click(sender As Object, e As EventArgs) Handles FTP_Check_Btn.Click
+        Try
+            Using Answer = Ftp_Request("", Net.WebRequestMethods.Ftp.ListDirectory).GetResponse(), Reader As New IO.StreamReader(Answer.GetResponseStream())
+                ErrorTextbox.Text = "FTP connected" & vbCrLf & Reader.ReadToEnd()
+            End Using
+        Catch ex As Exception
+            MsgBox("FTP not available" & vbNewLine & ex.Message)
+        End Try
+    End Sub
+    Private Sub File_Up_Btn_Click(sender As Object, e As EventArgs) Handles File_Up_Btn.Click
+        Using Pick As New OpenFileDialog
+            If Pick.ShowDialog() <> DialogResult.OK Then Exit Sub
+            Try
+                Dim Bytes As Byte() = IO.File.ReadAllBytes(Pick.FileName)
+                Dim R = Ftp_Request(IO.Path.GetFileName(Pick.FileName), Net.WebRequestMethods.Ftp.UploadFile)
+                Using S As IO.Stream = R.GetRequestStream()
+                    S.Write(Bytes, 0, Bytes.Length)
+                End Using
+                R.GetResponse().Close()
+                MsgBox(IO.Path.GetFileName(Pick.FileName) & " uploaded")
+            Catch ex As Exception
+                MsgBox("Upload failed" & vbNewLine & ex.Message)
+            End Try
+        End Using
+    End Sub
+    Private Sub downloadfile_btn_Click(sender As Object, e As EventArgs) Handles downloadfile_btn.Click
+        Dim Name As String = Trim(InputBox("File name on the FTP server", "Download"))
+        If Len(Name) = 0 Then Exit Sub
+        Using Keep As New SaveFileDialog With {.FileName = Name}
+            If Keep.ShowDialog() <> DialogResult.OK Then Exit Sub
+            Try
+                Using Answer = Ftp_Request(Name, Net.WebRequestMethods.Ftp.DownloadFile).GetResponse(), F As IO.FileStream = IO.File.Create(Keep.FileName)
+                    Answer.GetResponseStream().CopyTo(F)
+                End Using
+                MsgBox(Name & " downloaded")
+            Catch ex As Exception
+                MsgBox("Download failed" & vbNewLine & ex.Message)
+            End Try
+        End Using
+    End Sub
+
     ' ---- Start-up panels
     Private Sub FullScreen_Cbx_CheckedChanged(sender As Object, e As EventArgs) Handles FullScreen_Cbx.CheckedChanged
         If FullScreen_Cbx.Checked Then

@@ -983,37 +983,37 @@ Partial Class Form1
         Me.Menu_Color_GroupBox.Controls.Add(Me.MenuColorClose_LB)
         Me.MenuColorClose_LB.Name = "MenuColorClose_LB"
         Me.MenuColorClose_LB.Location = New System.Drawing.Point(10, 20)
-        Me.MenuColorClose_LB.Size = New System.Drawing.Size(150, 24)
+        Me.MenuColorClose_LB.Size = New System.Drawing.Size(110, 24)
         Me.MenuColorClose_LB.Text = "X"
         Me.Menu_Color_GroupBox.Controls.Add(Me.MCol_Col_LB)
         Me.MCol_Col_LB.Name = "MCol_Col_LB"
-        Me.MCol_Col_LB.Location = New System.Drawing.Point(170, 20)
-        Me.MCol_Col_LB.Size = New System.Drawing.Size(150, 24)
+        Me.MCol_Col_LB.Location = New System.Drawing.Point(130, 20)
+        Me.MCol_Col_LB.Size = New System.Drawing.Size(110, 24)
         Me.MCol_Col_LB.Text = ""
         Me.Menu_Color_GroupBox.Controls.Add(Me.MCol_Row_LB)
         Me.MCol_Row_LB.Name = "MCol_Row_LB"
-        Me.MCol_Row_LB.Location = New System.Drawing.Point(10, 48)
-        Me.MCol_Row_LB.Size = New System.Drawing.Size(150, 24)
+        Me.MCol_Row_LB.Location = New System.Drawing.Point(250, 20)
+        Me.MCol_Row_LB.Size = New System.Drawing.Size(110, 24)
         Me.MCol_Row_LB.Text = ""
         Me.Menu_Color_GroupBox.Controls.Add(Me.MCol_Col_Name_LB)
         Me.MCol_Col_Name_LB.Name = "MCol_Col_Name_LB"
-        Me.MCol_Col_Name_LB.Location = New System.Drawing.Point(170, 48)
-        Me.MCol_Col_Name_LB.Size = New System.Drawing.Size(150, 24)
+        Me.MCol_Col_Name_LB.Location = New System.Drawing.Point(370, 20)
+        Me.MCol_Col_Name_LB.Size = New System.Drawing.Size(110, 24)
         Me.MCol_Col_Name_LB.Text = ""
         Me.Menu_Color_GroupBox.Controls.Add(Me.MCol_RowName_LB)
         Me.MCol_RowName_LB.Name = "MCol_RowName_LB"
-        Me.MCol_RowName_LB.Location = New System.Drawing.Point(10, 76)
-        Me.MCol_RowName_LB.Size = New System.Drawing.Size(150, 24)
+        Me.MCol_RowName_LB.Location = New System.Drawing.Point(490, 20)
+        Me.MCol_RowName_LB.Size = New System.Drawing.Size(110, 24)
         Me.MCol_RowName_LB.Text = ""
         Me.Menu_Color_GroupBox.Controls.Add(Me.MenuColor_FSTR_Text)
         Me.MenuColor_FSTR_Text.Name = "MenuColor_FSTR_Text"
-        Me.MenuColor_FSTR_Text.Location = New System.Drawing.Point(170, 76)
-        Me.MenuColor_FSTR_Text.Size = New System.Drawing.Size(150, 24)
+        Me.MenuColor_FSTR_Text.Location = New System.Drawing.Point(610, 20)
+        Me.MenuColor_FSTR_Text.Size = New System.Drawing.Size(110, 24)
         Me.MenuColor_FSTR_Text.Text = ""
         Me.Menu_Color_GroupBox.Controls.Add(Me.MenuColor_DG)
         Me.MenuColor_DG.Name = "MenuColor_DG"
-        Me.MenuColor_DG.Location = New System.Drawing.Point(10, 104)
-        Me.MenuColor_DG.Size = New System.Drawing.Size(150, 24)
+        Me.MenuColor_DG.Location = New System.Drawing.Point(10, 48)
+        Me.MenuColor_DG.Size = New System.Drawing.Size(110, 24)
         Me.Menu_Color_GroupBox.Controls.Add(Me.MenuColor_Set_GroupBox2)
         Me.MenuColor_Set_GroupBox2.Name = "MenuColor_Set_GroupBox2"
         Me.MenuColor_Set_GroupBox2.Location = New System.Drawing.Point(10, 230)

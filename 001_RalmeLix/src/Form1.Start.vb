@@ -6,6 +6,9 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Forms.SplashScreen1.Icon
+        ' The splash stays in front of the main window while the start-up runs.
+        Dim Splash As Form = My.Application.SplashScreen
+        If Splash IsNot Nothing AndAlso Not Splash.InvokeRequired Then Splash.TopMost = True : Splash.BringToFront() : Splash.Refresh()
         If Start_Database() = 0 Then
             ' No server: the window stays open on the connection panel so the settings can be fixed.
             ServerSettingPanel.Visible = True
@@ -17,6 +20,7 @@ Partial Public Class Form1
             Execute_Close()
             Exit Sub
         End If
+        LoginForm1.TopMost = True
         If LoginForm1.ShowDialog() <> DialogResult.OK Then
             Execute_Close()
             Exit Sub
@@ -88,18 +92,20 @@ Partial Public Class Form1
     End Sub
 
     Public Sub Start_Folders()
-        Root_Directory = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\RalmeLix AppData"
-        ImageFileLocation = Root_Directory & "\Images\"
-        App_ImageFileLocation = Root_Directory & "\App_Images\"
-        App_PrintOut_FileLocation = Root_Directory & "\PrintOut_File"
-        App_PrintOut_FileLocation_Preview = Root_Directory & "\PrintOut_File_Preview"
-        App_PrintOut_FileLocation_DSC = Root_Directory & "\PrintOut_File_DSC"
-        App_PrintOut_FileLocation_Print = Root_Directory & "\PrintOut_File_Print"
+        ' Built with the platform's separator: images are read by GDI+, which sees the path as given.
+        Dim S As String = Path.DirectorySeparatorChar
+        Root_Directory = Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "RalmeLix AppData")
+        ImageFileLocation = Path.Combine(Root_Directory, "Images") & S
+        App_ImageFileLocation = Path.Combine(Root_Directory, "App_Images") & S
+        App_PrintOut_FileLocation = Path.Combine(Root_Directory, "PrintOut_File")
+        App_PrintOut_FileLocation_Preview = Path.Combine(Root_Directory, "PrintOut_File_Preview")
+        App_PrintOut_FileLocation_DSC = Path.Combine(Root_Directory, "PrintOut_File_DSC")
+        App_PrintOut_FileLocation_Print = Path.Combine(Root_Directory, "PrintOut_File_Print")
         For Each Folder As String In {Root_Directory, ImageFileLocation, App_ImageFileLocation, App_PrintOut_FileLocation, App_PrintOut_FileLocation_Preview, App_PrintOut_FileLocation_DSC, App_PrintOut_FileLocation_Print}
             DKCreateFolder(Folder)
         Next
         ' The button images shipped beside the program go where ImageFileLocation points.
-        Dim Shipped As String = Application.StartupPath & "\Images"
+        Dim Shipped As String = Path.Combine(Application.StartupPath, "Images")
         If Directory.Exists(Shipped) Then
             For Each Img As String In Directory.GetFiles(Shipped)
                 Dim Target As String = ImageFileLocation & Path.GetFileName(Img)

@@ -226,6 +226,15 @@ Partial Public Class Manufacturer
         Dim WrdStrings As String = UCase(IName)
         Dim WrdCount As Integer = AllowCharcoat.IndexOf(WrdStrings)
         With Me.NewDataGridView2
+            ' The bound row at the list's position cannot be hidden (Mono keeps the position on the
+            ' row last made current), so the position moves to the first match before any hiding.
+            Dim ListPosition As CurrencyManager = CType(Me.BindingContext(.DataSource), CurrencyManager)
+            For i = 0 To .Rows.Count - 1
+                If (UCase(.Rows(i).Cells(ItemName).Value) & " " & UCase(.Rows(i).Cells(ItemNameLocalLanguage).Value)).IndexOf(WrdStrings) <> -1 Then
+                    ListPosition.Position = i
+                    Exit For
+                End If
+            Next
             For i = 0 To .Rows.Count - 1
                 AllowCharcoat = UCase(.Rows(i).Cells(ItemName).Value) & " " & UCase(.Rows(i).Cells(ItemNameLocalLanguage).Value)
                 ' The match is a case-insensitive substring test on ItemName and the local name
@@ -257,8 +266,8 @@ Partial Public Class Manufacturer
                         ' the current cell cannot be hidden. So the current cell is cleared before
                         ' the row is hidden.
                         .CurrentCell = Nothing
-                        .Rows(i).Visible = False
-                    Else
+                        If i <> ListPosition.Position Then .Rows(i).Visible = False
+                    ElseIf i <> ListPosition.Position Then
                         .Rows(i).Visible = False
                     End If
                 End If

@@ -93,7 +93,6 @@ Partial Module Module1
                     ElseIf sz.Contains("varchar") Then
                         df = " default '' "
                     End If
-                    df = ""
                     MySQL_command = "ALTER TABLE " & TableName & "  MODIFY  " & fld & "  " & sz & " " & df & " ;"
                     QueryShowNoPrompt(DataBaseName_Module, MySQL_command)
                     ' Only MODIFY statements are shown here; ADD statements are not.

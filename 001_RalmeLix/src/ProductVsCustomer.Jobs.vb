@@ -134,6 +134,34 @@ Partial Public Class ProductVsCustomer
         InOut_DG.Rows(T).DefaultCellStyle.BackColor = Color.Orange
     End Sub
 
+#Region "Customer pick"
+    ''' <summary>Enter in the name box lists the matching customers (from the start of the name,
+    ''' or any part when Search_CVNameAnyPart_CB is ticked) in CustListGroupBox2.</summary>
+    Private Sub De_Name_TB_KeyDown(sender As Object, e As KeyEventArgs) Handles De_Name_TB.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        Dim Pattern As String = If(Search_CVNameAnyPart_CB.Checked, "%", "") & Trim(De_Name_TB.Text) & "%"
+        Try
+            Cust_DataGridView.DataSource = Report.RP_Query("SELECT ID, Customer_Name FROM dm_customertable WHERE ClientId=@p0 AND Customer_Name LIKE @p1 ORDER BY Customer_Name", ClientID_Module, Pattern)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        CustListGroupBox2.Visible = True
+        CustListGroupBox2.BringToFront()
+    End Sub
+
+    Private Sub Cust_DataGridView_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles Cust_DataGridView.CellDoubleClick
+        If e.RowIndex < 0 OrElse Cust_DataGridView.Rows(e.RowIndex).IsNewRow Then Exit Sub
+        Cust_ID.Text = Cust_DataGridView.Rows(e.RowIndex).Cells("ID").Value.ToString
+        De_Name_TB.Text = Cust_DataGridView.Rows(e.RowIndex).Cells("Customer_Name").Value.ToString
+        CustListGroupBox2.Visible = False
+    End Sub
+
+    Private Sub CustomerList_Close_Button_Click(sender As Object, e As EventArgs) Handles CustomerList_Close_Button.Click
+        CustListGroupBox2.Visible = False
+    End Sub
+#End Region
+
 #Region "Clone"
     Private Sub Clone_Pvs_Click(sender As Object, e As EventArgs) Handles Clone_Pvs.Click
         Clone_GroupBox.Visible = True

@@ -72,7 +72,7 @@ Partial Public Class Report
         With RP_Pre_DBNameDataGridView
             .Rows.Clear()
             .AllowUserToAddRows = True
-            .Rows.Add(MDGV0001_DataGridView.Rows.Count - 2)
+            .Rows.Add(MDGV0001_DataGridView.Rows.Count - 1)
             MMData_ListBox.Items.Clear()
             For l = 0 To MDGV0001_DataGridView.Rows.Count - 2
 

@@ -146,7 +146,7 @@ Partial Public Class Report
             newcol = New DataGridViewTextBoxColumn
             newcol.Name = "b_" & I
             newcol.HeaderText = PRSetting_Priority_DG.Rows(I).Cells(Pr_DisplayName.Name).Value
-            newcol.Width = Val(PRSetting_Priority_DG.Rows(I).Cells(Pr_Width.Name).Value)
+            newcol.Width = Math.Max(5, Val(PRSetting_Priority_DG.Rows(I).Cells(Pr_Width.Name).Value))
             newcol.Visible = False
             If Val(PRSetting_Priority_DG.Rows(I).Cells(Pr_Visible.Name).Value) = 1 Then
                 newcol.Visible = True
@@ -189,7 +189,7 @@ Partial Public Class Report
                     End If
 
                     Try
-                        PR_DG_View.Item(K, total_Row).Value = Val(PR_DG_View.Item(K, total_Row).Value) + Val(PR_DG_View.Item(K, i).Value)
+                        PR_DG_View.Item(K, total_Row).Value = Val(PR_DG_View.Item(K, total_Row).Value) + Val(PR_DG_Main.Item(K, i).Value)
                     Catch ex As Exception
                     End Try
                 Next

@@ -136,7 +136,7 @@ Partial Public Class Report
             newcol = New DataGridViewTextBoxColumn()
             newcol.Name = "b_" & I
             newcol.HeaderText = PRSetting_Priority_DG.Rows(I).Cells(Pr_DisplayName.Name).Value
-            newcol.Width = Val(PRSetting_Priority_DG.Rows(I).Cells(Pr_Width.Name).Value)
+            newcol.Width = Math.Max(5, Val(PRSetting_Priority_DG.Rows(I).Cells(Pr_Width.Name).Value))
             newcol.Visible = False
             If Val(PRSetting_Priority_DG.Rows(I).Cells(Pr_Visible.Name).Value) = 1 Then
                 newcol.Visible = True
@@ -173,7 +173,7 @@ Partial Public Class Report
                         PR_DG_View.Item(Q, I).Value = PR_DG_Main.Item(Q, I).Value
                     End If
                     Try
-                        If Not IsDBNull(PR_DG_View.Item(Q, I).Value) Then PR_DG_View.Item(Q, Temp_Qty).Value = Val(PR_DG_View.Item(Q, Temp_Qty).Value) + Val(PR_DG_View.Item(Q, I).Value)
+                        If Not IsDBNull(PR_DG_View.Item(Q, I).Value) Then PR_DG_View.Item(Q, Temp_Qty).Value = Val(PR_DG_View.Item(Q, Temp_Qty).Value) + Val(PR_DG_Main.Item(Q, I).Value)
                     Catch ex As Exception
                     End Try
                 Next

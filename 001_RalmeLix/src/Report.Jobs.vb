@@ -33,13 +33,14 @@ Partial Public Class Report
         Return dt
     End Function
 
+    ''' <summary>Runs a statement with @p0, @p1 ... parameters; an empty cell (Nothing) is stored as "", as the setting readers expect text.</summary>
     Friend Shared Sub RP_Execute(SQL As String, ParamArray Values() As Object)
         Using cn As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
             cn.Open()
             cn.ChangeDatabase(DataBaseName_Module)
             Using cmd As New MySqlCommand(SQL, cn)
                 For i = 0 To Values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(Values(i), DBNull.Value))
+                    cmd.Parameters.AddWithValue("@p" & i, If(Values(i), ""))
                 Next
                 cmd.ExecuteNonQuery()
             End Using
@@ -98,7 +99,16 @@ Partial Public Class Report
             Exit Sub
         End Try
 
+        ' The report grids fill their page, so a report shows whole on the tab its job selects.
+        For Each G As Control In {RP_ReportMain_Panel7, RP_ReportMainDataGridView, RP_2_ReportMainDataGridView, SP_RP_DataGridView, RptPmt_DG, PR_DG_View}
+            G.Dock = DockStyle.Fill
+        Next
+        ' Mono draws no cell text in a grid whose RowsDefaultCellStyle (set by the designer) has no Font.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then RP_Mono_RowFont(Me)
         Dim Mode As String = Current_Master.Text
+        If StrComp("Report | Products", Mode) = 0 Or StrComp("Report | Transaction", Mode) = 0 Or StrComp("Report | Stock", Mode) = 0 Then
+            If TabControl1.TabPages.Contains(TabPage9) Then TabControl1.SelectedTab = TabPage9
+        End If
         If StrComp("Report | Sales", Mode) = 0 Or StrComp("Report | Purchase", Mode) = 0 Or StrComp("Statutory Report", Mode) = 0 Then
             RP_Combo_Items("General", "Product_Details", "GST Report")
             ReportPrepareCall()
@@ -128,14 +138,25 @@ Partial Public Class Report
         ElseIf StrComp("Report | Stock", Mode) = 0 Then
             RP_Combo_Items("Stock")
         ElseIf StrComp("Payment Reigster | Bill Payable", Mode) = 0 Then
-            RP_Combo_Items("Bill Payable", "Purchase Vs Payment")
+            RP_Combo_Items("Bill Payable")
             RP_CVName_CheckBox.Text = "Vendor"
         ElseIf StrComp("Receipt Reigster | Bill Receivable", Mode) = 0 Then
-            RP_Combo_Items("Bill Receivable", "Sales Vs Receipt")
+            RP_Combo_Items("Bill Receivable")
             RP_CVName_CheckBox.Text = "Customer"
+        ElseIf Mode.Contains("Purchase Vs Payment") Or Mode.Contains("Sales Vs Receipt") Then
+            RP_Combo_Items(If(Mode.Contains("Purchase"), "Purchase Vs Payment", "Sales Vs Receipt"))
+            RP_CVName_CheckBox.Text = If(Mode.Contains("Purchase"), "Vendor", "Customer")
         ElseIf StrComp("GST | Report", Mode) = 0 Then
             RP_Combo_Items("GSTR-1 / GSTR-2")
         End If
+    End Sub
+
+    Private Sub RP_Mono_RowFont(Parent As Control)
+        For Each C As Control In Parent.Controls
+            Dim G As DataGridView = TryCast(C, DataGridView)
+            If G IsNot Nothing AndAlso G.RowsDefaultCellStyle.Font Is Nothing Then G.RowsDefaultCellStyle.Font = G.Font
+            RP_Mono_RowFont(C)
+        Next
     End Sub
 
     ''' <summary>The report choices of the open mode (the designer holds only "General").</summary>
@@ -579,6 +600,9 @@ Partial Public Class Report
         PR_DG_View.Columns.Clear()
         PR_DG_View.Rows.Clear()
         Dim Heads() As String = {"Item Code", "Item Name", "Opening", "Inward", "Outward", "Stock"}
+        ' PR_DG_View_ColumnWidthChanged looks each column up in PRSet_Priority_LBName by index.
+        PRSet_Priority_LBName.Items.Clear()
+        PRSet_Priority_LBName.Items.AddRange(Heads)
         For C = 0 To Heads.Length - 1
             PR_DG_View.Columns.Add("b_" & C, Heads(C))
             PR_DG_View.Columns(C).SortMode = DataGridViewColumnSortMode.NotSortable

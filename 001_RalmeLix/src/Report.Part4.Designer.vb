@@ -496,6 +496,10 @@ Partial Class Report
         Me.PRS_Setting_GroupBox2.Controls.Add(Me.PRSet_Priority_LBName)
         Me.PRS_Setting_GroupBox2.Controls.Add(Me.PRSet_Priority_ListActual)
         Me.PRS_Setting_GroupBox2.Controls.Add(Me.PRSet_Priority_Listsorted)
+        Me.PRSetting_LBox.Visible = False
+        Me.PRSet_Priority_LBName.Visible = False
+        Me.PRSet_Priority_ListActual.Visible = False
+        Me.PRSet_Priority_Listsorted.Visible = False
         Me.PRS_Setting_GroupBox2.Controls.Add(Me.PRSetting_DG)
         Me.PRSetting_DG.Location = New System.Drawing.Point(6, 148)
         Me.PRSetting_DG.Name = "PRSetting_DG"

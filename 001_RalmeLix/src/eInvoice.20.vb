@@ -497,10 +497,10 @@ Partial Public Class eInvoice
                 ' The checkbox picks the production endpoint. Otherwise the sandbox endpoint is
                 ' used.
                 If GSP_Production_Enable_Cbx.Checked = True Then
-                    Validate_Value = EwayBill.EwayBillModule.Generate_EWay_Bills_Master_India(EwayBill_Agt_IRN_RT.Text, "https://pro.mastersindia.co/generateEwaybillByIrn")
+                    Validate_Value = EwayBill.EwayBillModule.Generate_EWay_Bills_Master_India(EwayBill_Agt_IRN_RT.Text, Gsp_Url("https://pro.mastersindia.co/generateEwaybillByIrn"))
 
                 Else
-                    Validate_Value = EwayBill.EwayBillModule.Generate_EWay_Bills_Master_India(EwayBill_Agt_IRN_RT.Text, "https://clientbasic.mastersindia.co/generateEwaybillByIrn")
+                    Validate_Value = EwayBill.EwayBillModule.Generate_EWay_Bills_Master_India(EwayBill_Agt_IRN_RT.Text, Gsp_Url("https://clientbasic.mastersindia.co/generateEwaybillByIrn"))
 
                 End If
 
@@ -594,11 +594,11 @@ Partial Public Class eInvoice
                 Dim Display As String = ""
 
                 If GSP_Production_Enable_Cbx.Checked = True Then
-                    URL = "https://pro.mastersindia.co/getEwayBillData?access_token=" + Trim(EW_access_token.Text) + "&action=GetTransporterDetails&userGstin=" + Trim(EW_gstin_of_consignor.Text) + "&transporter_gstin=" + Trim(EW_Transporter_id.Text) + ""
+                    URL = Gsp_Url("https://pro.mastersindia.co/getEwayBillData") + "?access_token=" + Trim(EW_access_token.Text) + "&action=GetTransporterDetails&userGstin=" + Trim(EW_gstin_of_consignor.Text) + "&transporter_gstin=" + Trim(EW_Transporter_id.Text) + ""
                     Display = URL
                     URL = EwayBill.EwayBillModule.Generate_Any_Json_Master_India_GET(EwayGet_Main_Items_RT.Text, URL)
                 Else
-                    URL = "https://clientbasic.mastersindia.co/getEwayBillData?access_token=" + Trim(EW_access_token.Text) + "&action=GetTransporterDetails&userGstin=" + Trim(EW_gstin_of_consignor.Text) + "&transporter_gstin=" + Trim(EW_Transporter_id.Text) + ""
+                    URL = Gsp_Url("https://clientbasic.mastersindia.co/getEwayBillData") + "?access_token=" + Trim(EW_access_token.Text) + "&action=GetTransporterDetails&userGstin=" + Trim(EW_gstin_of_consignor.Text) + "&transporter_gstin=" + Trim(EW_Transporter_id.Text) + ""
                     Display = URL
                     URL = EwayBill.EwayBillModule.Generate_Any_Json_Master_India_GET(EwayGet_Main_Items_RT.Text, URL)
                 End If
@@ -650,10 +650,10 @@ Partial Public Class eInvoice
 
                 Dim URL As String = ""
                 If GSP_Production_Enable_Cbx.Checked = True Then
-                    URL = "https://pro.mastersindia.co/getEwayBillData?access_token=" + Trim(EW_access_token.Text) + "&action=GetTransporterDetails&userGstin=" + Trim(CompanyAddressGSTNO_Module) + "&transporter_gstin=" + Trim(EwInv_transporter_id.Text) + ""
+                    URL = Gsp_Url("https://pro.mastersindia.co/getEwayBillData") + "?access_token=" + Trim(EW_access_token.Text) + "&action=GetTransporterDetails&userGstin=" + Trim(CompanyAddressGSTNO_Module) + "&transporter_gstin=" + Trim(EwInv_transporter_id.Text) + ""
                     URL = EwayBill.EwayBillModule.Generate_Any_Json_Master_India_GET(EwayGet_Main_Items_RT.Text, URL)
                 Else
-                    URL = "https://clientbasic.mastersindia.co/getEwayBillData?access_token=" + Trim(EW_access_token.Text) + "&action=GetTransporterDetails&userGstin=" + Trim(CompanyAddressGSTNO_Module) + "&transporter_gstin=" + Trim(EwInv_transporter_id.Text) + ""
+                    URL = Gsp_Url("https://clientbasic.mastersindia.co/getEwayBillData") + "?access_token=" + Trim(EW_access_token.Text) + "&action=GetTransporterDetails&userGstin=" + Trim(CompanyAddressGSTNO_Module) + "&transporter_gstin=" + Trim(EwInv_transporter_id.Text) + ""
                     URL = EwayBill.EwayBillModule.Generate_Any_Json_Master_India_GET(EwayGet_Main_Items_RT.Text, URL)
 
                 End If

@@ -251,9 +251,9 @@ Partial Public Class eInvoice
             ' The checkbox picks the production endpoint; otherwise the request goes to the test
             ' endpoint.
             If GSP_Production_Enable_Cbx.Checked Then
-                Resp_string = EwayBillModule.Generate_EWay_Bills_Master_India(Cancel_EwayBill_Pass_RT.Text, "https://pro.mastersindia.co/ewayBillCancel")
+                Resp_string = EwayBillModule.Generate_EWay_Bills_Master_India(Cancel_EwayBill_Pass_RT.Text, Gsp_Url("https://pro.mastersindia.co/ewayBillCancel"))
             Else
-                Resp_string = EwayBillModule.Generate_EWay_Bills_Master_India(Cancel_EwayBill_Pass_RT.Text, "https://clientbasic.mastersindia.co/ewayBillCancel")
+                Resp_string = EwayBillModule.Generate_EWay_Bills_Master_India(Cancel_EwayBill_Pass_RT.Text, Gsp_Url("https://clientbasic.mastersindia.co/ewayBillCancel"))
             End If
 
             MsgBox(Resp_string)
@@ -427,9 +427,9 @@ Partial Public Class eInvoice
         ExecutionStatus = MsgBox("Change Vehicle No - Execute ", MsgBoxStyle.YesNo)
         If ExecutionStatus = vbYes Then
             If GSP_Production_Enable_Cbx.Checked Then
-                Resp_string = EwayBillModule.Generate_EWay_Bills_Master_India(EwayGet_Main_Items_RT.Text, "https://pro.mastersindia.co/updateVehicleNumber")
+                Resp_string = EwayBillModule.Generate_EWay_Bills_Master_India(EwayGet_Main_Items_RT.Text, Gsp_Url("https://pro.mastersindia.co/updateVehicleNumber"))
             Else
-                Resp_string = EwayBillModule.Generate_EWay_Bills_Master_India(EwayGet_Main_Items_RT.Text, "https://clientbasic.mastersindia.co/updateVehicleNumber")
+                Resp_string = EwayBillModule.Generate_EWay_Bills_Master_India(EwayGet_Main_Items_RT.Text, Gsp_Url("https://clientbasic.mastersindia.co/updateVehicleNumber"))
             End If
 
         End If

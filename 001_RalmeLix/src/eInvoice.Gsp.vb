@@ -153,6 +153,14 @@ Partial Public Class eInvoice
         Setting_TabControl.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Buyer_GST_No, the read-only buyer GSTIN on the GSP panel that GST_Invoice_Generate checks,
+    ''' follows the document's GST No.
+    ''' </summary>
+    Private Sub J_GSTNo_TextChanged(sender As Object, e As EventArgs) Handles J_GSTNo.TextChanged
+        Buyer_GST_No.Text = Trim(J_GSTNo.Text)
+    End Sub
+
     Private Sub Cancel_IRN_Click(sender As Object, e As EventArgs) Handles Cancel_IRN.Click
         Execute_Cancel_Einvoice_IRN(1)
     End Sub
@@ -462,6 +470,46 @@ Partial Public Class eInvoice
         Else
             MsgBox(Resp_string)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The "M" button beside the transporter: lists the vehicles and transporters of this client's
+    ''' earlier e-way bills (gst_e_invewb) in Eway_VehicleNo_DG to pick from.
+    ''' </summary>
+    Private Sub Get_DG_EINV_TransporterName_Btn_Click(sender As Object, e As EventArgs) Handles Get_DG_EINV_TransporterName_Btn.Click
+        Dim Used As New DataTable
+        Try
+            Using Cn As MySqlConnection = Gsp_Connection()
+                Dim Cmd As New MySqlCommand("SELECT DISTINCT Ewb_Vehicle_Number, Ewb_Transporter_id, Ewb_Transporter_name FROM gst_e_invewb WHERE ClientID=@Client AND (LENGTH(Ewb_Vehicle_Number) > 0 OR LENGTH(Ewb_Transporter_id) > 0)", Cn)
+                Cmd.Parameters.AddWithValue("@Client", Val(ClientID_Module))
+                Call New MySqlDataAdapter(Cmd).Fill(Used)
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        If Used.Rows.Count = 0 Then
+            MsgBox("No earlier vehicle or transporter")
+            Exit Sub
+        End If
+        Eway_VehicleNo_DG.DataSource = Used
+        Eway_VehicleNo_DG.Size = New Size(Eway_VehicleNo_DG.Width, Math.Min(Used.Rows.Count + 1, 10) * Eway_VehicleNo_DG.RowTemplate.Height)
+        Eway_VehicleNo_DG.Visible = True
+        Eway_VehicleNo_DG.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' A picked row of Eway_VehicleNo_DG fills the vehicle number and, where stored, the transporter.
+    ''' </summary>
+    Private Sub Eway_VehicleNo_DG_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Eway_VehicleNo_DG.CellContentClick, Eway_VehicleNo_DG.CellDoubleClick
+        If e.RowIndex < 0 Or e.RowIndex >= Eway_VehicleNo_DG.Rows.Count Then Exit Sub
+        Dim Row As DataGridViewRow = Eway_VehicleNo_DG.Rows(e.RowIndex)
+        If Len(Gsp_Cell(Row, "Ewb_Vehicle_Number")) > 0 Then EwInv_vehicle_number.Text = Gsp_Cell(Row, "Ewb_Vehicle_Number")
+        If Len(Gsp_Cell(Row, "Ewb_Transporter_id")) > 0 Then
+            EwInv_transporter_id.Text = Gsp_Cell(Row, "Ewb_Transporter_id")
+            EwInv_transporter_name.Text = Gsp_Cell(Row, "Ewb_Transporter_name")
+        End If
+        Eway_VehicleNo_DG.Visible = False
     End Sub
 
 End Class

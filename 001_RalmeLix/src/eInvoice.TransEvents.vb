@@ -113,6 +113,12 @@ Partial Public Class eInvoice
         If Other_Reference_GBx.Visible Then Open_PendingList()
     End Sub
 
+    ''' <summary>The pending list shows the second and third item names when set.</summary>
+    Private Sub PLS_Item_V_CheckedChanged(sender As Object, e As EventArgs) Handles PLS_Item02_V_ChBx.CheckedChanged, PLS_Item03_V_ChBx.CheckedChanged
+        PLD_ItemName02.Visible = PLS_Item02_V_ChBx.Checked
+        PLD_ItemName03.Visible = PLS_Item03_V_ChBx.Checked
+    End Sub
+
     ' ---- document header fields ----
     Private Sub DocumentType_CB_TextChanged(sender As Object, e As EventArgs) Handles DocumentType_CB.TextChanged, DocumentType_CB.SelectedIndexChanged
         Td_document_type.Text = DocumentType_CB.Text
@@ -129,11 +135,6 @@ Partial Public Class eInvoice
     Private Sub J_GSTNo_Leave(sender As Object, e As EventArgs) Handles J_GSTNo.Leave
         J_GSTNo.Text = UCase(Trim(J_GSTNo.Text))
         If J_GSTNo.Text.Length = 15 AndAlso IsNumeric(J_GSTNo.Text.Substring(0, 2)) AndAlso Val(State_Code.Text) <> Val(J_GSTNo.Text.Substring(0, 2)) Then State_Code.Text = J_GSTNo.Text.Substring(0, 2)
-    End Sub
-
-    Private Sub CurrencySymbol_CB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CurrencySymbol_CB.SelectedIndexChanged
-        Dim T As String = CurrencySymbol_CB.Text.Replace("–", "-")
-        If T.Contains("-") Then CurrencySymbol_TB.Text = Trim(T.Substring(T.LastIndexOf("-") + 1))
     End Sub
 
     Private Sub ExchangeValue_TB_Leave(sender As Object, e As EventArgs) Handles ExchangeValue_TB.Leave

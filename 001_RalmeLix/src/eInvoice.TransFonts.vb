@@ -71,7 +71,7 @@ Partial Public Class eInvoice
         Next
     End Sub
 
-    ''' <summary>The printers of this machine for the user's printer choice, portrait by default.</summary>
+    ''' <summary>The printers of this machine for the user's printer choice, portrait by default, and a starting print layout.</summary>
     Private Sub PrintSetting()
         cboPrinter_User.Items.Clear()
         For Each P As String In PrinterSettings.InstalledPrinters
@@ -79,6 +79,48 @@ Partial Public Class eInvoice
         Next
         If cboPrinter_User.Items.Count > 0 And cboPrinter_User.Text = "" Then cboPrinter_User.SelectedIndex = 0
         If De_Orientation_CB_User.Text = "" Then De_Orientation_CB_User.Text = "Portrait"
+        ' A starting layout for a master with none saved (Show_PrintSetup replaces it with the
+        ' saved one): company, number, date and party at the top, one line a product, then the
+        ' visible totals lines and the amount in words.
+        If De_Itm_Pr_DataGridView.Rows.Count <= 1 Then
+            For Each C In {New With {.N = "Sl", .D = "AutoSerialNo", .X = 20, .W = 30}, New With {.N = "ItemName", .D = "DATA", .X = 55, .W = 255}, New With {.N = "HSN", .D = "DATA", .X = 315, .W = 70}, New With {.N = "Quantity", .D = "DATA", .X = 390, .W = 60}, New With {.N = "Price", .D = "DATA_Rd_2", .X = 455, .W = 75}, New With {.N = "Gst_Rate", .D = "DATA", .X = 535, .W = 45}, New With {.N = "Total_Amount", .D = "DATA_Rd_2", .X = 585, .W = 110}}
+                Dim R As Integer = De_Itm_Pr_DataGridView.Rows.Add()
+                DefaultSetupRow_De_Itm_Pr_DataGridView(R)
+                With De_Itm_Pr_DataGridView.Rows(R)
+                    .Cells(De_Itm_Pr_PrintYesNo.Name).Value = "YES" : .Cells(De_Itm_Pr_MainName.Name).Value = C.N : .Cells(De_Itm_Pr_DataCalculate.Name).Value = C.D
+                    .Cells(De_Itm_Pr_DC_01.Name).Value = C.N : .Cells(De_Itm_Pr_X.Name).Value = C.X : .Cells(De_Itm_Pr_W.Name).Value = C.W : .Cells(De_Itm_Pr_H.Name).Value = 18
+                    .Cells(De_Itm_Pr_FontName.Name).Value = "Verdana" : .Cells(De_Itm_Pr_Method.Name).Value = "ALL"
+                End With
+            Next
+            ' The print methods M01..M06 each carry their own item start line.
+            For Each T As TextBox In {De_ItemPrintStart_TB, De_Pr_M01, De_Pr_M02, De_Pr_M03, De_Pr_M04, De_Pr_M05, De_Pr_M06}
+                T.Text = "260"
+            Next
+            De_ItemPrint_Gap.Text = "20" : De_Corp_PageCutoffRow.Text = "760" : De_PrintSetup_Total_Row_TB.Text = "780"
+        End If
+        If De_PrintSetup_Main_DataGridView1.Rows.Count <= 1 Then
+            For Each M In {New With {.T = "Co_Name", .TN = "", .X = 20, .Y = 20, .W = 600, .S = 14, .F = "Bold", .R = 0}, New With {.T = "Text", .TN = Current_Master.Text.Replace("Transaction-", ""), .X = 500, .Y = 20, .W = 200, .S = 12, .F = "Bold", .R = 0},
+                           New With {.T = "Text", .TN = "No:", .X = 20, .Y = 70, .W = 60, .S = 10, .F = "Regular", .R = 0}, New With {.T = "#M-A_No_", .TN = "", .X = 80, .Y = 70, .W = 200, .S = 10, .F = "Bold", .R = 0},
+                           New With {.T = "Text", .TN = "Date:", .X = 450, .Y = 70, .W = 60, .S = 10, .F = "Regular", .R = 0}, New With {.T = "#M-Dated", .TN = "", .X = 510, .Y = 70, .W = 150, .S = 10, .F = "Bold", .R = 0},
+                           New With {.T = "#M-CV_Name", .TN = "", .X = 20, .Y = 105, .W = 500, .S = 11, .F = "Bold", .R = 0}, New With {.T = "#M-CV_address_200", .TN = "", .X = 20, .Y = 125, .W = 500, .S = 10, .F = "Regular", .R = 0},
+                           New With {.T = "#M-CV_gstin", .TN = "", .X = 20, .Y = 185, .W = 300, .S = 10, .F = "Regular", .R = 0},
+                           New With {.T = "Text", .TN = "Sl", .X = 20, .Y = 235, .W = 30, .S = 9, .F = "Bold", .R = 0}, New With {.T = "Text", .TN = "Product", .X = 55, .Y = 235, .W = 255, .S = 9, .F = "Bold", .R = 0},
+                           New With {.T = "Text", .TN = "HSN", .X = 315, .Y = 235, .W = 70, .S = 9, .F = "Bold", .R = 0}, New With {.T = "Text", .TN = "Qty", .X = 390, .Y = 235, .W = 60, .S = 9, .F = "Bold", .R = 0},
+                           New With {.T = "Text", .TN = "Rate", .X = 455, .Y = 235, .W = 75, .S = 9, .F = "Bold", .R = 0}, New With {.T = "Text", .TN = "GST %", .X = 535, .Y = 235, .W = 45, .S = 9, .F = "Bold", .R = 0},
+                           New With {.T = "Text", .TN = "Amount", .X = 585, .Y = 235, .W = 110, .S = 9, .F = "Bold", .R = 0},
+                           New With {.T = "Side_Tot_Name", .TN = "1", .X = 400, .Y = 790, .W = 180, .S = 10, .F = "Regular", .R = 20}, New With {.T = "Side_Tot_Value", .TN = "1", .X = 585, .Y = 790, .W = 110, .S = 10, .F = "Bold", .R = 20},
+                           New With {.T = "#M-Net_Total", .TN = "", .X = 20, .Y = 790, .W = 360, .S = 10, .F = "Italic", .R = 0}}
+                Dim R As Integer = De_PrintSetup_Main_DataGridView1.Rows.Add()
+                With De_PrintSetup_Main_DataGridView1.Rows(R)
+                    .Cells(De_Print_M_DG_Type.Name).Value = M.T : .Cells(De_Print_M_DG_TextName.Name).Value = M.TN : .Cells(De_Print_M_DG_All_Page_LastPage.Name).Value = If(M.T.StartsWith("Side") Or M.T = "#M-Net_Total", "Last Page", "All Pages")
+                    .Cells(De_Print_M_DG_RsW_Data.Name).Value = If(M.T = "#M-Net_Total", "Amount in Words", "DATA") : .Cells(De_Print_M_DG_PostFix.Name).Value = If(M.T.StartsWith("Side"), "30", "")
+                    .Cells(De_Print_M_DG_X.Name).Value = M.X : .Cells(De_Print_M_DG_Y.Name).Value = M.Y : .Cells(De_Print_M_DG_Width.Name).Value = M.W : .Cells(De_Print_M_DG_Height.Name).Value = If(M.T = "#M-CV_address_200" Or M.T = "#M-Net_Total", 55, 20)
+                    .Cells(De_Print_M_DG_FontSize.Name).Value = M.S : .Cells(De_Print_M_DG_Font.Name).Value = "Verdana" : .Cells(De_Print_M_DG_FontStyle.Name).Value = M.F
+                    .Cells(De_Print_M_DG_FontColor.Name).Value = "#000000" : .Cells(De_Print_M_DG_BG_Color.Name).Value = "#FFFFFF" : .Cells(De_Print_M_DG_Alignment.Name).Value = If(M.T = "Side_Tot_Value", "Far", "Near")
+                    .Cells(De_Print_M_DG_RowAdj.Name).Value = M.R : .Cells(De_Print_M_DG_Method.Name).Value = "ALL"
+                End With
+            Next
+        End If
     End Sub
 
 End Class

@@ -137,6 +137,8 @@ Partial Public Class eInvoice
         ActivateADD01 = 1
         For Each C As DataGridViewColumn In De_ProductDataGridView.Columns
             Dim V As Object = De_ProductDataGridView.Rows(P).Cells(C.Index).Value
+            ' The product's own key and owner columns are not the line's.
+            If New String() {"UniqueKey", "ClientID", "CompanyID", "Financial_Year"}.Contains(C.Name, StringComparer.OrdinalIgnoreCase) Then Continue For
             If DG.Columns.Contains(C.Name) AndAlso Not IsDBNull(V) Then DG.Rows(GRow).Cells(C.Name).Value = V
         Next
         Dim Hsn As String = CustCell(De_ProductDataGridView, P, If(Default_HSN2nd.Checked, "HSN2nd", "TariffNo"))
@@ -235,6 +237,7 @@ Partial Public Class eInvoice
         GRow = e.RowIndex : GCol = e.ColumnIndex
         Dim N As String = De_Item_Main_Generator_DG.Columns(e.ColumnIndex).Name
         If (N = "ItemCode" Or N = "ItemName") And ItemEditExecute = 1 Then
+            If De_ProductDataGridView.Rows.Count = 0 Then LoadMainItemData()
             ProductGroupBox2.Visible = True
             ProductGroupBox2.BringToFront()
         End If
@@ -285,13 +288,13 @@ Partial Public Class eInvoice
     End Sub
 
     ' ---- dragging the floating boxes ----
-    Private Sub Floating_MouseDown(sender As Object, e As MouseEventArgs) Handles ProductGroupBox2.MouseDown, EwayInvoice_Panel.MouseDown, Other_Reference_GBx.MouseDown, TM_GroupBox.MouseDown, Setting_TabControl.MouseDown
+    Private Sub Floating_MouseDown(sender As Object, e As MouseEventArgs) Handles ProductGroupBox2.MouseDown, EwayInvoice_Panel.MouseDown, Other_Reference_GBx.MouseDown, TM_GroupBox.MouseDown, Setting_TabControl.MouseDown, Ref_Help_ListBox.MouseDown
         allowCoolMove = True
         myCoolPoint = New Point(e.X, e.Y)
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub Floating_MouseMove(sender As Object, e As MouseEventArgs) Handles ProductGroupBox2.MouseMove, EwayInvoice_Panel.MouseMove, Other_Reference_GBx.MouseMove, TM_GroupBox.MouseMove
+    Private Sub Floating_MouseMove(sender As Object, e As MouseEventArgs) Handles ProductGroupBox2.MouseMove, EwayInvoice_Panel.MouseMove, Other_Reference_GBx.MouseMove, TM_GroupBox.MouseMove, Ref_Help_ListBox.MouseMove
         If allowCoolMove Then
             With CType(sender, Control)
                 .Location = New Point(.Location.X + e.X - myCoolPoint.X, .Location.Y + e.Y - myCoolPoint.Y)
@@ -299,7 +302,7 @@ Partial Public Class eInvoice
         End If
     End Sub
 
-    Private Sub Floating_MouseUp(sender As Object, e As MouseEventArgs) Handles ProductGroupBox2.MouseUp, EwayInvoice_Panel.MouseUp, Other_Reference_GBx.MouseUp, TM_GroupBox.MouseUp
+    Private Sub Floating_MouseUp(sender As Object, e As MouseEventArgs) Handles ProductGroupBox2.MouseUp, EwayInvoice_Panel.MouseUp, Other_Reference_GBx.MouseUp, TM_GroupBox.MouseUp, Ref_Help_ListBox.MouseUp
         allowCoolMove = False
         Me.Cursor = Cursors.Default
     End Sub

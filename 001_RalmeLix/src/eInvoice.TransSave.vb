@@ -68,9 +68,6 @@ Partial Public Class eInvoice
         For Each R As DataGridViewRow In De_Item_Main_Generator_DG.Rows
             If R.IsNewRow OrElse (Cs(ItemCellObj(R.Index, "ItemCode")) = "" And ItemVal(R.Index, "Quantity") = 0) Then Continue For
             Dim IN2 As New List(Of String), IV As New List(Of Object)
-            For Each C As DataGridViewColumn In De_Item_Main_Generator_DG.Columns
-                If Cs(R.Cells(C.Index).Value) <> "" Then Trans_Put(IC, IN2, IV, C.Name, R.Cells(C.Index).Value)
-            Next
             For Each H In {"Dated", "A_Dated", "Document_Date"}
                 Trans_Put(IC, IN2, IV, H, Dt)
             Next
@@ -81,6 +78,10 @@ Partial Public Class eInvoice
             Trans_Put(IC, IN2, IV, "CV_Code", Cust_ID.Text) : Trans_Put(IC, IN2, IV, "CV_gstin", J_GSTNo.Text) : Trans_Put(IC, IN2, IV, "CV_Name", De_Name_TB.Text)
             Trans_Put(IC, IN2, IV, "CompanyID", CompanyID_Module) : Trans_Put(IC, IN2, IV, "Financial_Year", Financial_Year_Module)
             Trans_Put(IC, IN2, IV, "Clientid", ClientID_Module) : Trans_Put(IC, IN2, IV, "UniqueKey", Key)
+            ' The document's own values first: a line's cells cannot override its key or header.
+            For Each C As DataGridViewColumn In De_Item_Main_Generator_DG.Columns
+                If Cs(R.Cells(C.Index).Value) <> "" Then Trans_Put(IC, IN2, IV, C.Name, R.Cells(C.Index).Value)
+            Next
             Trans_Insert(ItemT, IN2, IV)
             Lines += 1
         Next

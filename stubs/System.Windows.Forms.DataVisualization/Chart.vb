@@ -79,7 +79,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Draw(e.Graphics)
         End Sub
 
-        ' Title on top, then per X label one column of each series side by side, the values above
+        ' Title centred on top, then per X label one column of each series side by side, the values above
         ' them when the series asks for it, the X labels under the X axis line, and a legend line of
         ' series names when the chart has a legend. Points are stood up on the largest value.
         Private Sub Draw(G As Graphics)
@@ -88,7 +88,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             If Titles.Count > 0 AndAlso Titles(0).Text <> "" Then
                 Dim TF As Font = If(Titles(0).Font, Font)
                 Using B As New SolidBrush(Titles(0).ForeColor)
-                    G.DrawString(Titles(0).Text, TF, B, 5, Top)
+                    G.DrawString(Titles(0).Text, TF, B, Math.Max(5, (Width - G.MeasureString(Titles(0).Text, TF).Width) / 2), Top)
                 End Using
                 Top += TF.GetHeight(G) + 5
             End If

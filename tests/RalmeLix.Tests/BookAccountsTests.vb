@@ -14,7 +14,11 @@ Public Class BookAccountsTests
 
     Private Const Db As String = "h8_book_tests"
     Private Shared Prepared As Boolean = False
-    Private Shared ReadOnly Form1Main As New Form1
+    Private Shared ReadOnly Property Form1Main As Form1
+        Get
+            Return Global.RalmeLix.My.MyProject.Forms.Form1
+        End Get
+    End Property
     Private ReadOnly Closer As New Timer With {.Interval = 200}
 
     Public Sub New()
@@ -37,12 +41,7 @@ Public Class BookAccountsTests
         ' Form1's start creates the database, its tables and the standard account heads.
         Form1Main.Start_Database()
         ClientID_Module = 10 : CompanyID_Module = 1
-        Dim Dir As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until Dir Is Nothing OrElse IO.Directory.Exists(IO.Path.Combine(Dir.FullName, "001_RalmeLix"))
-            Dir = Dir.Parent
-        Loop
-        ImageFileLocation = IO.Path.Combine(Dir.FullName, "001_RalmeLix", "src", "Images") & IO.Path.DirectorySeparatorChar
-        App_PrintOut_FileLocation = IO.Path.GetTempPath() & "h8_print"
+        Form1Main.Start_Folders()
         Prepared = True
     End Sub
 
@@ -173,6 +172,7 @@ Public Class BookAccountsTests
     <Fact>
     Public Sub Account_head_added_under_its_group()
         Dim F As Book_Accounts = Open("AccountHeadToolStripMenuItem")
+        C(Of TabControl)(F, "TabControl2").SelectedTab = C(Of TabPage)(F, "TabPage12")
         C(Of TextBox)(F, "AH_SubAccountHead_No_TB").Text = "31200"
         C(Of Button)(F, "AH_NewSubAccount_Button").PerformClick()
         Dim No As Double = Val(C(Of TextBox)(F, "AH_SubAccount_No_TB").Text)

@@ -34,12 +34,11 @@ Public Class MastersItemTests
     Private Shared Function AutoAnswer(ParamArray Keep() As Form) As Timer
         Dim T As New Timer With {.Interval = 200}
         AddHandler T.Tick, Sub()
-                               For Each F As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                   If Keep.Contains(F) OrElse Not F.Modal Then Continue For
-                                   Dim B = TryCast(F.AcceptButton, Button)
-                                   If B Is Nothing Then B = AllButtons(F).FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
-                                   If B IsNot Nothing Then B.PerformClick()
-                               Next
+                               Dim F = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso Not Keep.Contains(x))
+                               If F Is Nothing Then Return
+                               Dim B = TryCast(F.AcceptButton, Button)
+                               If B Is Nothing Then B = AllButtons(F).FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
+                               If B IsNot Nothing Then B.PerformClick()
                            End Sub
         T.Start()
         Return T
@@ -86,6 +85,7 @@ Public Class MastersItemTests
         Assert.Equal(55000.0, CDbl(Saved("MRP")))
         Assert.Equal(4.0, CDbl(Saved("Stock")))
         F.TextBox8.Text = "H3P1"
+        F.Delete_Button_Enable.Checked = True
         F.Delete_Btn.PerformClick()
         Assert.Equal(-1, AV.ListItemCode.FindStringExact("H3P1"))
         T.Stop()
@@ -119,6 +119,7 @@ Public Class MastersItemTests
     Public Sub Grid_IsExportedToXlsx_AndReadBack()
         Dim Dir = Path.Combine(Path.GetTempPath(), "h3_export")
         IO.Directory.CreateDirectory(Dir)
+        File.Delete(Path.Combine(Dir, "h3grid.xlsx"))
         Dim Host As New Form
         Dim G As New DataGridView
         Host.Controls.Add(G)

@@ -2,8 +2,8 @@ Imports Xunit
 Imports RalmeLix
 
 ''' <summary>
-''' Customer and vendor master (MasterCustomerVendor) as Form1 opens it, read back through the
-''' module's own loaders. Runs on the MariaDB of this machine, database h2_party_test.
+''' Customer and vendor master (MasterCustomerVendor) as Form1 opens it, read back by eInvoice's
+''' FillData and the module's loader. Runs on the MariaDB of this machine, database h2_party_test.
 ''' </summary>
 Public Class MastersPartyTests
 
@@ -26,7 +26,7 @@ Public Class MastersPartyTests
     End Function
 
     <Fact>
-    Public Sub Customer_Saved_Then_Read_By_Module_Loader()
+    Public Sub Customer_Saved_Is_Picked_By_Name_In_A_Sales_Invoice()
         Dim F As MasterCustomerVendor = NewPartyForm("Master-Customer")
         F.New_Entry()
         F.Name_TB.Text = "Arun Traders"
@@ -36,16 +36,30 @@ Public Class MastersPartyTests
         Assert.True(F.Save_CustomerVendor())
         Assert.Equal("C1", F.ID_TB.Text)
 
-        ALLView.Cust_Code_ListBox.Items.Clear()
-        FillRefresh_CustomerDG()
-        Dim Row As DataGridViewRow = ALLView.Cust_DataGridView.Rows(0)
-        Assert.Equal("C1", Row.Cells("ID").Value)
-        Assert.Equal("Arun Traders", Row.Cells("Customer_Name").Value)
-        Assert.Equal("33AAAAA0000A1Z5", Row.Cells("Tax_No2").Value)
-        Assert.Equal("33", Row.Cells("State_Code").Value)
-        Assert.Equal("INR", Row.Cells("Currency").Value)
-        Assert.Equal("Main", Row.Cells("Category").Value)
-        Assert.Equal("C1", ALLView.Cust_Code_ListBox.Items(0))
+        ' The invoice as Form1's Transaction menu opens it, in today's financial year (as Form1
+        ' sets it); the name typed and Enter run FillData.
+        Financial_Year_Module = RalmeLix.My.MyProject.Forms.Form1.GetFinancialYear(Today)
+        RalmeLix.My.MyProject.Forms.Form1.Start_Folders()
+        For Each WayNo In {2, 14, 44, 342, 343}
+            UpdateDatabase(WayNo)
+        Next
+        Dim Closer As New Timer With {.Interval = 200}
+        AddHandler Closer.Tick, Sub()
+                                    For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If M.GetType().Name = "MessageBoxForm" Then M.Close()
+                                    Next
+                                End Sub
+        Closer.Start()
+        MenuStripCall_Transaction_Main("Sales")
+        Application.DoEvents()
+        Dim Inv As eInvoice = Application.OpenForms.OfType(Of eInvoice)().Last()
+        Inv.De_Name_TB.Text = "Arun Traders"
+        GetType(eInvoice).GetMethod("De_Name_TB_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Inv, {Inv.De_Name_TB, New KeyEventArgs(Keys.Enter)})
+        Assert.Equal("C1", Inv.Cust_ID.Text)
+        Assert.Equal("33AAAAA0000A1Z5", Inv.J_GSTNo.Text)
+        Assert.Equal("33", Inv.State_Code.Text)
+        Inv.Close()
+        Closer.Stop()
     End Sub
 
     <Fact>

@@ -8,12 +8,12 @@ Imports RalmeLix
 ''' </summary>
 Public Class ReportTests
 
-    Private Shared Function OpenReport(Master As String) As Report
+    Friend Shared Function OpenReport(Master As String) As Report
         DataBaseName_Module = "h7_report_test"
         ClientID_Module = 10 : CompanyID_Module = 1
         Financial_Year_Module = "2025-2026" : Start_Financial_Year_Module = "2025-04-01"
         QueryShowNoPrompt("mysql", "DROP DATABASE IF EXISTS h7_report_test")
-        For Each W In {0, 11, 14, 44, 342, 3421}
+        For Each W In {0, 11, 14, 44, 342, 343}
             UpdateDatabase(W)
         Next
         Dim Ins As String = "INSERT INTO {0} (Dated, Transaction_1, No_, CV_Code, CV_Name, CV_gstin, {1}Total_Amount, Companyid, Financial_Year, Clientid, Uniquekey) VALUES "
@@ -86,6 +86,7 @@ Public Class ReportTests
     <Fact>
     Public Sub Layout_Saved_Is_Read_Back_By_Its_Name()
         Dim F As Report = OpenReport("Report | Transaction")
+        F.RP_SettingButton.PerformClick()
         Dim Row As Integer = F.PRSetting_LBox.FindStringExact("einv_main.CV_gstin")
         F.PRSetting_DG.Rows(Row).Cells("RPS_Priority").Value = 7
         F.PRSetting_DG.Rows(Row).Cells("RPS_DisplayName").Value = "GSTIN"
@@ -104,7 +105,7 @@ Public Class ReportTests
         F2.Close()
     End Sub
 
-    Private Shared Function OpenReportKeepData(Master As String) As Report
+    Friend Shared Function OpenReportKeepData(Master As String) As Report
         Dim F As New Report
         F.Current_Master.Text = Master
         F.Show()

@@ -43,6 +43,11 @@ Public Class StartTests
         Closer.Stop()
     End Sub
 
+    ''' <summary>A button's Click as the user gives it (PerformClick needs the form on screen).</summary>
+    Private Shared Sub Click(ByVal B As Button)
+        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(B, {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Scalar(ByVal Sql As String) As Double
         Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Database=" & Db)
             con.Open()
@@ -89,7 +94,7 @@ Public Class StartTests
         F.FinancialYearforAll.Text = "2024-2025"
         F.De_OT_FinancialYear.Items.Add("2023-2024")
         F.De_OT_FinancialYear.Text = "2023-2024"
-        F.ChangeFYButton.PerformClick()
+        Click(F.ChangeFYButton)
         Assert.Equal("2023-2024", Financial_Year_Module)
         Assert.Equal("2023-04-01", Start_Financial_Year_Module)
         Assert.Equal("2024-03-31", End_Financial_Year_Module)
@@ -98,11 +103,11 @@ Public Class StartTests
 
     <Fact>
     Public Sub Menu_colour_is_saved_and_loaded_back()
-        F.MenuColor_Default_Refresh_Button.PerformClick()
+        Click(F.MenuColor_Default_Refresh_Button)
         F.MenuColor_DG.Rows(0).Cells("BG_AREA_R").Value = 120
-        F.SaveDFaultCompanyIDButton2.PerformClick()
+        Click(F.SaveDFaultCompanyIDButton2)
         Assert.Equal(120.0, Scalar("SELECT Int01 FROM dm_setting01 WHERE UniqueKey='MenuColor_Setup|-|BackGround|-|10|-|1'"))
-        F.MenuColor_Default_Refresh_Button.PerformClick()
+        Click(F.MenuColor_Default_Refresh_Button)
         F.Show_Main_Page_BG_Color()
         Assert.Equal(120.0, Val(F.MenuColor_DG.Rows(0).Cells("BG_AREA_R").Value))
     End Sub

@@ -1,0 +1,228 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports RalmeLix
+Imports Xunit
+
+''' <summary>
+''' The e-invoice / e-way bill jobs of eInvoice and its helper GST_E_Invoice_MI_EMas against the
+''' provider stand-in (stubs/GspProvider), which these tests start on a port of their own and
+''' point the program at with GSP_PROVIDER_URL. Sales invoices to Anna Traders (33AAAAA1111A1Z1)
+''' from company GSTIN 33ABCDE1234F1Z5, in a database of these tests' own.
+''' </summary>
+Public Class GspTests
+    Implements IDisposable
+
+    Private Const Db As String = "h5b_gsp_tests"
+    Private Const Company_Gstin As String = "33ABCDE1234F1Z5"
+    Private Const Credentials As String = "{""username"":""demo"",""password"":""demo"",""client_id"":""id"",""client_secret"":""secret"",""grant_type"":""password""}"
+    Private Shared Provider As Process
+    Private Shared Shared_Invoice As eInvoice
+    Private ReadOnly Answer As New Timer With {.Interval = 200}
+
+    Public Sub New()
+        ' Answers every message box with Yes / OK as a user would, so each job runs through.
+        AddHandler Answer.Tick, Sub()
+                                    For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If M.GetType().Name <> "MessageBoxForm" Then Continue For
+                                        Console.WriteLine("DBG MSG: " & CStr(M.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(M)))
+                                        Dim B = All_Buttons(M).FirstOrDefault(Function(x) {"Yes", "OK"}.Contains(x.Text.Replace("&", "")))
+                                        If B IsNot Nothing Then B.PerformClick() Else M.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Access_Token_Module = ""
+        AV.SANDBOX_API_RT.Text = Credentials
+        If Provider IsNot Nothing Then Exit Sub
+        Dim Dir As New IO.DirectoryInfo(This_Folder())
+        Do Until IO.Directory.Exists(IO.Path.Combine(Dir.FullName, "stubs"))
+            Dir = Dir.Parent
+        Loop
+        Dim Port As Integer = New Random().Next(20000, 40000)
+        Dim Psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(Dir.FullName, "stubs", "GspProvider", "bin", "Debug", "GspProvider.exe") & """ " & Port) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Psi.EnvironmentVariables("GSP_STUB_STATE") = IO.Path.Combine(IO.Path.GetTempPath(), "h5b_gsp_state_" & Port & ".json")
+        Provider = Process.Start(Psi)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Provider.Kill()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Provider.Kill()
+        Provider.StandardOutput.ReadLine()
+        Environment.SetEnvironmentVariable("GSP_PROVIDER_URL", "http://127.0.0.1:" & Port)
+
+        DataBaseName_Module = Db
+        ClientID_Module = 10 : CompanyID_Module = 1
+        Financial_Year_Module = Global.RalmeLix.My.MyProject.Forms.Form1.GetFinancialYear(Today) : CompanyFromStateCode_Module = "33"
+        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";")
+            con.Open()
+            Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db & "; CREATE DATABASE " & Db, con).ExecuteNonQuery()
+        End Using
+        For Each WayNo In {2, 14, 44, 342, 343, 1515}
+            UpdateDatabase(WayNo)
+        Next
+        Global.RalmeLix.My.MyProject.Forms.Form1.Start_Folders()
+        Dim Cust As New DataTable()
+        For Each C In {"ID", "Customer_Name", "Tax_No2", "State", "State_Code", "City", "Zip_Code", "Address", "Category"}
+            Cust.Columns.Add(C)
+        Next
+        Cust.Rows.Add("C1", "Anna Traders", "33AAAAA1111A1Z1", "Tamil Nadu", "33", "Chennai", "600001", "1 Main Road", "Main")
+        AV.Cust_DataGridView.DataSource = Cust
+        Dim Item As New DataTable()
+        For Each C In {"ItemCode", "ItemName", "TariffNo", "HSN_Ref", "Field3", "MRP", "SPrice01"}
+            Item.Columns.Add(C)
+        Next
+        Item.Rows.Add("IT001", "Keyboard", "8471", "1", "NOS", "500", "400")
+        AV.Item_DataGridView.DataSource = Item
+        With AV
+            For Each C In {.HSN_Code, .HSN_Tax1, .HSN_Tax2, .HSN_Tax3, .HSN_Tax4, .HSN_Tax5, .HSN_RefNo}
+                If Not .HSNDataGridView.Columns.Contains("D_" & C.Name) Then .HSNDataGridView.Columns.Add("D_" & C.Name, C.Name)
+            Next
+            Dim R As Integer = .HSNDataGridView.Rows.Add()
+            For Each Cell In {(.HSN_Code, "8471"), (.HSN_Tax1, "9"), (.HSN_Tax2, "9"), (.HSN_Tax3, "18"), (.HSN_RefNo, "1")}
+                .HSNDataGridView.Rows(R).Cells("D_" & Cell.Item1.Name).Value = Cell.Item2
+            Next
+            .HSN_ListBox.Items.Add("8471-1")
+        End With
+        CompanyAddressGSTNO_Module = Company_Gstin
+    End Sub
+
+    ''' The folder of this source file (in the repository, wherever the tests are built to).
+    Private Shared Function This_Folder(<Runtime.CompilerServices.CallerFilePath> Optional Source As String = "") As String
+        Return IO.Path.GetDirectoryName(Source)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answer.Stop()
+    End Sub
+
+    Private Shared ReadOnly Property AV As ALLView
+        Get
+            Return Global.RalmeLix.My.MyProject.Forms.ALLView
+        End Get
+    End Property
+
+    Private Shared Iterator Function All_Buttons(C As Control) As IEnumerable(Of Button)
+        For Each X As Control In C.Controls
+            If TypeOf X Is Button Then Yield DirectCast(X, Button)
+            For Each Y In All_Buttons(X) : Yield Y : Next
+        Next
+    End Function
+
+    Private Shared Function Run(ByVal F As eInvoice, ByVal Name As String, ParamArray Args() As Object) As Object
+        Return GetType(eInvoice).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, Args)
+    End Function
+
+    Private Shared Function Stored(ByVal F As eInvoice, ByVal Column As String) As String
+        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Database=" & Db)
+            con.Open()
+            Dim Cmd As New MySqlCommand("SELECT " & Column & " FROM gst_e_invewb WHERE UniqueKey=@k", con)
+            Cmd.Parameters.AddWithValue("@k", Company_Gstin & "|-|" & Financial_Year_Module & "|-|10|-|1|-|" & F.Current_Master.Text & "|-|" & Val(F.De_No.Text))
+            Return Cmd.ExecuteScalar() & ""
+        End Using
+    End Function
+
+    ''' <summary>Saves a one-line sales invoice from the Transaction menu and generates its IRN with the
+    ''' form's own job (GST_Invoice_Generate starts the helper); waits for GST_Irn_Timer to show it.</summary>
+    Private Shared Function Invoice_With_Irn() As eInvoice
+        MenuStripCall_Transaction_Main("Sales")
+        Application.DoEvents()
+        Dim F = Application.OpenForms.OfType(Of eInvoice)().Last()
+        F.De_Name_TB.Focus()
+        F.De_Name_TB.Text = "Anna Traders"
+        Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
+        Dim G As DataGridView = F.De_Item_Main_Generator_DG
+        G.CurrentCell = G.Rows(G.Rows.Count - 1).Cells("ItemCode")
+        F.De_ProductDataGridView.CurrentCell = F.De_ProductDataGridView.Rows(0).Cells("ItemCode")
+        Run(F, "De_ProductDataGridView_KeyDown", F.De_ProductDataGridView, New KeyEventArgs(Keys.Enter))
+        G.Rows(G.CurrentCell.RowIndex).Cells("Quantity").Value = 2
+        G.Rows(G.CurrentCell.RowIndex).Cells("Price").Value = 400
+        Run(F, "De_Item_Main_Generator_DG_CellEndEdit", G, New DataGridViewCellEventArgs(G.Columns("Price").Index, G.CurrentCell.RowIndex))
+        F.SaveButton.PerformClick()
+        F.GST_E_Invoice_CB.Checked = True
+        F.EInv_CheckMain.Checked = True
+        Console.WriteLine("DBG PRE: " & F.Buyer_GST_No.Text & "/" & F.J_GSTNo.Text & "/" & F.De_Total_DataGridView4.Rows(0).Cells(F.De_Tot_Gross_Total.Name).Value & "/" & F.EINV_IRN_RT.Text) : Run(F, "GST_Invoice_Generate")
+        Console.WriteLine("DBG ARG: " & F.Copy_RichTextBox.Text & " TOKEN " & Access_Token_Module)
+        Dim Till As Date = Now.AddSeconds(60)
+        Do While Len(F.EINV_IRN_RT.Text) = 0 And Now < Till
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Return F
+    End Function
+
+    <Fact>
+    Public Sub Irn_is_generated_stored_and_shown_for_a_saved_invoice()
+        Dim F = Invoice_With_Irn()
+        Assert.Equal(64, Len(F.EINV_IRN_RT.Text))
+        Assert.Equal(F.EINV_IRN_RT.Text, Stored(F, "Irn"))
+        Assert.NotEqual("", Stored(F, "AckNo"))
+        Assert.NotNull(F.GST_QrCode_Picture.Image)
+    End Sub
+
+    <Fact>
+    Public Sub Cancel_Irn_stores_the_cancel_date()
+        Dim F = Invoice_With_Irn()
+        Run(F, "Execute_Cancel_Einvoice_IRN", 1)
+        Assert.NotEqual("", F.IRN_Cancelled_DateTime_TB.Text)
+        Assert.Equal(F.IRN_Cancelled_DateTime_TB.Text, Stored(F, "CancelDate"))
+    End Sub
+
+    <Fact>
+    Public Sub Eway_bill_by_irn_is_stored()
+        Dim F = Invoice_With_Irn()
+        F.EwInv_vehicle_number.Text = "TN01AB1234"
+        F.EwInv_transportation_distance.Text = "120"
+        F.Generate_EwayBill_IRN_Btn.PerformClick()
+        Assert.Equal(12, Len(F.EINV_EwbNo.Text))
+        Assert.Equal(F.EINV_EwbNo.Text, Stored(F, "EwbNo"))
+        Assert.Equal("TN01AB1234", Stored(F, "Ewb_Vehicle_Number"))
+    End Sub
+
+    <Fact>
+    Public Sub Cancel_eway_bill_stores_the_cancel_date()
+        Dim F = Invoice_With_Irn()
+        F.EwInv_vehicle_number.Text = "TN01AB1234"
+        F.EwInv_transportation_distance.Text = "120"
+        F.Generate_EwayBill_IRN_Btn.PerformClick()
+        Run(F, "Execute_Cancel_Eway_Bill")
+        Assert.NotEqual("", Stored(F, "CancelDate_Waybill"))
+    End Sub
+
+    <Fact>
+    Public Sub Transporter_name_is_read_for_a_registered_gstin()
+        If Shared_Invoice Is Nothing Then Shared_Invoice = Invoice_With_Irn()
+        Shared_Invoice.EwInv_transporter_id.Text = "33AAAAA1111A1Z1"
+        Shared_Invoice.Get_EINV_TransporterName_Btn.PerformClick()
+        Assert.Equal("Anna Traders", Shared_Invoice.EwInv_transporter_name.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Refused_credentials_give_no_token()
+        If Shared_Invoice Is Nothing Then Shared_Invoice = Invoice_With_Irn()
+        AV.SANDBOX_API_RT.Text = "{""username"":""demo"",""password"":""""}"
+        Shared_Invoice.EW_access_token.Text = ""
+        Run(Shared_Invoice, "GET_AccessCode_New")
+        Assert.Equal("", Shared_Invoice.EW_access_token.Text)
+        Assert.Equal("", Access_Token_Module)
+    End Sub
+
+    <Fact>
+    Public Sub Provider_error_for_an_unregistered_transporter_leaves_the_name_empty()
+        If Shared_Invoice Is Nothing Then Shared_Invoice = Invoice_With_Irn()
+        Shared_Invoice.EwInv_transporter_id.Text = "29ZZZZZ9999Z1Z9"
+        Shared_Invoice.EwInv_transporter_name.Text = ""
+        Shared_Invoice.Get_EINV_TransporterName_Btn.PerformClick()
+        Assert.Contains("not registered", Shared_Invoice.KM_TranID_RT.Text)
+        Assert.Equal("", Shared_Invoice.EwInv_transporter_name.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Duplicate_irn_is_refused_and_the_stored_irn_kept()
+        If Shared_Invoice Is Nothing Then Shared_Invoice = Invoice_With_Irn()
+        Using Helper As New WindowsApplication1.MainForm()
+            Helper.Show()
+            GetType(WindowsApplication1.MainForm).GetField("RecedCommand", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Helper, Shared_Invoice.Copy_RichTextBox.Text)
+            Assert.Equal(0, Helper.Execute_E_Invoice())
+            Assert.Contains("Duplicate IRN", Helper.Controls.Find("Error_Text_RT", True)(0).Text)
+        End Using
+        Assert.Equal(Shared_Invoice.EINV_IRN_RT.Text, Stored(Shared_Invoice, "Irn"))
+    End Sub
+
+End Class
