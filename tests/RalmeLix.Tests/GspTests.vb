@@ -17,7 +17,6 @@ Public Class GspTests
     Private Const Company_Gstin As String = "33ABCDE1234F1Z5"
     Private Const Credentials As String = "{""username"":""demo"",""password"":""demo"",""client_id"":""id"",""client_secret"":""secret"",""grant_type"":""password""}"
     Private Shared Provider As Process
-    Private Shared Shared_Invoice As eInvoice
     Private ReadOnly Answer As New Timer With {.Interval = 200}
 
     Public Sub New()
@@ -25,7 +24,7 @@ Public Class GspTests
         AddHandler Answer.Tick, Sub()
                                     For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
                                         If M.GetType().Name <> "MessageBoxForm" Then Continue For
-                                        Console.WriteLine("DBG MSG: " & CStr(M.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(M)))
+                                        Console.WriteLine("DBG MSG: " & Replace(CStr(M.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(M)), vbLf, " "))
                                         Dim B = All_Buttons(M).FirstOrDefault(Function(x) {"Yes", "OK"}.Contains(x.Text.Replace("&", "")))
                                         If B IsNot Nothing Then B.PerformClick() Else M.Close()
                                     Next
@@ -89,6 +88,9 @@ Public Class GspTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf F Is eInvoice Then F.Close()
+        Next
         Answer.Stop()
     End Sub
 
@@ -120,10 +122,14 @@ Public Class GspTests
 
     ''' <summary>Saves a one-line sales invoice from the Transaction menu and generates its IRN with the
     ''' form's own job (GST_Invoice_Generate starts the helper); waits for GST_Irn_Timer to show it.</summary>
-    Private Shared Function Invoice_With_Irn() As eInvoice
+    Private Shared Function Open_Sales() As eInvoice
         MenuStripCall_Transaction_Main("Sales")
         Application.DoEvents()
-        Dim F = Application.OpenForms.OfType(Of eInvoice)().Last()
+        Return Application.OpenForms.OfType(Of eInvoice)().Last()
+    End Function
+
+    Private Shared Function Invoice_With_Irn() As eInvoice
+        Dim F = Open_Sales()
         F.De_Name_TB.Focus()
         F.De_Name_TB.Text = "Anna Traders"
         Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
@@ -159,7 +165,7 @@ Public Class GspTests
     <Fact>
     Public Sub Cancel_Irn_stores_the_cancel_date()
         Dim F = Invoice_With_Irn()
-        Run(F, "Execute_Cancel_Einvoice_IRN", 1)
+        F.Cancel_IRN.PerformClick()
         Assert.NotEqual("", F.IRN_Cancelled_DateTime_TB.Text)
         Assert.Equal(F.IRN_Cancelled_DateTime_TB.Text, Stored(F, "CancelDate"))
     End Sub
@@ -181,48 +187,50 @@ Public Class GspTests
         F.EwInv_vehicle_number.Text = "TN01AB1234"
         F.EwInv_transportation_distance.Text = "120"
         F.Generate_EwayBill_IRN_Btn.PerformClick()
-        Run(F, "Execute_Cancel_Eway_Bill")
-        Assert.NotEqual("", Stored(F, "CancelDate_Waybill"))
+        F.eway_cancel_No_CBx.Text = "1"
+        F.CancelIRN_Btn.PerformClick()
+        Assert.NotEqual("", F.EsayBillCancelDt_LB.Text)
+        Assert.Equal(F.EsayBillCancelDt_LB.Text, Stored(F, "CancelDate_Waybill"))
     End Sub
 
     <Fact>
     Public Sub Transporter_name_is_read_for_a_registered_gstin()
-        If Shared_Invoice Is Nothing Then Shared_Invoice = Invoice_With_Irn()
-        Shared_Invoice.EwInv_transporter_id.Text = "33AAAAA1111A1Z1"
-        Shared_Invoice.Get_EINV_TransporterName_Btn.PerformClick()
-        Assert.Equal("Anna Traders", Shared_Invoice.EwInv_transporter_name.Text)
+        Dim F = Invoice_With_Irn()
+        F.EwInv_transporter_id.Text = "33AAAAA1111A1Z1"
+        F.Get_EINV_TransporterName_Btn.PerformClick()
+        Assert.Equal("Anna Traders", F.EwInv_transporter_name.Text)
     End Sub
 
     <Fact>
     Public Sub Refused_credentials_give_no_token()
-        If Shared_Invoice Is Nothing Then Shared_Invoice = Invoice_With_Irn()
+        Dim F = Open_Sales()
         AV.SANDBOX_API_RT.Text = "{""username"":""demo"",""password"":""""}"
-        Shared_Invoice.EW_access_token.Text = ""
-        Run(Shared_Invoice, "GET_AccessCode_New")
-        Assert.Equal("", Shared_Invoice.EW_access_token.Text)
+        F.EW_access_token.Text = ""
+        Run(F, "GET_AccessCode_New")
+        Assert.Equal("", F.EW_access_token.Text)
         Assert.Equal("", Access_Token_Module)
     End Sub
 
     <Fact>
     Public Sub Provider_error_for_an_unregistered_transporter_leaves_the_name_empty()
-        If Shared_Invoice Is Nothing Then Shared_Invoice = Invoice_With_Irn()
-        Shared_Invoice.EwInv_transporter_id.Text = "29ZZZZZ9999Z1Z9"
-        Shared_Invoice.EwInv_transporter_name.Text = ""
-        Shared_Invoice.Get_EINV_TransporterName_Btn.PerformClick()
-        Assert.Contains("not registered", Shared_Invoice.KM_TranID_RT.Text)
-        Assert.Equal("", Shared_Invoice.EwInv_transporter_name.Text)
+        Dim F = Open_Sales()
+        F.EwInv_transporter_id.Text = "29ZZZZZ9999Z1Z9"
+        F.EwInv_transporter_name.Text = ""
+        F.Get_EINV_TransporterName_Btn.PerformClick()
+        Assert.Contains("not registered", F.KM_TranID_RT.Text)
+        Assert.Equal("", F.EwInv_transporter_name.Text)
     End Sub
 
     <Fact>
     Public Sub Duplicate_irn_is_refused_and_the_stored_irn_kept()
-        If Shared_Invoice Is Nothing Then Shared_Invoice = Invoice_With_Irn()
+        Dim F = Invoice_With_Irn()
         Using Helper As New WindowsApplication1.MainForm()
             Helper.Show()
-            GetType(WindowsApplication1.MainForm).GetField("RecedCommand", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Helper, Shared_Invoice.Copy_RichTextBox.Text)
+            GetType(WindowsApplication1.MainForm).GetField("RecedCommand", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Helper, F.Copy_RichTextBox.Text)
             Assert.Equal(0, Helper.Execute_E_Invoice())
             Assert.Contains("Duplicate IRN", Helper.Controls.Find("Error_Text_RT", True)(0).Text)
         End Using
-        Assert.Equal(Shared_Invoice.EINV_IRN_RT.Text, Stored(Shared_Invoice, "Irn"))
+        Assert.Equal(F.EINV_IRN_RT.Text, Stored(F, "Irn"))
     End Sub
 
 End Class
