@@ -24,7 +24,6 @@ Partial Public Class Form1
         UpdateDatabase(2)
         UpdateDatabase(3)
         UpdateDatabase(4)
-        MsgBox(111)
         UpdateDatabase(5)
         UpdateDatabase(6)
         UpdateDatabase(7)

@@ -892,47 +892,47 @@ Partial Class Form1
         Me.Out_TextBox.Text = ""
         Me.Connect_GroupBox1.Controls.Add(Me.CloseLabel)
         Me.CloseLabel.Name = "CloseLabel"
-        Me.CloseLabel.Location = New System.Drawing.Point(10, 20)
+        Me.CloseLabel.Location = New System.Drawing.Point(10, 132)
         Me.CloseLabel.Size = New System.Drawing.Size(150, 24)
         Me.CloseLabel.Text = "X"
         Me.Connect_GroupBox1.Controls.Add(Me.Label3)
         Me.Label3.Name = "Label3"
-        Me.Label3.Location = New System.Drawing.Point(170, 20)
+        Me.Label3.Location = New System.Drawing.Point(10, 20)
         Me.Label3.Size = New System.Drawing.Size(150, 24)
         Me.Label3.Text = "Host"
         Me.Connect_GroupBox1.Controls.Add(Me.Host_CB)
         Me.Host_CB.Name = "Host_CB"
-        Me.Host_CB.Location = New System.Drawing.Point(10, 48)
+        Me.Host_CB.Location = New System.Drawing.Point(170, 20)
         Me.Host_CB.Size = New System.Drawing.Size(150, 24)
         Me.Host_CB.Text = ""
         Me.Connect_GroupBox1.Controls.Add(Me.Label4)
         Me.Label4.Name = "Label4"
-        Me.Label4.Location = New System.Drawing.Point(170, 48)
+        Me.Label4.Location = New System.Drawing.Point(10, 48)
         Me.Label4.Size = New System.Drawing.Size(150, 24)
         Me.Label4.Text = "Database"
         Me.Connect_GroupBox1.Controls.Add(Me.Database_CB)
         Me.Database_CB.Name = "Database_CB"
-        Me.Database_CB.Location = New System.Drawing.Point(10, 76)
+        Me.Database_CB.Location = New System.Drawing.Point(170, 48)
         Me.Database_CB.Size = New System.Drawing.Size(150, 24)
         Me.Database_CB.Text = ""
         Me.Connect_GroupBox1.Controls.Add(Me.Label5)
         Me.Label5.Name = "Label5"
-        Me.Label5.Location = New System.Drawing.Point(170, 76)
+        Me.Label5.Location = New System.Drawing.Point(10, 76)
         Me.Label5.Size = New System.Drawing.Size(150, 24)
         Me.Label5.Text = "User"
         Me.Connect_GroupBox1.Controls.Add(Me.User_CB)
         Me.User_CB.Name = "User_CB"
-        Me.User_CB.Location = New System.Drawing.Point(10, 104)
+        Me.User_CB.Location = New System.Drawing.Point(170, 76)
         Me.User_CB.Size = New System.Drawing.Size(150, 24)
         Me.User_CB.Text = ""
         Me.Connect_GroupBox1.Controls.Add(Me.Label6)
         Me.Label6.Name = "Label6"
-        Me.Label6.Location = New System.Drawing.Point(170, 104)
+        Me.Label6.Location = New System.Drawing.Point(10, 104)
         Me.Label6.Size = New System.Drawing.Size(150, 24)
         Me.Label6.Text = "Password"
         Me.Connect_GroupBox1.Controls.Add(Me.Password_TB)
         Me.Password_TB.Name = "Password_TB"
-        Me.Password_TB.Location = New System.Drawing.Point(10, 132)
+        Me.Password_TB.Location = New System.Drawing.Point(170, 104)
         Me.Password_TB.Size = New System.Drawing.Size(150, 24)
         Me.Password_TB.Text = ""
         Me.Connect_GroupBox1.Controls.Add(Me.CheckBox1)

@@ -110,6 +110,7 @@ Partial Module Module1
         ' This runs even when the load failed, so the lists are rebuilt from the grid's earlier
         ' data source in that case.
         ALLView.Cust_DB_ListBox.Items.Clear()
+        ALLView.Cust_Code_ListBox.Items.Clear()
         '' ==================== for Mapping = Customer detail 
         Customer_table = New DataTable("Table")
 
@@ -280,6 +281,7 @@ Partial Module Module1
         End If
 
         ALLView.Vend_DB_ListBox.Items.Clear()
+        ALLView.Vend_Code_ListBox.Items.Clear()
         '' ==================== for Mapping = Vendor detail 
         Vendor_table = New DataTable("Table")
 

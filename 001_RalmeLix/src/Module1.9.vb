@@ -341,8 +341,8 @@ Partial Module Module1
             EdgeLicence.ID_Thread_Sleep_CB.Items.Clear()
             Dim RowText As String
             Dim RowNo As Integer
-            With EdgeLicence.FullDataGridView
-                For I = 0 To EdgeLicence.FullDataGridView.Rows.Count - 2
+            With ALLView.ALLDG_01
+                For I = 0 To ALLView.ALLDG_01.Rows.Count - 2
                     RowText = UCase(.Rows(I).Cells("Command").Value)
                     If StrComp(RowText, "SLEEP") = 0 Then
                         EdgeLicence.ID_Thread_Sleep_CB.Items.Add(.Rows(I).Cells("Id").Value)

@@ -148,6 +148,7 @@ Partial Public Class ProductVsCustomer
         End Try
         CustListGroupBox2.Visible = True
         CustListGroupBox2.BringToFront()
+        Cust_DataGridView.BringToFront()
     End Sub
 
     Private Sub Cust_DataGridView_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles Cust_DataGridView.CellDoubleClick
@@ -203,7 +204,7 @@ Partial Public Class ProductVsCustomer
 #End Region
 
 #Region "Setting box"
-    Private Sub RP_SettingButton_Click(sender As Object, e As EventArgs) Handles RP_SettingButton.Click
+    Private Sub RP_SettingButton_Click(sender As Object, e As EventArgs) Handles RP_SettingButton.Click, RM_Setting_View.Click
         Setting_Report_GroupBox.Visible = Not Setting_Report_GroupBox.Visible
         Setting_Report_GroupBox.BringToFront()
     End Sub

@@ -221,7 +221,7 @@ Partial Public Class Report
                 RP_ViewReport_Transaction(" * ", 222)
                 Show_GST_Main_View(2)
                 Prepare_forGSTR2_Report(2)
-                TabControl1.SelectedTab = TabPage3
+                If TabControl1.TabPages.Contains(TabPage3) Then TabControl1.SelectedTab = TabPage3
             End If
 
         ElseIf StrComp("Report | Products", Current_Master.Text) = 0 Then

@@ -110,7 +110,7 @@ Partial Public Class Report
             If TabControl1.TabPages.Contains(TabPage9) Then TabControl1.SelectedTab = TabPage9
         End If
         If StrComp("Report | Sales", Mode) = 0 Or StrComp("Report | Purchase", Mode) = 0 Or StrComp("Statutory Report", Mode) = 0 Then
-            RP_Combo_Items("General", "Product_Details", "GST Report")
+            If StrComp("Statutory Report", Mode) = 0 Then RP_Combo_Items("General", "Product_Details", "GST Report") Else RP_Combo_Items("General", "Product_Details")
             ReportPrepareCall()
             With RP_Pre_DBNameDataGridView
                 For l = 0 To .Rows.Count - 1
@@ -135,8 +135,6 @@ Partial Public Class Report
             Next
             PRS_Layout_Defaults()
             Get_Product_View_Name_Details()
-        ElseIf StrComp("Report | Stock", Mode) = 0 Then
-            RP_Combo_Items("Stock")
         ElseIf StrComp("Payment Reigster | Bill Payable", Mode) = 0 Then
             RP_Combo_Items("Bill Payable")
             RP_CVName_CheckBox.Text = "Vendor"
@@ -146,8 +144,6 @@ Partial Public Class Report
         ElseIf Mode.Contains("Purchase Vs Payment") Or Mode.Contains("Sales Vs Receipt") Then
             RP_Combo_Items(If(Mode.Contains("Purchase"), "Purchase Vs Payment", "Sales Vs Receipt"))
             RP_CVName_CheckBox.Text = If(Mode.Contains("Purchase"), "Vendor", "Customer")
-        ElseIf StrComp("GST | Report", Mode) = 0 Then
-            RP_Combo_Items("GSTR-1 / GSTR-2")
         End If
     End Sub
 
@@ -159,8 +155,10 @@ Partial Public Class Report
         Next
     End Sub
 
-    ''' <summary>The report choices of the open mode (the designer holds only "General").</summary>
+    ''' <summary>The report choices of the open mode, unless the opener already gave them (the
+    ''' designer holds only "General").</summary>
     Private Sub RP_Combo_Items(ParamArray Names() As String)
+        If Not (RP_Report_Select_ComboBox.Items.Count = 1 AndAlso RP_Report_Select_ComboBox.Items(0).ToString = "General") Then Exit Sub
         RP_Report_Select_ComboBox.Items.Clear()
         RP_Report_Select_ComboBox.Items.AddRange(Names)
         RP_Report_Select_ComboBox.Text = Names(0)
@@ -401,6 +399,13 @@ Partial Public Class Report
         Return Trim(S)
     End Function
 
+    ' The invoice's tax of one kind: value_details_total_<kind>_value as the invoice form saves
+    ' it, else the Tax1/Tax2/Tax3 column (CGST/SGST/IGST).
+    Private Function GST_Value(R As DataRow, Kind As String, TaxCol As String) As Double
+        Dim V As Double = RP_Num(R("value_details_total_" & Kind & "_value"))
+        Return If(V <> 0, V, RP_Num(R(TaxCol)))
+    End Function
+
     Private Function GST_CutOff() As Double
         If Val(B2cl_Cutoff_Amount_CB.Text) > 0 Then Return Val(B2cl_Cutoff_Amount_CB.Text)
         Return 100000
@@ -426,7 +431,7 @@ Partial Public Class Report
         Dim Sum(5) As Double
         If GST_Inv_Table IsNot Nothing Then
             For Each R As DataRow In GST_Inv_Table.Rows
-                Dim V() As Double = {RP_Num(R("Net_Total")), RP_Num(R("Total_Amount")), RP_Num(R("Tax3")), RP_Num(R("Tax1")), RP_Num(R("Tax2")), RP_Num(R("Total_Tax_Cess"))}
+                Dim V() As Double = {RP_Num(R("Net_Total")), RP_Num(R("Total_Amount")), GST_Value(R, "igst", "Tax3"), GST_Value(R, "cgst", "Tax1"), GST_Value(R, "sgst", "Tax2"), RP_Num(R("Total_Tax_Cess"))}
                 T.Rows.Add(R("CV_gstin"), R("CV_Name"), If(Way = 2 And Len(Trim(R("VInv_No").ToString)) > 0, R("VInv_No"), R("No_")), CDate(R("Dated")).ToString("dd-MMM-yyyy"), V(0), V(1), V(2), V(3), V(4), V(5), GST_Place(R))
                 For k = 0 To 5 : Sum(k) += V(k) : Next
             Next
@@ -619,7 +624,7 @@ Partial Public Class Report
         PR_DG_View.Rows(T).DefaultCellStyle.BackColor = Color.Orange
         PR_DG_View.BringToFront()
         PR_DG_View.Visible = True
-        TabControl1.SelectedTab = TabPage9
+        If TabControl1.TabPages.Contains(TabPage9) Then TabControl1.SelectedTab = TabPage9
     End Sub
 
     ''' <summary>Bill-wise payments (Bill Payable) or receipts (Bill Receivable) of the period,
@@ -652,7 +657,7 @@ Partial Public Class Report
         RptPmt_DG.BringToFront()
         RptPmt_DG.Visible = True
         RP_ReportMain_Panel7.Visible = True
-        TabControl1.SelectedTab = TabPage1
+        If TabControl1.TabPages.Contains(TabPage1) Then TabControl1.SelectedTab = TabPage1
     End Sub
 
     ''' <summary>Way 111: the bills (sales or purchase, by the report chosen) of the period into
@@ -700,7 +705,7 @@ Partial Public Class Report
         Dim T As Integer = SP_RP_DataGridView.Rows.Add("", Kind & " Total", "", "", "", "", Tot(0).ToString("0.00"), Tot(2).ToString("0.00"), Tot(1).ToString("0.00"), Tot(2).ToString("0.00"))
         SP_RP_DataGridView.Rows(T).DefaultCellStyle.BackColor = Color.Orange
         RP_ReportMain_Panel7.Visible = True
-        TabControl1.SelectedTab = TabPage1
+        If TabControl1.TabPages.Contains(TabPage1) Then TabControl1.SelectedTab = TabPage1
     End Sub
 #End Region
 

@@ -53,7 +53,8 @@ Partial Public Class eInvoice
 
     Private Sub Load_Eway_Bill_Data()
 
-
+        ' The mode number follows the mode the box shows (a new document clears only the number).
+        EwInv_transportation_mode_CB_SelectedIndexChanged(EwInv_transportation_mode_CB, EventArgs.Empty)
         Ship_VC_Code.Text = ""
 
         ' The ship-to customer is used when one is entered. Otherwise the bill-to customer is

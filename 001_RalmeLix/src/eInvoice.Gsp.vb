@@ -196,6 +196,7 @@ Partial Public Class eInvoice
         If Way = 2 And Val(eway_cancel_No_CBx.Text) < 0 Then Exit Sub
         If Cancel_Mode = 1 Then
             If Len(Trim(EINV_EwbNo.Text)) > 5 Then EsayBillNo_LB.Text = Trim(EINV_EwbNo.Text)
+            EsayBillCancelDt_LB.Text = ""
             Execute_Cancel_Eway_Bill()
             If Len(EsayBillCancelDt_LB.Text) > 5 Then
                 IRN_Cancelled_DateTime_TB.Text = EsayBillCancelDt_LB.Text

@@ -163,6 +163,7 @@ Partial Public Class eInvoice
     Private Sub Refresh_Button_Click(sender As Object, e As EventArgs) Handles Refresh_Button.Click, Cust_Update_Button.Click
         Fill_CustomerDATA()
         ShowHelpSetting(2)
+        HSN_SAC_Refresh()
         LoadMainItemData()
     End Sub
 

@@ -114,6 +114,8 @@ Partial Public Class eInvoice
 
     ''' <summary>The product list is the item master already read into ALLView.</summary>
     Private Sub LoadMainItemData()
+        ' The products' GST rates come from ALLView's HSN lists (Fill_HSN); read them once.
+        If ALLView.HSN_ListBox.Items.Count = 0 Then HSN_SAC_Refresh()
         De_ProductDataGridView.DataSource = ALLView.Item_DataGridView.DataSource
         De_ProductDataGridView.ReadOnly = True
         De_ProductDataGridView.AllowUserToAddRows = False

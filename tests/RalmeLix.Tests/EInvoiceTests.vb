@@ -15,13 +15,17 @@ Public Class EInvoiceTests
 
     Private Const Db As String = "h4_einv_tests"
     Private Shared Prepared As Boolean = False
+    ' While set, a Yes/No question is answered Yes instead of being closed.
+    Private Shared AnswerYes As Boolean = False
     Private ReadOnly Closer As New Timer With {.Interval = 200}
 
     Public Sub New()
         ' Message boxes are modal: close each one as it appears so a job runs through.
         AddHandler Closer.Tick, Sub()
                                     For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If M.GetType().Name = "MessageBoxForm" Then M.Close()
+                                        If M.GetType().Name <> "MessageBoxForm" Then Continue For
+                                        Dim Yes = M.Controls.OfType(Of Button)().FirstOrDefault(Function(B) B.Text.Replace("&", "") = "Yes")
+                                        If AnswerYes And Yes IsNot Nothing Then Yes.PerformClick() Else M.Close()
                                     Next
                                 End Sub
         Closer.Start()
@@ -38,12 +42,8 @@ Public Class EInvoiceTests
             UpdateDatabase(WayNo)
         Next
         Global.RalmeLix.My.MyProject.Forms.Form1.Start_Folders()
-        ' The QR placeholder picture comes from the program's Images folder.
-        Dim Dir As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until Dir Is Nothing OrElse IO.Directory.Exists(IO.Path.Combine(Dir.FullName, "001_RalmeLix"))
-            Dir = Dir.Parent
-        Loop
-        ImageFileLocation = IO.Path.Combine(Dir.FullName, "001_RalmeLix", "src", "Images") & IO.Path.DirectorySeparatorChar
+        ' The QR placeholder picture comes from the program's Images folder (copied beside the build).
+        ImageFileLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images") & IO.Path.DirectorySeparatorChar
         Dim Cust As New DataTable()
         For Each C In {"ID", "Customer_Name", "Tax_No2", "State", "State_Code", "City", "Zip_Code", "Address", "Category"}
             Cust.Columns.Add(C)
@@ -156,6 +156,24 @@ Public Class EInvoiceTests
         Assert.Equal("Anna Traders", F.De_Name_TB.Text)
         Assert.Equal("IT002", F.De_Item_Main_Generator_DG.Rows(0).Cells("ItemCode").Value & "")
         Assert.Equal(35.0, Total(F, F.De_Tot_Gross_Total))
+    End Sub
+
+    <Fact>
+    Public Sub Cancelled_document_keeps_its_number_with_no_lines()
+        Dim F = Open("Sales")
+        Dim No As Integer = CInt(Val(F.De_No.Text))
+        Fill(F, "Anna Traders", 0, 1, 100)
+        F.SaveButton.PerformClick()
+        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No
+        AnswerYes = True
+        Try
+            F.Inv_Cancel_Btn.PerformClick()
+        Finally
+            AnswerYes = False
+        End Try
+        Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM einv_main WHERE CV_Name='CANCELLED' AND Net_Total=0 AND Uniquekey='" & Key & "'"))
+        Assert.Equal(0.0, Scalar("SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Key & "'"))
+        Assert.Equal(CStr(No), F.De_No.Text)
     End Sub
 
     <Fact>

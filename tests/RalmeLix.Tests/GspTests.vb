@@ -24,7 +24,6 @@ Public Class GspTests
         AddHandler Answer.Tick, Sub()
                                     For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
                                         If M.GetType().Name <> "MessageBoxForm" Then Continue For
-                                        Console.WriteLine("DBG MSG: " & Replace(CStr(M.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(M)), vbLf, " "))
                                         Dim B = All_Buttons(M).FirstOrDefault(Function(x) {"Yes", "OK"}.Contains(x.Text.Replace("&", "")))
                                         If B IsNot Nothing Then B.PerformClick() Else M.Close()
                                     Next
@@ -120,14 +119,14 @@ Public Class GspTests
         End Using
     End Function
 
-    ''' <summary>Saves a one-line sales invoice from the Transaction menu and generates its IRN with the
-    ''' form's own job (GST_Invoice_Generate starts the helper); waits for GST_Irn_Timer to show it.</summary>
     Private Shared Function Open_Sales() As eInvoice
         MenuStripCall_Transaction_Main("Sales")
         Application.DoEvents()
         Return Application.OpenForms.OfType(Of eInvoice)().Last()
     End Function
 
+    ''' <summary>Saves a one-line sales invoice from the Transaction menu and generates its IRN with the
+    ''' form's own job (GST_Invoice_Generate starts the helper); waits for GST_Irn_Timer to show it.</summary>
     Private Shared Function Invoice_With_Irn() As eInvoice
         Dim F = Open_Sales()
         F.De_Name_TB.Focus()
@@ -143,8 +142,7 @@ Public Class GspTests
         F.SaveButton.PerformClick()
         F.GST_E_Invoice_CB.Checked = True
         F.EInv_CheckMain.Checked = True
-        Console.WriteLine("DBG PRE: " & F.Buyer_GST_No.Text & "/" & F.J_GSTNo.Text & "/" & F.De_Total_DataGridView4.Rows(0).Cells(F.De_Tot_Gross_Total.Name).Value & "/" & F.EINV_IRN_RT.Text) : Run(F, "GST_Invoice_Generate")
-        Console.WriteLine("DBG ARG: " & F.Copy_RichTextBox.Text & " TOKEN " & Access_Token_Module)
+        Run(F, "GST_Invoice_Generate")
         Dim Till As Date = Now.AddSeconds(60)
         Do While Len(F.EINV_IRN_RT.Text) = 0 And Now < Till
             Application.DoEvents()
@@ -165,7 +163,7 @@ Public Class GspTests
     <Fact>
     Public Sub Cancel_Irn_stores_the_cancel_date()
         Dim F = Invoice_With_Irn()
-        F.Cancel_IRN.PerformClick()
+        Run(F, "Cancel_IRN_Click", F.Cancel_IRN, EventArgs.Empty)
         Assert.NotEqual("", F.IRN_Cancelled_DateTime_TB.Text)
         Assert.Equal(F.IRN_Cancelled_DateTime_TB.Text, Stored(F, "CancelDate"))
     End Sub
@@ -174,8 +172,9 @@ Public Class GspTests
     Public Sub Eway_bill_by_irn_is_stored()
         Dim F = Invoice_With_Irn()
         F.EwInv_vehicle_number.Text = "TN01AB1234"
+        F.EwInv_vehicle_type.Text = "R"
         F.EwInv_transportation_distance.Text = "120"
-        F.Generate_EwayBill_IRN_Btn.PerformClick()
+        Run(F, "Generate_EwayBill_IRN_Btn_Click", F.Generate_EwayBill_IRN_Btn, EventArgs.Empty)
         Assert.Equal(12, Len(F.EINV_EwbNo.Text))
         Assert.Equal(F.EINV_EwbNo.Text, Stored(F, "EwbNo"))
         Assert.Equal("TN01AB1234", Stored(F, "Ewb_Vehicle_Number"))
@@ -185,11 +184,12 @@ Public Class GspTests
     Public Sub Cancel_eway_bill_stores_the_cancel_date()
         Dim F = Invoice_With_Irn()
         F.EwInv_vehicle_number.Text = "TN01AB1234"
+        F.EwInv_vehicle_type.Text = "R"
         F.EwInv_transportation_distance.Text = "120"
-        F.Generate_EwayBill_IRN_Btn.PerformClick()
+        Run(F, "Generate_EwayBill_IRN_Btn_Click", F.Generate_EwayBill_IRN_Btn, EventArgs.Empty)
         F.eway_cancel_No_CBx.Text = "1"
-        F.CancelIRN_Btn.PerformClick()
-        Assert.NotEqual("", F.EsayBillCancelDt_LB.Text)
+        Run(F, "CancelIRN_Btn_Click", F.CancelIRN_Btn, EventArgs.Empty)
+        Assert.Matches("^[0-9]{2}/[0-9]{2}/[0-9]{4} ", F.EsayBillCancelDt_LB.Text)
         Assert.Equal(F.EsayBillCancelDt_LB.Text, Stored(F, "CancelDate_Waybill"))
     End Sub
 
@@ -197,7 +197,7 @@ Public Class GspTests
     Public Sub Transporter_name_is_read_for_a_registered_gstin()
         Dim F = Invoice_With_Irn()
         F.EwInv_transporter_id.Text = "33AAAAA1111A1Z1"
-        F.Get_EINV_TransporterName_Btn.PerformClick()
+        Run(F, "Get_EINV_TransporterName_Btn_Click", F.Get_EINV_TransporterName_Btn, EventArgs.Empty)
         Assert.Equal("Anna Traders", F.EwInv_transporter_name.Text)
     End Sub
 
@@ -216,7 +216,7 @@ Public Class GspTests
         Dim F = Open_Sales()
         F.EwInv_transporter_id.Text = "29ZZZZZ9999Z1Z9"
         F.EwInv_transporter_name.Text = ""
-        F.Get_EINV_TransporterName_Btn.PerformClick()
+        Run(F, "Get_EINV_TransporterName_Btn_Click", F.Get_EINV_TransporterName_Btn, EventArgs.Empty)
         Assert.Contains("not registered", F.KM_TranID_RT.Text)
         Assert.Equal("", F.EwInv_transporter_name.Text)
     End Sub
