@@ -1,6 +1,6 @@
 ' Form1's menu items, colour panel, Go To list, licence labels, timers and set-up panel events.
-' Menu items whose target has no code anywhere keep no handler: OpeningStock (both), Customers
-' Summary, Vendors Summary, Inward (MenuStripCall_Inventory_Main is empty).
+' Menu items whose target has no code anywhere keep no handler: OpeningStock (both), Inward
+' (MenuStripCall_Inventory_Main is empty).
 Partial Public Class Form1
 
     ' ---- Vouchers (Book_Accounts TabPage4, Current_Master as Book_Accounts.5.vb compares it)
@@ -38,6 +38,13 @@ Partial Public Class Form1
     End Sub
     Private Sub OpeningBalanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpeningBalanceToolStripMenuItem.Click, OpeningBalanceToolStripMenuItem1.Click
         Book_Accounts_Page_Open("Opening Balance", 5)
+    End Sub
+    ' The customers' and vendors' outstanding bills: Book_Accounts' bill register (TabPage7).
+    Private Sub CustomersSummaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CustomersSummaryToolStripMenuItem.Click
+        Book_Accounts_Page_Open("Bill Receivable Register", 7)
+    End Sub
+    Private Sub VendorsSummaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VendorsSummaryToolStripMenuItem.Click
+        Book_Accounts_Page_Open("Bill Payable Register", 7)
     End Sub
 
     ' ---- Reports (modes as Report.2.vb compares Current_Master)

@@ -688,8 +688,8 @@ Partial Class Form1
         Me.DirAll.Text = ""
         Me.PC_Panel1.Controls.Add(Me.Server_Dated_LB)
         Me.Server_Dated_LB.Name = "Server_Dated_LB"
-        Me.Server_Dated_LB.Location = New System.Drawing.Point(170, 244)
-        Me.Server_Dated_LB.Size = New System.Drawing.Size(150, 24)
+        Me.Server_Dated_LB.Location = New System.Drawing.Point(10, 328)
+        Me.Server_Dated_LB.Size = New System.Drawing.Size(310, 24)
         Me.Server_Dated_LB.Text = ""
         Me.PC_Panel1.Controls.Add(Me.New_Update_Label)
         Me.New_Update_Label.Name = "New_Update_Label"

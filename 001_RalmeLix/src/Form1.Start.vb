@@ -287,7 +287,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    ''' <summary>Book_Accounts with one page left (account heads 2, opening balance 5).</summary>
+    ''' <summary>Book_Accounts with one page left (account heads 2, opening balance 5, bill register 7).</summary>
     Private Sub Book_Accounts_Page_Open(ByVal WindowName As String, ByVal PageNo As Integer)
         ZAccountBook = New Book_Accounts
         With ZAccountBook
@@ -332,7 +332,10 @@ Partial Public Class Form1
                 .RP_Report_Select_ComboBox.Text = Kinds(0)
                 .BringToFront()
                 .WindowState = FormWindowState.Maximized
+                ' The report pages stay where the designer puts them, below the date and control panel.
+                Dim Place As Rectangle = .TabControl1.Bounds
                 Keep_Pages(.TabControl1, {.TabPage1, .TabPage2, .TabPage3, .TabPage4, .TabPage5, .TabPage6, .TabPage7, .TabPage8, .TabPage9, .TabPage10, .TabPage11, .TabPage12, .TabPage13, .TabPage14, .TabPage15}, Keep)
+                .TabControl1.Dock = DockStyle.None : .TabControl1.Bounds = Place
                 .BackColor = Color.Aquamarine
                 .Show()
             End If

@@ -12,6 +12,7 @@ Partial Public Class ProductVsCustomer
 
     Private Sub ProductVsCustomer_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.Icon = Form1.Icon
+        Setting_Report_GroupBox.Visible = False
         Set_Inward_CheckedListBox.Items.Clear()
         Set_Outward_CheckedListBox.Items.Clear()
         For Each Itm As ToolStripItem In Form1.TransactionToolStripMenuItem.DropDown.Items

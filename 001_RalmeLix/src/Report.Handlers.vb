@@ -113,6 +113,8 @@ Partial Public Class Report
     Private Sub Print_Btn_Click(sender As Object, e As EventArgs) Handles Print_Btn.Click
         RP_PrintGrid = RP_Current_Grid()
         If RP_PrintGrid.Columns.Count = 0 Then MsgBox("Nothing to print") : Exit Sub
+        ' With no printer installed the preview cannot run; the print-out page is shown instead.
+        If PrinterSettings.InstalledPrinters.Count = 0 Then PrintingToolStripMenuItem_Click(sender, e) : Exit Sub
         PrintRow = 0
         PrintPageNo = 0
         RP_PrintDocument.DocumentName = Me.Text

@@ -51,7 +51,7 @@ Partial Public Class eInvoice
                                       Td_document_type.Text & "|*|" & Td_supply_type.Text & "|*|" & Td_charge_type.Text & "|*|" & Td_Igst_on_intra.Text & "|*|" & Trim(CompanyAddressGSTNO_Module) & "|*|" & Trim(Field_for_Einvoice_RTB.Text)
                                         End If
                                         Copy_RichTextBox.Text = Argu
-                                        Process.Start(My.Computer.FileSystem.CurrentDirectory & "\GST_E_Invoice_MI_EMas.exe", Argu)
+                                        Process.Start(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "GST_E_Invoice_MI_EMas.exe"), Argu)
                                     Catch ex As Exception
                                         MsgBox(ex.Message)
                                     End Try

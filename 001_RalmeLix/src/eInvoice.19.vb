@@ -607,7 +607,7 @@ Partial Public Class eInvoice
     End Sub
 
     Private Sub Convert_to_E_Invoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Convert_to_E_Invoice.Click
-
+        GST_Invoice_Generate()
     End Sub
 
     Private Sub ItemFullPage_BTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemFullPage_BTN.Click

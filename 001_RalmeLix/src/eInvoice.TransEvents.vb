@@ -162,7 +162,7 @@ Partial Public Class eInvoice
     ''' <summary>Reads the party and product masters again (after they were changed elsewhere).</summary>
     Private Sub Refresh_Button_Click(sender As Object, e As EventArgs) Handles Refresh_Button.Click, Cust_Update_Button.Click
         Fill_CustomerDATA()
-        ShowHelpSetting(2)
+        ShowHelpSetting(1)
         HSN_SAC_Refresh()
         LoadMainItemData()
     End Sub

@@ -58,6 +58,12 @@ Partial Public Class eInvoice
         If e.RowIndex >= 0 Then Ref_Help_Open()
     End Sub
 
+    ''' <summary>Leaving the reference fields for anywhere but their help list hides the list.</summary>
+    Private Sub De_Main_DataGridView_Leave(sender As Object, e As EventArgs) Handles De_Main_DataGridView.Leave
+        ' Focus reaches the next control only after Leave, so the check waits for it.
+        If IsHandleCreated Then BeginInvoke(Sub() If Not Ref_Help_ListBox.Focused Then Ref_Help_ListBox.Visible = False)
+    End Sub
+
     Private Sub Ref_Help_Open()
         If Ref_Help_ListBox.Items.Count = 0 Then Exit Sub
         Ref_Help_ListBox.Visible = True

@@ -126,7 +126,7 @@ Public Class GspTests
     End Function
 
     ''' <summary>Saves a one-line sales invoice from the Transaction menu and generates its IRN with the
-    ''' form's own job (GST_Invoice_Generate starts the helper); waits for GST_Irn_Timer to show it.</summary>
+    ''' form's own button (Convert_to_E_Invoice runs GST_Invoice_Generate, which starts the helper); waits for GST_Irn_Timer to show it.</summary>
     Private Shared Function Invoice_With_Irn() As eInvoice
         Dim F = Open_Sales()
         F.De_Name_TB.Focus()
@@ -142,7 +142,7 @@ Public Class GspTests
         F.SaveButton.PerformClick()
         F.GST_E_Invoice_CB.Checked = True
         F.EInv_CheckMain.Checked = True
-        Run(F, "GST_Invoice_Generate")
+        Run(F, "Convert_to_E_Invoice_Click", F.Convert_to_E_Invoice, EventArgs.Empty)
         Dim Till As Date = Now.AddSeconds(60)
         Do While Len(F.EINV_IRN_RT.Text) = 0 And Now < Till
             Application.DoEvents()

@@ -13,6 +13,7 @@ Public Class StartTests
 
     Private Const Db As String = "h1_start_tests"
     Private Shared Started As Integer = -1
+    Private Shared StartedOn As Form1
     Private ReadOnly Closer As New Timer With {.Interval = 200}
 
     Private Shared ReadOnly Property F As Form1
@@ -29,14 +30,20 @@ Public Class StartTests
                                     Next
                                 End Sub
         Closer.Start()
-        If Started >= 0 Then Exit Sub
+        ' Other test classes point the modules at their own database: each test sets its own.
         DataBaseName_Module = Db
         ClientID_Module = 10 : CompanyID_Module = 1
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";")
-            con.Open()
-            Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db, con).ExecuteNonQuery()
-        End Using
-        Started = F.Start_Database()
+        If Started < 0 Then
+            Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";")
+                con.Open()
+                Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db, con).ExecuteNonQuery()
+            End Using
+            Started = F.Start_Database()
+        ElseIf F IsNot StartedOn Then
+            ' Default form instances are kept per thread: a Form1 new to this thread gets the second start.
+            F.Start_Database()
+        End If
+        StartedOn = F
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -91,8 +98,11 @@ Public Class StartTests
 
     <Fact>
     Public Sub Financial_year_change_sets_the_year_and_its_dates()
-        F.FinancialYearforAll.Text = "2024-2025"
-        F.De_OT_FinancialYear.Items.Add("2023-2024")
+        ' Its own starting point, as Start_Session sets it: the year list and the current year 2024-2025
+        ' (set twice so that TextChanged runs even where an earlier test left that text).
+        F.De_OT_FinancialYear.Items.Clear()
+        F.De_OT_FinancialYear.Items.AddRange({"2023-2024", "2024-2025"})
+        F.FinancialYearforAll.Text = "2023-2024" : F.FinancialYearforAll.Text = "2024-2025"
         F.De_OT_FinancialYear.Text = "2023-2024"
         Click(F.ChangeFYButton)
         Assert.Equal("2023-2024", Financial_Year_Module)
