@@ -488,6 +488,8 @@ Partial Public Class eInvoice
         Else
             CV_Label.Text = "Customer"
         End If
+        ' The party list follows the switch (not while the designer sets the default).
+        If IsHandleCreated Then Fill_CustomerDATA() : ShowHelpSetting(1)
     End Sub
 
     Private Sub ProductVsCustomer_GB_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles ProductVsCustomer_GB.MouseMove

@@ -78,6 +78,8 @@ Partial Public Class eInvoice
             Trans_Put(IC, IN2, IV, "CV_Code", Cust_ID.Text) : Trans_Put(IC, IN2, IV, "CV_gstin", J_GSTNo.Text) : Trans_Put(IC, IN2, IV, "CV_Name", De_Name_TB.Text)
             Trans_Put(IC, IN2, IV, "CompanyID", CompanyID_Module) : Trans_Put(IC, IN2, IV, "Financial_Year", Financial_Year_Module)
             Trans_Put(IC, IN2, IV, "Clientid", ClientID_Module) : Trans_Put(IC, IN2, IV, "UniqueKey", Key)
+            ' Signed quantity the stock sums read: + in, - out, when the document moves stock (Stock Validated).
+            Trans_Put(IC, IN2, IV, "Stock", If(De_StockValidated_Yes_RadioButton.Checked, If(De_Document_In_RadioButton.Checked, 1, -1) * ItemVal(R.Index, "Quantity"), 0))
             ' The document's own values first: a line's cells cannot override its key or header.
             For Each C As DataGridViewColumn In De_Item_Main_Generator_DG.Columns
                 If Cs(R.Cells(C.Index).Value) <> "" Then Trans_Put(IC, IN2, IV, C.Name, R.Cells(C.Index).Value)
@@ -128,11 +130,14 @@ Partial Public Class eInvoice
             Dim SV As String = Cs(R.Cells(Def_SValue.Name).Value)
             P(Cs(R.Cells(DeF_DbName.Name).Value), If(SV <> "", SV, R.Cells(DeF_Value.Name).Value))
         Next
+        Dim T0 As DataGridViewRow = De_Total_DataGridView4.Rows(0)
+        ' Under GST, Tax1/Tax2/Tax3 hold the CGST/SGST/IGST totals (as the HSN rates fill the
+        ' Tax1..Tax3 percents and the sales/purchase reports read them).
+        If GST_CheckBox.Checked Then P("Tax1", T0.Cells(De_Tot_Cgst.Name).Value) : P("Tax2", T0.Cells(De_Tot_Sgst.Name).Value) : P("Tax3", T0.Cells(De_Tot_Igst.Name).Value)
         ' Every line of the totals list is stored in the einv_main column it names.
         For Each R As DataGridViewRow In Total_Main_DG.Rows
             If Not R.IsNewRow Then P(Cs(R.Cells(TG_DBName.Name).Value), R.Cells(TG_TotalAmt.Name).Value)
         Next
-        Dim T0 As DataGridViewRow = De_Total_DataGridView4.Rows(0)
         For Each A In {New With {.Col = "Add1name", .RNo = RNo_11}, New With {.Col = "Add2name", .RNo = RNo_12}, New With {.Col = "Add3name", .RNo = RNo_13}, New With {.Col = "Add4name", .RNo = RNo_14}}
             If Val(A.RNo.Text) >= 0 And Val(A.RNo.Text) < Total_Main_DG.Rows.Count Then P(A.Col, Total_Main_DG.Rows(CInt(Val(A.RNo.Text))).Cells(TG_Name.Name).Value)
         Next

@@ -144,6 +144,25 @@ Public Class EInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub Sales_fills_the_report_tax_columns_and_takes_its_quantity_off_stock()
+        Dim F = Open("Sales")
+        F.De_StockValidated_Yes_RadioButton.Checked = True
+        Dim No As Integer = CInt(Val(F.De_No.Text))
+        ' The stock report's and RefreshCompleteStock's sum for the item.
+        Dim StockSql As String = "SELECT IFNULL(SUM(Stock), 0) FROM einv_items WHERE ItemCode='IT001'"
+        Dim Before As Double = Scalar(StockSql)
+        Fill(F, "Anna Traders", 0, 3, 100)
+        F.SaveButton.PerformClick()
+        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No
+        ' 300 at 18 % intra-state: CGST 27 (Tax1), SGST 27 (Tax2), no IGST (Tax3).
+        Assert.Equal(27.0, Scalar("SELECT Tax1 FROM einv_main WHERE Uniquekey='" & Key & "'"))
+        Assert.Equal(27.0, Scalar("SELECT Tax2 FROM einv_main WHERE Uniquekey='" & Key & "'"))
+        Assert.Equal(0.0, Scalar("SELECT Tax3 FROM einv_main WHERE Uniquekey='" & Key & "'"))
+        Assert.Equal(-3.0, Scalar("SELECT Stock FROM einv_items WHERE UniqueKey='" & Key & "'"))
+        Assert.Equal(Before - 3, Scalar(StockSql))
+    End Sub
+
+    <Fact>
     Public Sub Saved_number_reopens_with_its_lines_and_totals()
         Dim F = Open("Sales")
         Dim No As Integer = CInt(Val(F.De_No.Text))
