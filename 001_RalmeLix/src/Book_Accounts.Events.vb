@@ -347,7 +347,7 @@ Partial Public Class Book_Accounts
 
     ''' <summary>Double-click fills in the saved name of the sub account number, for modification.</summary>
     Private Sub AH_SubAccount_Name_TB_DoubleClick(sender As Object, e As EventArgs) Handles AH_SubAccount_Name_TB.DoubleClick
-        Dim T As DataTable = BA_Query("Select Account_Head from dm_accountheads Where ClientID=@c and ACID=@a", "@c", ClientID_Module, "@a", Val(AH_SubAccount_No_TB.Text))
+        Dim T As DataTable = Param_Table("Select Account_Head from dm_accountheads Where ClientID=@p0 and ACID=@p1", ClientID_Module, Val(AH_SubAccount_No_TB.Text))
         If T.Rows.Count > 0 Then AH_SubAccount_Name_TB.Text = T.Rows(0)(0)
     End Sub
 
@@ -360,7 +360,7 @@ Partial Public Class Book_Accounts
             AH_SubAccount_No_TB.Text = ""
             MsgBox("Range between  " & Head + 1 & " - " & Head + 99)
         Else
-            Dim T As DataTable = BA_Query("Select Account_Head from dm_accountheads Where ClientID=@c and ACID=@a", "@c", ClientID_Module, "@a", No)
+            Dim T As DataTable = Param_Table("Select Account_Head from dm_accountheads Where ClientID=@p0 and ACID=@p1", ClientID_Module, No)
             Label3.Text = IIf(T.Rows.Count > 0, "Modification", "New")
             If T.Rows.Count > 0 Then AH_SubAccount_Name_TB.Text = T.Rows(0)(0)
         End If
@@ -374,7 +374,7 @@ Partial Public Class Book_Accounts
             AH_SubAccountHead_Name_TB.Focus()
             Exit Sub
         End If
-        Dim T As DataTable = BA_Query("Select max(ACID) from dm_accountheads Where ClientID=@c and ACID>@h and ACID<@e", "@c", ClientID_Module, "@h", Head, "@e", Head + 100)
+        Dim T As DataTable = Param_Table("Select max(ACID) from dm_accountheads Where ClientID=@p0 and ACID>@p1 and ACID<@p2", ClientID_Module, Head, Head + 100)
         AH_SubAccount_No_TB.Text = IIf(T.Rows.Count = 0 OrElse IsDBNull(T.Rows(0)(0)), Head + 1, Val("" & T.Rows(0)(0)) + 1)
         AH_SubAccount_Name_TB.Text = ""
         Label3.Text = "New"
@@ -387,11 +387,11 @@ Partial Public Class Book_Accounts
             MsgBox("Enter Account Number and Name")
             Exit Sub
         End If
-        Dim T As DataTable = BA_Query("Select ACID from dm_accountheads Where ClientID=@c and ACID=@a", "@c", ClientID_Module, "@a", ACID)
+        Dim T As DataTable = Param_Table("Select ACID from dm_accountheads Where ClientID=@p0 and ACID=@p1", ClientID_Module, ACID)
         If T.Rows.Count > 0 Then
-            BA_Query("Update dm_accountheads Set Account_Head=@n Where ClientID=@c and ACID=@a", "@n", Trim(HeadName), "@c", ClientID_Module, "@a", ACID)
+            Param_Execute("Update dm_accountheads Set Account_Head=@p0 Where ClientID=@p1 and ACID=@p2", Trim(HeadName), ClientID_Module, ACID)
         Else
-            BA_Query("Insert into dm_accountheads (ACID, Account_Head, ClientID) Values (@a, @n, @c)", "@a", ACID, "@n", Trim(HeadName), "@c", ClientID_Module)
+            Param_Execute("Insert into dm_accountheads (ACID, Account_Head, ClientID) Values (@p0, @p1, @p2)", ACID, Trim(HeadName), ClientID_Module)
         End If
         MainAccount_head_Change_Module += 1 ' every open window reloads its account list on next use
         FillDatagrid()
@@ -446,11 +446,11 @@ Partial Public Class Book_Accounts
             Exit Sub
         End If
         ListAccount_DG.Visible = False
-        Dim AcFilter As String = IIf(All, "", " and Dr_No_CP=@ac")
-        Dim Base As String = " from md_ledger Where ClientID=@c and CompanyID=@co and Financial_Year=@fy and DRCR<>'BB'" & AcFilter
-        Dim Args() As Object = {"@c", ClientID_Module, "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@ac", Val(Ld_AccountNo_2_TB.Text), "@f", CDate(LD_FY_Start_From_1.Text), "@t", CDate(LD_FY_End_To_1.Text)}
-        Dim Opening As DataTable = BA_Query("Select sum(Amount_Dr) as Dr, sum(Amount_Cr) as Cr" & Base & " and Dated<=@f", Args)
-        Dim Rows As DataTable = BA_Query("Select Dated, Transaction_1, No_, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Narration" & Base & " and Dated>@f and Dated<@t Order by Dated, Transaction_1, No_", Args)
+        Dim AcFilter As String = IIf(All, "", " and Dr_No_CP=@p3")
+        Dim Base As String = " from md_ledger Where ClientID=@p0 and CompanyID=@p1 and Financial_Year=@p2 and DRCR<>'BB'" & AcFilter
+        Dim Args() As Object = {ClientID_Module, Val(CompanyID_Module), Financial_Year_Module, Val(Ld_AccountNo_2_TB.Text), CDate(LD_FY_Start_From_1.Text), CDate(LD_FY_End_To_1.Text)}
+        Dim Opening As DataTable = Param_Table("Select sum(Amount_Dr) as Dr, sum(Amount_Cr) as Cr" & Base & " and Dated<=@p4", Args)
+        Dim Rows As DataTable = Param_Table("Select Dated, Transaction_1, No_, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Narration" & Base & " and Dated>@p4 and Dated<@p5 Order by Dated, Transaction_1, No_", Args)
         Ld_MainDataGridView.Rows.Clear()
         LProgressBar1.Maximum = Math.Max(Rows.Rows.Count, 1)
         LProgressBar1.Value = 0
@@ -605,8 +605,8 @@ Partial Public Class Book_Accounts
         If AcNo = 0 Then Exit Sub
         Drill_ACNo_LB.Text = AcNo
         Drill_ACName_LB.Text = "" & FA_TB_DataGridView.CurrentRow.Cells(0).Value
-        Dim Sums As DataTable = BA_Query("Select year(Dated) as Y, month(Dated) as M, sum(Amount_Dr) as Dr, sum(Amount_Cr) as Cr from md_ledger Where ClientID=@c and CompanyID=@co and Financial_Year=@fy and Dr_No_CP=@ac Group by year(Dated), month(Dated)",
-                                         "@c", ClientID_Module, "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@ac", AcNo)
+        Dim Sums As DataTable = Param_Table("Select year(Dated) as Y, month(Dated) as M, sum(Amount_Dr) as Dr, sum(Amount_Cr) as Cr from md_ledger Where ClientID=@p0 and CompanyID=@p1 and Financial_Year=@p2 and Dr_No_CP=@p3 Group by year(Dated), month(Dated)",
+                                         ClientID_Module, Val(CompanyID_Module), Financial_Year_Module, AcNo)
         Month_DG.Rows.Clear()
         MDrill_List.Items.Clear()
         Dim Start As Date = CDate(Start_Financial_Year_Module)
@@ -647,8 +647,8 @@ Partial Public Class Book_Accounts
         Dim F As Date = CDate(Month_DG.CurrentRow.Cells(MDG_Start_Date.Name).Value)
         Dim T As Date = IIf(Month_DG.CurrentRow.Index = 0, F, F.AddMonths(1))
         If Month_DG.CurrentRow.Index = 0 Then F = F.AddYears(-100)
-        Drill2_DG.DataSource = BA_Query("Select Dated, Transaction_1, No_, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Narration, UniqueKey from md_ledger Where ClientID=@c and CompanyID=@co and Financial_Year=@fy and Dr_No_CP=@ac and Dated>=@f and Dated<@t Order by Dated, No_",
-                                        "@c", ClientID_Module, "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@ac", Val(Drill_ACNo_LB.Text), "@f", F, "@t", T)
+        Drill2_DG.DataSource = Param_Table("Select Dated, Transaction_1, No_, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Narration, UniqueKey from md_ledger Where ClientID=@p0 and CompanyID=@p1 and Financial_Year=@p2 and Dr_No_CP=@p3 and Dated>=@p4 and Dated<@p5 Order by Dated, No_",
+                                        ClientID_Module, Val(CompanyID_Module), Financial_Year_Module, Val(Drill_ACNo_LB.Text), F, T)
         Drill2_GB.Text = Drill_ACName_LB.Text & " : " & Month_DG.CurrentRow.Cells(MDG_Month.Name).Value
         Drill2_GB.Visible = True
         Drill2_GB.BringToFront()
@@ -714,24 +714,24 @@ Partial Public Class Book_Accounts
     Private Sub OB_SaveButton_Click(sender As Object, e As EventArgs) Handles OB_SaveButton.Click
         Calculate_OB_Diff()
         Dim Key As String = OB_UniqueKey()
-        BA_Query("Delete from md_ledger Where UniqueKey=@k or (Financial_Year=@fd and ClientID=@c and CompanyID=@co)", "@k", Key, "@fd", Financial_Year_Module & "DiffinOB", "@c", ClientID_Module, "@co", Val(CompanyID_Module))
+        Param_Execute("Delete from md_ledger Where UniqueKey=@p0 or (Financial_Year=@p1 and ClientID=@p2 and CompanyID=@p3)", Key, Financial_Year_Module & "DiffinOB", ClientID_Module, Val(CompanyID_Module))
         Dim Saved As Integer = 0
         For i As Integer = 0 To OB_MainDataGridView.Rows.Count - 2
             With OB_MainDataGridView.Rows(i)
                 Dim Dr As Double = Val(.Cells(OB_MDG_AmountDr.Name).Value), Cr As Double = Val(.Cells(OB_MDG_AmountCr.Name).Value)
                 If Dr = 0 And Cr = 0 Or Val(.Cells(OB_MDG_AcNo.Name).Value) = 0 Then Continue For
-                BA_Query("Insert into md_ledger (Dated, Transaction_1, No_, Name, DRCR, DR_ID, Dr_No, Dr_No_CP, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Amount, Narration, CompanyID, Financial_Year, UniqueKey, ClientID) " &
-                         "Values (@d, @t, 0, @n, @drcr, @id, @drno, @cp, @n, @t, @dr, @cr, @amt, @t, @co, @fy, @k, @c)",
-                         "@d", OB_DateTimePicker.Value.Date, "@t", OB_Master, "@n", "" & .Cells(OB_MDG_AccountName.Name).Value, "@drcr", IIf(Dr > 0, "Dr", "Cr"),
-                         "@id", "" & .Cells(OB_MDG_AcNo.Name).Value, "@drno", Val(.Cells(OB_MDG_AcNo2.Name).Value), "@cp", Val(.Cells(OB_MDG_AcNo.Name).Value),
-                         "@dr", Dr, "@cr", Cr, "@amt", Dr - Cr, "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@k", Key, "@c", ClientID_Module)
+                Param_Execute("Insert into md_ledger (Dated, Transaction_1, No_, Name, DRCR, DR_ID, Dr_No, Dr_No_CP, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Amount, Narration, CompanyID, Financial_Year, UniqueKey, ClientID) " &
+                         "Values (@p0, @p1, 0, @p2, @p3, @p4, @p5, @p6, @p2, @p1, @p7, @p8, @p9, @p1, @p10, @p11, @p12, @p13)",
+                         OB_DateTimePicker.Value.Date, OB_Master, "" & .Cells(OB_MDG_AccountName.Name).Value, IIf(Dr > 0, "Dr", "Cr"),
+                         "" & .Cells(OB_MDG_AcNo.Name).Value, Val(.Cells(OB_MDG_AcNo2.Name).Value), Val(.Cells(OB_MDG_AcNo.Name).Value),
+                         Dr, Cr, Dr - Cr, Val(CompanyID_Module), Financial_Year_Module, Key, ClientID_Module)
                 Saved += 1
             End With
         Next
         DiffinOpeningBalance = Val(OB_OpenDiff_Dr_LB.Text) - Val(OB_OpenDiff_Cr_LB.Text)
-        BA_Query("Insert into md_ledger (Dated, Transaction_1, No_, DRCR, Dr_No_CP, Amount_Dr, Amount_Cr, Amount, CompanyID, Financial_Year, UniqueKey, ClientID) Values (@d, @t, 0, 'OB', 0, @dr, @cr, @amt, @co, @fd, @k, @c)",
-                 "@d", OB_DateTimePicker.Value.Date, "@t", OB_Master, "@dr", Val(OB_OpenDiff_Dr_LB.Text), "@cr", Val(OB_OpenDiff_Cr_LB.Text), "@amt", DiffinOpeningBalance,
-                 "@co", Val(CompanyID_Module), "@fd", Financial_Year_Module & "DiffinOB", "@k", Key & "|-|DiffinOB", "@c", ClientID_Module)
+        Param_Execute("Insert into md_ledger (Dated, Transaction_1, No_, DRCR, Dr_No_CP, Amount_Dr, Amount_Cr, Amount, CompanyID, Financial_Year, UniqueKey, ClientID) Values (@p0, @p1, 0, 'OB', 0, @p2, @p3, @p4, @p5, @p6, @p7, @p8)",
+                 OB_DateTimePicker.Value.Date, OB_Master, Val(OB_OpenDiff_Dr_LB.Text), Val(OB_OpenDiff_Cr_LB.Text), DiffinOpeningBalance,
+                 Val(CompanyID_Module), Financial_Year_Module & "DiffinOB", Key & "|-|DiffinOB", ClientID_Module)
         MsgBox("Opening Balance Saved : " & Saved & " Accounts, Difference " & Format(DiffinOpeningBalance, "0.00"))
     End Sub
 #End Region

@@ -1,40 +1,9 @@
-Imports MySql.Data.MySqlClient
-
 ' Members of Book_Accounts that its load, save and payment code call: the account lists, the
 ' voucher totals and saving, bill settlement, the final accounts and the opening balance.
 Partial Public Class Book_Accounts
     Inherits System.Windows.Forms.Form
 
     Const OB_Master As String = "Opening Balance"
-
-    ''' <summary>
-    ''' Runs one statement with its values as parameters ("@name", value, ...). A SELECT returns
-    ''' its rows; anything else returns an empty table. An error is shown and gives an empty table.
-    ''' </summary>
-    Private Function BA_Query(ByVal Sql As String, ByVal ParamArray NameValues() As Object) As DataTable
-        Dim dt As New DataTable
-        Try
-            Using cn As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-                cn.Open()
-                cn.ChangeDatabase(DataBaseName_Module)
-                Using cm As New MySqlCommand(Sql, cn)
-                    For i As Integer = 0 To NameValues.Length - 2 Step 2
-                        cm.Parameters.AddWithValue(NameValues(i), NameValues(i + 1))
-                    Next
-                    If Sql.TrimStart.StartsWith("Select", StringComparison.OrdinalIgnoreCase) Then
-                        Using ad As New MySqlDataAdapter(cm)
-                            ad.Fill(dt)
-                        End Using
-                    Else
-                        cm.ExecuteNonQuery()
-                    End If
-                End Using
-            End Using
-        Catch ex As Exception
-            MsgBox(ex.Message & vbNewLine & Sql)
-        End Try
-        Return dt
-    End Function
 
     ''' <summary>The key shared by einv_main, md_ledger and md_Ledger_transaction_items rows.</summary>
     Private Function Journal_UniqueKey() As String
@@ -62,7 +31,7 @@ Partial Public Class Book_Accounts
 
     ''' <summary>Account heads of this client: all of them in code order, and the heads a new account hangs from.</summary>
     Private Sub FillDatagrid()
-        Dim Heads As DataTable = BA_Query("Select ACID, Account_Head from dm_accountheads Where ClientID=@c Order by ACID", "@c", ClientID_Module)
+        Dim Heads As DataTable = Param_Table("Select ACID, Account_Head from dm_accountheads Where ClientID=@p0 Order by ACID", ClientID_Module)
         AH_DataGridView1.DataSource = Heads
         ' Codes ending in 00 are main heads (x0000) and account heads (xx x00); HeadList2_DG2 offers them.
         Dim Groups As New DataView(Heads.Copy)
@@ -102,28 +71,28 @@ Partial Public Class Book_Accounts
 
     Private Sub Save_JournalMain()
         Dim Key As String = Journal_UniqueKey()
-        BA_Query("Delete from einv_main Where Uniquekey=@k", "@k", Key)
-        BA_Query("Insert into einv_main (Dated, Transaction_1, No_, Name, OTNo_1, Otdate_1, OTNo_2, Total_Amount, Companyid, Financial_Year, Uniquekey, Clientid) " &
-                 "Values (@d, @t, @n, @name, @o1, @od1, @o2, @amt, @co, @fy, @k, @cl)",
-                 "@d", Jr_DateTimePicker.Value.Date, "@t", Current_Master.Text, "@n", Val(JournalNo.Text),
-                 "@name", Jr_TypeComboBox.Text, "@o1", Jr_ChqNo_TB.Text, "@od1", Chq_DateTimePicker2.Value.Date, "@o2", Jr_DetailsComboBox3.Text,
-                 "@amt", Val(Jr_DebitTotal_LB.Text), "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@k", Key, "@cl", ClientID_Module)
+        Param_Execute("Delete from einv_main Where Uniquekey=@p0", Key)
+        Param_Execute("Insert into einv_main (Dated, Transaction_1, No_, Name, OTNo_1, Otdate_1, OTNo_2, Total_Amount, Companyid, Financial_Year, Uniquekey, Clientid) " &
+                 "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11)",
+                 Jr_DateTimePicker.Value.Date, Current_Master.Text, Val(JournalNo.Text),
+                 Jr_TypeComboBox.Text, Jr_ChqNo_TB.Text, Chq_DateTimePicker2.Value.Date, Jr_DetailsComboBox3.Text,
+                 Val(Jr_DebitTotal_LB.Text), Val(CompanyID_Module), Financial_Year_Module, Key, ClientID_Module)
     End Sub
 
     ''' <summary>One md_Ledger_transaction_items row per voucher line, read back by GetJournalItemMain_Data.</summary>
     Private Sub Save_JournalItem()
         Dim Key As String = Journal_UniqueKey()
-        BA_Query("Delete from md_Ledger_transaction_items Where UniqueKey=@k", "@k", Key)
+        Param_Execute("Delete from md_Ledger_transaction_items Where UniqueKey=@p0", Key)
         For m As Integer = 0 To Jr_Journal_DataGridView.Rows.Count - 2
             With Jr_Journal_DataGridView.Rows(m)
-                BA_Query("Insert into md_Ledger_transaction_items (Dated, Transaction_1, No_, A_No_, NCode, Name, AddColumn1, AddColumn2, SPrice01, SPrice02, Amount, Field2, CompanyID, Financial_Year, Clientid, UniqueKey) " &
-                         "Values (@d, @t, @n, @a, @nc, @name, @ac1, @ac2, @dr, @cr, @amt, @nar, @co, @fy, @cl, @k)",
-                         "@d", Jr_DateTimePicker.Value.Date, "@t", Current_Master.Text, "@n", Val(JournalNo.Text), "@a", m + 1,
-                         "@nc", Trim("" & .Cells(Jr_DGMain_DrCr.Name).Value), "@name", Trim("" & .Cells(Jr_DGMain_ACName.Name).Value),
-                         "@ac1", "" & .Cells(Jr_DGMain_ACNo.Name).Value, "@ac2", "" & .Cells(Jr_DGMain_ACNo2.Name).Value,
-                         "@dr", Val(.Cells(Jr_DGMain_DebitAmount.Name).Value), "@cr", Val(.Cells(Jr_DGMain_CreditAmount.Name).Value),
-                         "@amt", Val(.Cells(Jr_AmtCrDr.Name).Value), "@nar", Trim("" & .Cells(Jr_DGMain_Narration.Name).Value),
-                         "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@cl", ClientID_Module, "@k", Key)
+                Param_Execute("Insert into md_Ledger_transaction_items (Dated, Transaction_1, No_, A_No_, NCode, Name, AddColumn1, AddColumn2, SPrice01, SPrice02, Amount, Field2, CompanyID, Financial_Year, Clientid, UniqueKey) " &
+                         "Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15)",
+                         Jr_DateTimePicker.Value.Date, Current_Master.Text, Val(JournalNo.Text), m + 1,
+                         Trim("" & .Cells(Jr_DGMain_DrCr.Name).Value), Trim("" & .Cells(Jr_DGMain_ACName.Name).Value),
+                         "" & .Cells(Jr_DGMain_ACNo.Name).Value, "" & .Cells(Jr_DGMain_ACNo2.Name).Value,
+                         Val(.Cells(Jr_DGMain_DebitAmount.Name).Value), Val(.Cells(Jr_DGMain_CreditAmount.Name).Value),
+                         Val(.Cells(Jr_AmtCrDr.Name).Value), Trim("" & .Cells(Jr_DGMain_Narration.Name).Value),
+                         Val(CompanyID_Module), Financial_Year_Module, ClientID_Module, Key)
             End With
         Next
     End Sub
@@ -135,7 +104,7 @@ Partial Public Class Book_Accounts
     ''' </summary>
     Private Sub Save_Journal_Ledger_Voucher()
         Dim Key As String = Journal_UniqueKey()
-        BA_Query("Delete from md_ledger Where UniqueKey=@k", "@k", Key)
+        Param_Execute("Delete from md_ledger Where UniqueKey=@p0", Key)
         Dim Last As Integer = Jr_Journal_DataGridView.Rows.Count - 2
         For m As Integer = 0 To Last
             Dim R As DataGridViewRow = Jr_Journal_DataGridView.Rows(m)
@@ -146,16 +115,16 @@ Partial Public Class Book_Accounts
             Next
             Dim Dr As Double = Val(R.Cells(Jr_DGMain_DebitAmount.Name).Value)
             Dim Cr As Double = Val(R.Cells(Jr_DGMain_CreditAmount.Name).Value)
-            BA_Query("Insert into md_ledger (Dated, Transaction_1, No_, A_No_, A_Dated, NCode, Name, DRCR, DR_ID, Dr_No, Dr_No_CP, DR_Name, CN_ID, CN_Name, Cr_No, Cr_No_CP, Amount_Dr, Amount_Cr, Amount, Narration, Tran_Details, Tran_Dated, Tran_Details_1, Unique_PayRec, CompanyID, Financial_Year, UniqueKey, ClientID) " &
-                     "Values (@d, @t, @n, @a, @d, '0', @name, @drcr, @id, @drno, @cp, @name, @cid, @cname, @crno, @crcp, @dr, @cr, @amt, @nar, @det, @cd, @chq, '', @co, @fy, @k, @cl)",
-                     "@d", Jr_DateTimePicker.Value.Date, "@t", Current_Master.Text, "@n", Val(JournalNo.Text), "@a", JournalNo.Text,
-                     "@name", Trim("" & R.Cells(Jr_DGMain_ACName.Name).Value), "@drcr", DrCr, "@id", "" & R.Cells(Jr_DGMain_ACNo.Name).Value,
-                     "@drno", Val(R.Cells(Jr_DGMain_ACNo2.Name).Value), "@cp", Val(R.Cells(Jr_DGMain_ACNo.Name).Value),
-                     "@cid", "" & Contra.Cells(Jr_DGMain_ACNo.Name).Value, "@cname", Trim("" & Contra.Cells(Jr_DGMain_ACName.Name).Value),
-                     "@crno", Val(Contra.Cells(Jr_DGMain_ACNo2.Name).Value), "@crcp", Val(Contra.Cells(Jr_DGMain_ACNo.Name).Value),
-                     "@dr", Dr, "@cr", Cr, "@amt", Dr - Cr, "@nar", Trim("" & R.Cells(Jr_DGMain_Narration.Name).Value),
-                     "@det", Jr_DetailsComboBox3.Text, "@cd", Chq_DateTimePicker2.Value.Date, "@chq", Jr_ChqNo_TB.Text,
-                     "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@k", Key, "@cl", ClientID_Module)
+            Param_Execute("Insert into md_ledger (Dated, Transaction_1, No_, A_No_, A_Dated, NCode, Name, DRCR, DR_ID, Dr_No, Dr_No_CP, DR_Name, CN_ID, CN_Name, Cr_No, Cr_No_CP, Amount_Dr, Amount_Cr, Amount, Narration, Tran_Details, Tran_Dated, Tran_Details_1, Unique_PayRec, CompanyID, Financial_Year, UniqueKey, ClientID) " &
+                     "Values (@p0, @p1, @p2, @p3, @p0, '0', @p4, @p5, @p6, @p7, @p8, @p4, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, '', @p20, @p21, @p22, @p23)",
+                     Jr_DateTimePicker.Value.Date, Current_Master.Text, Val(JournalNo.Text), JournalNo.Text,
+                     Trim("" & R.Cells(Jr_DGMain_ACName.Name).Value), DrCr, "" & R.Cells(Jr_DGMain_ACNo.Name).Value,
+                     Val(R.Cells(Jr_DGMain_ACNo2.Name).Value), Val(R.Cells(Jr_DGMain_ACNo.Name).Value),
+                     "" & Contra.Cells(Jr_DGMain_ACNo.Name).Value, Trim("" & Contra.Cells(Jr_DGMain_ACName.Name).Value),
+                     Val(Contra.Cells(Jr_DGMain_ACNo2.Name).Value), Val(Contra.Cells(Jr_DGMain_ACNo.Name).Value),
+                     Dr, Cr, Dr - Cr, Trim("" & R.Cells(Jr_DGMain_Narration.Name).Value),
+                     Jr_DetailsComboBox3.Text, Chq_DateTimePicker2.Value.Date, Jr_ChqNo_TB.Text,
+                     Val(CompanyID_Module), Financial_Year_Module, Key, ClientID_Module)
         Next
 
         If ControlList <> 1 And ControlList <> 2 Then Exit Sub
@@ -165,12 +134,12 @@ Partial Public Class Book_Accounts
                 If Val(.Cells(Jr_Pay_M_PayAmt.Name).Value) = 0 Then Continue For
                 Dim Party As Double = Val(Split(Trim("" & .Cells(Jr_Pay_Details.Name).Value) & " ", " ")(0)) ' "No Name": the number only
                 If Party = 0 Then Party = Val(Jr_VC_Code_LB.Text)
-                BA_Query("Insert into md_ledger (Dated, Transaction_1, No_, A_No_, A_Dated, DRCR, DR_ID, Dr_No, Dr_No_CP, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Amount, Tran_Details, Tran_Dated, Unique_PayRec, CompanyID, Financial_Year, UniqueKey, ClientID) " &
-                         "Values (@d, @t, @n, @a, @ad, 'BB', @id, @drno, @cp, 'Jr', 'Jr', 0, 0, @amt, @det, @td, @pr, @co, @fy, @k, @cl)",
-                         "@d", .Cells(Jr_Pay_M_Date_y_m_d.Name).Value, "@t", .Cells(Jr_Pay_M_Transaction.Name).Value, "@n", Val(.Cells(Jr_Pay_M_No.Name).Value),
-                         "@a", JournalNo.Text, "@ad", Jr_DateTimePicker.Value.Date, "@id", Party, "@drno", IIf(ControlList = 1, 20101, 10101), "@cp", Party,
-                         "@amt", -Val(.Cells(Jr_Pay_M_PayAmt.Name).Value), "@det", .Cells(Jr_Pay_M_F_Year.Name).Value, "@td", Today, "@pr", PayRec,
-                         "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module & "=BR-BP", "@k", Key, "@cl", ClientID_Module)
+                Param_Execute("Insert into md_ledger (Dated, Transaction_1, No_, A_No_, A_Dated, DRCR, DR_ID, Dr_No, Dr_No_CP, DR_Name, CN_Name, Amount_Dr, Amount_Cr, Amount, Tran_Details, Tran_Dated, Unique_PayRec, CompanyID, Financial_Year, UniqueKey, ClientID) " &
+                         "Values (@p0, @p1, @p2, @p3, @p4, 'BB', @p5, @p6, @p7, 'Jr', 'Jr', 0, 0, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15)",
+                         .Cells(Jr_Pay_M_Date_y_m_d.Name).Value, .Cells(Jr_Pay_M_Transaction.Name).Value, Val(.Cells(Jr_Pay_M_No.Name).Value),
+                         JournalNo.Text, Jr_DateTimePicker.Value.Date, Party, IIf(ControlList = 1, 20101, 10101), Party,
+                         -Val(.Cells(Jr_Pay_M_PayAmt.Name).Value), .Cells(Jr_Pay_M_F_Year.Name).Value, Today, PayRec,
+                         Val(CompanyID_Module), Financial_Year_Module & "=BR-BP", Key, ClientID_Module)
             End With
         Next
     End Sub
@@ -224,21 +193,21 @@ Partial Public Class Book_Accounts
     ''' their 'BB' settlements, that still have a balance. PartyNo 0 takes every party of the kind.
     ''' </summary>
     Public Function Pending_Bills(ByVal Receivable As Boolean, ByVal PartyNo As Double, ByVal FromDate As Date, ByVal ToDate As Date) As DataTable
-        Dim Params As New List(Of Object) From {"@c", ClientID_Module, "@co", Val(CompanyID_Module), "@f", FromDate.Date, "@t", ToDate.Date}
+        Dim Params As New List(Of Object) From {ClientID_Module, Val(CompanyID_Module), FromDate.Date, ToDate.Date}
         Dim Names As New List(Of String)
         For i As Integer = 0 To IIf(PartyNo = 0, ListAccount_DG.Rows.Count - 1, -1)
             With ListAccount_DG.Rows(i)
                 If (PartyNo = 0 And StrComp("" & .Cells(Ld_Ledger.Name).Value, IIf(Receivable, "Debtor", "Creditor")) = 0) Or Val(.Cells(Ld_AccountNo.Name).Value) = PartyNo Then
-                    Names.Add("@p" & Names.Count)
-                    Params.AddRange({Names(Names.Count - 1), Val(.Cells(Ld_AccountNo.Name).Value)})
+                    Names.Add("@p" & Params.Count)
+                    Params.Add(Val(.Cells(Ld_AccountNo.Name).Value))
                 End If
             End With
         Next
-        If Names.Count = 0 Then Names.Add("@p0") : Params.AddRange({"@p0", PartyNo})
-        Dim Where As String = " Where ClientID=@c and CompanyID=@co and Dr_No_CP in (" & String.Join(",", Names) & ")"
-        Dim Bills As DataTable = BA_Query("Select Dr_No_CP, Transaction_1, No_, Dated, Financial_Year, sum(" & If(Receivable, "Amount_Dr", "Amount_Cr") & ") as BillAmt from md_ledger" & Where &
-                                          " and DRCR<>'BB' and Transaction_1 not like 'Voucher-%' and Dated between @f and @t Group by Dr_No_CP, Transaction_1, No_, Dated, Financial_Year Order by Dated, No_", Params.ToArray)
-        Dim Paid As DataTable = BA_Query("Select Dr_No_CP, Transaction_1, No_, Dated, sum(abs(Amount)) as PaidAmt from md_ledger" & Where & " and DRCR='BB' Group by Dr_No_CP, Transaction_1, No_, Dated", Params.ToArray)
+        If Names.Count = 0 Then Names.Add("@p" & Params.Count) : Params.Add(PartyNo)
+        Dim Where As String = " Where ClientID=@p0 and CompanyID=@p1 and Dr_No_CP in (" & String.Join(",", Names) & ")"
+        Dim Bills As DataTable = Param_Table("Select Dr_No_CP, Transaction_1, No_, Dated, Financial_Year, sum(" & If(Receivable, "Amount_Dr", "Amount_Cr") & ") as BillAmt from md_ledger" & Where &
+                                          " and DRCR<>'BB' and Transaction_1 not like 'Voucher-%' and Dated between @p2 and @p3 Group by Dr_No_CP, Transaction_1, No_, Dated, Financial_Year Order by Dated, No_", Params.ToArray)
+        Dim Paid As DataTable = Param_Table("Select Dr_No_CP, Transaction_1, No_, Dated, sum(abs(Amount)) as PaidAmt from md_ledger" & Where & " and DRCR='BB' Group by Dr_No_CP, Transaction_1, No_, Dated", Params.ToArray)
         Dim Result As New DataTable
         For Each C As String In {"Party", "Party_No", "Transaction", "No", "Dated", "Bill_Amount", "Paid", "Balance", "Days", "F_Year"}
             Result.Columns.Add(C, IIf(C = "Dated", GetType(Date), IIf(C = "Bill_Amount" Or C = "Paid" Or C = "Balance", GetType(Double), GetType(String))))
@@ -259,14 +228,14 @@ Partial Public Class Book_Accounts
 #Region "FINAL ACCOUNTS"
     Private Sub FillAccountID()
         LoadMainAccountData()
-        FA_ACName_DG.DataSource = BA_Query("Select ACID, Account_Head from dm_accountheads Where ClientID=@c Order by ACID", "@c", ClientID_Module)
+        FA_ACName_DG.DataSource = Param_Table("Select ACID, Account_Head from dm_accountheads Where ClientID=@p0 Order by ACID", ClientID_Module)
     End Sub
 
     ''' <summary>Dr and Cr totals of every account for the year, up to the As-on date.</summary>
     Private Sub FillSumofGeneralLedger_ALL()
         If Ason_DateTimePicker.Value > CDate(End_Financial_Year_Module) Then Ason_DateTimePicker.Value = CDate(End_Financial_Year_Module)
-        FA_GLSUM_ALL_DataGridView.DataSource = BA_Query("Select Dr_No_CP, sum(Amount_Dr) as DrTotal, sum(Amount_Cr) as CrTotal from md_ledger Where ClientID=@c and CompanyID=@co and Financial_Year=@fy and Dated<=@d Group by Dr_No_CP Order by Dr_No_CP",
-                                                        "@c", ClientID_Module, "@co", Val(CompanyID_Module), "@fy", Financial_Year_Module, "@d", Ason_DateTimePicker.Value.Date)
+        FA_GLSUM_ALL_DataGridView.DataSource = Param_Table("Select Dr_No_CP, sum(Amount_Dr) as DrTotal, sum(Amount_Cr) as CrTotal from md_ledger Where ClientID=@p0 and CompanyID=@p1 and Financial_Year=@p2 and Dated<=@p3 Group by Dr_No_CP Order by Dr_No_CP",
+                                                        ClientID_Module, Val(CompanyID_Module), Financial_Year_Module, Ason_DateTimePicker.Value.Date)
     End Sub
 
     ''' <summary>Section of an account code by its first digit (Module1.6: 1 liabilities, 2 assets, 3 P and L Dr, 4 P and L Cr).</summary>
@@ -393,7 +362,7 @@ Partial Public Class Book_Accounts
 #Region "OPENING BALANCE"
     ''' <summary>Every ledger account with its saved opening Dr/Cr of this year, then the difference.</summary>
     Private Sub Get_OpeningBalance()
-        Dim Saved As DataTable = BA_Query("Select Dr_No_CP, Amount_Dr, Amount_Cr, Dated from md_ledger Where UniqueKey=@k", "@k", OB_UniqueKey())
+        Dim Saved As DataTable = Param_Table("Select Dr_No_CP, Amount_Dr, Amount_Cr, Dated from md_ledger Where UniqueKey=@p0", OB_UniqueKey())
         OB_MainDataGridView.Rows.Clear()
         OB_DateTimePicker.Value = CDate(Start_Financial_Year_Module)
         For i As Integer = 0 To ListAccount_DG.Rows.Count - 1

@@ -107,9 +107,9 @@ Partial Public Class Job_First_Form
             B(Total_help_CB_01), B(Total_help_CB_02), B(Total_help_CB_03), B(Total_help_CB_04), B(Total_help_CB_05), B(Total_help_CB_06), B(Total_help_CB_07), B(Total_help_CB_08), B(Total_help_CB_09), B(Total_help_CB_10), Current_Master.Text, UKEY, Val(ClientID_Module)}
         Dim Names2() As String = {"FStr01", "Int01", "Int02", "Int03", "Int04", "Int05", "Dec01", "Dec02", "Dec03", "Transaction_FStr", "UniqueKey", "ClientID"}
         Dim Values2() As Object = {Total_help_CB_11.Name, B(Enable_Total_Help_CB), B(Total_help_CB_11), B(Total_help_CB_12), B(Total_help_CB_13), B(Total_help_CB_14), B(Total_help_CB_15), B(Total_help_CB_16), B(Total_help_CB_022), Current_Master.Text, UKEY, Val(ClientID_Module)}
-        Mf_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", UKEY)
-        Mf_Insert("invdm_setting01", Names1, Values1)
-        Mf_Insert("invdm_setting01", Names2, Values2)
+        Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", UKEY)
+        Param_Insert("invdm_setting01", Names1, Values1)
+        Param_Insert("invdm_setting01", Names2, Values2)
         If way = 1 Then
             Show_Other_Setting()
             De_Calculate()

@@ -86,8 +86,8 @@ Partial Public Class Manufacturer
             MsgBox("Machine ID and Machine Name are needed")
             Exit Sub
         End If
-        Mf_Execute("Delete from md_manufacturer_machine Where Uniquekey=@p0", Machine_Key())
-        Mf_Insert("md_manufacturer_machine", {"Dated", "Machine_id", "Machine_Description", "RatePerHr", "Companyid", "Uniquekey", "ClientID"}, {Now.Date, Trim(NPM_TB_ID.Text), Trim(NPM_CB_MachineName.Text), Val(NPM_TB_RatePerHr.Text), Val(CompanyID_Module), Machine_Key(), Val(ClientID_Module)})
+        Param_Execute("Delete from md_manufacturer_machine Where Uniquekey=@p0", Machine_Key())
+        Param_Insert("md_manufacturer_machine", {"Dated", "Machine_id", "Machine_Description", "RatePerHr", "Companyid", "Uniquekey", "ClientID"}, {Now.Date, Trim(NPM_TB_ID.Text), Trim(NPM_CB_MachineName.Text), Val(NPM_TB_RatePerHr.Text), Val(CompanyID_Module), Machine_Key(), Val(ClientID_Module)})
         Fill_Machine_Name() : Show_Machine_Lists()
         MsgBox("Machine Saved - " & Trim(NPM_TB_ID.Text))
     End Sub
@@ -95,7 +95,7 @@ Partial Public Class Manufacturer
     Private Sub NPM_Btn_Remove_Click(sender As Object, e As EventArgs) Handles NPM_Btn_Remove.Click
         If Len(Trim(NPM_TB_ID.Text)) = 0 Then Exit Sub
         If MessageBox.Show("Remove Machine - " & NPM_TB_ID.Text, "Remove", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
-        Mf_Execute("Delete from md_manufacturer_machine Where Uniquekey=@p0", Machine_Key())
+        Param_Execute("Delete from md_manufacturer_machine Where Uniquekey=@p0", Machine_Key())
         NPM_TB_ID.Text = "" : NPM_CB_MachineName.Text = "" : NPM_TB_RatePerHr.Text = ""
         Fill_Machine_Name() : Show_Machine_Lists()
     End Sub
@@ -106,8 +106,8 @@ Partial Public Class Manufacturer
             MsgBox("Employee ID and Name are needed")
             Exit Sub
         End If
-        Mf_Execute("Delete from employees Where EmployeeCode=@p0 and ClientID=@p1", Trim(EMP_ID_Cbx.Text), Val(ClientID_Module))
-        Mf_Insert("employees", {"EmployeeCode", "EmployeeName", "ContactNo", "CompanyId", "ClientID"}, {Trim(EMP_ID_Cbx.Text), Trim(Emp_Name_Cbx.Text), Trim(Emp_Mobile_No_TB.Text), Val(CompanyID_Module), Val(ClientID_Module)})
+        Param_Execute("Delete from employees Where EmployeeCode=@p0 and ClientID=@p1", Trim(EMP_ID_Cbx.Text), Val(ClientID_Module))
+        Param_Insert("employees", {"EmployeeCode", "EmployeeName", "ContactNo", "CompanyId", "ClientID"}, {Trim(EMP_ID_Cbx.Text), Trim(Emp_Name_Cbx.Text), Trim(Emp_Mobile_No_TB.Text), Val(CompanyID_Module), Val(ClientID_Module)})
         Fill_Employee_Name() : Show_Employee_Lists()
         MsgBox("Employee Saved - " & Trim(EMP_ID_Cbx.Text))
     End Sub
@@ -115,7 +115,7 @@ Partial Public Class Manufacturer
     Private Sub Emp_Remove_Btn_Click(sender As Object, e As EventArgs) Handles Emp_Remove_Btn.Click
         If Len(Trim(EMP_ID_Cbx.Text)) = 0 Then Exit Sub
         If MessageBox.Show("Remove Employee - " & EMP_ID_Cbx.Text, "Remove", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
-        Mf_Execute("Delete from employees Where EmployeeCode=@p0 and ClientID=@p1", Trim(EMP_ID_Cbx.Text), Val(ClientID_Module))
+        Param_Execute("Delete from employees Where EmployeeCode=@p0 and ClientID=@p1", Trim(EMP_ID_Cbx.Text), Val(ClientID_Module))
         Emp_New_Btn.PerformClick()
         Fill_Employee_Name() : Show_Employee_Lists()
     End Sub
@@ -129,7 +129,7 @@ Partial Public Class Manufacturer
     Private Sub Show_Method_Recipe(ByVal Changed As Boolean)
         If Len(Trim(RM_CompStkCode_TB.Text)) <= 3 Then Exit Sub
         Dim Key As String = RM_CompStkCode_TB.Text & "|" & RM_Method_TB.Text & "|-|" & ClientID_Module
-        If Mf_Table("SELECT UniqueKey FROM md_Manufacturer_NormItem WHERE UniqueKey=@p0", Key).Rows.Count > 0 Then
+        If Param_Table("SELECT UniqueKey FROM md_Manufacturer_NormItem WHERE UniqueKey=@p0", Key).Rows.Count > 0 Then
             Show_RMFM_Code(Key)
         ElseIf Changed Then
             RM_RawMat_DG.Rows.Clear()
@@ -156,7 +156,7 @@ Partial Public Class Manufacturer
         For Each PR As DataGridViewRow In SJ_Plus_DG.Rows
             Dim Made As Double = Val(PR.Cells("Quantity").Value & "")
             If PR.IsNewRow OrElse Len(Trim(PR.Cells("ItemCode").Value & "")) = 0 OrElse Made <= 0 Then Continue For
-            Dim Recipe As DataTable = Mf_Table("SELECT FMorRM, ItemCode, ItemName, ItemNameLocalLanguage, Quantity, UOM FROM md_Manufacturer_NormItem WHERE UniqueKey=@p0", Trim(PR.Cells("ItemCode").Value & "") & "|" & PR.Cells("MTD").Value & "|-|" & ClientID_Module)
+            Dim Recipe As DataTable = Param_Table("SELECT FMorRM, ItemCode, ItemName, ItemNameLocalLanguage, Quantity, UOM FROM md_Manufacturer_NormItem WHERE UniqueKey=@p0", Trim(PR.Cells("ItemCode").Value & "") & "|" & PR.Cells("MTD").Value & "|-|" & ClientID_Module)
             Dim FMQty As Double = 1
             For Each R As DataRow In Recipe.Rows
                 If StrComp(R("FMorRM") & "", "FM") = 0 And Val(R("Quantity") & "") > 0 Then FMQty = Val(R("Quantity") & "")
@@ -221,14 +221,14 @@ Partial Public Class Manufacturer
             .Cells("Sgst_Rate").Value = Val(Tax02Percent.Text)
             .Cells("Igst_Rate").Value = Val(Tax03Percent.Text)
             If Is_Process_Mode() And Len(.Cells("Process_No").Value & "") = 0 Then
-                Dim Stages As DataTable = Mf_Table("SELECT Process_No, Process_Name FROM md_manufacturer_process WHERE ItemCode=@p0 AND ClientID=@p1 ORDER BY Process_No", Code, Val(ClientID_Module))
+                Dim Stages As DataTable = Param_Table("SELECT Process_No, Process_Name FROM md_manufacturer_process WHERE ItemCode=@p0 AND ClientID=@p1 ORDER BY Process_No", Code, Val(ClientID_Module))
                 If Stages.Rows.Count > 0 Then
                     .Cells("Process_No").Value = Val(Stages.Rows(0)("Process_No") & "")
                     .Cells("Process_Name").Value = Stages.Rows(0)("Process_Name") & ""
                 End If
             End If
             If StrComp("Norms Conversion", Current_Master.Text) = 0 And Len(.Cells("MTD").Value & "") = 0 Then
-                Dim Methods As DataTable = Mf_Table("SELECT Method FROM md_Manufacturer_NormItem WHERE MasterItemCode=@p0 AND FMorRM='FM' AND ClientID=@p1 ORDER BY Method", Code, Val(ClientID_Module))
+                Dim Methods As DataTable = Param_Table("SELECT Method FROM md_Manufacturer_NormItem WHERE MasterItemCode=@p0 AND FMorRM='FM' AND ClientID=@p1 ORDER BY Method", Code, Val(ClientID_Module))
                 .Cells("MTD").Value = If(Methods.Rows.Count > 0, Methods.Rows(0)("Method") & "", "M01")
             End If
         End With
@@ -444,14 +444,14 @@ Partial Public Class Manufacturer
     Private Sub Save_Process_Create_Btn_Click(sender As Object, e As EventArgs) Handles Save_Process_Create_Btn.Click
         Dim Code As String = Trim(Process_Itean_Code_LB.Text)
         If Len(Code) <= 3 Or StrComp(Process_GroupBox.Text, "Process Stock") = 0 Then Exit Sub
-        Mf_Execute("Delete from md_manufacturer_process Where ItemCode=@p0 and ClientID=@p1 and Companyid=@p2", Code, Val(ClientID_Module), Val(CompanyID_Module))
+        Param_Execute("Delete from md_manufacturer_process Where ItemCode=@p0 and ClientID=@p1 and Companyid=@p2", Code, Val(ClientID_Module), Val(CompanyID_Module))
         Dim Stage As Integer = 0
         For Each PR As DataGridViewRow In Process_DG.Rows
             Dim StageName As String = Trim(PR.Cells(PRC_Process_Name.Name).Value & "")
             If PR.IsNewRow Or Len(StageName) = 0 Or StrComp(StageName, "Total") = 0 Then Continue For
             Stage = Stage + 1
             Dim StageNo As Double = If(Val(PR.Cells(PRC_Process_No.Name).Value & "") > 0, Val(PR.Cells(PRC_Process_No.Name).Value & ""), Stage)
-            Mf_Insert("md_manufacturer_process", {"Dated", "ItemCode", "Method", "Process", "Process_Name", "Process_No", "Elapse_Minutes", "Wgt", "Companyid", "ClientID"}, {Now.Date, Code, Process_Method.Text, StageName, StageName, StageNo, Val(PR.Cells(PRC_Elapse.Name).Value & ""), Val(PR.Cells(PRC_Wgt.Name).Value & ""), Val(CompanyID_Module), Val(ClientID_Module)})
+            Param_Insert("md_manufacturer_process", {"Dated", "ItemCode", "Method", "Process", "Process_Name", "Process_No", "Elapse_Minutes", "Wgt", "Companyid", "ClientID"}, {Now.Date, Code, Process_Method.Text, StageName, StageName, StageNo, Val(PR.Cells(PRC_Elapse.Name).Value & ""), Val(PR.Cells(PRC_Wgt.Name).Value & ""), Val(CompanyID_Module), Val(ClientID_Module)})
         Next
         Check_process_avail(Code, 1)
         MsgBox("Process Saved - " & Code & " - " & Stage)
@@ -461,7 +461,7 @@ Partial Public Class Manufacturer
         Dim Code As String = Trim(Process_Itean_Code_LB.Text)
         If Len(Code) <= 3 Then Exit Sub
         If MessageBox.Show("Delete all process stages of " & Code, "Delete", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
-        Mf_Execute("Delete from md_manufacturer_process Where ItemCode=@p0 and ClientID=@p1 and Companyid=@p2", Code, Val(ClientID_Module), Val(CompanyID_Module))
+        Param_Execute("Delete from md_manufacturer_process Where ItemCode=@p0 and ClientID=@p1 and Companyid=@p2", Code, Val(ClientID_Module), Val(CompanyID_Module))
         Check_process_avail(Code, 1)
     End Sub
 

@@ -24,7 +24,7 @@ Partial Public Class Manufacturer
 
     ''' <summary>Removes the item rows of the current entry from TableName before they are saved again.</summary>
     Private Sub DeleteRecord(ByVal TableName As String)
-        Mf_Execute("Delete from " & TableName & " Where Uniquekey=@p0", SJ_UniqueKey())
+        Param_Execute("Delete from " & TableName & " Where Uniquekey=@p0", SJ_UniqueKey())
     End Sub
 
     ''' <summary>
@@ -41,7 +41,7 @@ Partial Public Class Manufacturer
             Dim Qty As Double = Val(GR.Cells("Quantity").Value & "")
             If Len(Code) > 0 And Qty > 0 Then
                 Dim Values() As Object = {SJ_DateTimePicker.Value.Date, Current_Master.Text, Mat_Manipulate_CB.Text, Val(SJ_No.Text), Code, GR.Cells("ItemName").Value & "", GR.Cells("ItemNameLocalLanguage").Value & "", Qty, GR.Cells("Unit").Value & "", GR.Cells("Unit").Value & "", GR.Cells("Field2").Value & "", GR.Cells("MTD").Value & "", GR.Cells("Process_Name").Value & "", Val(GR.Cells("Process_No").Value & ""), AtPlace, ToFrom, Cust_ID.Text, De_Name_TB.Text, GR.Cells("HSN").Value & "", Val(GR.Cells("Cgst_Rate").Value & ""), Val(GR.Cells("Sgst_Rate").Value & ""), Val(GR.Cells("Igst_Rate").Value & ""), CStr(Side), Sign * Qty, Val(CompanyID_Module), FinancialYear_LB.Text, Val(ClientID_Module), SJ_UniqueKey()}
-                If Mf_Insert(TableName, Names, Values) > 0 Then
+                If Param_Insert(TableName, Names, Values) > 0 Then
                     Saved = 1
                     ' The item codes saved feed the stock recount that Save_DC_Btn starts.
                     For_Stock_Update_ItemCode_ListBox = For_Stock_Update_ItemCode_ListBox & Code & "|"
@@ -159,7 +159,7 @@ Partial Public Class Manufacturer
     Private Function Process_Stock_At(ByVal ItemCodeMa As String, ByVal AtPlace As String, ByVal ProcessNoM As Double) As Double
         Dim Sql As String = "SELECT SUM(Stock) FROM md_manufacturer_items WHERE ItemCode=@p0 AND Process_At=@p1 AND Process=@p2 AND ClientID=@p3 AND CompanyID=@p4"
         If StrComp(AtPlace, "Vendor") = 0 And Len(Trim(Cust_ID.Text)) > 0 Then Sql = Sql & " AND CV_Code=@p5"
-        Dim T As DataTable = Mf_Table(Sql, ItemCodeMa, AtPlace, ProcessNoM, Val(ClientID_Module), Val(CompanyID_Module), Trim(Cust_ID.Text))
+        Dim T As DataTable = Param_Table(Sql, ItemCodeMa, AtPlace, ProcessNoM, Val(ClientID_Module), Val(CompanyID_Module), Trim(Cust_ID.Text))
         If T.Rows.Count = 0 Then Return 0
         Return Val(T.Rows(0)(0) & "")
     End Function
@@ -168,13 +168,13 @@ Partial Public Class Manufacturer
     Private Sub Process_Stock_Create(ByVal way As Integer)
         Dim Sql As String = "SELECT ItemCode, Process, Process_At, SUM(Stock) as Stock FROM md_manufacturer_items WHERE ClientID=@p0 AND CompanyID=@p1"
         If way <> 1 Then Sql = Sql & " AND ItemCode=@p2"
-        Fill_Process_Stock_DG.DataSource = Mf_Table(Sql & " GROUP BY ItemCode, Process, Process_At", Val(ClientID_Module), Val(CompanyID_Module), Trim(Process_Itean_Code_LB.Text))
+        Fill_Process_Stock_DG.DataSource = Param_Table(Sql & " GROUP BY ItemCode, Process, Process_At", Val(ClientID_Module), Val(CompanyID_Module), Trim(Process_Itean_Code_LB.Text))
     End Sub
 
     ''' <summary>Lists the stage names already used in the process master, to pick for Process_DG.</summary>
     Private Sub Fill_Process_Name_Listbox()
         Process_Name_Listbox.Items.Clear()
-        For Each R As DataRow In Mf_Table("SELECT DISTINCT Process_Name FROM md_manufacturer_process WHERE ClientID=@p0 ORDER BY Process_Name", Val(ClientID_Module)).Rows
+        For Each R As DataRow In Param_Table("SELECT DISTINCT Process_Name FROM md_manufacturer_process WHERE ClientID=@p0 ORDER BY Process_Name", Val(ClientID_Module)).Rows
             Process_Name_Listbox.Items.Add(R("Process_Name") & "")
         Next
     End Sub

@@ -20,7 +20,7 @@ Partial Public Class ProductVsCustomer
             Set_Outward_CheckedListBox.Items.Add(Itm.Text)
         Next
         Try
-            For Each R As DataRow In Report.RP_Query("SELECT FStr02, FStr03 FROM invdm_setting01 WHERE UniqueKey=@p0", PVC_SettingKey).Rows
+            For Each R As DataRow In Param_Table("SELECT FStr02, FStr03 FROM invdm_setting01 WHERE UniqueKey=@p0", PVC_SettingKey).Rows
                 Dim L As CheckedListBox = If(R("FStr02").ToString = "Inward", Set_Inward_CheckedListBox, Set_Outward_CheckedListBox)
                 Dim I As Integer = L.Items.IndexOf(R("FStr03").ToString)
                 If I <> -1 Then L.SetItemChecked(I, True)
@@ -58,7 +58,7 @@ Partial Public Class ProductVsCustomer
         Dim SQL As String = "SELECT Dated, No_, ItemCode, ItemName, Hsn_Code, Quantity, Transaction_1, CASE WHEN Transaction_1 IN (" & String.Join(",", InL) & ") THEN 1 ELSE 2 END AS Way FROM " & Trim(emd_transaction_items_Module) &
             " WHERE CV_Code=@p0 AND Dated<=@p1 AND ClientID=@p2 AND CompanyID=@p3 AND (Transaction_1 IN (" & String.Join(",", InL) & ") OR Transaction_1 IN (" & String.Join(",", OutL) & "))"
         If Len(Trim(ItemCode)) > 0 Then SQL &= " AND ItemCode=@p" & Pars.Count : Pars.Add(Trim(ItemCode))
-        Return Report.RP_Query(SQL & " ORDER BY Dated, No_", Pars.ToArray)
+        Return Param_Table(SQL & " ORDER BY Dated, No_", Pars.ToArray)
     End Function
 
     ''' <summary>Pvc_DG: per product of the customer, opening before the month, inward, outward and closing of the month.</summary>
@@ -142,7 +142,7 @@ Partial Public Class ProductVsCustomer
         If e.KeyCode <> Keys.Enter Then Exit Sub
         Dim Pattern As String = If(Search_CVNameAnyPart_CB.Checked, "%", "") & Trim(De_Name_TB.Text) & "%"
         Try
-            Cust_DataGridView.DataSource = Report.RP_Query("SELECT ID, Customer_Name FROM dm_customertable WHERE ClientId=@p0 AND Customer_Name LIKE @p1 ORDER BY Customer_Name", ClientID_Module, Pattern)
+            Cust_DataGridView.DataSource = Param_Table("SELECT ID, Customer_Name FROM dm_customertable WHERE ClientId=@p0 AND Customer_Name LIKE @p1 ORDER BY Customer_Name", ClientID_Module, Pattern)
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
@@ -217,10 +217,10 @@ Partial Public Class ProductVsCustomer
     ''' <summary>Keeps the ticked inward / outward transactions, one row each, under this form's key.</summary>
     Private Sub Save_PRS_Btn_Click(sender As Object, e As EventArgs) Handles Save_PRS_Btn.Click
         Try
-            Report.RP_Execute("DELETE FROM invdm_setting01 WHERE UniqueKey=@p0", PVC_SettingKey)
+            If Param_Execute("DELETE FROM invdm_setting01 WHERE UniqueKey=@p0", PVC_SettingKey) < 0 Then Exit Sub
             For Each Pair In {New With {.Way = "Inward", .L = Set_Inward_CheckedListBox}, New With {.Way = "Outward", .L = Set_Outward_CheckedListBox}}
                 For Each S In Pair.L.CheckedItems
-                    Report.RP_Execute("INSERT INTO invdm_setting01 (UniqueKey, ClientID, FStr01, FStr02, FStr03) VALUES (@p0,@p1,@p2,@p3,@p4)", PVC_SettingKey, ClientID_Module, Setting_Report_GroupBox.Name, Pair.Way, S.ToString)
+                    Param_Execute("INSERT INTO invdm_setting01 (UniqueKey, ClientID, FStr01, FStr02, FStr03) VALUES (@p0,@p1,@p2,@p3,@p4)", PVC_SettingKey, ClientID_Module, Setting_Report_GroupBox.Name, Pair.Way, S.ToString)
                 Next
             Next
             MsgBox("Setting Saved")

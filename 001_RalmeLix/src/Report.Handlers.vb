@@ -33,7 +33,7 @@ Partial Public Class Report
         If Len(Trim(PRSetting_Name_CB.Text)) = 0 Then Exit Sub
         If MsgBox("Remove report setting " & PRSetting_Name_CB.Text & " ?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
         Try
-            RP_Execute("DELETE FROM invdm_setting01 WHERE UniqueKey=@p0", ClientID_Module & "|-|" & CompanyID_Module & "|-|" & Current_Master.Text & "Report_ProductSetting_RP|-|" & PRSetting_Name_CB.Text)
+            If Param_Execute("DELETE FROM invdm_setting01 WHERE UniqueKey=@p0", ClientID_Module & "|-|" & CompanyID_Module & "|-|" & Current_Master.Text & "Report_ProductSetting_RP|-|" & PRSetting_Name_CB.Text) < 0 Then Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub

@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Imports System.Drawing.Printing
 
 ' The report jobs the buttons of Report call: the general sales / purchase view, the product
@@ -15,38 +14,6 @@ Partial Public Class Report
     Dim RP_PrintGrid As DataGridView
 
 #Region "Data access"
-    ''' <summary>Runs a SELECT whose values are passed as @p0, @p1 ... parameters.</summary>
-    Friend Shared Function RP_Query(SQL As String, ParamArray Values() As Object) As DataTable
-        Dim dt As New DataTable("Table")
-        Using cn As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            cn.Open()
-            cn.ChangeDatabase(DataBaseName_Module)
-            Using cmd As New MySqlCommand(SQL, cn)
-                For i = 0 To Values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(Values(i), DBNull.Value))
-                Next
-                Using ad As New MySqlDataAdapter(cmd)
-                    ad.Fill(dt)
-                End Using
-            End Using
-        End Using
-        Return dt
-    End Function
-
-    ''' <summary>Runs a statement with @p0, @p1 ... parameters; an empty cell (Nothing) is stored as "", as the setting readers expect text.</summary>
-    Friend Shared Sub RP_Execute(SQL As String, ParamArray Values() As Object)
-        Using cn As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            cn.Open()
-            cn.ChangeDatabase(DataBaseName_Module)
-            Using cmd As New MySqlCommand(SQL, cn)
-                For i = 0 To Values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(Values(i), ""))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>"Sales Invoice" for the sales side of the open mode, "Purchase Invoice" for the purchase side.</summary>
     Private Function RP_DocumentUsage(Optional GstWay As Integer = 0) As String
         If GstWay = 2 Then Return "Purchase Invoice"
@@ -60,7 +27,7 @@ Partial Public Class Report
     ''' <summary>The Transaction_1 values ("Transaction-" + title) of the transactions whose document usage is Usage.</summary>
     Private Function RP_TransactionNames(Usage As String) As List(Of String)
         Dim L As New List(Of String)
-        Dim dt As DataTable = RP_Query("SELECT Title FROM dm_transaction_main WHERE ClientID=@p0 AND Document=@p1 ORDER BY IDNo", ClientID_Module, Usage)
+        Dim dt As DataTable = Param_Table("SELECT Title FROM dm_transaction_main WHERE ClientID=@p0 AND Document=@p1 ORDER BY IDNo", ClientID_Module, Usage)
         For Each R As DataRow In dt.Rows
             L.Add("Transaction-" & Trim(R("Title").ToString))
         Next
@@ -92,8 +59,8 @@ Partial Public Class Report
         Dim Main_T As String = Trim(emd_transaction_main_Module)
         Dim Item_T As String = Trim(emd_transaction_items_Module)
         Try
-            MDGV0001_DataGridView.DataSource = RP_Query("SHOW COLUMNS FROM " & Main_T)
-            Itm_MDGV0001_DataGridView.DataSource = RP_Query("SHOW COLUMNS FROM " & Item_T)
+            MDGV0001_DataGridView.DataSource = Param_Table("SHOW COLUMNS FROM " & Main_T)
+            Itm_MDGV0001_DataGridView.DataSource = Param_Table("SHOW COLUMNS FROM " & Item_T)
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
@@ -168,7 +135,7 @@ Partial Public Class Report
     Private Function RP_Saved_Layouts() As List(Of String)
         Dim L As New List(Of String)
         Dim Prefix As String = ClientID_Module & "|-|" & CompanyID_Module & "|-|" & Current_Master.Text & "Report_ProductSetting_RP|-|"
-        For Each R As DataRow In RP_Query("SELECT DISTINCT UniqueKey FROM invdm_setting01 WHERE LEFT(UniqueKey, @p0)=@p1", Prefix.Length, Prefix).Rows
+        For Each R As DataRow In Param_Table("SELECT DISTINCT UniqueKey FROM invdm_setting01 WHERE LEFT(UniqueKey, @p0)=@p1", Prefix.Length, Prefix).Rows
             L.Add(R("UniqueKey").ToString.Substring(Prefix.Length))
         Next
         Return L
@@ -330,12 +297,12 @@ Partial Public Class Report
         Dim Order As String = " ORDER BY " & DateField & ", " & Main_T & ".No_"
         Try
             If Way = 1 Then
-                RP_2_ReportMainDataGridView.DataSource = RP_Query("SELECT " & Fields & " FROM " & Main_T & Where & Order, Pars.ToArray)
+                RP_2_ReportMainDataGridView.DataSource = Param_Table("SELECT " & Fields & " FROM " & Main_T & Where & Order, Pars.ToArray)
             ElseIf Way = 2 Then
-                RP_2_ReportMainDataGridView.DataSource = RP_Query("SELECT " & Fields & Join & Where & Order, Pars.ToArray)
+                RP_2_ReportMainDataGridView.DataSource = Param_Table("SELECT " & Fields & Join & Where & Order, Pars.ToArray)
             Else
-                GST_Inv_Table = RP_Query("SELECT " & Main_T & ".* FROM " & Main_T & Where & Order, Pars.ToArray)
-                GST_Item_Table = RP_Query("SELECT " & Item_T & ".*, " & Main_T & ".Place_Of_Supply_StateCode AS Inv_POS, " & Main_T & ".CV_state_code AS Inv_CVState, " & Main_T & ".Co_state_code AS Inv_CoState " & Join & Where & Order, Pars.ToArray)
+                GST_Inv_Table = Param_Table("SELECT " & Main_T & ".* FROM " & Main_T & Where & Order, Pars.ToArray)
+                GST_Item_Table = Param_Table("SELECT " & Item_T & ".*, " & Main_T & ".Place_Of_Supply_StateCode AS Inv_POS, " & Main_T & ".CV_state_code AS Inv_CVState, " & Main_T & ".Co_state_code AS Inv_CoState " & Join & Where & Order, Pars.ToArray)
                 If Way = 111 Then Gst1_Main_DataGridView.DataSource = GST_Inv_Table : hsn_Main_DG.DataSource = GST_Item_Table
             End If
         Catch ex As Exception
@@ -597,7 +564,7 @@ Partial Public Class Report
         If RP_ItemName_CheckBox.Checked And Len(Trim(RP_ItemCode_TextBox.Text)) > 0 Then SQL &= " AND ItemCode=@p4 " : Pars.Add(Trim(RP_ItemCode_TextBox.Text))
         Dim dt As DataTable
         Try
-            dt = RP_Query(SQL & " GROUP BY ItemCode ORDER BY ItemCode", Pars.ToArray)
+            dt = Param_Table(SQL & " GROUP BY ItemCode ORDER BY ItemCode", Pars.ToArray)
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
@@ -640,7 +607,7 @@ Partial Public Class Report
         If RP_CVName_CheckBox.Checked And Len(Trim(RP_CVCode_TextBox.Text)) > 2 Then SQL &= " AND NCode=@p" & Pars.Count : Pars.Add(Trim(RP_CVCode_TextBox.Text))
         Dim dt As DataTable
         Try
-            dt = RP_Query(SQL & " GROUP BY UniqueKey, NCode ORDER BY Dated", Pars.ToArray)
+            dt = Param_Table(SQL & " GROUP BY UniqueKey, NCode ORDER BY Dated", Pars.ToArray)
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
@@ -676,7 +643,7 @@ Partial Public Class Report
         If Bills Is Nothing Then Exit Sub
         Dim Paid As DataTable
         Try
-            Paid = RP_Query("SELECT Transaction_1, No_, SUM(ABS(Amount)) AS Paid, GROUP_CONCAT(Tran_Details SEPARATOR ', ') AS Details, MAX(UniqueKey) AS VKey FROM md_ledger WHERE DRCR='BB' AND ClientID=@p0 AND CompanyID=@p1 AND Financial_Year=@p2 GROUP BY Transaction_1, No_", ClientID_Module, CompanyID_Module, Financial_Year_Module)
+            Paid = Param_Table("SELECT Transaction_1, No_, SUM(ABS(Amount)) AS Paid, GROUP_CONCAT(Tran_Details SEPARATOR ', ') AS Details, MAX(UniqueKey) AS VKey FROM md_ledger WHERE DRCR='BB' AND ClientID=@p0 AND CompanyID=@p1 AND Financial_Year=@p2 GROUP BY Transaction_1, No_", ClientID_Module, CompanyID_Module, Financial_Year_Module)
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
@@ -718,21 +685,21 @@ Partial Public Class Report
         Dim MasterNo As String = ClientID_Module & "|-|" & CompanyID_Module & "|-|" & Current_Master.Text & "Report_ProductSetting_RP|-|" & PRSetting_Name_CB.Text
         Dim Ins As String = "INSERT INTO invdm_setting01 (UniqueKey, ClientID, FStr02, FStr01, "
         Try
-            RP_Execute("DELETE FROM invdm_setting01 WHERE UniqueKey=@p0", MasterNo)
+            If Param_Execute("DELETE FROM invdm_setting01 WHERE UniqueKey=@p0", MasterNo) < 0 Then Exit Sub
             For I = 0 To PRSetting_DG.Rows.Count - 1
                 With PRSetting_DG.Rows(I)
                     If Len(Trim(.Cells(RPS_LBoxName.Name).Value)) = 0 Then Continue For
-                    RP_Execute(Ins & "FStr04, FStr05, FStr07, FStr08, FStr09, FStr10, FStr11, Int01, Int02, Int03, Int04, FStrText) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15)",
-                        MasterNo, ClientID_Module, PRSetting_Name_CB.Text, PRSetting_DG.Name & "|-|" & Current_Master.Text, .Cells(RPS_DisplayName.Name).Value, .Cells(RPS_Total.Name).Value, .Cells(RPS_Filter.Name).Value, .Cells(RPS_LBoxName.Name).Value,
-                        .Cells(RPS_Format.Name).Value, .Cells(RPS_Sumof.Name).Value, .Cells(RPS_Align.Name).Value, Val(.Cells(RPS_Width.Name).Value), Val(.Cells(RPS_Priority.Name).Value), Val(.Cells(RPS_PrnWidth.Name).Value), Val(.Cells(RPS_Visible.Name).Value), .Cells(RPS_LBoxNameOption.Name).Value)
+                    Param_Execute(Ins & "FStr04, FStr05, FStr07, FStr08, FStr09, FStr10, FStr11, Int01, Int02, Int03, Int04, FStrText) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15)",
+                        MasterNo, ClientID_Module, PRSetting_Name_CB.Text, PRSetting_DG.Name & "|-|" & Current_Master.Text, If(.Cells(RPS_DisplayName.Name).Value, ""), If(.Cells(RPS_Total.Name).Value, ""), If(.Cells(RPS_Filter.Name).Value, ""), If(.Cells(RPS_LBoxName.Name).Value, ""),
+                        If(.Cells(RPS_Format.Name).Value, ""), If(.Cells(RPS_Sumof.Name).Value, ""), If(.Cells(RPS_Align.Name).Value, ""), Val(.Cells(RPS_Width.Name).Value), Val(.Cells(RPS_Priority.Name).Value), Val(.Cells(RPS_PrnWidth.Name).Value), Val(.Cells(RPS_Visible.Name).Value), If(.Cells(RPS_LBoxNameOption.Name).Value, ""))
                 End With
             Next
             For I = 0 To CustomSetting_DG.Rows.Count - 1
                 With CustomSetting_DG.Rows(I)
                     If .IsNewRow Then Continue For
-                    RP_Execute(Ins & "FStr03, FStr04, FStr05, FStr06, FStr07, FStr08, FStr09, FStr10, FStr11, FStr12, Int01, Int02) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15)",
-                        MasterNo, ClientID_Module, PRSetting_Name_CB.Text, CustomSetting_DG.Name & "|-|" & Current_Master.Text, .Cells(CSD_Title.Name).Value, .Cells(CSD_C01.Name).Value, .Cells(CSD_Join_01.Name).Value, .Cells(CSD_C02.Name).Value, .Cells(CSD_Join_02.Name).Value,
-                        .Cells(CSD_C03.Name).Value, .Cells(CSD_Visible.Name).Value, .Cells(CSD_Format.Name).Value, .Cells(CSD_Align.Name).Value, .Cells(CSD_Total.Name).Value, Val(.Cells(CSD_Width.Name).Value), Val(.Cells(CSD_PrtWidth.Name).Value))
+                    Param_Execute(Ins & "FStr03, FStr04, FStr05, FStr06, FStr07, FStr08, FStr09, FStr10, FStr11, FStr12, Int01, Int02) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15)",
+                        MasterNo, ClientID_Module, PRSetting_Name_CB.Text, CustomSetting_DG.Name & "|-|" & Current_Master.Text, If(.Cells(CSD_Title.Name).Value, ""), If(.Cells(CSD_C01.Name).Value, ""), If(.Cells(CSD_Join_01.Name).Value, ""), If(.Cells(CSD_C02.Name).Value, ""), If(.Cells(CSD_Join_02.Name).Value, ""),
+                        If(.Cells(CSD_C03.Name).Value, ""), If(.Cells(CSD_Visible.Name).Value, ""), If(.Cells(CSD_Format.Name).Value, ""), If(.Cells(CSD_Align.Name).Value, ""), If(.Cells(CSD_Total.Name).Value, ""), Val(.Cells(CSD_Width.Name).Value), Val(.Cells(CSD_PrtWidth.Name).Value))
                 End With
             Next
             Dim TranText As String = ""
@@ -740,13 +707,13 @@ Partial Public Class Report
                 TranText &= PRSetting_TranList_CB.Items(I).ToString & "|@|" & If(PRSetting_TranList_CB.GetItemChecked(I), 1, 0) & "|+|"
             Next
             Dim G As CheckedListBox = PRS_Group_CheckedListBox
-            RP_Execute(Ins & "Int01, FStr04, FStrText, Int02, Int03, Int04, Int05, FStr20, Dec01, Dec02, Dec03, FStr05, FStr06, FStr07, FStr08, FStr09, FStr10, FStr11, FStr12, FStr13, FStr14, FStr15, FStr16, FStr17, FStr18, FStr19) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28,@p29)",
+            Param_Execute(Ins & "Int01, FStr04, FStrText, Int02, Int03, Int04, Int05, FStr20, Dec01, Dec02, Dec03, FStr05, FStr06, FStr07, FStr08, FStr09, FStr10, FStr11, FStr12, FStr13, FStr14, FStr15, FStr16, FStr17, FStr18, FStr19) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28,@p29)",
                 MasterNo, ClientID_Module, PRSetting_Name_CB.Text, PRSetting_Dated_CB.Name & "|-|" & Current_Master.Text, If(PRSetting_Cust_RdBtn.Checked, 1, 0), PRSetting_Dated_CB.Text, TranText,
                 If(G.GetItemChecked(0), 1, 0), If(G.GetItemChecked(1), 1, 0), If(G.GetItemChecked(2), 1, 0), If(G.GetItemChecked(3), 1, 0), If(G.GetItemChecked(4), "1", "0"),
                 If(InFilter_1_CheckBox.Checked, 1, 0), If(InFilter_2_CheckBox.Checked, 1, 0), If(InFilter_3_CheckBox.Checked, 1, 0), InFilter_1_FieldName_LB.Text, InFilter_2_FieldName_LB.Text, InFilter_3_FieldName_LB.Text,
                 InFilter_1_Cobox.Text, InFilter_2_Cobox.Text, InFilter_3_Cobox.Text, InFilter_1_DBName_LB.Text, InFilter_2_DBName_LB.Text, InFilter_3_DBName_LB.Text,
                 FontSizeComboBox.Text, FontNameComboBox.Text, CSDG_Font_CoBox.Text, CSDG_FontName_CoBox.Text, SeperatePrintout_ChBox.Checked.ToString, OrderBy_TextBox.Text)
-            RP_Execute(Ins & "Int01, Int02, FStr09, Int03, Int04, Dec02, Int05, Dec01, FStr04, FStr05) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)",
+            Param_Execute(Ins & "Int01, Int02, FStr09, Int03, Int04, Dec02, Int05, Dec01, FStr04, FStr05) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)",
                 MasterNo, ClientID_Module, PRSetting_Name_CB.Text, G.Name & "|-|" & Current_Master.Text, If(G.GetItemChecked(5), 1, 0), If(Custom_Conditon_CB.Checked, 1, 0), Custom_TextBox.Text, If(WithoutControlofFY_CB.Checked, 1, 0),
                 If(G.GetItemChecked(6), 1, 0), If(G.GetItemChecked(7), 1, 0), If(DisableFromDateControl_CB.Checked, 1, 0), If(HideStockZero_CB.Checked, 1, 0), Third_Option_Main_TB.Text, Third_Option_Name_TB.Text)
         Catch ex As Exception

@@ -131,9 +131,9 @@ Partial Public Class eInvoice
             P(Cs(R.Cells(DeF_DbName.Name).Value), If(SV <> "", SV, R.Cells(DeF_Value.Name).Value))
         Next
         Dim T0 As DataGridViewRow = De_Total_DataGridView4.Rows(0)
-        ' Under GST, Tax1/Tax2/Tax3 hold the CGST/SGST/IGST totals (as the HSN rates fill the
-        ' Tax1..Tax3 percents and the sales/purchase reports read them).
-        If GST_CheckBox.Checked Then P("Tax1", T0.Cells(De_Tot_Cgst.Name).Value) : P("Tax2", T0.Cells(De_Tot_Sgst.Name).Value) : P("Tax3", T0.Cells(De_Tot_Igst.Name).Value)
+        ' A document with GST keeps its CGST/SGST/IGST totals in Tax1/Tax2/Tax3 (as the HSN rates
+        ' fill the Tax1..Tax3 percents and the sales/purchase reports read them).
+        If Val(CStr(T0.Cells(De_Tot_Total_GST_Tax.Name).Value)) <> 0 Then P("Tax1", T0.Cells(De_Tot_Cgst.Name).Value) : P("Tax2", T0.Cells(De_Tot_Sgst.Name).Value) : P("Tax3", T0.Cells(De_Tot_Igst.Name).Value)
         ' Every line of the totals list is stored in the einv_main column it names.
         For Each R As DataGridViewRow In Total_Main_DG.Rows
             If Not R.IsNewRow Then P(Cs(R.Cells(TG_DBName.Name).Value), R.Cells(TG_TotalAmt.Name).Value)
