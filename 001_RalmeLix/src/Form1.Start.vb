@@ -171,66 +171,41 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub Seed_Transaction_Main()
         Dim Docs() As String = {"Quotation", "Offer", "Proforma Invoice", "DC-Out-Vendor", "DC-IN-Vendor", "DC-Out-Customer", "DC-IN-Customer", "Purchase Order", "Purchase Invoice", "Purchase Return", "Sales Order", "Sales Invoice", "Sales Return"}
-        Using C As New MySqlConnection(ConValue)
-            C.Open()
-            C.ChangeDatabase(DataBaseName_Module)
-            Using Q As New MySqlCommand("SELECT COUNT(*) FROM dm_transaction_main WHERE clientID=@c", C)
-                Q.Parameters.AddWithValue("@c", ClientID_Module)
-                If Val(Q.ExecuteScalar()) > 0 Then Exit Sub
-            End Using
-            For I As Integer = 0 To Docs.Length - 1
-                Dim D As String = Docs(I)
-                Using Q As New MySqlCommand("INSERT INTO dm_transaction_main (IDNo, Title, Document, Stock_Validated, To_From, LedgerPosting, Document_Type, SortRowNo, UniqueKey, clientID) VALUES (@id, @t, @t, @s, @tf, @lp, @t, @id, @u, @c)", C)
-                    Q.Parameters.AddWithValue("@id", I + 1)
-                    Q.Parameters.AddWithValue("@t", D)
-                    ' Stock moves out on sales and outward challans, in on purchases and returns.
-                    Q.Parameters.AddWithValue("@s", If(D.Contains("Out") Or D.StartsWith("Sales Invoice") Or D = "Purchase Return", "Out", If(D.Contains("IN") Or D = "Purchase Invoice" Or D = "Sales Return", "In", "None")))
-                    Q.Parameters.AddWithValue("@tf", If(D.Contains("Vendor") Or D.StartsWith("Purchase"), "Vendor", "Customer"))
-                    Q.Parameters.AddWithValue("@lp", If(D.EndsWith("Invoice") And D <> "Proforma Invoice" Or D.EndsWith("Return"), "Yes", "LedgerPosting_LB"))
-                    Q.Parameters.AddWithValue("@u", ClientID_Module & "|-|" & D)
-                    Q.Parameters.AddWithValue("@c", ClientID_Module)
-                    Q.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
+        Dim Have As DataTable = Param_Table("SELECT COUNT(*) FROM dm_transaction_main WHERE clientID=@p0", ClientID_Module)
+        If Have.Rows.Count = 0 OrElse Val(Have.Rows(0)(0)) > 0 Then Exit Sub
+        For I As Integer = 0 To Docs.Length - 1
+            Dim D As String = Docs(I)
+            ' Stock moves out on sales and outward challans, in on purchases and returns.
+            Param_Insert("dm_transaction_main", {"IDNo", "Title", "Document", "Stock_Validated", "To_From", "LedgerPosting", "Document_Type", "SortRowNo", "UniqueKey", "clientID"},
+                         {I + 1, D, D, If(D.Contains("Out") Or D.StartsWith("Sales Invoice") Or D = "Purchase Return", "Out", If(D.Contains("IN") Or D = "Purchase Invoice" Or D = "Sales Return", "In", "None")),
+                          If(D.Contains("Vendor") Or D.StartsWith("Purchase"), "Vendor", "Customer"), If(D.EndsWith("Invoice") And D <> "Proforma Invoice" Or D.EndsWith("Return"), "Yes", "LedgerPosting_LB"),
+                          D, I + 1, ClientID_Module & "|-|" & D, ClientID_Module})
+        Next
     End Sub
 
     ''' <summary>The company row Show_Company_Information reads, when the company has none yet.</summary>
     Public Sub Seed_Company()
         Dim Key As String = "Company_Information" & "|-|" & CompanyID_Module & "|-|" & ClientID_Module
-        Using C As New MySqlConnection(ConValue)
-            C.Open()
-            C.ChangeDatabase(DataBaseName_Module)
-            Using Q As New MySqlCommand("SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey=@k", C)
-                Q.Parameters.AddWithValue("@k", Key)
-                If Val(Q.ExecuteScalar()) > 0 Then Exit Sub
-            End Using
-            ' Show_Company_Information reads every column (as String or Val): none may be NULL. Its
-            ' columns: FStr02 name, FStr14 state, FStr15 state code, FStr16 country code.
-            Dim Cols As New List(Of String)
-            For i As Integer = 1 To 30
-                Cols.Add("FStr" & i.ToString("00"))
-            Next
-            Cols.AddRange({"SLNo1", "SLNo2", "FStrText", "Transaction_FStr"})
-            Dim Nums() As String = {"Int01", "Int02", "Int03", "Int04", "Int05", "Dec01", "Dec02", "Dec03", "Dec04", "Dec05"}
-            Using Q As New MySqlCommand("INSERT INTO invdm_setting01 (" & String.Join(", ", Cols) & ", " & String.Join(", ", Nums) & ", UniqueKey, ClientID) VALUES (@" & String.Join(", @", Cols) & ", @" & String.Join(", @", Nums) & ", @k, @c)", C)
-                For Each Col As String In Cols
-                    Q.Parameters.AddWithValue("@" & Col, "")
-                Next
-                For Each Col As String In Nums
-                    Q.Parameters.AddWithValue("@" & Col, 0)
-                Next
-                Dim St As Integer = ALLView.State_Code_ListBox.FindStringExact(State_Code_Module.ToString("00"))
-                Q.Parameters("@FStr01").Value = "Company_information_Main"
-                Q.Parameters("@FStr02").Value = "Company " & CompanyID_Module
-                If St >= 0 Then Q.Parameters("@FStr14").Value = ALLView.State_Name_ListBox.Items(St).ToString
-                Q.Parameters("@FStr15").Value = State_Code_Module.ToString("00")
-                Q.Parameters("@FStr16").Value = "IN"
-                Q.Parameters.AddWithValue("@k", Key)
-                Q.Parameters.AddWithValue("@c", ClientID_Module)
-                Q.ExecuteNonQuery()
-            End Using
-        End Using
+        Dim Have As DataTable = Param_Table("SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey=@p0", Key)
+        If Have.Rows.Count = 0 OrElse Val(Have.Rows(0)(0)) > 0 Then Exit Sub
+        ' Show_Company_Information reads every column (as String or Val): none may be NULL. Its
+        ' columns: FStr02 name, FStr14 state, FStr15 state code, FStr16 country code.
+        Dim Cols As New List(Of String)
+        For i As Integer = 1 To 30
+            Cols.Add("FStr" & i.ToString("00"))
+        Next
+        Cols.AddRange({"SLNo1", "SLNo2", "FStrText", "Transaction_FStr"})
+        Dim Vals As New List(Of Object)(Cols.Select(Function(c) CObj("")))
+        Dim Nums() As String = {"Int01", "Int02", "Int03", "Int04", "Int05", "Dec01", "Dec02", "Dec03", "Dec04", "Dec05"}
+        Cols.AddRange(Nums) : Vals.AddRange(Nums.Select(Function(c) CObj(0)))
+        Dim St As Integer = ALLView.State_Code_ListBox.FindStringExact(State_Code_Module.ToString("00"))
+        Vals(Cols.IndexOf("FStr01")) = "Company_information_Main"
+        Vals(Cols.IndexOf("FStr02")) = "Company " & CompanyID_Module
+        If St >= 0 Then Vals(Cols.IndexOf("FStr14")) = ALLView.State_Name_ListBox.Items(St).ToString
+        Vals(Cols.IndexOf("FStr15")) = State_Code_Module.ToString("00")
+        Vals(Cols.IndexOf("FStr16")) = "IN"
+        Cols.AddRange({"UniqueKey", "ClientID"}) : Vals.Add(Key) : Vals.Add(ClientID_Module)
+        Param_Insert("invdm_setting01", Cols.ToArray, Vals.ToArray)
     End Sub
 
     ''' <summary>Licence labels from the saved settings; DateCutoff (yyyyMMdd) is what Check_Demo records.</summary>

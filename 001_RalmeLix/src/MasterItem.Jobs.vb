@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 ' The product master's jobs that had no code: loading its lists, Save and Delete of the
 ' dm_itemtable row, the brand and product code lists, and the form's remaining events.
 Partial Public Class MasterItem
@@ -67,28 +65,14 @@ Partial Public Class MasterItem
                                 "Field1", "Field2", "Field3", "EOF", "TariffNo", "BCodeAdd", "UniqueBarCode", "StockRemind", "Warranty", "HSN2nd", "HSN_Ref", "ClientID"}
         Dim Vals() As Object = {Trim(TextBox5.Text), TextBox6.Text, TextBox7.Text, Trim(TextBox11.Text), Trim(TextBox9.Text), Val(TextBox10.Text), Val(TextBox13.Text), Val(TextBox12.Text), Val(SP1_TB.Text), Val(SP2_TB.Text), Val(SP3_TB.Text),
                                 Field_1_TB.Text, Field_2_TB.Text, Field_3_TB.Text, EOFComboBox.Text, Trim(TariffNo.Text), BCodeAdd_TB.Text, If(Len(Trim(TextBox11.Text)) = 0, CObj(DBNull.Value), ClientID_Module & "|-|" & Trim(TextBox11.Text)), Val(StockRemind_TB.Text), Warranty_TB.Text, HSN2nd_TB.Text, Trim(Val(HSN_RefNo_TB.Text)), ClientID_Module}
-        Dim SetList As String = String.Join(",", Cols.Select(Function(c) c & "=@" & c))
-        If UpDateOpenStockCheckBox.Checked Then SetList = SetList & ",Stock=@Stock"
-        Try
-            Using Conn As New MySqlConnection(ConValue)
-                Conn.Open()
-                Conn.ChangeDatabase(DataBaseName_Module)
-                Dim Cmd As New MySqlCommand("UPDATE dm_itemtable SET " & SetList & " WHERE UniqueKey=@UniqueKey", Conn)
-                For i = 0 To Cols.Length - 1
-                    Cmd.Parameters.AddWithValue("@" & Cols(i), Vals(i))
-                Next
-                Cmd.Parameters.AddWithValue("@Stock", Val(OpenStock_TB.Text))
-                Cmd.Parameters.AddWithValue("@ItemCode", Code)
-                Cmd.Parameters.AddWithValue("@UniqueKey", ClientID_Module & "|-|" & Code)
-                If Cmd.ExecuteNonQuery() = 0 Then
-                    Cmd.CommandText = "INSERT INTO dm_itemtable (ItemCode,UniqueKey,Stock," & String.Join(",", Cols) & ") VALUES (@ItemCode,@UniqueKey,@Stock,@" & String.Join(",@", Cols) & ")"
-                    Cmd.ExecuteNonQuery()
-                End If
-            End Using
-        Catch ex As Exception
-            MsgBox("Item not saved: " & ex.Message)
-            Exit Sub
-        End Try
+        ' Values @p0 .. of Cols, then Stock, ItemCode and UniqueKey.
+        Dim SetList As String = String.Join(",", Cols.Select(Function(c, i) c & "=@p" & i))
+        If UpDateOpenStockCheckBox.Checked Then SetList = SetList & ",Stock=@p" & Cols.Length
+        Dim Pars As New List(Of Object)(Vals)
+        Pars.AddRange({Val(OpenStock_TB.Text), Code, ClientID_Module & "|-|" & Code})
+        Dim Done As Integer = Param_Execute("UPDATE dm_itemtable SET " & SetList & " WHERE UniqueKey=@p" & (Cols.Length + 2), Pars.ToArray)
+        If Done = 0 Then Done = Param_Insert("dm_itemtable", Cols.Concat({"Stock", "ItemCode", "UniqueKey"}).ToArray, Pars.ToArray)
+        If Done < 0 Then Exit Sub
         FillRefresh_ProductDG()
         ProductData_Change_Module = ProductData_Change_Module + 1
         MsgBox("Saved : " & Code)
@@ -102,18 +86,7 @@ Partial Public Class MasterItem
             Exit Sub
         End If
         If MsgBox("Delete item " & Code & " ?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
-        Try
-            Using Conn As New MySqlConnection(ConValue)
-                Conn.Open()
-                Conn.ChangeDatabase(DataBaseName_Module)
-                Dim Cmd As New MySqlCommand("DELETE FROM dm_itemtable WHERE UniqueKey=@UniqueKey", Conn)
-                Cmd.Parameters.AddWithValue("@UniqueKey", ClientID_Module & "|-|" & Code)
-                Cmd.ExecuteNonQuery()
-            End Using
-        Catch ex As Exception
-            MsgBox("Item not deleted: " & ex.Message)
-            Exit Sub
-        End Try
+        If Param_Execute("DELETE FROM dm_itemtable WHERE UniqueKey=@p0", ClientID_Module & "|-|" & Code) < 0 Then Exit Sub
         FillRefresh_ProductDG()
         ProductData_Change_Module = ProductData_Change_Module + 1
         ClearWay(1)
@@ -139,24 +112,10 @@ Partial Public Class MasterItem
             MsgBox("Enter a two letter code")
             Exit Sub
         End If
-        Try
-            Using Conn As New MySqlConnection(ConValue)
-                Conn.Open()
-                Conn.ChangeDatabase(DataBaseName_Module)
-                Dim Cmd As New MySqlCommand("DELETE FROM " & Table & " WHERE UniqueKey=@UniqueKey", Conn)
-                Cmd.Parameters.AddWithValue("@UniqueKey", ClientID_Module & "|-|" & UCase(Trim(CodeTB.Text)))
-                Cmd.Parameters.AddWithValue("@Code", UCase(Trim(CodeTB.Text)))
-                Cmd.Parameters.AddWithValue("@Name", Trim(NameTB.Text))
-                Cmd.Parameters.AddWithValue("@ClientID", ClientID_Module)
-                Cmd.ExecuteNonQuery()
-                If Not Delete Then
-                    Cmd.CommandText = "INSERT INTO " & Table & " (" & Kind & "_Code," & Kind & "_Name,ClientID,UniqueKey) VALUES (@Code,@Name,@ClientID,@UniqueKey)"
-                    Cmd.ExecuteNonQuery()
-                End If
-            End Using
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
+        Dim Key As String = ClientID_Module & "|-|" & UCase(Trim(CodeTB.Text))
+        If Param_Execute("DELETE FROM " & Table & " WHERE UniqueKey=@p0", Key) >= 0 And Not Delete Then
+            Param_Insert(Table, {Kind & "_Code", Kind & "_Name", "ClientID", "UniqueKey"}, {UCase(Trim(CodeTB.Text)), Trim(NameTB.Text), ClientID_Module, Key})
+        End If
         Fill_Code_List(Table, Kind, Cb, Lb)
     End Sub
 

@@ -141,12 +141,7 @@ Partial Public Class ProductVsCustomer
     Private Sub De_Name_TB_KeyDown(sender As Object, e As KeyEventArgs) Handles De_Name_TB.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
         Dim Pattern As String = If(Search_CVNameAnyPart_CB.Checked, "%", "") & Trim(De_Name_TB.Text) & "%"
-        Try
-            Cust_DataGridView.DataSource = Param_Table("SELECT ID, Customer_Name FROM dm_customertable WHERE ClientId=@p0 AND Customer_Name LIKE @p1 ORDER BY Customer_Name", ClientID_Module, Pattern)
-        Catch ex As Exception
-            MsgBox(ex.Message)
-            Exit Sub
-        End Try
+        Cust_DataGridView.DataSource = Param_Table("SELECT ID, Customer_Name FROM dm_customertable WHERE ClientId=@p0 AND Customer_Name LIKE @p1 ORDER BY Customer_Name", ClientID_Module, Pattern)
         CustListGroupBox2.Visible = True
         CustListGroupBox2.BringToFront()
         Cust_DataGridView.BringToFront()

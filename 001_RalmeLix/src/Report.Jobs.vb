@@ -58,13 +58,8 @@ Partial Public Class Report
         RP_To_DateTimePicker.Value = Today
         Dim Main_T As String = Trim(emd_transaction_main_Module)
         Dim Item_T As String = Trim(emd_transaction_items_Module)
-        Try
-            MDGV0001_DataGridView.DataSource = Param_Table("SHOW COLUMNS FROM " & Main_T)
-            Itm_MDGV0001_DataGridView.DataSource = Param_Table("SHOW COLUMNS FROM " & Item_T)
-        Catch ex As Exception
-            MsgBox(ex.Message)
-            Exit Sub
-        End Try
+        MDGV0001_DataGridView.DataSource = Param_Table("SHOW COLUMNS FROM " & Main_T)
+        Itm_MDGV0001_DataGridView.DataSource = Param_Table("SHOW COLUMNS FROM " & Item_T)
 
         ' The report grids fill their page, so a report shows whole on the tab its job selects.
         For Each G As Control In {RP_ReportMain_Panel7, RP_ReportMainDataGridView, RP_2_ReportMainDataGridView, SP_RP_DataGridView, RptPmt_DG, PR_DG_View}
@@ -562,13 +557,7 @@ Partial Public Class Report
             "SUM(Stock) AS Stock FROM " & Item_T & " WHERE ClientID=@p1 AND CompanyID=@p2 AND Dated<=@p3 "
         Dim Pars As New List(Of Object) From {RP_From_DateTimePicker.Value.Date, ClientID_Module, CompanyID_Module, RP_To_DateTimePicker.Value.Date}
         If RP_ItemName_CheckBox.Checked And Len(Trim(RP_ItemCode_TextBox.Text)) > 0 Then SQL &= " AND ItemCode=@p4 " : Pars.Add(Trim(RP_ItemCode_TextBox.Text))
-        Dim dt As DataTable
-        Try
-            dt = Param_Table(SQL & " GROUP BY ItemCode ORDER BY ItemCode", Pars.ToArray)
-        Catch ex As Exception
-            MsgBox(ex.Message)
-            Exit Sub
-        End Try
+        Dim dt As DataTable = Param_Table(SQL & " GROUP BY ItemCode ORDER BY ItemCode", Pars.ToArray)
         PR_DG_View.Columns.Clear()
         PR_DG_View.Rows.Clear()
         Dim Heads() As String = {"Item Code", "Item Name", "Opening", "Inward", "Outward", "Stock"}
@@ -605,13 +594,7 @@ Partial Public Class Report
         SQL &= " AND Dated>=@p" & Pars.Count : Pars.Add(RP_From_DateTimePicker.Value.Date)
         SQL &= " AND Dated<=@p" & Pars.Count : Pars.Add(RP_To_DateTimePicker.Value.Date)
         If RP_CVName_CheckBox.Checked And Len(Trim(RP_CVCode_TextBox.Text)) > 2 Then SQL &= " AND NCode=@p" & Pars.Count : Pars.Add(Trim(RP_CVCode_TextBox.Text))
-        Dim dt As DataTable
-        Try
-            dt = Param_Table(SQL & " GROUP BY UniqueKey, NCode ORDER BY Dated", Pars.ToArray)
-        Catch ex As Exception
-            MsgBox(ex.Message)
-            Exit Sub
-        End Try
+        Dim dt As DataTable = Param_Table(SQL & " GROUP BY UniqueKey, NCode ORDER BY Dated", Pars.ToArray)
         RptPmt_DG.Rows.Clear()
         Dim Total As Double = 0
         For Each R As DataRow In dt.Rows
@@ -641,13 +624,7 @@ Partial Public Class Report
         Dim Bills As DataTable = TryCast(RP_2_ReportMainDataGridView.DataSource, DataTable)
         SP_RP_DataGridView.Rows.Clear()
         If Bills Is Nothing Then Exit Sub
-        Dim Paid As DataTable
-        Try
-            Paid = Param_Table("SELECT Transaction_1, No_, SUM(ABS(Amount)) AS Paid, GROUP_CONCAT(Tran_Details SEPARATOR ', ') AS Details, MAX(UniqueKey) AS VKey FROM md_ledger WHERE DRCR='BB' AND ClientID=@p0 AND CompanyID=@p1 AND Financial_Year=@p2 GROUP BY Transaction_1, No_", ClientID_Module, CompanyID_Module, Financial_Year_Module)
-        Catch ex As Exception
-            MsgBox(ex.Message)
-            Exit Sub
-        End Try
+        Dim Paid As DataTable = Param_Table("SELECT Transaction_1, No_, SUM(ABS(Amount)) AS Paid, GROUP_CONCAT(Tran_Details SEPARATOR ', ') AS Details, MAX(UniqueKey) AS VKey FROM md_ledger WHERE DRCR='BB' AND ClientID=@p0 AND CompanyID=@p1 AND Financial_Year=@p2 GROUP BY Transaction_1, No_", ClientID_Module, CompanyID_Module, Financial_Year_Module)
         Dim View As DataView = Bills.DefaultView
         View.Sort = If(SortWay = 1, "CV_Name, Dated, No_", "Dated, No_")
         ProgressBar1.Visible = True
