@@ -1,59 +1,7 @@
-Imports MySql.Data.MySqlClient
 Imports System.Linq
 
 Partial Public Class eInvoice
     Inherits System.Windows.Forms.Form
-
-    ''' <summary>
-    ''' Runs one statement on the company database with its values as parameters @p0, @p1, ...
-    ''' Returns the rows affected, or -1 after showing the error.
-    ''' </summary>
-    Private Function Trans_Exec(ByVal Sql As String, ByVal ParamArray Values() As Object) As Integer
-        Using cn As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;Database=" & DataBaseName_Module)
-            Try
-                cn.Open()
-                Using cm As New MySqlCommand(Sql, cn)
-                    For i As Integer = 0 To Values.Length - 1
-                        cm.Parameters.AddWithValue("@p" & i, If(Values(i), DBNull.Value))
-                    Next
-                    Return cm.ExecuteNonQuery()
-                End Using
-            Catch ex As Exception
-                MsgBox(ex.Message & vbNewLine & Sql)
-                Return -1
-            End Try
-        End Using
-    End Function
-
-    ''' <summary>Reads rows with parameters @p0, @p1, ... into a new table (empty on error).</summary>
-    Private Function Trans_Read(ByVal Sql As String, ByVal ParamArray Values() As Object) As DataTable
-        Dim dt As New DataTable("Table")
-        Using cn As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;Database=" & DataBaseName_Module)
-            Try
-                cn.Open()
-                Using cm As New MySqlCommand(Sql, cn)
-                    For i As Integer = 0 To Values.Length - 1
-                        cm.Parameters.AddWithValue("@p" & i, If(Values(i), DBNull.Value))
-                    Next
-                    Using ad As New MySqlDataAdapter(cm)
-                        ad.Fill(dt)
-                    End Using
-                End Using
-            Catch ex As Exception
-                MsgBox(ex.Message & vbNewLine & Sql)
-            End Try
-        End Using
-        Return dt
-    End Function
-
-    ''' <summary>Inserts one row; Names and Values are parallel.</summary>
-    Private Function Trans_Insert(ByVal Table As String, ByVal Names As List(Of String), ByVal Values As List(Of Object)) As Integer
-        Dim P As New List(Of String)
-        For i As Integer = 0 To Names.Count - 1
-            P.Add("@p" & i)
-        Next
-        Return Trans_Exec("INSERT INTO " & Table & " (" & String.Join(",", Names) & ") VALUES (" & String.Join(",", P) & ")", Values.ToArray())
-    End Function
 
     ''' <summary>
     ''' One invdm_setting01 row: FStr01 = Section, FStr02.. from FStr (every FStr column gets text,
@@ -72,7 +20,7 @@ Partial Public Class eInvoice
         N.Add("SLNo1") : V.Add("") : N.Add("SLNo2") : V.Add("")
         N.Add("FStrText") : V.Add(FStrText) : N.Add("Transaction_FStr") : V.Add(Current_Master.Text)
         N.Add("UniqueKey") : V.Add(UniqueKey) : N.Add("ClientID") : V.Add(Val(ClientID_Module))
-        Trans_Insert(Table, N, V)
+        Param_Insert(Table, N.ToArray(), V.ToArray())
     End Sub
 
     Private Shared Function OnOff(ByVal c As CheckBox) As String
@@ -92,7 +40,7 @@ Partial Public Class eInvoice
     Private Sub Save_Other_Setting(ByVal Way As Integer)
         Dim K As String = "Save_Other_Setting|-|" & Current_Master.Text & "|-|" & ClientID_Module
         Const T As String = "invdm_setting01"
-        Trans_Exec("Delete from " & T & " Where Uniquekey=@p0", K)
+        Param_Execute("Delete from " & T & " Where Uniquekey=@p0", K)
         Trans_SettingRow(T, K, Trim(Enable_Total_Help_CB.Name), {Total_help_TB_01.Text, Total_help_TB_02.Text, Total_help_TB_03.Text, Total_help_TB_04.Text, Total_help_TB_05.Text, Total_help_TB_06.Text, Total_help_TB_07.Text, Total_help_TB_08.Text, Total_help_TB_09.Text, Total_help_TB_10.Text, Total_help_TB_11.Text, Total_help_TB_12.Text, Total_help_TB_13.Text, Total_help_TB_14.Text, Total_help_TB_15.Text, Total_help_TB_16.Text, Total_help_TB_022.Text, Total_help_TB_041.Text, Total_help_TB_042.Text, Total_help_TB_043.Text, Total_help_TB_044.Text, Total_help_TB_045.Text, Total_help_TB_046.Text, Total_help_TB_047.Text},
             {OnOffI(Total_help_CB_01), OnOffI(Total_help_CB_02), OnOffI(Total_help_CB_03), OnOffI(Total_help_CB_04), OnOffI(Total_help_CB_05)}, {OnOffI(Total_help_CB_06), OnOffI(Total_help_CB_07), OnOffI(Total_help_CB_08), OnOffI(Total_help_CB_09), OnOffI(Total_help_CB_10)})
         Trans_SettingRow(T, K, Trim(Total_help_CB_11.Name), {Priorty_TB_01.Text, Priorty_TB_02.Text, Priorty_TB_03.Text, Priorty_TB_04.Text, Priorty_TB_05.Text, Priorty_TB_06.Text, Priorty_TB_07.Text, Priorty_TB_08.Text, Priorty_TB_09.Text, Priorty_TB_10.Text, Priorty_TB_11.Text, Priorty_TB_12.Text, Priorty_TB_13.Text, Priorty_TB_14.Text, Priorty_TB_15.Text, Priorty_TB_16.Text, Priorty_TB_022.Text, Priorty_TB_041.Text, Priorty_TB_042.Text, Priorty_TB_043.Text, Priorty_TB_044.Text, Priorty_TB_045.Text, Priorty_TB_046.Text, Priorty_TB_047.Text, Priorty_TB_101.Text},
@@ -119,7 +67,7 @@ Partial Public Class eInvoice
         If Way = 2 Or Way = 3 Or Way = 33 Then Tag = "Transaction-" & De_OnlineSetup_ComboBox1.Text
         If Way = 4 Then Tag = De_PrintFormat.Text
         Const T As String = "invdm_setting01"
-        Trans_Exec("Delete from " & T & " Where Uniquekey=@p0", K)
+        Param_Execute("Delete from " & T & " Where Uniquekey=@p0", K)
         Dim Row As Func(Of DataGridViewRow, DataGridViewColumn(), String()) = Function(r, cols) cols.Select(Function(c) If(r.Cells(c.Name).Value Is Nothing OrElse IsDBNull(r.Cells(c.Name).Value), "", CStr(r.Cells(c.Name).Value))).ToArray()
         For Each r As DataGridViewRow In De_Itm_Pr_DataGridView.Rows
             If Not r.IsNewRow Then Trans_SettingRow(T, K, "Print_De_Itm_Pr_DataGridView_Setting|-|" & Tag, Row(r, {De_Itm_Pr_MainName, De_Itm_Pr_PrintYesNo, De_Itm_Pr_DataCalculate, De_Itm_Pr_Priority, De_Itm_Pr_Display, De_Itm_Pr_X, De_Itm_Pr_W, De_Itm_Pr_H, De_Itm_Pr_FontSize, De_Itm_Pr_FontName, De_Itm_Pr_FontStyle, De_Itm_Pr_FontColor, De_Itm_Pr_Alignment, De_Itm_Pr_PreText, De_Itm_Pr_DC_01, De_Itm_Pr_ADC_01, De_Itm_Pr_Mid_01, De_Itm_Pr_DC_02, De_Itm_Pr_ADC_02, De_Itm_Pr_Mid_02, De_Itm_Pr_DC_03, De_Itm_Pr_ADC_03, De_Itm_Pr_Mid_03, De_Itm_Pr_DC_04, De_Itm_Pr_ADC_04, De_Itm_Pr_Mid_04, De_Itm_Pr_DC_05, De_Itm_Pr_PostText, De_Itm_Pr_Method}))

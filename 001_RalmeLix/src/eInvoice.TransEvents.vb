@@ -19,7 +19,7 @@ Partial Public Class eInvoice
         Dim Help As String = UCase(Cs(De_Main_DataGridView.Rows(e.RowIndex).Cells(Def_HelpCell.Name).Value))
         If Help = "" OrElse Not Trans_TableColumns(Trim(Trans_md_transaction_main_Form)).ContainsKey(Col) Then Exit Sub
         Dim Sql As String = "SELECT DISTINCT " & Col & " FROM " & Trim(Trans_md_transaction_main_Form) & " WHERE " & Col & " IS NOT NULL" & If(Help = "ALL", "", " AND Clientid=@p0") & " ORDER BY " & Col & " DESC LIMIT 200"
-        For Each R As DataRow In Trans_Read(Sql, ClientID_Module).Rows
+        For Each R As DataRow In Param_Table(Sql, ClientID_Module).Rows
             If Cs(R(0)) <> "" Then Ref_Help_ListBox.Items.Add(If(TypeOf R(0) Is Date, CDate(R(0)).ToString("dd/MM/yyyy"), Cs(R(0))))
         Next
         Ref_Help_ListBox.Visible = Ref_Help_ListBox.Items.Count > 0

@@ -9,7 +9,7 @@ Partial Public Class eInvoice
     Private Function Trans_TableColumns(ByVal Table As String) As Dictionary(Of String, String)
         If Not Trans_Columns.ContainsKey(Table) Then
             Dim D As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-            For Each R As DataRow In Trans_Read("SHOW COLUMNS FROM " & Table).Rows
+            For Each R As DataRow In Param_Table("SHOW COLUMNS FROM " & Table).Rows
                 D(Cs(R("Field"))) = LCase(Cs(R("Type")))
             Next
             Trans_Columns(Table) = D
@@ -55,13 +55,13 @@ Partial Public Class eInvoice
         PPTrn_TextBox.Text = Trans_DocNumberText()
         Dim Key As String = Trans_UniqueKey()
         Dim MainT As String = Trim(Trans_md_transaction_main_Form), ItemT As String = Trim(Trans_md_transaction_item_Form)
-        Trans_Exec("Delete from " & MainT & " Where Uniquekey=@p0", Key)
-        Trans_Exec("Delete from " & ItemT & " Where Uniquekey=@p0", Key)
+        Param_Execute("Delete from " & MainT & " Where Uniquekey=@p0", Key)
+        Param_Execute("Delete from " & ItemT & " Where Uniquekey=@p0", Key)
         Save_All_Ledger_Remove_If_Available()
         Dim N As New List(Of String), V As New List(Of Object)
         Trans_MainValues(Key, N, V)
         Dim Dt As String = De_Dated.Value.ToString("yyyy-MM-dd")
-        Trans_Insert(MainT, N, V)
+        Param_Insert(MainT, N.ToArray(), V.ToArray())
 
         Dim IC = Trans_TableColumns(ItemT)
         Dim Lines As Integer = 0
@@ -84,7 +84,7 @@ Partial Public Class eInvoice
             For Each C As DataGridViewColumn In De_Item_Main_Generator_DG.Columns
                 If Cs(R.Cells(C.Index).Value) <> "" Then Trans_Put(IC, IN2, IV, C.Name, R.Cells(C.Index).Value)
             Next
-            Trans_Insert(ItemT, IN2, IV)
+            Param_Insert(ItemT, IN2.ToArray(), IV.ToArray())
             Lines += 1
         Next
         If De_LedgerPosting_Yes_RadioButton.Checked Then Save_Ledger_Postings(Key)
@@ -174,7 +174,7 @@ Partial Public Class eInvoice
                        Pt("Narration", Current_Master.Text.Replace("Transaction-", "") & " " & PPTrn_TextBox.Text) : Pt("Tran_Details", PPTrn_TextBox.Text)
                        Pt("Tran_Dated", De_Dated.Value) : Pt("Unique_SalePur", Current_Master.Text)
                        Pt("CompanyID", CompanyID_Module) : Pt("Financial_Year", Financial_Year_Module) : Pt("UniqueKey", Key) : Pt("ClientID", ClientID_Module)
-                       Trans_Insert("md_ledger", N, V)
+                       Param_Insert("md_ledger", N.ToArray(), V.ToArray())
                    End Sub
         Post(Party, De_Name_TB.Text, Val(CStr(T0.Cells(De_Tot_Gross_Total.Name).Value)), PartyDr)
         Dim SalesAc As String = ""
@@ -307,7 +307,7 @@ Partial Public Class eInvoice
         If Len(Trim(Cust_ID.Text)) > 0 Then Sql &= " AND m.CV_Code=@p3"
         Dim FromDt As Date = Today.AddMonths(-Months)
         If PL_From_Date_DTP.Value.Date < Today Then FromDt = PL_From_Date_DTP.Value.Date
-        For Each R As DataRow In Trans_Read(Sql & " ORDER BY m.Dated", ClientID_Module, CompanyID_Module, FromDt, Trim(Cust_ID.Text)).Rows
+        For Each R As DataRow In Param_Table(Sql & " ORDER BY m.Dated", ClientID_Module, CompanyID_Module, FromDt, Trim(Cust_ID.Text)).Rows
             Dim Q As Double = Val(Cs(R("Quantity")))
             Dim Out As Boolean = CStr(R("Transaction_1")) = Current_Master.Text
             PL_DG.Rows.Add(Cs(R("CV_Code")), Cs(R("CV_Name")), Cs(R("PO_No")), Cs(R("PO_Date")), Cs(R("SO_No")), Cs(R("SO_Date")), Cs(R("VPO_No")), Cs(R("VPO_Date")), Cs(R("DC_No")), Cs(R("DC_Date")), Cs(R("INDC_No")), Cs(R("INDC_Date")), Cs(R("ItemCode")), Cs(R("ItemName")), Cs(R("ItemName02")), Cs(R("ItemName03")), Cs(R("Transaction_1")), Cs(R("Common_NoS")), Cs(R("Price")), If(Out, 0, Q), If(Out, Q, 0), If(Out, -Q, Q), False)

@@ -13,7 +13,7 @@ Partial Public Class eInvoice
     End Function
 
     Private Function SettingRows(ByVal Key As String) As DataTable
-        Return Trans_Read("Select * from invdm_setting01 Where Uniquekey=@p0", Key)
+        Return Param_Table("Select * from invdm_setting01 Where Uniquekey=@p0", Key)
     End Function
 
     Private Shared Function Cs(ByVal V As Object) As String
@@ -24,7 +24,7 @@ Partial Public Class eInvoice
     Private Sub Show_md_transaction_items_Columns()
         De_Item_Main_Generat_ListBox.Items.Clear()
         De_Item_Main_Generat_ListBox_DataType.Items.Clear()
-        For Each R As DataRow In Trans_Read("SHOW COLUMNS FROM " & Trim(Trans_md_transaction_item_Form)).Rows
+        For Each R As DataRow In Param_Table("SHOW COLUMNS FROM " & Trim(Trans_md_transaction_item_Form)).Rows
             De_Item_Main_Generat_ListBox.Items.Add(Cs(R("Field")))
             De_Item_Main_Generat_ListBox_DataType.Items.Add(Cs(R("Type")))
         Next
@@ -52,7 +52,7 @@ Partial Public Class eInvoice
 
     Private Sub Save_De_Item_Setting()
         Dim K As String = SettingKey("Item_Setting")
-        Trans_Exec("Delete from invdm_setting01 Where Uniquekey=@p0", K)
+        Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", K)
         For Each R As DataGridViewRow In De_Item_Setting_DataGridView.Rows
             If R.IsNewRow Or Len(Cs(R.Cells(De_It_DBName.Name).Value)) = 0 Then Continue For
             Trans_SettingRow("invdm_setting01", K, "Item_Setting", {Cs(R.Cells(De_It_DBName.Name).Value), Cs(R.Cells(De_It_Display.Name).Value), Cs(R.Cells(De_It_Type.Name).Value), Cs(R.Cells(De_It_Width.Name).Value), Cs(R.Cells(De_It_Visible.Name).Value), Cs(R.Cells(De_It_Priority.Name).Value), Cs(R.Cells(De_It_ReadWrite.Name).Value), Cs(R.Cells(De_It_Alignment.Name).Value), Cs(R.Cells(De_It_Decimal.Name).Value), Cs(R.Cells(De_It_Characteristic.Name).Value), Cs(R.Cells(De_It_PrnMethod.Name).Value), Cs(R.Cells(De_It_Null.Name).Value)})
@@ -110,7 +110,7 @@ Partial Public Class eInvoice
         ' einv_main column in the order of De_Main_BEnd_ListBox (the print looks names up there).
         If Transaction_Main_DG.Columns.Count = 0 Then
             De_Main_BEnd_ListBox.Items.Clear()
-            For Each R As DataRow In Trans_Read("SHOW COLUMNS FROM " & Trim(Trans_md_transaction_main_Form)).Rows
+            For Each R As DataRow In Param_Table("SHOW COLUMNS FROM " & Trim(Trans_md_transaction_main_Form)).Rows
                 Transaction_Main_DG.Columns.Add(Cs(R("Field")), Cs(R("Field")))
                 De_Main_BEnd_ListBox.Items.Add(Cs(R("Field")))
             Next
@@ -122,7 +122,7 @@ Partial Public Class eInvoice
         Next
         If B.Rows.Count = 0 Then
             Dim Skip() As String = {"Dated", "Transaction_1", "Transaction_2", "No_", "Name", "Companyid", "Financial_Year", "Uniquekey", "Clientid"}
-            For Each R As DataRow In Trans_Read("SHOW COLUMNS FROM " & Trim(Trans_md_transaction_main_Form)).Rows
+            For Each R As DataRow In Param_Table("SHOW COLUMNS FROM " & Trim(Trans_md_transaction_main_Form)).Rows
                 Dim F As String = Cs(R("Field")), Ty As String = Cs(R("Type"))
                 If Skip.Contains(F) Or F.StartsWith("Co_") Or F.StartsWith("CV_") Or F.StartsWith("ship_") Or F.StartsWith("value_details") Or Ty.StartsWith("double") Then Continue For
                 Dim P As Integer = Array.IndexOf(Trans_DefaultMainCols, F)
@@ -147,7 +147,7 @@ Partial Public Class eInvoice
 
     Private Sub Save_De_Main_BEnd()
         Dim K As String = SettingKey(Trans_md_transaction_main_Form)
-        Trans_Exec("Delete from invdm_setting01 Where Uniquekey=@p0", K)
+        Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", K)
         For Each R As DataGridViewRow In De_Main_BEnd_DataGridView.Rows
             If R.IsNewRow Then Continue For
             Dim V As New List(Of String)
@@ -198,7 +198,7 @@ Partial Public Class eInvoice
 
     Private Sub SaveSettingButton_Click(sender As Object, e As EventArgs) Handles SaveSettingButton.Click
         Dim K As String = SettingKey("CV_Help_Setting")
-        Trans_Exec("Delete from invdm_setting01 Where Uniquekey=@p0", K)
+        Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", K)
         For Each R As DataGridViewRow In Setting_DataGridView.Rows
             If R.IsNewRow Or Cs(R.Cells(ST_DBName.Name).Value) = "" Then Continue For
             Trans_SettingRow("invdm_setting01", K, "CV_Help_Setting", {Cs(R.Cells(ST_DBName.Name).Value), Cs(R.Cells(ST_DisplayName.Name).Value), Cs(R.Cells(ST_Priority.Name).Value), Cs(R.Cells(ST_HVisible.Name).Value), Cs(R.Cells(ST_FVisible.Name).Value), Cs(R.Cells(ST_Width.Name).Value)})
@@ -225,7 +225,7 @@ Partial Public Class eInvoice
 
     Private Sub PPSave_Click(sender As Object, e As EventArgs) Handles PPSave.Click
         Dim K As String = SettingKey("TRANPREPOSTNO")
-        Trans_Exec("Delete from invdm_setting01 Where Uniquekey=@p0", K)
+        Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", K)
         For Each R As DataGridViewRow In TrnPrefixPostDG.Rows
             If R.IsNewRow Then Continue For
             Trans_SettingRow("invdm_setting01", K, "TRANPREPOSTNO", {Cs(R.Cells(PP_StartDate.Name).Value), Cs(R.Cells(PP_PTxt.Name).Value), Cs(R.Cells(PP_Formula.Name).Value), Cs(R.Cells(PP_PostTxt.Name).Value), Cs(R.Cells(PP_PostFormula.Name).Value)})
@@ -255,7 +255,7 @@ Partial Public Class eInvoice
 
     Private Sub PTRT_Save_Click(sender As Object, e As EventArgs) Handles PTRT_Save.Click
         Dim K As String = SettingKey("PTRT")
-        Trans_Exec("Delete from invdm_setting01 Where Uniquekey=@p0", K)
+        Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", K)
         For Each R As DataGridViewRow In PTRT_DG.Rows
             If Not R.IsNewRow Then Trans_SettingRow("invdm_setting01", K, "PTRT", {Cs(R.Cells(PTRT_Name.Name).Value), Cs(R.Cells(PTRT_Details.Name).Value)})
         Next
@@ -279,7 +279,7 @@ Partial Public Class eInvoice
 
     Private Sub TM_Save_Btn_Click(sender As Object, e As EventArgs) Handles TM_Save_Btn.Click
         Dim K As String = SettingKey("Transporter_Master")
-        Trans_Exec("Delete from invdm_setting01 Where Uniquekey=@p0", K)
+        Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", K)
         For Each R As DataGridViewRow In TM_DG.Rows
             If Not R.IsNewRow AndAlso Len(Cs(R.Cells(TD_Gstin.Name).Value)) > 0 Then Trans_SettingRow("invdm_setting01", K, "Transporter_Master", {Cs(R.Cells(TD_Gstin.Name).Value), Cs(R.Cells(TD_Name.Name).Value)})
         Next
