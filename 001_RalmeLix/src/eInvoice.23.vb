@@ -420,7 +420,8 @@ Partial Public Class eInvoice
         EwayGet_Main_Items_RT.Text = EwayGet_Main_Items_RT.Text.Replace("em-state_of_consignor", EW_state_of_consignor.Text)
         EwayGet_Main_Items_RT.Text = EwayGet_Main_Items_RT.Text.Replace("em-transporter_document_number", EW_Transporter_document_number.Text)
         EwayGet_Main_Items_RT.Text = EwayGet_Main_Items_RT.Text.Replace("em-transporter_document_date", EW_Transporter_document_date_TB.Text)
-        EwayGet_Main_Items_RT.Text = EwayGet_Main_Items_RT.Text.Replace("em-transportation_mode", EW_transportation_mode.Text)
+        ' The provider takes the mode as 1 Road, 2 Rail, 3 Air, 4 Ship: the list's order.
+        EwayGet_Main_Items_RT.Text = EwayGet_Main_Items_RT.Text.Replace("em-transportation_mode", If(EW_transportation_mode.FindStringExact(Trim(EW_transportation_mode.Text)) >= 0, CStr(EW_transportation_mode.FindStringExact(Trim(EW_transportation_mode.Text)) + 1), EW_transportation_mode.Text))
 
         Dim Resp_string As String = ""
         Dim ExecutionStatus As Integer = 0

@@ -149,6 +149,20 @@ Partial Public Class eInvoice
         If Idx >= 0 Then EwInv_transportation_mode.Text = Idx + 1
     End Sub
 
+    ''' <summary>
+    ''' The provider takes a vehicle number in capitals without spaces or dashes (e.g. TN09CD4321).
+    ''' </summary>
+    Private Sub Vehicle_Number_TextChanged(sender As Object, e As EventArgs) Handles EW_vehicle_number.TextChanged, EwInv_vehicle_number.TextChanged
+        Dim Box As TextBox = CType(sender, TextBox)
+        Dim Plain As String = UCase(Box.Text).Replace(" ", "").Replace("-", "")
+        If Plain <> Box.Text Then Box.Text = Plain : Box.SelectionStart = Len(Plain)
+    End Sub
+
+    ''' <summary>A vehicle can be changed only on an e-way bill that exists.</summary>
+    Private Sub EsayBillNo_LB_TextChanged(sender As Object, e As EventArgs) Handles EsayBillNo_LB.TextChanged
+        ChangeVeh_Btn.Enabled = Len(Trim(EsayBillNo_LB.Text)) > 0
+    End Sub
+
     Private Sub Close_DigSig_Btn_Click(sender As Object, e As EventArgs) Handles Close_DigSig_Btn.Click
         Setting_TabControl.Visible = False
     End Sub
@@ -337,7 +351,7 @@ Partial Public Class eInvoice
             Dim Taxable As Double = Val(Gsp_Cell(Row, "Total_Amount"))
             If Taxable = 0 Then Taxable = Val(Gsp_Cell(Row, "Amount"))
             EwayBill_Main_DG.Rows.Add(Gsp_Cell(Row, "ItemName"), Gsp_Cell(Row, "ItemName"), Gsp_Cell(Row, "HSN"), Val(Gsp_Cell(Row, "Quantity")), Gsp_Cell(Row, "Unit"),
-                                      Val(Gsp_Cell(Row, "Tax1_Per")), Val(Gsp_Cell(Row, "Tax2_Per")), Val(Gsp_Cell(Row, "Tax3_Per")), Val(Gsp_Cell(Row, "Cesrt")), 0, Taxable)
+                                      Val(Gsp_Cell(Row, "Cgst_Rate")), Val(Gsp_Cell(Row, "Sgst_Rate")), Val(Gsp_Cell(Row, "Igst_Rate")), Val(Gsp_Cell(Row, "Cesrt")), 0, Taxable)
         Next
 
         Dim Missing As String = ""

@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports System.Windows.Forms
-Imports MySql.Data.MySqlClient
 Imports RalmeLix
 Imports Xunit
 
@@ -19,29 +18,16 @@ Public Class BookAccountsTests
             Return Global.RalmeLix.My.MyProject.Forms.Form1
         End Get
     End Property
-    Private ReadOnly Closer As New Timer With {.Interval = 200}
+    Private ReadOnly Closer As Timer = Message_Closer()
 
     Public Sub New()
-        ' Message boxes are modal: close each one as it appears so a job runs through.
-        AddHandler Closer.Tick, Sub()
-                                    For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If F.GetType().Name = "MessageBoxForm" Then F.Close()
-                                    Next
-                                End Sub
-        Closer.Start()
         DataBaseName_Module = Db
         ClientID_Module = 10 : CompanyID_Module = 1
         Financial_Year_Module = Now.Year & "-" & (Now.Year + 1)
         Start_Financial_Year_Module = Now.Year & "-01-01" : End_Financial_Year_Module = Now.Year & "-12-31"
         If Prepared Then Exit Sub
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            con.Open()
-            Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db, con).ExecuteNonQuery()
-        End Using
         ' Form1's start creates the database, its tables and the standard account heads.
-        Form1Main.Start_Database()
-        ClientID_Module = 10 : CompanyID_Module = 1
-        Form1Main.Start_Folders()
+        Start_Test_Database(Db)
         Prepared = True
     End Sub
 
@@ -53,10 +39,7 @@ Public Class BookAccountsTests
     End Sub
 
     Private Shared Function Scalar(ByVal Sql As String) As Double
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;Database=" & Db)
-            con.Open()
-            Return Val(New MySqlCommand(Sql, con).ExecuteScalar() & "")
-        End Using
+        Return TestSupport.Scalar(Db, Sql)
     End Function
 
     ''' <summary>Clicks Form1's menu item and returns the Book_Accounts it opened.</summary>
@@ -69,10 +52,6 @@ Public Class BookAccountsTests
     ''' <summary>A designer control of the form (WithEvents fields are properties).</summary>
     Private Shared Function C(Of T)(ByVal F As Object, ByVal Name As String) As T
         Return CType(F.GetType().GetProperty(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(F), T)
-    End Function
-
-    Private Shared Function Run(ByVal F As Object, ByVal Name As String, ParamArray Args() As Object) As Object
-        Return F.GetType().GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(F, Args)
     End Function
 
     ''' <summary>Types an account and an amount into a voucher line, as the overlay pick and cell edit do.</summary>

@@ -10,17 +10,8 @@ Imports Xunit
 Public Class EwayBillHelperTests
     Implements IDisposable
 
-    Private ReadOnly Closer As New Timer With {.Interval = 200}
-
-    Public Sub New()
-        ' The library shows a message box on a missing key: close each one as it appears.
-        AddHandler Closer.Tick, Sub()
-                                    For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If M.GetType().Name = "MessageBoxForm" Then M.Close()
-                                    Next
-                                End Sub
-        Closer.Start()
-    End Sub
+    ' The library shows a message box on a missing key: closed as it appears.
+    Private ReadOnly Closer As Timer = Message_Closer()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Closer.Stop()

@@ -56,28 +56,7 @@ Public Class GspTests
             UpdateDatabase(WayNo)
         Next
         Global.RalmeLix.My.MyProject.Forms.Form1.Start_Folders()
-        Dim Cust As New DataTable()
-        For Each C In {"ID", "Customer_Name", "Tax_No2", "State", "State_Code", "City", "Zip_Code", "Address", "Category"}
-            Cust.Columns.Add(C)
-        Next
-        Cust.Rows.Add("C1", "Anna Traders", "33AAAAA1111A1Z1", "Tamil Nadu", "33", "Chennai", "600001", "1 Main Road", "Main")
-        AV.Cust_DataGridView.DataSource = Cust
-        Dim Item As New DataTable()
-        For Each C In {"ItemCode", "ItemName", "TariffNo", "HSN_Ref", "Field3", "MRP", "SPrice01"}
-            Item.Columns.Add(C)
-        Next
-        Item.Rows.Add("IT001", "Keyboard", "8471", "1", "NOS", "500", "400")
-        AV.Item_DataGridView.DataSource = Item
-        With AV
-            For Each C In {.HSN_Code, .HSN_Tax1, .HSN_Tax2, .HSN_Tax3, .HSN_Tax4, .HSN_Tax5, .HSN_RefNo}
-                If Not .HSNDataGridView.Columns.Contains("D_" & C.Name) Then .HSNDataGridView.Columns.Add("D_" & C.Name, C.Name)
-            Next
-            Dim R As Integer = .HSNDataGridView.Rows.Add()
-            For Each Cell In {(.HSN_Code, "8471"), (.HSN_Tax1, "9"), (.HSN_Tax2, "9"), (.HSN_Tax3, "18"), (.HSN_RefNo, "1")}
-                .HSNDataGridView.Rows(R).Cells("D_" & Cell.Item1.Name).Value = Cell.Item2
-            Next
-            .HSN_ListBox.Items.Add("8471-1")
-        End With
+        Fill_Sales_Masters()
         CompanyAddressGSTNO_Module = Company_Gstin
     End Sub
 
@@ -98,17 +77,6 @@ Public Class GspTests
             Return Global.RalmeLix.My.MyProject.Forms.ALLView
         End Get
     End Property
-
-    Private Shared Iterator Function All_Buttons(C As Control) As IEnumerable(Of Button)
-        For Each X As Control In C.Controls
-            If TypeOf X Is Button Then Yield DirectCast(X, Button)
-            For Each Y In All_Buttons(X) : Yield Y : Next
-        Next
-    End Function
-
-    Private Shared Function Run(ByVal F As eInvoice, ByVal Name As String, ParamArray Args() As Object) As Object
-        Return GetType(eInvoice).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, Args)
-    End Function
 
     Private Shared Function Stored(ByVal F As eInvoice, ByVal Column As String) As String
         Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Database=" & Db)

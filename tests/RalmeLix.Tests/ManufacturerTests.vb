@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports System.Windows.Forms
-Imports MySql.Data.MySqlClient
 Imports RalmeLix
 Imports Xunit
 
@@ -11,35 +10,24 @@ Imports Xunit
 Public Class ManufacturerTests
     Implements IDisposable
 
+    Private Const Db As String = "h6_mfg_tests"
     Private Shared Prepared As Boolean = False
-    Private ReadOnly Closer As New Timer With {.Interval = 200}
+    Private ReadOnly Closer As Timer = Message_Closer()
 
     Public Sub New()
-        ' Message boxes are modal: close each one as it appears so a job runs through.
-        AddHandler Closer.Tick, Sub()
-                                    For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If F.GetType().Name = "MessageBoxForm" Then F.Close()
-                                    Next
-                                End Sub
-        Closer.Start()
         If Prepared Then Exit Sub
-        DataBaseName_Module = "h6_mfg_tests"
-        ClientID_Module = 10 : CompanyID_Module = 1
+        ' Form1's start makes the database with every table (the item list the forms read included).
+        Start_Test_Database(Db)
         Financial_Year_Module = Now.Year & "-" & (Now.Year + 1)
         Start_Financial_Year_Module = Now.Year & "-01-01" : End_Financial_Year_Module = Now.Year & "-12-31"
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
-            con.Open()
-            Call New MySqlCommand("DROP DATABASE IF EXISTS h6_mfg_tests; CREATE DATABASE h6_mfg_tests", con).ExecuteNonQuery()
-        End Using
-        For Each WayNo In {8680, 8681, 8682, 8683, 343, 3431, 45}
-            UpdateDatabase(WayNo)
-        Next
+        FillRefresh_ProductDG()
         ' The form's button images: the program's Images folder, copied beside the test assembly.
         ImageFileLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images") & IO.Path.DirectorySeparatorChar
         Prepared = True
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Wait_Stock_Worker()
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf F Is Manufacturer Or TypeOf F Is PrintPreviewDialog Then F.Close()
         Next
@@ -54,11 +42,8 @@ Public Class ManufacturerTests
     End Function
     Private Shared ReadOnly Form1Main As New Form1
 
-    Private Function Scalar(ByVal Sql As String) As Double
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;Database=h6_mfg_tests")
-            con.Open()
-            Return Val(New MySqlCommand(Sql, con).ExecuteScalar() & "")
-        End Using
+    Private Shared Function Scalar(ByVal Sql As String) As Double
+        Return TestSupport.Scalar(Db, Sql)
     End Function
 
     ''' <summary>Raises a control's event as a key press or a finished cell edit would.</summary>

@@ -37,18 +37,11 @@ Public Class MastersItemTests
                                Dim F = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso Not Keep.Contains(x))
                                If F Is Nothing Then Return
                                Dim B = TryCast(F.AcceptButton, Button)
-                               If B Is Nothing Then B = AllButtons(F).FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
+                               If B Is Nothing Then B = All_Buttons(F).FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
                                If B IsNot Nothing Then B.PerformClick()
                            End Sub
         T.Start()
         Return T
-    End Function
-
-    Private Shared Iterator Function AllButtons(C As Control) As IEnumerable(Of Button)
-        For Each X As Control In C.Controls
-            If TypeOf X Is Button Then Yield DirectCast(X, Button)
-            For Each Y In AllButtons(X) : Yield Y : Next
-        Next
     End Function
 
     Private Shared ReadOnly Property AV As ALLView

@@ -43,13 +43,7 @@ Public Class MastersPartyTests
         For Each WayNo In {2, 14, 44, 342, 343}
             UpdateDatabase(WayNo)
         Next
-        Dim Closer As New Timer With {.Interval = 200}
-        AddHandler Closer.Tick, Sub()
-                                    For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If M.GetType().Name = "MessageBoxForm" Then M.Close()
-                                    Next
-                                End Sub
-        Closer.Start()
+        Dim Closer As Timer = Message_Closer()
         MenuStripCall_Transaction_Main("Sales")
         Application.DoEvents()
         Dim Inv As eInvoice = Application.OpenForms.OfType(Of eInvoice)().Last()

@@ -17,7 +17,7 @@ Public Class ReportTests
             UpdateDatabase(W)
         Next
         Dim Ins As String = "INSERT INTO {0} (Dated, Transaction_1, No_, CV_Code, CV_Name, CV_gstin, {1}Total_Amount, Companyid, Financial_Year, Clientid, Uniquekey) VALUES "
-        QueryShowNoPrompt(DataBaseName_Module, "INSERT INTO dm_transaction_main (IDNo, Title, Document, clientID) VALUES (1,'Sales','Sales Invoice',10),(2,'Purchase','Purchase Invoice',10)")
+        QueryShowNoPrompt(DataBaseName_Module, "INSERT INTO dm_transaction_main (IDNo, Title, Document, UniqueKey, clientID) VALUES (1,'Sales','Sales Invoice','10|-|Sales',10),(2,'Purchase','Purchase Invoice','10|-|Purchase',10)")
         QueryShowNoPrompt(DataBaseName_Module, String.Format(Ins, "einv_main", "Co_state_code, Place_Of_Supply_StateCode, Tax1, Tax2, Tax3, Total_Tax, Net_Total, ") &
             "('2025-05-10','Transaction-Sales',1,'C1','Arun Traders','33AAAAA0000A1Z5','33','33',90,90,0,180,1180,1000,1,'2025-2026',10,'S1')," &
             "('2025-05-12','Transaction-Sales',2,'C2','Cash Buyer','','33','33',45,45,0,90,590,500,1,'2025-2026',10,'S2')," &
