@@ -17,12 +17,14 @@ Partial Public Class Form1
         End If
         ' Demo licence: stops the program once the cut-off date has passed.
         If Check_Demo() = 0 Then
-            Execute_Close()
+            ' Closed once the message loop runs: a form closed inside its own Load is disposed
+            ' before Application.Run shows it.
+            BeginInvoke(New MethodInvoker(AddressOf Execute_Close))
             Exit Sub
         End If
         LoginForm1.TopMost = True
         If LoginForm1.ShowDialog() <> DialogResult.OK Then
-            Execute_Close()
+            BeginInvoke(New MethodInvoker(AddressOf Execute_Close))
             Exit Sub
         End If
         Start_Session()

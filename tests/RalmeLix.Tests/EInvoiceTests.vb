@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports RalmeLix
@@ -44,32 +43,7 @@ Public Class EInvoiceTests
         Global.RalmeLix.My.MyProject.Forms.Form1.Start_Folders()
         ' The QR placeholder picture comes from the program's Images folder (copied beside the build).
         ImageFileLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images") & IO.Path.DirectorySeparatorChar
-        Dim Cust As New DataTable()
-        For Each C In {"ID", "Customer_Name", "Tax_No2", "State", "State_Code", "City", "Zip_Code", "Address", "Category"}
-            Cust.Columns.Add(C)
-        Next
-        Cust.Rows.Add("C1", "Anna Traders", "33AAAAA1111A1Z1", "Tamil Nadu", "33", "Chennai", "600001", "1 Main Road", "Main")
-        Cust.Rows.Add("C2", "Bala Stores", "29BBBBB2222B1Z2", "Karnataka", "29", "Bengaluru", "560001", "2 Park Road", "Main")
-        AV.Cust_DataGridView.DataSource = Cust
-        Dim Item As New DataTable()
-        For Each C In {"ItemCode", "ItemName", "TariffNo", "HSN_Ref", "Field3", "MRP", "SPrice01"}
-            Item.Columns.Add(C)
-        Next
-        Item.Rows.Add("IT001", "Keyboard", "8471", "1", "NOS", "500", "400")
-        Item.Rows.Add("IT002", "Mouse", "8471", "1", "NOS", "300", "250")
-        AV.Item_DataGridView.DataSource = Item
-        With AV
-            For Each C In {.HSN_Code, .HSN_Tax1, .HSN_Tax2, .HSN_Tax3, .HSN_Tax4, .HSN_Tax5, .HSN_RefNo}
-                If Not .HSNDataGridView.Columns.Contains("D_" & C.Name) Then .HSNDataGridView.Columns.Add("D_" & C.Name, C.Name)
-            Next
-            Dim R As Integer = .HSNDataGridView.Rows.Add()
-            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_Code.Name).Value = "8471"
-            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_Tax1.Name).Value = "9"
-            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_Tax2.Name).Value = "9"
-            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_Tax3.Name).Value = "18"
-            .HSNDataGridView.Rows(R).Cells("D_" & .HSN_RefNo.Name).Value = "1"
-            .HSN_ListBox.Items.Add("8471-1")
-        End With
+        Fill_Sales_Masters()
         Prepared = True
     End Sub
 
@@ -80,27 +54,10 @@ Public Class EInvoiceTests
         Closer.Stop()
     End Sub
 
-    Private Shared ReadOnly Property AV As ALLView
-        Get
-            Return Global.RalmeLix.My.MyProject.Forms.ALLView
-        End Get
-    End Property
-
     Private Shared Function Open(ByVal Title As String) As eInvoice
         MenuStripCall_Transaction_Main(Title)
         Application.DoEvents()
         Return Application.OpenForms.OfType(Of eInvoice)().Last()
-    End Function
-
-    Private Shared Function Run(ByVal F As eInvoice, ByVal Name As String, ParamArray Args() As Object) As Object
-        Return GetType(eInvoice).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, Args)
-    End Function
-
-    Private Shared Function Scalar(ByVal Sql As String) As Double
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Database=" & Db)
-            con.Open()
-            Return Val(New MySqlCommand(Sql, con).ExecuteScalar() & "")
-        End Using
     End Function
 
     Private Shared Function Total(ByVal F As eInvoice, ByVal Col As DataGridViewColumn) As Double
@@ -133,13 +90,13 @@ Public Class EInvoiceTests
         F.SaveButton.PerformClick()
         Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No
         ' 2 x 100.20 + 50 = 250.40, CGST and SGST 22.54 each: 295.48, rounded to 295.
-        Assert.Equal(295.0, Scalar("SELECT Net_Total FROM einv_main WHERE Uniquekey='" & Key & "'"))
-        Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM einv_main WHERE CV_Name='Anna Traders' AND CV_Code='C1' AND Uniquekey='" & Key & "'"))
-        Assert.Equal(2.0, Scalar("SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Key & "'"))
-        Assert.Equal(22.54, Scalar("SELECT SUM(Cgst_Amount) FROM einv_items WHERE UniqueKey='" & Key & "'"))
+        Assert.Equal(295.0, Scalar(Db, "SELECT Net_Total FROM einv_main WHERE Uniquekey='" & Key & "'"))
+        Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_main WHERE CV_Name='Anna Traders' AND CV_Code='C1' AND Uniquekey='" & Key & "'"))
+        Assert.Equal(2.0, Scalar(Db, "SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Key & "'"))
+        Assert.Equal(22.54, Scalar(Db, "SELECT SUM(Cgst_Amount) FROM einv_items WHERE UniqueKey='" & Key & "'"))
         ' The customer's account (C1 -> 2011) is debited the rounded total; debits equal credits.
-        Assert.Equal(295.0, Scalar("SELECT Amount_Dr FROM md_ledger WHERE Dr_No_CP=2011 AND UniqueKey='" & Key & "'"))
-        Assert.Equal(Math.Round(Scalar("SELECT SUM(Amount_Dr) FROM md_ledger WHERE UniqueKey='" & Key & "'"), 2), Math.Round(Scalar("SELECT SUM(Amount_Cr) FROM md_ledger WHERE UniqueKey='" & Key & "'"), 2))
+        Assert.Equal(295.0, Scalar(Db, "SELECT Amount_Dr FROM md_ledger WHERE Dr_No_CP=2011 AND UniqueKey='" & Key & "'"))
+        Assert.Equal(Math.Round(Scalar(Db, "SELECT SUM(Amount_Dr) FROM md_ledger WHERE UniqueKey='" & Key & "'"), 2), Math.Round(Scalar(Db, "SELECT SUM(Amount_Cr) FROM md_ledger WHERE UniqueKey='" & Key & "'"), 2))
         Assert.Equal(CDbl(No + 1), CDbl(F.NewNoGet("Transaction-Sales", 1)))
     End Sub
 
@@ -150,16 +107,16 @@ Public Class EInvoiceTests
         Dim No As Integer = CInt(Val(F.De_No.Text))
         ' The stock report's and RefreshCompleteStock's sum for the item.
         Dim StockSql As String = "SELECT IFNULL(SUM(Stock), 0) FROM einv_items WHERE ItemCode='IT001'"
-        Dim Before As Double = Scalar(StockSql)
+        Dim Before As Double = Scalar(Db, StockSql)
         Fill(F, "Anna Traders", 0, 3, 100)
         F.SaveButton.PerformClick()
         Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No
         ' 300 at 18 % intra-state: CGST 27 (Tax1), SGST 27 (Tax2), no IGST (Tax3).
-        Assert.Equal(27.0, Scalar("SELECT Tax1 FROM einv_main WHERE Uniquekey='" & Key & "'"))
-        Assert.Equal(27.0, Scalar("SELECT Tax2 FROM einv_main WHERE Uniquekey='" & Key & "'"))
-        Assert.Equal(0.0, Scalar("SELECT Tax3 FROM einv_main WHERE Uniquekey='" & Key & "'"))
-        Assert.Equal(-3.0, Scalar("SELECT Stock FROM einv_items WHERE UniqueKey='" & Key & "'"))
-        Assert.Equal(Before - 3, Scalar(StockSql))
+        Assert.Equal(27.0, Scalar(Db, "SELECT Tax1 FROM einv_main WHERE Uniquekey='" & Key & "'"))
+        Assert.Equal(27.0, Scalar(Db, "SELECT Tax2 FROM einv_main WHERE Uniquekey='" & Key & "'"))
+        Assert.Equal(0.0, Scalar(Db, "SELECT Tax3 FROM einv_main WHERE Uniquekey='" & Key & "'"))
+        Assert.Equal(-3.0, Scalar(Db, "SELECT Stock FROM einv_items WHERE UniqueKey='" & Key & "'"))
+        Assert.Equal(Before - 3, Scalar(Db, StockSql))
     End Sub
 
     <Fact>
@@ -190,8 +147,8 @@ Public Class EInvoiceTests
         Finally
             AnswerYes = False
         End Try
-        Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM einv_main WHERE CV_Name='CANCELLED' AND Net_Total=0 AND Uniquekey='" & Key & "'"))
-        Assert.Equal(0.0, Scalar("SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Key & "'"))
+        Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_main WHERE CV_Name='CANCELLED' AND Net_Total=0 AND Uniquekey='" & Key & "'"))
+        Assert.Equal(0.0, Scalar(Db, "SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Key & "'"))
         Assert.Equal(CStr(No), F.De_No.Text)
     End Sub
 

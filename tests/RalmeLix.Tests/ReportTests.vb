@@ -7,6 +7,13 @@ Imports RalmeLix
 ''' sale outside the period and one purchase.
 ''' </summary>
 Public Class ReportTests
+    Implements IDisposable
+
+    Private ReadOnly Closer As Timer = Message_Closer()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Closer.Stop()
+    End Sub
 
     Friend Shared Function OpenReport(Master As String) As Report
         DataBaseName_Module = "h7_report_test"

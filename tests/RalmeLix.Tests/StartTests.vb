@@ -1,5 +1,4 @@
 Imports System.Windows.Forms
-Imports MySql.Data.MySqlClient
 Imports RalmeLix
 Imports Xunit
 
@@ -14,7 +13,7 @@ Public Class StartTests
     Private Const Db As String = "h1_start_tests"
     Private Shared Started As Integer = -1
     Private Shared StartedOn As Form1
-    Private ReadOnly Closer As New Timer With {.Interval = 200}
+    Private ReadOnly Closer As Timer = Message_Closer()
 
     Private Shared ReadOnly Property F As Form1
         Get
@@ -23,22 +22,11 @@ Public Class StartTests
     End Property
 
     Public Sub New()
-        ' Message boxes are modal: close each one as it appears.
-        AddHandler Closer.Tick, Sub()
-                                    For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If M.GetType().Name = "MessageBoxForm" Then M.Close()
-                                    Next
-                                End Sub
-        Closer.Start()
         ' Other test classes point the modules at their own database: each test sets its own.
         DataBaseName_Module = Db
         ClientID_Module = 10 : CompanyID_Module = 1
         If Started < 0 Then
-            Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";")
-                con.Open()
-                Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db, con).ExecuteNonQuery()
-            End Using
-            Started = F.Start_Database()
+            Started = Start_Test_Database(Db)
         ElseIf F IsNot StartedOn Then
             ' Default form instances are kept per thread: a Form1 new to this thread gets the second start.
             F.Start_Database()
@@ -55,45 +43,48 @@ Public Class StartTests
         GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(B, {EventArgs.Empty})
     End Sub
 
-    Private Shared Function Scalar(ByVal Sql As String) As Double
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Database=" & Db)
-            con.Open()
-            Return Val(New MySqlCommand(Sql, con).ExecuteScalar() & "")
-        End Using
-    End Function
-
     <Fact>
     Public Sub Fresh_start_creates_database_tables_and_seed_rows()
         Assert.Equal(1, Started)
         For Each T In {"einv_main", "einv_items", "gst_e_invewb", "md_manufacturer_items", "md_manufacturer_main", "md_ledger_transaction_items", "dm_setting01", "invdm_setting01"}
-            Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM information_schema.tables WHERE table_schema='" & Db & "' AND table_name='" & T & "'"))
+            Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM information_schema.tables WHERE table_schema='" & Db & "' AND table_name='" & T & "'"))
         Next
-        Assert.Equal(13.0, Scalar("SELECT COUNT(*) FROM dm_transaction_main WHERE clientID=10"))
-        Assert.True(Scalar("SELECT COUNT(*) FROM dm_accountheads WHERE ClientID=10") > 0)
-        Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey='Company_Information|-|1|-|10'"))
+        Assert.Equal(13.0, Scalar(Db, "SELECT COUNT(*) FROM dm_transaction_main WHERE clientID=10"))
+        Assert.True(Scalar(Db, "SELECT COUNT(*) FROM dm_accountheads WHERE ClientID=10") > 0)
+        Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey='Company_Information|-|1|-|10'"))
     End Sub
 
     <Fact>
     Public Sub Second_start_finds_the_database_and_adds_no_rows()
-        Dim Heads As Double = Scalar("SELECT COUNT(*) FROM dm_accountheads")
+        Dim Heads As Double = Scalar(Db, "SELECT COUNT(*) FROM dm_accountheads")
         Assert.Equal(1, F.Start_Database())
         Assert.False(F.IsDisposed)
-        Assert.Equal(13.0, Scalar("SELECT COUNT(*) FROM dm_transaction_main"))
-        Assert.Equal(Heads, Scalar("SELECT COUNT(*) FROM dm_accountheads"))
+        Assert.Equal(13.0, Scalar(Db, "SELECT COUNT(*) FROM dm_transaction_main"))
+        Assert.Equal(Heads, Scalar(Db, "SELECT COUNT(*) FROM dm_accountheads"))
     End Sub
 
     <Fact>
     Public Sub Saved_settings_are_read_back_as_written()
-        F._host_TB.Text = _host : F._user_TB.Text = _user : F._pass_TB.Text = _pass : F._port1_TB.Text = _port
-        F._ClientID.Text = "10" : F._CompanyID.Text = "1"
-        DBforAllNo = 0
-        F.File_Host_Write(3)
-        _host = "" : _port = "" : ClientID_Module = 0
-        Assert.Equal(1, F.Host_DB_File_Read())
-        Assert.Equal(F._host_TB.Text, _host)
-        Assert.Equal("3306", _port)
-        Assert.Equal(10.0, ClientID_Module)
-        Assert.Equal(0, DBforAllNo)
+        ' The settings file goes to a folder of the test's own: the user's file under Root_Directory stays as it is.
+        Dim Kept As String = Root_Directory
+        Root_Directory = IO.Path.Combine(IO.Path.GetTempPath(), "h1_start_tests_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Root_Directory)
+        Try
+            F._host_TB.Text = _host : F._user_TB.Text = _user : F._pass_TB.Text = _pass : F._port1_TB.Text = _port
+            F._ClientID.Text = "10" : F._CompanyID.Text = "1"
+            DBforAllNo = 0
+            F.File_Host_Write(3)
+            _host = "" : _port = "" : ClientID_Module = 0
+            Assert.Equal(1, F.Host_DB_File_Read())
+            Assert.Equal(F._host_TB.Text, _host)
+            Assert.Equal("3306", _port)
+            Assert.Equal(10.0, ClientID_Module)
+            Assert.Equal(0, DBforAllNo)
+        Finally
+            IO.File.Delete(Root_Directory & "\Host_DB_File.txt")
+            IO.Directory.Delete(Root_Directory, True)
+            Root_Directory = Kept
+        End Try
     End Sub
 
     <Fact>
@@ -116,7 +107,7 @@ Public Class StartTests
         Click(F.MenuColor_Default_Refresh_Button)
         F.MenuColor_DG.Rows(0).Cells("BG_AREA_R").Value = 120
         Click(F.SaveDFaultCompanyIDButton2)
-        Assert.Equal(120.0, Scalar("SELECT Int01 FROM dm_setting01 WHERE UniqueKey='MenuColor_Setup|-|BackGround|-|10|-|1'"))
+        Assert.Equal(120.0, Scalar(Db, "SELECT Int01 FROM dm_setting01 WHERE UniqueKey='MenuColor_Setup|-|BackGround|-|10|-|1'"))
         Click(F.MenuColor_Default_Refresh_Button)
         F.Show_Main_Page_BG_Color()
         Assert.Equal(120.0, Val(F.MenuColor_DG.Rows(0).Cells("BG_AREA_R").Value))
