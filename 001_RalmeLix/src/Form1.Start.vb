@@ -107,7 +107,7 @@ Partial Public Class Form1
             DKCreateFolder(Folder)
         Next
         ' The button images shipped beside the program go where ImageFileLocation points.
-        Dim Shipped As String = Path.Combine(Application.StartupPath, "Images")
+        Dim Shipped As String = Path.Combine(Path.GetDirectoryName(GetType(Form1).Assembly.Location), "Images")
         If Directory.Exists(Shipped) Then
             For Each Img As String In Directory.GetFiles(Shipped)
                 Dim Target As String = ImageFileLocation & Path.GetFileName(Img)

@@ -25,6 +25,7 @@ Partial Module Module1
     Public Sub UpdateDatabase(ByVal WayNo As Int32)
 
         Dim BatchNo As Int32 = 0
+        DFLWODbox.Items.Clear()
 
         If WayNo = 0 Then
 
