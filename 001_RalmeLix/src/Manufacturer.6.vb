@@ -117,6 +117,7 @@ Partial Public Class Manufacturer
 
         CustListGroupBox2.Visible = False
         Process_GroupBox.Visible = False
+        CellMa_Minus.Visible = False : CellMa_Plus.Visible = False
 
     End Sub
     Private Sub SJ_Process_Execute()

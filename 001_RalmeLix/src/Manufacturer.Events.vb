@@ -443,7 +443,7 @@ Partial Public Class Manufacturer
     ''' <summary>Saves the stages listed in Process_DG as the process master of the item shown.</summary>
     Private Sub Save_Process_Create_Btn_Click(sender As Object, e As EventArgs) Handles Save_Process_Create_Btn.Click
         Dim Code As String = Trim(Process_Itean_Code_LB.Text)
-        If Len(Code) <= 3 Or StrComp(Process_GroupBox.Text, "Process Stock") = 0 Then Exit Sub
+        If Len(Code) = 0 Or StrComp(Process_GroupBox.Text, "Process Stock") = 0 Then Exit Sub
         Param_Execute("Delete from md_manufacturer_process Where ItemCode=@p0 and ClientID=@p1 and Companyid=@p2", Code, Val(ClientID_Module), Val(CompanyID_Module))
         Dim Stage As Integer = 0
         For Each PR As DataGridViewRow In Process_DG.Rows
@@ -459,7 +459,7 @@ Partial Public Class Manufacturer
 
     Private Sub Delete_Process_Create_Btn_Click(sender As Object, e As EventArgs) Handles Delete_Process_Create_Btn.Click
         Dim Code As String = Trim(Process_Itean_Code_LB.Text)
-        If Len(Code) <= 3 Then Exit Sub
+        If Len(Code) = 0 Then Exit Sub
         If MessageBox.Show("Delete all process stages of " & Code, "Delete", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
         Param_Execute("Delete from md_manufacturer_process Where ItemCode=@p0 and ClientID=@p1 and Companyid=@p2", Code, Val(ClientID_Module), Val(CompanyID_Module))
         Check_process_avail(Code, 1)

@@ -95,6 +95,8 @@ Partial Public Class eInvoice
     End Sub
 
     Private Sub TaxMethod_CB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TaxMethod_CB.SelectedIndexChanged
+        ' Load sets the method before the totals grid exists, then loads the tax rows itself and marks "Change".
+        If TaxLabel_Change.Text <> "Change" Then Exit Sub
         Show_SaveTaxSetting()
         De_Calculate()
     End Sub

@@ -98,6 +98,10 @@ Partial Public Class eInvoice
             Next
             De_ItemPrint_Gap.Text = "20" : De_Corp_PageCutoffRow.Text = "760" : De_PrintSetup_Total_Row_TB.Text = "780"
         End If
+        ' The layout types the print draws (eInvoice.16.vb), and "#M-" with each einv_main column.
+        For Each T As String In "B2C_Text|Branches|Cgst_Rate|Co_Address_L_1|Co_Address_L_2|Co_Address_L_3|Co_Bank_Account_Number|Co_Bank_Branch_IFSC|Co_Bank_Details|Co_Bank_Type_of_Accounts|Co_Details_TitleHead|Co_GST_No|Co_Name|Doc_Details|Doc_MUL_Details|EINV_AckDt|EINV_AckNo|EINV_EwbValidTill|EInv_EwbDated|EInv_EwbNo|EInv_IRN_No|EInv_Text|Footer_01|Footer_02|Gst_Rate|If Ship_Name Exist - Text|If-IGST-ELSE-CGST|If-IGST-ELSE-SGST|Igst_Rate|Line|Multi_H_Line|Multi_V_Line|Now|OutStanding|Print_Copy|Print_PageNo|Print_Text_Run_Time|Rectangle-BGColor|Retail_IF_Text|Sgst_Rate|Side_Tot_Name|Side_Tot_Value|User_Login|VC_Details|VC_MUL_Details".Split("|"c).Concat({"If-IGST-TEXT-AAAA|ELSE|TEXT-BBBB"}).Concat(De_Main_BEnd_ListBox.Items.Cast(Of Object).Select(Function(x) "#M-" & x.ToString))
+            If Not De_Print_M_DG_Type.Items.Contains(T) Then De_Print_M_DG_Type.Items.Add(T)
+        Next
         If De_PrintSetup_Main_DataGridView1.Rows.Count <= 1 Then
             For Each M In {New With {.T = "Co_Name", .TN = "", .X = 20, .Y = 20, .W = 600, .S = 14, .F = "Bold", .R = 0}, New With {.T = "Text", .TN = Current_Master.Text.Replace("Transaction-", ""), .X = 500, .Y = 20, .W = 200, .S = 12, .F = "Bold", .R = 0},
                            New With {.T = "Text", .TN = "No:", .X = 20, .Y = 70, .W = 60, .S = 10, .F = "Regular", .R = 0}, New With {.T = "#M-A_No_", .TN = "", .X = 80, .Y = 70, .W = 200, .S = 10, .F = "Bold", .R = 0},

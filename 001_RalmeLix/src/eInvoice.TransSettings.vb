@@ -273,12 +273,15 @@ Partial Public Class eInvoice
         For Each R As DataRow In SettingRows(SettingKey("Transporter_Master")).Rows
             TM_DG.Rows.Add(Cs(R("FStr02")), Cs(R("FStr03")))
         Next
+        TM_GroupBox.Height = TM_DG.Bottom + 8
         TM_GroupBox.Visible = True
         TM_GroupBox.BringToFront()
     End Sub
 
     Private Sub TM_Save_Btn_Click(sender As Object, e As EventArgs) Handles TM_Save_Btn.Click
         Dim K As String = SettingKey("Transporter_Master")
+        ' The grid is read-only: Save adds the e-way bill's current transporter to the master.
+        If Len(Trim(EwInv_transporter_id.Text)) > 0 AndAlso Not TM_DG.Rows.Cast(Of DataGridViewRow).Any(Function(x) Cs(x.Cells(TD_Gstin.Name).Value) = Trim(EwInv_transporter_id.Text)) Then TM_DG.Rows.Add(Trim(EwInv_transporter_id.Text), Trim(EwInv_transporter_name.Text))
         Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", K)
         For Each R As DataGridViewRow In TM_DG.Rows
             If Not R.IsNewRow AndAlso Len(Cs(R.Cells(TD_Gstin.Name).Value)) > 0 Then Trans_SettingRow("invdm_setting01", K, "Transporter_Master", {Cs(R.Cells(TD_Gstin.Name).Value), Cs(R.Cells(TD_Name.Name).Value)})
