@@ -85,7 +85,8 @@ Partial Public Class Book_Accounts
         End If
     End Sub
 
-    Private Sub ListAccount_DG_MouseDown(sender As Object, e As MouseEventArgs) Handles ListAccount_DG.MouseDown
+    ''' <summary>The account list and the head list move with a right-button drag.</summary>
+    Private Sub ListAccount_DG_MouseDown(sender As Object, e As MouseEventArgs) Handles ListAccount_DG.MouseDown, HeadList2_DG2.MouseDown
         If e.Button = MouseButtons.Right Then
             allowCoolMove = True
             myCoolPoint = New Point(e.X, e.Y)
@@ -93,11 +94,12 @@ Partial Public Class Book_Accounts
         End If
     End Sub
 
-    Private Sub ListAccount_DG_MouseMove(sender As Object, e As MouseEventArgs) Handles ListAccount_DG.MouseMove
-        If allowCoolMove Then ListAccount_DG.Location = New Point(ListAccount_DG.Left + e.X - myCoolPoint.X, ListAccount_DG.Top + e.Y - myCoolPoint.Y)
+    Private Sub ListAccount_DG_MouseMove(sender As Object, e As MouseEventArgs) Handles ListAccount_DG.MouseMove, HeadList2_DG2.MouseMove
+        Dim L As Control = CType(sender, Control)
+        If allowCoolMove Then L.Location = New Point(L.Left + e.X - myCoolPoint.X, L.Top + e.Y - myCoolPoint.Y)
     End Sub
 
-    Private Sub ListAccount_DG_MouseUp(sender As Object, e As MouseEventArgs) Handles ListAccount_DG.MouseUp
+    Private Sub ListAccount_DG_MouseUp(sender As Object, e As MouseEventArgs) Handles ListAccount_DG.MouseUp, HeadList2_DG2.MouseUp
         allowCoolMove = False
         Me.Cursor = Cursors.Default
     End Sub
@@ -297,23 +299,6 @@ Partial Public Class Book_Accounts
         ElseIf e.KeyCode = Keys.Escape Then
             HeadList2_DG2.Visible = False
         End If
-    End Sub
-
-    Private Sub HeadList2_DG2_MouseDown(sender As Object, e As MouseEventArgs) Handles HeadList2_DG2.MouseDown
-        If e.Button = MouseButtons.Right Then
-            allowCoolMove = True
-            myCoolPoint = New Point(e.X, e.Y)
-            Me.Cursor = Cursors.SizeAll
-        End If
-    End Sub
-
-    Private Sub HeadList2_DG2_MouseMove(sender As Object, e As MouseEventArgs) Handles HeadList2_DG2.MouseMove
-        If allowCoolMove Then HeadList2_DG2.Location = New Point(HeadList2_DG2.Left + e.X - myCoolPoint.X, HeadList2_DG2.Top + e.Y - myCoolPoint.Y)
-    End Sub
-
-    Private Sub HeadList2_DG2_MouseUp(sender As Object, e As MouseEventArgs) Handles HeadList2_DG2.MouseUp
-        allowCoolMove = False
-        Me.Cursor = Cursors.Default
     End Sub
 
     ''' <summary>A moved list stays on top of the boxes it covers.</summary>

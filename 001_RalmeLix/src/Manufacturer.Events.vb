@@ -16,31 +16,28 @@ Partial Public Class Manufacturer
 
     ''' <summary>Puts the machines that Fill_Machine_Name read (ALLView.Machine_DG) into this form's machine lists.</summary>
     Private Sub Show_Machine_Lists()
-        Dim T As DataTable = TryCast(ALLView.Machine_DG.DataSource, DataTable)
-        For Each Cb As ComboBox In {SJ_MachineNo_CoBx, SJ_MachineName_CoBx, NPM_TB_ID, NPM_CB_MachineName}
-            Cb.Items.Clear()
-        Next
-        If T Is Nothing Then Exit Sub
-        For Each R As DataRow In T.Rows
-            SJ_MachineNo_CoBx.Items.Add(R("Machine_id") & "")
-            NPM_TB_ID.Items.Add(R("Machine_id") & "")
-            SJ_MachineName_CoBx.Items.Add(R("Machine_Description") & "")
-            NPM_CB_MachineName.Items.Add(R("Machine_Description") & "")
-        Next
+        Show_Lists(ALLView.Machine_DG, "Machine_id", "Machine_Description", {SJ_MachineNo_CoBx, NPM_TB_ID}, {SJ_MachineName_CoBx, NPM_CB_MachineName})
     End Sub
 
     ''' <summary>Puts the employees that Fill_Employee_Name read (ALLView.Employee_DG) into this form's employee lists.</summary>
     Private Sub Show_Employee_Lists()
-        Dim T As DataTable = TryCast(ALLView.Employee_DG.DataSource, DataTable)
-        For Each Cb As ComboBox In {SJ_EmpNo_CoBx, SJ_EmpName_CoBx, EMP_ID_Cbx, Emp_Name_Cbx}
+        Show_Lists(ALLView.Employee_DG, "EmployeeCode", "EmployeeName", {SJ_EmpNo_CoBx, EMP_ID_Cbx}, {SJ_EmpName_CoBx, Emp_Name_Cbx})
+    End Sub
+
+    ''' <summary>Fills the code lists and the name lists from the rows of a module grid, in the same order.</summary>
+    Private Sub Show_Lists(ByVal Grid As DataGridView, ByVal CodeCol As String, ByVal NameCol As String, ByVal CodeBoxes() As ComboBox, ByVal NameBoxes() As ComboBox)
+        Dim T As DataTable = TryCast(Grid.DataSource, DataTable)
+        For Each Cb As ComboBox In CodeBoxes.Concat(NameBoxes)
             Cb.Items.Clear()
         Next
         If T Is Nothing Then Exit Sub
         For Each R As DataRow In T.Rows
-            SJ_EmpNo_CoBx.Items.Add(R("EmployeeCode") & "")
-            EMP_ID_Cbx.Items.Add(R("EmployeeCode") & "")
-            SJ_EmpName_CoBx.Items.Add(R("EmployeeName") & "")
-            Emp_Name_Cbx.Items.Add(R("EmployeeName") & "")
+            For Each Cb As ComboBox In CodeBoxes
+                Cb.Items.Add(R(CodeCol) & "")
+            Next
+            For Each Cb As ComboBox In NameBoxes
+                Cb.Items.Add(R(NameCol) & "")
+            Next
         Next
     End Sub
 
