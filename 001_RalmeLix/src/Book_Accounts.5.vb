@@ -82,6 +82,9 @@ Partial Public Class Book_Accounts
         Jr_Pay_Save_DataGridView2.Rows.Clear()
 
         Jr_ChqNo_TB.Text = ""
+        Jr_VC_Code_LB.Text = ""
+        VC_NAME_LB.Text = ""
+        Jr_BaseValue_LB.Text = "0"
 
         Free_Select_CkBox.Checked = False
 

@@ -240,6 +240,7 @@ Partial Public Class Book_Accounts
         Dim s_ACID As String
         Dim Vch_no As String
         Jr_Journal_DataGridView.Rows.Clear()
+        Balance_DataGridView.Rows.Clear()
         RowIdx = 0
         s_ACID = ""
         Vch_no = ""
@@ -269,6 +270,8 @@ Partial Public Class Book_Accounts
             Else
                 Jr_Journal_DataGridView.Rows(RowIdx).Cells(Jr_AmtCrDr.Name).Value = Jr_Journal_DataGridView.Rows(RowIdx).Cells(Jr_DGMain_CreditAmount.Name).Value
             End If
+            Jr_Journal_DataGridView.Rows(RowIdx).Cells(Jr_DGMain_Amount.Name).Value = Jr_Journal_DataGridView.Rows(RowIdx).Cells(Jr_AmtCrDr.Name).Value
+            Balance_DataGridView.Rows.Add(Jr_Journal_DataGridView.Rows(RowIdx).Cells(Jr_DGMain_ACName.Name).Value, ToGetBalance(Jr_Journal_DataGridView.Rows(RowIdx).Cells(Jr_DGMain_ACNo.Name).Value), "", Jr_Journal_DataGridView.Rows(RowIdx).Cells(Jr_DGMain_ACNo.Name).Value, Jr_Journal_DataGridView.Rows(RowIdx).Cells(Jr_DGMain_ACNo2.Name).Value)
 
 
         Next

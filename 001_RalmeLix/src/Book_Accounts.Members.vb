@@ -33,6 +33,7 @@ Partial Public Class Book_Accounts
     Private Sub FillDatagrid()
         Dim Heads As DataTable = Param_Table("Select ACID, Account_Head from dm_accountheads Where ClientID=@p0 Order by ACID", ClientID_Module)
         AH_DataGridView1.DataSource = Heads
+        FA_ACName_DG.DataSource = Heads.Copy ' AccountNameOf finds the main heads here
         ' Codes ending in 00 are main heads (x0000) and account heads (xx x00); HeadList2_DG2 offers them.
         Dim Groups As New DataView(Heads.Copy)
         If Heads.Columns.Contains("ACID") Then Groups.RowFilter = "ACID % 100 = 0"
