@@ -109,7 +109,7 @@ Partial Public Class eInvoice
         P("Co_address1", CompanyAddressLine1_Module) : P("Co_address2", CompanyAddressLine2_Module) : P("Co_location", CompanyLocality_Module)
         P("Co_pincode", CompanyPinCode_Module) : P("Co_state_code", CompanyFromStateCode_Module) : P("Co_state_Name", CompanyState_Module)
         P("Co_phone_number", CompanyPhoneNo_Module) : P("Co_email", CompanyEmailID_Module)
-        P("Name", De_Name_TB.Text) : P("CV_Code", Cust_ID.Text) : P("CV_gstin", J_GSTNo.Text) : P("CV_Name", De_Name_TB.Text)
+        P("Name", De_Name_TB.Text) : P("CV_Code", Cust_ID.Text) : P("CV_gstin", J_GSTNo.Text) : P("Tax2_No", J_GSTNo.Text) : P("CV_Name", De_Name_TB.Text)
         P("CV_trade_name", De_Name_TB.Text) : P("CV_place_of_supply", StateTB.Text) : P("CV_address1", J_Address.Text)
         P("CV_address_200", J_Address.Text) : P("CV_location", CityTB.Text) : P("CV_pincode", ZipTB.Text)
         P("CV_state_code", State_Code.Text) : P("CV_state_Name", StateTB.Text) : P("CV_Country", CountryTB.Text)
@@ -204,7 +204,8 @@ Partial Public Class eInvoice
     ''' </summary>
     Private Function SAVE_CHECK() As Integer
         If Len(Trim(De_Name_TB.Text)) = 0 Then MsgBox(" Select the " & If(De_RD_Vendor.Checked, "Vendor", "Customer")) : Return 0
-        If Val(CStr(De_Total_DataGridView4.Rows(0).Cells(De_Tot_Products.Name).Value)) = 0 And De_Name_TB.Text <> "CANCELLED" Then De_Calculate()
+        ' The product count is recounted from the lines on screen, never taken from an earlier total.
+        If De_Name_TB.Text <> "CANCELLED" Then De_Calculate()
         If Val(CStr(De_Total_DataGridView4.Rows(0).Cells(De_Tot_Products.Name).Value)) = 0 And De_Name_TB.Text <> "CANCELLED" Then MsgBox(" No Item Entered") : Return 0
         PrintView_or_Save(2)
         Return CInt(Val(De_No.Text))
@@ -245,6 +246,8 @@ Partial Public Class eInvoice
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
         If SAVE_CHECK() = 0 Then Exit Sub
         MsgBox(Current_Master.Text.Replace("Transaction-", "") & " " & PPTrn_TextBox.Text & " Saved")
+        ' "Save & Generate E-Invoice" (EinvoiceforCheckBox, copied to EInv_CheckMain for each new document) generates on Save.
+        If EInv_CheckMain.Checked Then GST_Invoice_Generate()
         If De_Auto_NextNo_Save_CB.Checked Then NewButtonExecute(1) : De_Calculate()
     End Sub
 

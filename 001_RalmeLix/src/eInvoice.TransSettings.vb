@@ -66,7 +66,17 @@ Partial Public Class eInvoice
     ''' </summary>
     Private Sub Show_De_Item_Main_Generator()
         Dim Rows = De_Item_Setting_DataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow AndAlso Len(Cs(x.Cells(De_It_DBName.Name).Value)) > 0).OrderBy(Function(x) Val(Cs(x.Cells(De_It_Priority.Name).Value))).ToList()
+        ' The open document's lines are kept by column name through the rebuild.
+        Dim Lines As New List(Of Dictionary(Of String, Object))
         With De_Item_Main_Generator_DG
+            For Each L As DataGridViewRow In .Rows
+                If L.IsNewRow Then Continue For
+                Dim V As New Dictionary(Of String, Object)
+                For Each Cl As DataGridViewColumn In .Columns
+                    V(Cl.Name) = L.Cells(Cl.Index).Value
+                Next
+                If V.Values.Any(Function(x) Len(Cs(x)) > 0) Then Lines.Add(V)
+            Next
             .Rows.Clear()
             .Columns.Clear()
             For Each R As DataGridViewRow In Rows
@@ -84,9 +94,16 @@ Partial Public Class eInvoice
                 If Len(Cs(R.Cells(De_It_Decimal.Name).Value)) > 0 Then C.DefaultCellStyle.Format = "N" & CInt(Val(Cs(R.Cells(De_It_Decimal.Name).Value)))
                 .Columns.Add(C)
             Next
+            For Each V In Lines
+                Dim N As Integer = .Rows.Add(1)
+                For Each K As String In V.Keys
+                    If .Columns.Contains(K) Then .Rows(N).Cells(K).Value = V(K)
+                Next
+            Next
             .Rows.Add(1)
         End With
         GRow = 0
+        If Lines.Count > 0 Then De_Calculate()
     End Sub
 
     Private Sub Save_Button_De_It_Setting_Click(sender As Object, e As EventArgs) Handles Save_Button_De_It_Setting.Click
@@ -267,8 +284,14 @@ Partial Public Class eInvoice
         If e.RowIndex >= 0 And PTRT_Enable_CB.Checked Then PTRT_TextBox.Text = Cs(PTRT_DG.Rows(e.RowIndex).Cells(PTRT_Details.Name).Value)
     End Sub
 
+    ' The transporter boxes the master saves from and picks into: those of the panel it was opened from.
+    Private TM_Id_Box As Control, TM_Name_Box As Control
+
     ''' <summary>Transporter master (GSTIN, name) kept under "Transporter_Master|-|master|-|client".</summary>
     Private Sub Transporter_Master_Click(sender As Object, e As EventArgs) Handles Transporter_Master.Click
+        Dim OnEInv As Boolean = Ewb_Inv_Group.Contains(CType(sender, Control))
+        TM_Id_Box = If(OnEInv, CType(EwInv_transporter_id, Control), EW_Transporter_id)
+        TM_Name_Box = If(OnEInv, CType(EwInv_transporter_name, Control), EW_Transporter_name)
         TM_DG.Rows.Clear()
         For Each R As DataRow In SettingRows(SettingKey("Transporter_Master")).Rows
             TM_DG.Rows.Add(Cs(R("FStr02")), Cs(R("FStr03")))
@@ -281,7 +304,7 @@ Partial Public Class eInvoice
     Private Sub TM_Save_Btn_Click(sender As Object, e As EventArgs) Handles TM_Save_Btn.Click
         Dim K As String = SettingKey("Transporter_Master")
         ' The grid is read-only: Save adds the e-way bill's current transporter to the master.
-        If Len(Trim(EwInv_transporter_id.Text)) > 0 AndAlso Not TM_DG.Rows.Cast(Of DataGridViewRow).Any(Function(x) Cs(x.Cells(TD_Gstin.Name).Value) = Trim(EwInv_transporter_id.Text)) Then TM_DG.Rows.Add(Trim(EwInv_transporter_id.Text), Trim(EwInv_transporter_name.Text))
+        If TM_Id_Box IsNot Nothing AndAlso Len(Trim(TM_Id_Box.Text)) > 0 AndAlso Not TM_DG.Rows.Cast(Of DataGridViewRow).Any(Function(x) Cs(x.Cells(TD_Gstin.Name).Value) = Trim(TM_Id_Box.Text)) Then TM_DG.Rows.Add(Trim(TM_Id_Box.Text), Trim(TM_Name_Box.Text))
         Param_Execute("Delete from invdm_setting01 Where Uniquekey=@p0", K)
         For Each R As DataGridViewRow In TM_DG.Rows
             If Not R.IsNewRow AndAlso Len(Cs(R.Cells(TD_Gstin.Name).Value)) > 0 Then Trans_SettingRow("invdm_setting01", K, "Transporter_Master", {Cs(R.Cells(TD_Gstin.Name).Value), Cs(R.Cells(TD_Name.Name).Value)})
@@ -293,11 +316,11 @@ Partial Public Class eInvoice
         If TM_DG.CurrentRow IsNot Nothing AndAlso Not TM_DG.CurrentRow.IsNewRow Then TM_DG.Rows.Remove(TM_DG.CurrentRow)
     End Sub
 
-    ''' <summary>The chosen transporter fills the e-way bill transporter id and name.</summary>
+    ''' <summary>The chosen transporter fills the transporter id and name of the panel the master was opened from.</summary>
     Private Sub TM_DG_DoubleClick(sender As Object, e As EventArgs) Handles TM_DG.DoubleClick
-        If TM_DG.CurrentRow Is Nothing OrElse TM_DG.CurrentRow.IsNewRow Then Exit Sub
-        EwInv_transporter_id.Text = Cs(TM_DG.CurrentRow.Cells(TD_Gstin.Name).Value)
-        EwInv_transporter_name.Text = Cs(TM_DG.CurrentRow.Cells(TD_Name.Name).Value)
+        If TM_DG.CurrentRow Is Nothing OrElse TM_DG.CurrentRow.IsNewRow OrElse TM_Id_Box Is Nothing Then Exit Sub
+        TM_Id_Box.Text = Cs(TM_DG.CurrentRow.Cells(TD_Gstin.Name).Value)
+        TM_Name_Box.Text = Cs(TM_DG.CurrentRow.Cells(TD_Name.Name).Value)
         TM_GroupBox.Visible = False
     End Sub
 
