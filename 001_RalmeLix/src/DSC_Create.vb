@@ -45,7 +45,7 @@ Public Class DSC_Create
         Dim XY As String() = Trim(SignXY_TB.Text).Split(New Char() {","c, "|"c, " "c, ";"c}, StringSplitOptions.RemoveEmptyEntries)
         If XY.Length >= 2 Then X = Val(XY(0)) : Y = Val(XY(1))
         Try
-            If GlobalFontSettings.FontResolver Is Nothing Then GlobalFontSettings.FontResolver = New DSC_FontResolver()
+            If GlobalFontSettings.FontResolver Is Nothing Then GlobalFontSettings.FontResolver = New TransPdfFontResolver()
             Dim Document As PdfDocument = PdfReader.Open(Source, PdfDocumentOpenMode.Modify)
             Dim Page As PdfPage = Document.Pages(Document.PageCount - 1)
             Using Gfx As XGraphics = XGraphics.FromPdfPage(Page, XGraphicsPdfPageOptions.Append)
@@ -65,24 +65,4 @@ Public Class DSC_Create
         End Try
     End Function
 
-End Class
-
-''' <summary>
-''' PDFsharp finds no fonts by itself off Windows: every family is served from the DejaVu Sans
-''' files of the system (bold where asked).
-''' </summary>
-Public Class DSC_FontResolver
-    Implements IFontResolver
-
-    Public Function ResolveTypeface(familyName As String, bold As Boolean, italic As Boolean) As FontResolverInfo Implements IFontResolver.ResolveTypeface
-        Return New FontResolverInfo(If(bold, "DejaVuSans-Bold", "DejaVuSans"))
-    End Function
-
-    Public Function GetFont(faceName As String) As Byte() Implements IFontResolver.GetFont
-        For Each Folder As String In New String() {"/usr/share/fonts/truetype/dejavu", Environment.GetFolderPath(Environment.SpecialFolder.Fonts)}
-            Dim FontFile As String = Path.Combine(Folder & "", faceName & ".ttf")
-            If File.Exists(FontFile) Then Return File.ReadAllBytes(FontFile)
-        Next
-        Return Nothing
-    End Function
 End Class

@@ -1,6 +1,3 @@
-Imports System.Data.Common
-Imports MySql.Data.MySqlClient
-Imports System.Data.SqlClient
 Public Class MasterCustomerVendor
 
     ''' <summary>UniqueKey of the row picked from the list; empty for a new entry.</summary>
@@ -143,65 +140,28 @@ Public Class MasterCustomerVendor
         If Len(Trim(Category_CB.Text)) = 0 Then Category_CB.Text = "Main"
         Dim Table As String = If(IsVendor(), "dm_vendortable", "dm_customertable")
         Dim NameCol As String = If(IsVendor(), "Vendor_Name", "Customer_Name")
-        Dim Cn As DbConnection
-        If DBforAllNo = 10 Then
-            Cn = New SqlConnection("Data Source=" & _host & "; Initial Catalog=" & DataBaseName_Module & "; User ID=" & _user & "; Password=" & _pass & ";")
+        Dim IDNO As Integer
+        Dim QuerryText As String
+        If Len(Picked_UniqueKey) = 0 Then
+            Dim Max_Table As DataTable = Param_Table("SELECT MAX(IDNO) FROM " & Table & " WHERE ClientID=@p0", ClientID_Module)
+            If Max_Table.Rows.Count = 0 Then Return False
+            IDNO = Val(Max_Table.Rows(0)(0).ToString) + 1
+            ID_TB.Text = If(IsVendor(), "V", "C") & IDNO
+            QuerryText = "INSERT INTO " & Table & " (ID, IDNO, " & NameCol & ", Tax_No2, Address, City, Zip_Code, Mobile_No, eMail_ID, Shipping_Address, State, State_Code, Country, Currency, Category, UniqueKey, ClientID)" &
+                " VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p0)"
         Else
-            Cn = New MySqlConnection(ConValue)
+            IDNO = Val(Mid(ID_TB.Text, 2))
+            QuerryText = "UPDATE " & Table & " SET " & NameCol & "=@p3, Tax_No2=@p4, Address=@p5, City=@p6, Zip_Code=@p7, Mobile_No=@p8," &
+                " eMail_ID=@p9, Shipping_Address=@p10, State=@p11," &
+                " State_Code=@p12, Country=@p13, Currency=@p14, Category=@p15, UniqueKey=@p16 WHERE UniqueKey=@p17"
         End If
-        Try
-            Cn.Open()
-            Cn.ChangeDatabase(DataBaseName_Module)
-            Dim Cmd As DbCommand = Cn.CreateCommand()
-            AddParam(Cmd, "@ClientID", ClientID_Module)
-            Dim IDNO As Integer
-            If Len(Picked_UniqueKey) = 0 Then
-                Cmd.CommandText = "SELECT MAX(IDNO) FROM " & Table & " WHERE ClientID=@ClientID"
-                IDNO = Val(Cmd.ExecuteScalar().ToString) + 1
-                ID_TB.Text = If(IsVendor(), "V", "C") & IDNO
-                Cmd.CommandText = "INSERT INTO " & Table & " (ID, IDNO, " & NameCol & ", Tax_No2, Address, City, Zip_Code, Mobile_No, eMail_ID, Shipping_Address, State, State_Code, Country, Currency, Category, UniqueKey, ClientID)" &
-                    " VALUES (@ID, @IDNO, @Name, @Tax_No2, @Address, @City, @Zip_Code, @Mobile_No, @eMail_ID, @Shipping_Address, @State, @State_Code, @Country, @Currency, @Category, @UniqueKey, @ClientID)"
-            Else
-                IDNO = Val(Mid(ID_TB.Text, 2))
-                Cmd.CommandText = "UPDATE " & Table & " SET " & NameCol & "=@Name, Tax_No2=@Tax_No2, Address=@Address, City=@City, Zip_Code=@Zip_Code, Mobile_No=@Mobile_No," &
-                    " eMail_ID=@eMail_ID, Shipping_Address=@Shipping_Address, State=@State," &
-                    " State_Code=@State_Code, Country=@Country, Currency=@Currency, Category=@Category, UniqueKey=@UniqueKey WHERE UniqueKey=@OldKey"
-                AddParam(Cmd, "@OldKey", Picked_UniqueKey)
-            End If
-            Dim NewKey As String = ID_TB.Text & "|-|" & Trim(Category_CB.Text) & "|-|" & ClientID_Module
-            AddParam(Cmd, "@ID", ID_TB.Text)
-            AddParam(Cmd, "@IDNO", IDNO)
-            AddParam(Cmd, "@Name", Trim(Name_TB.Text))
-            AddParam(Cmd, "@Tax_No2", UCase(Trim(GSTIN_TB.Text)))
-            AddParam(Cmd, "@Address", Trim(Address_TB.Text))
-            AddParam(Cmd, "@City", Trim(City_TB.Text))
-            AddParam(Cmd, "@Zip_Code", Trim(Zip_Code_TB.Text))
-            AddParam(Cmd, "@Mobile_No", Trim(Mobile_No_TB.Text))
-            AddParam(Cmd, "@eMail_ID", Trim(eMail_ID_TB.Text))
-            AddParam(Cmd, "@Shipping_Address", Trim(Shipping_Address_TB.Text))
-            AddParam(Cmd, "@State", Trim(StateTB.Text))
-            AddParam(Cmd, "@State_Code", Trim(State_Code.Text))
-            AddParam(Cmd, "@Country", Trim(CountryTB.Text))
-            AddParam(Cmd, "@Currency", Trim(Curency.Text))
-            AddParam(Cmd, "@Category", Trim(Category_CB.Text))
-            AddParam(Cmd, "@UniqueKey", NewKey)
-            Cmd.ExecuteNonQuery()
-            Picked_UniqueKey = NewKey
-        Catch ex As Exception
-            MsgBox(ex.Message)
-            Return False
-        Finally
-            Cn.Close()
-        End Try
+        Dim NewKey As String = ID_TB.Text & "|-|" & Trim(Category_CB.Text) & "|-|" & ClientID_Module
+        If Param_Execute(QuerryText, ClientID_Module, ID_TB.Text, IDNO, Trim(Name_TB.Text), UCase(Trim(GSTIN_TB.Text)), Trim(Address_TB.Text), Trim(City_TB.Text),
+                         Trim(Zip_Code_TB.Text), Trim(Mobile_No_TB.Text), Trim(eMail_ID_TB.Text), Trim(Shipping_Address_TB.Text), Trim(StateTB.Text),
+                         Trim(State_Code.Text), Trim(CountryTB.Text), Trim(Curency.Text), Trim(Category_CB.Text), NewKey, Picked_UniqueKey) < 0 Then Return False
+        Picked_UniqueKey = NewKey
         CustomerorVendorData_Change_Module = CustomerorVendorData_Change_Module + 1
         Refresh_CV_List()
         Return True
     End Function
-
-    Private Sub AddParam(Cmd As DbCommand, Name As String, Value As Object)
-        Dim P As DbParameter = Cmd.CreateParameter()
-        P.ParameterName = Name
-        P.Value = Value
-        Cmd.Parameters.Add(P)
-    End Sub
 End Class

@@ -3,16 +3,26 @@ Imports MySql.Data.MySqlClient
 ' The program's parameterised statements: every value is passed as a parameter (@p0, @p1 ...)
 ' on the program's own connection settings and database.
 Partial Module Module1
-    Private Function Param_Command(ByVal QuerryText As String, ByVal con1 As MySqlConnection, ByVal Values() As Object) As MySqlCommand
-        Dim cmd As New MySqlCommand(QuerryText, con1)
+    Private Function Param_Command(ByVal QuerryText As String, ByVal con1 As Common.DbConnection, ByVal Values() As Object) As Common.DbCommand
+        Dim cmd As Common.DbCommand = con1.CreateCommand()
+        cmd.CommandText = QuerryText
         For i = 0 To Values.Length - 1
-            cmd.Parameters.AddWithValue("@p" & i, If(Values(i), DBNull.Value))
+            Dim P As Common.DbParameter = cmd.CreateParameter()
+            P.ParameterName = "@p" & i
+            P.Value = If(Values(i), DBNull.Value)
+            cmd.Parameters.Add(P)
         Next
         Return cmd
     End Function
 
-    Private Function Param_Open() As MySqlConnection
-        Dim con1 As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
+    ''' <summary>The program's server: SQL Server where DBforAllNo is 10, as Module1's own functions choose, else MySQL.</summary>
+    Private Function Param_Open() As Common.DbConnection
+        Dim con1 As Common.DbConnection
+        If DBforAllNo = 10 Then
+            con1 = New SqlClient.SqlConnection("Data Source=" & _host & "; Initial Catalog=" & DataBaseName_Module & "; User ID=" & _user & "; Password=" & _pass & ";")
+        Else
+            con1 = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
+        End If
         con1.Open()
         con1.ChangeDatabase(DataBaseName_Module)
         Return con1
@@ -34,8 +44,12 @@ Partial Module Module1
     Friend Function Param_Table(ByVal QuerryText As String, ByVal ParamArray Values() As Object) As DataTable
         Dim dt As New DataTable("Table")
         Try
-            Using con1 = Param_Open(), cmd = Param_Command(QuerryText, con1, Values), ad As New MySqlDataAdapter(cmd)
-                ad.Fill(dt)
+            Using con1 = Param_Open(), cmd = Param_Command(QuerryText, con1, Values)
+                If TypeOf cmd Is MySqlCommand Then
+                    Call New MySqlDataAdapter(cmd).Fill(dt)
+                Else
+                    Call New SqlClient.SqlDataAdapter(cmd).Fill(dt)
+                End If
             End Using
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & QuerryText)

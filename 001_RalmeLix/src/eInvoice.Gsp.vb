@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Imports EwayBill
 Imports Newtonsoft.Json.Linq
 Imports QRCoder
@@ -258,10 +257,6 @@ Partial Public Class eInvoice
         End If
     End Sub
 
-    Private Function Gsp_Connection() As MySqlConnection
-        Return New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;Database=" & DataBaseName_Module)
-    End Function
-
     ''' <summary>
     ''' Like Check_Irn_Available for a delivery challan's e-way bill: fills the e-way labels from
     ''' the gst_e_invewb row of UKey and returns 0, or clears them and returns 1 when none is stored.
@@ -269,17 +264,7 @@ Partial Public Class eInvoice
     Public Function Check_EwayBill_Available(ByVal UKey As String) As Integer
         EsayBillNo_LB.Text = "" : EsayBillDt_LB.Text = "" : EsayBillValidDt_LB.Text = ""
         EsayBillCancelDt_LB.Text = "" : EsayBill_URL_RT.Text = ""
-        Dim Row_Table As New DataTable
-        Try
-            Using Cn As MySqlConnection = Gsp_Connection()
-                Dim Cmd As New MySqlCommand("SELECT EwbNo, EwbDt, EwbValidTill, EWayPdf, CancelDate_Waybill FROM gst_e_invewb WHERE UniqueKey=@UKey", Cn)
-                Cmd.Parameters.AddWithValue("@UKey", UKey)
-                Call New MySqlDataAdapter(Cmd).Fill(Row_Table)
-            End Using
-        Catch ex As Exception
-            MsgBox(ex.Message)
-            Return 1
-        End Try
+        Dim Row_Table As DataTable = Param_Table("SELECT EwbNo, EwbDt, EwbValidTill, EWayPdf, CancelDate_Waybill FROM gst_e_invewb WHERE UniqueKey=@p0", UKey)
         If Row_Table.Rows.Count = 0 Then Return 1
         With Row_Table.Rows(0)
             If Len(Trim(Convert.ToString(.Item("EwbNo")))) <= 5 Then Return 1
@@ -423,30 +408,11 @@ Partial Public Class eInvoice
         EsayBillValidDt_LB.Text = Gsp_Reply_Value(Resp_string, "validUpto")
         EsayBill_URL_RT.Text = Gsp_Reply_Value(Resp_string, "url")
         Dim UKey As String = CompanyAddressGSTNO_Module & "|-|" & Financial_Year_Module & "|-|" & ClientID_Module & "|-|" & CompanyID_Module & "|-|" & Current_Master.Text & "|-|" & Val(De_No.Text)
-        Try
-            Using Cn As MySqlConnection = Gsp_Connection()
-                Cn.Open()
-                Dim Cmd As New MySqlCommand("INSERT INTO gst_e_invewb (UniqueKey, ClientID, GSP, SandBox_Or_Production, document_type, InvNo, GSTNo, EwbNo, EwbDt, EwbValidTill, EWayPdf, Json_DC_EwayBill_File, Ewb_Vehicle_Number, Ewb_Distance, Way_Program) " &
-                    "VALUES (@UKey, @Client, 'MastersIndia', @Mode, @DocType, @InvNo, @Gstin, @EwbNo, @EwbDt, @Valid, @Url, @Json, @Veh, @Dist, 'DC-E-WayBill') " &
-                    "ON DUPLICATE KEY UPDATE EwbNo=@EwbNo, EwbDt=@EwbDt, EwbValidTill=@Valid, EWayPdf=@Url, Json_DC_EwayBill_File=@Json, Ewb_Vehicle_Number=@Veh, Ewb_Distance=@Dist, CancelDate_Waybill=NULL", Cn)
-                Cmd.Parameters.AddWithValue("@UKey", UKey)
-                Cmd.Parameters.AddWithValue("@Client", Val(ClientID_Module))
-                Cmd.Parameters.AddWithValue("@Mode", If(GSP_Production_Enable_Cbx.Checked, "Production", "Sandbox"))
-                Cmd.Parameters.AddWithValue("@DocType", EW_document_type.Text)
-                Cmd.Parameters.AddWithValue("@InvNo", EW_document_number.Text)
-                Cmd.Parameters.AddWithValue("@Gstin", EW_gstin_of_consignee.Text)
-                Cmd.Parameters.AddWithValue("@EwbNo", EsayBillNo_LB.Text)
-                Cmd.Parameters.AddWithValue("@EwbDt", EsayBillDt_LB.Text)
-                Cmd.Parameters.AddWithValue("@Valid", EsayBillValidDt_LB.Text)
-                Cmd.Parameters.AddWithValue("@Url", EsayBill_URL_RT.Text)
-                Cmd.Parameters.AddWithValue("@Json", Resp_string)
-                Cmd.Parameters.AddWithValue("@Veh", EW_vehicle_number.Text)
-                Cmd.Parameters.AddWithValue("@Dist", EW_transportation_distance.Text)
-                Cmd.ExecuteNonQuery()
-            End Using
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
+        Param_Execute("INSERT INTO gst_e_invewb (UniqueKey, ClientID, GSP, SandBox_Or_Production, document_type, InvNo, GSTNo, EwbNo, EwbDt, EwbValidTill, EWayPdf, Json_DC_EwayBill_File, Ewb_Vehicle_Number, Ewb_Distance, Way_Program) " &
+            "VALUES (@p0, @p1, 'MastersIndia', @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, 'DC-E-WayBill') " &
+            "ON DUPLICATE KEY UPDATE EwbNo=@p6, EwbDt=@p7, EwbValidTill=@p8, EWayPdf=@p9, Json_DC_EwayBill_File=@p10, Ewb_Vehicle_Number=@p11, Ewb_Distance=@p12, CancelDate_Waybill=NULL",
+            UKey, Val(ClientID_Module), If(GSP_Production_Enable_Cbx.Checked, "Production", "Sandbox"), EW_document_type.Text, EW_document_number.Text, EW_gstin_of_consignee.Text,
+            EsayBillNo_LB.Text, EsayBillDt_LB.Text, EsayBillValidDt_LB.Text, EsayBill_URL_RT.Text, Resp_string, EW_vehicle_number.Text, EW_transportation_distance.Text)
         MsgBox("E-Way Bill No: " & EsayBillNo_LB.Text)
     End Sub
 
@@ -493,17 +459,7 @@ Partial Public Class eInvoice
     ''' earlier e-way bills (gst_e_invewb) in Eway_VehicleNo_DG to pick from.
     ''' </summary>
     Private Sub Get_DG_EINV_TransporterName_Btn_Click(sender As Object, e As EventArgs) Handles Get_DG_EINV_TransporterName_Btn.Click
-        Dim Used As New DataTable
-        Try
-            Using Cn As MySqlConnection = Gsp_Connection()
-                Dim Cmd As New MySqlCommand("SELECT DISTINCT Ewb_Vehicle_Number, Ewb_Transporter_id, Ewb_Transporter_name FROM gst_e_invewb WHERE ClientID=@Client AND (LENGTH(Ewb_Vehicle_Number) > 0 OR LENGTH(Ewb_Transporter_id) > 0)", Cn)
-                Cmd.Parameters.AddWithValue("@Client", Val(ClientID_Module))
-                Call New MySqlDataAdapter(Cmd).Fill(Used)
-            End Using
-        Catch ex As Exception
-            MsgBox(ex.Message)
-            Exit Sub
-        End Try
+        Dim Used As DataTable = Param_Table("SELECT DISTINCT Ewb_Vehicle_Number, Ewb_Transporter_id, Ewb_Transporter_name FROM gst_e_invewb WHERE ClientID=@p0 AND (LENGTH(Ewb_Vehicle_Number) > 0 OR LENGTH(Ewb_Transporter_id) > 0)", Val(ClientID_Module))
         If Used.Rows.Count = 0 Then
             MsgBox("No earlier vehicle or transporter")
             Exit Sub
