@@ -42,7 +42,7 @@ Public Class DSC_Create
             Exit Function
         End If
         Dim X As Double = 380, Y As Double = 720
-        Dim XY As String() = Trim(SignXY_TB.Text).Split(New Char() {","c, "|"c, " "c, ";"c}, StringSplitOptions.RemoveEmptyEntries)
+        Dim XY As String() = Trim(SignXY_TB.Text).Split(New Char() {","c, "|"c, " "c, ";"c, ":"c, "["c, "]"c}, StringSplitOptions.RemoveEmptyEntries)
         If XY.Length >= 2 Then X = Val(XY(0)) : Y = Val(XY(1))
         Try
             If GlobalFontSettings.FontResolver Is Nothing Then GlobalFontSettings.FontResolver = New DSC_FontResolver()

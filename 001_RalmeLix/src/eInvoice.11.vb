@@ -50,6 +50,7 @@ Partial Public Class eInvoice
                                             Argu = "E-INvoice" & "|*|" & "Production" & "|*|" & Access_Token_Module & "|*|" & "Data2" & "|*|" & DataBaseName_Module & "|*|" & _host & "|*|" & _pass & "|*|" & _port & "|*|" & _user & "|*|" & ClientID_Module & "|*|" & CompanyID_Module & "|*|" & uniqueid & "|*|" &
                                       Td_document_type.Text & "|*|" & Td_supply_type.Text & "|*|" & Td_charge_type.Text & "|*|" & Td_Igst_on_intra.Text & "|*|" & Trim(CompanyAddressGSTNO_Module) & "|*|" & Trim(Field_for_Einvoice_RTB.Text)
                                         End If
+                                        Argu = Argu & "|*|" & Trim(Other_Data_RT.Text)
                                         Copy_RichTextBox.Text = Argu
                                         Process.Start(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "GST_E_Invoice_MI_EMas.exe"), Argu)
                                     Catch ex As Exception

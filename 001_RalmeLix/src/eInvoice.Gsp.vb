@@ -215,6 +215,8 @@ Partial Public Class eInvoice
             If Len(EsayBillCancelDt_LB.Text) > 5 Then
                 IRN_Cancelled_DateTime_TB.Text = EsayBillCancelDt_LB.Text
                 Update_Cancel_GST_Edge_Data(Way, "Cancel-E-WayBill")
+                ' The IRN stays active: the screen shows it again with the e-way bill's cancel date.
+                Check_Irn_Available(CompanyAddressGSTNO_Module & "|-|" & Financial_Year_Module & "|-|" & ClientID_Module & "|-|" & CompanyID_Module & "|-|" & Current_Master.Text & "|-|" & Val(De_No.Text))
             End If
             Exit Sub
         End If
@@ -321,7 +323,7 @@ Partial Public Class eInvoice
         EW_gstin_of_consignee.Text = Trim(Buyer_GST_No.Text)
         If Len(EW_gstin_of_consignee.Text) <> 15 Then EW_gstin_of_consignee.Text = "URP"
         EW_legal_name_of_consignee.Text = Trim(De_Name_TB.Text)
-        EW_address1_of_consignee.Text = Mid(De_Address.Text.Replace(",", "").Replace("""", "").Replace(vbCrLf, " "), 1, 99)
+        EW_address1_of_consignee.Text = Mid(J_Address.Text.Replace(",", "").Replace("""", "").Replace(vbCrLf, " "), 1, 99)
         EW_place_of_consignee.Text = Trim(CityTB.Text)
         EW_pincode_of_consignee.Text = Trim(ZipTB.Text)
         EW_state_of_supply.Text = Trim(StateTB.Text)

@@ -5,8 +5,9 @@ Imports Newtonsoft.Json.Linq
 ' The e-invoice job of the helper that RalmeLix's eInvoice starts as GST_E_Invoice_MI_EMas.exe
 ' with 18 fields joined by "|*|": E-INvoice, Sandbox/Production, access token, Data2, database,
 ' host, password, port, user, ClientID, CompanyID, the document key (FY|-|Client|-|Company|-|
-' Master|-|No), document type, supply type, charge type, igst_on_intra, company GSTIN and the
-' form's e-invoice field. It loads the document from einv_main / einv_items, posts the IRN
+' Master|-|No), document type, supply type, charge type, igst_on_intra, company GSTIN, the
+' form's e-invoice "Item Field" (the item fields of a line's description) and, 19th, the e-way
+' bill details given with the IRN. It loads the document from einv_main / einv_items, posts the IRN
 ' request to the provider (address: the setting GSP_PROVIDER_URL, as in RalmeLix) and stores the
 ' reply in gst_e_invewb, where eInvoice's Check_Irn_Available reads it.
 Partial Public Class MainForm
@@ -105,6 +106,7 @@ Partial Public Class MainForm
         For Each Col As DataGridViewColumn In Main_DG.Columns
             Dim Db_Name As String = Col.Name
             If Db_Name.StartsWith("seller_") Then Db_Name = "Co_" & Db_Name.Substring(7)
+            If Db_Name = "Co_trade_name" Then Db_Name = "Co_Name"
             If Db_Name.StartsWith("buy_") Then Db_Name = "CV_" & Db_Name.Substring(4)
             If Db_Name = "CV_legal_name" Then Db_Name = "CV_Name"
             If Main_Table.Columns.Contains(Db_Name) Then Main_DG.Rows(0).Cells(Col.Index).Value = Trim(Convert.ToString(Main_Table.Rows(0).Item(Db_Name)))
@@ -115,7 +117,22 @@ Partial Public Class MainForm
             .Cells("transction_Igst_on_intra").Value = Td_Igst_on_intra
             .Cells("document_document_type").Value = Td_document_type
             .Cells("seller_gstin").Value = EI_gstin
+            ' A company without a legal name of its own is known by its name.
+            If Len(Convert.ToString(.Cells("seller_legal_name").Value)) = 0 Then .Cells("seller_legal_name").Value = .Cells("seller_trade_name").Value
         End With
+        ' The e-way bill details RalmeLix hands on with the IRN ("Eway Bill Include"): its
+        ' e-way-by-IRN template with the transport filled in, quotes lost on the command line.
+        If Arg_Fields.Length > 18 Then
+            For Each Pair As String In Arg_Fields(18).Replace("{", ",").Replace("}", ",").Replace("""", "").Split(","c)
+                Dim Key As String = Trim(Pair.Split(":"c)(0)), Value As String = Trim(Mid(Pair, InStr(Pair, ":") + 1))
+                If Key = "distance" Then Key = "transportation_distance"
+                If InStr(Pair, ":") > 0 And Main_DG.Columns.Contains("ewaybill_" & Key) And Not Value.StartsWith("ewaybill_") Then Main_DG.Rows(0).Cells("ewaybill_" & Key).Value = Value
+            Next
+        End If
+        ' The item fields named one a line in the e-invoice setting "Item Field" (ItemName when
+        ' none is named) make a line's description.
+        ItemFName_split_vbcrlf = If(Arg_Fields.Length > 17, Arg_Fields(17), "").Replace(vbCr, "").Split(New Char() {vbLf, " "c}, StringSplitOptions.RemoveEmptyEntries)
+        If ItemFName_split_vbcrlf.Length = 0 Then ItemFName_split_vbcrlf = New String() {"ItemName"}
         For Each Item_Row As DataRow In Item_Table.Rows
             Dim R As Integer = Item_DG.Rows.Add()
             For Each Col As DataGridViewColumn In Item_DG.Columns
@@ -125,6 +142,18 @@ Partial Public Class MainForm
                 If Item_Table.Columns.Contains(Db_Name) Then Item_DG.Rows(R).Cells(Col.Index).Value = Trim(Convert.ToString(Item_Row.Item(Db_Name)))
             Next
             If Len(Trim(Convert.ToString(Item_DG.Rows(R).Cells("item_list_item_serial_number").Value))) = 0 Then Item_DG.Rows(R).Cells("item_list_item_serial_number").Value = R + 1
+            If Len(Convert.ToString(Item_DG.Rows(R).Cells("item_list_hsn_code").Value)) = 0 Then Item_DG.Rows(R).Cells("item_list_hsn_code").Value = Trim(Convert.ToString(Item_Row.Item("HSN")))
+            If Len(Convert.ToString(Item_DG.Rows(R).Cells("item_list_product_description").Value)) = 0 Then
+                FieldNameGet = ""
+                For Each FName As String In ItemFName_split_vbcrlf
+                    If Item_Table.Columns.Contains(Trim(FName)) Then FieldNameGet = Trim(FieldNameGet & " " & Trim(Convert.ToString(Item_Row.Item(Trim(FName)))))
+                Next
+                Item_DG.Rows(R).Cells("item_list_product_description").Value = FieldNameGet
+            End If
+            ' Is_Service as saved, else Y for a SAC code (chapter 99), N for goods.
+            Td_item_list_is_service = UCase(Trim(Convert.ToString(Item_DG.Rows(R).Cells("item_list_is_service").Value)))
+            If Td_item_list_is_service <> "Y" And Td_item_list_is_service <> "N" Then Td_item_list_is_service = If(Convert.ToString(Item_DG.Rows(R).Cells("item_list_hsn_code").Value).StartsWith("99"), "Y", "N")
+            Item_DG.Rows(R).Cells("item_list_is_service").Value = Td_item_list_is_service
             Batch_DG.Rows.Add(Trim(Convert.ToString(Item_Row.Item("BatchNo"))), Trim(Convert.ToString(Item_Row.Item("expiry_date"))), Trim(Convert.ToString(Item_Row.Item("warranty_date"))))
         Next
         Return 1

@@ -8,8 +8,9 @@
 ' It works from its input: tokens are issued and checked, GSTINs are format-checked, the IRN is
 ' the SHA-256 of supplier GSTIN, financial year, document type and number, acknowledgement and
 ' e-way bill numbers run in sequence, validity follows the distance, a second IRN for the same
-' document and a cancel of an unknown one are refused. What it issues is kept in
-' GspProvider_state.json (GSP_STUB_STATE) for later calls. The signed invoice and QR are JWTs
+' document, a request without the seller's / buyer's legal name and address or an item's
+' description, is_service, HSN, price, amount or rate, and a cancel of an unknown one are
+' refused. What it issues is kept in GspProvider_state.json (GSP_STUB_STATE) for later calls. The signed invoice and QR are JWTs
 ' signed HS256 with the stand-in's own key, not NIC's. Distance is an estimate from the pincodes;
 ' exchange rates come from its own table. Replies are HTTP 200 with compact JSON.
 Imports System.IO
@@ -153,6 +154,11 @@ Public Module GspProvider
         Return ""
     End Function
 
+    ''' The names of Need that J (Block) leaves empty, each as " Block.name".
+    Private Function Missing_Fields(J As JToken, Block As String, ParamArray Need As String()) As String
+        Return String.Concat(Need.Where(Function(N) Len(Field(J, N)) = 0).Select(Function(N) " " & Block & "." & N))
+    End Function
+
     Private Function Gstin_Ok(G As String) As Boolean
         Return Gstin_Rx.IsMatch(G & "")
     End Function
@@ -195,6 +201,13 @@ Public Module GspProvider
         If Not DateTime.TryParseExact(Field(Doc, "document_date"), "dd/MM/yyyy", Nothing, Globalization.DateTimeStyles.None, Doc_Date) OrElse Doc_Date > Today Then Return Fail("Invalid Document Date")
         Dim Items As JArray = TryCast(Req("item_list"), JArray)
         If Items Is Nothing OrElse Items.Count = 0 Then Return Fail("Item list is empty")
+        Dim Missing As String = Missing_Fields(Seller, "seller_details", "legal_name", "address1", "location", "pincode", "state_code") &
+            Missing_Fields(Buyer, "buyer_details", "legal_name", "address1", "location", "pincode", "state_code", "place_of_supply")
+        For Each Item As JToken In Items
+            Missing &= Missing_Fields(Item, "item_list", "item_serial_number", "product_description", "is_service", "hsn_code", "unit_price", "total_amount", "gst_rate")
+            If Not {"Y", "N"}.Contains(Field(Item, "is_service")) Then Missing &= " item_list.is_service (Y/N)"
+        Next
+        If Len(Missing) > 0 Then Return Fail("Required field missing:" & Missing)
         Dim Fy_Start As Integer = If(Doc_Date.Month >= 4, Doc_Date.Year, Doc_Date.Year - 1)
         Dim Fy As String = Fy_Start & "-" & ((Fy_Start + 1) Mod 100).ToString("00")
         Dim Irn As String = Sha256_Hex(Gstin & Fy & Doc_Type & Doc_No)
@@ -209,7 +222,9 @@ Public Module GspProvider
         Inv_Data.Remove("access_token")
         Inv_Data("Irn") = Irn : Inv_Data("AckNo") = Ack_No : Inv_Data("AckDt") = Ack_Dt
         State("irns")(Irn) = New JObject From {{"gstin", Gstin}, {"doc_no", Doc_No}, {"doc_type", Doc_Type}, {"doc_date", Field(Doc, "document_date")}, {"ack_no", Ack_No}, {"ack_dt", Ack_Dt},
-            {"buyer", Buyer_Gstin}, {"total", Total}, {"qr", Signed_Qr}, {"status", "ACT"}, {"cancel_date", Nothing}, {"ewb", Nothing}}
+            {"buyer", Buyer_Gstin}, {"total", Total}, {"qr", Signed_Qr}, {"status", "ACT"}, {"cancel_date", Nothing}, {"ewb", Nothing},
+            {"seller_legal_name", Field(Seller, "legal_name")}, {"buyer_legal_name", Field(Buyer, "legal_name")}, {"items", New JArray(Items.Select(Function(I) Field(I, "product_description") & " [" & Field(I, "hsn_code") & ", service " & Field(I, "is_service") & "]"))}}
+        Console.WriteLine("IRN " & Irn & " for " & Doc_No & ": seller " & Field(Seller, "legal_name") & ", items " & String.Join("; ", State("irns")(Irn)("items").Select(Function(I) I.ToString())))
         Register(Gstin, Field(Seller, "legal_name"), Field(Seller, "trade_name"))
         Register(Buyer_Gstin, Field(Buyer, "legal_name"), Field(Buyer, "trade_name"))
         Dim Msg As New JObject From {{"AckNo", Ack_No}, {"AckDt", Ack_Dt}, {"Irn", Irn}, {"SignedInvoice", Jwt(Inv_Data)}, {"SignedQRCode", Signed_Qr}, {"Status", "ACT"},
