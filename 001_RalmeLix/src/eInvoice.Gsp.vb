@@ -215,7 +215,9 @@ Partial Public Class eInvoice
             If Len(EsayBillCancelDt_LB.Text) > 5 Then
                 IRN_Cancelled_DateTime_TB.Text = EsayBillCancelDt_LB.Text
                 Update_Cancel_GST_Edge_Data(Way, "Cancel-E-WayBill")
-                ' The IRN stays active: the screen shows it again with the e-way bill's cancel date.
+                ' The IRN stays active: no CANCELLED stamp (that is a challan's e-way label); the
+                ' IRN shows again with its e-way bill's cancel date.
+                EsayBillCancelDt_LB.Text = ""
                 Check_Irn_Available(CompanyAddressGSTNO_Module & "|-|" & Financial_Year_Module & "|-|" & ClientID_Module & "|-|" & CompanyID_Module & "|-|" & Current_Master.Text & "|-|" & Val(De_No.Text))
             End If
             Exit Sub
