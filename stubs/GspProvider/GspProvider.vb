@@ -205,7 +205,7 @@ Public Module GspProvider
             Missing_Fields(Buyer, "buyer_details", "legal_name", "address1", "location", "pincode", "state_code", "place_of_supply")
         For Each Item As JToken In Items
             Missing &= Missing_Fields(Item, "item_list", "item_serial_number", "product_description", "is_service", "hsn_code", "unit_price", "total_amount", "gst_rate")
-            If Not {"Y", "N"}.Contains(Field(Item, "is_service")) Then Missing &= " item_list.is_service (Y/N)"
+            If Len(Field(Item, "is_service")) > 0 And Not {"Y", "N"}.Contains(Field(Item, "is_service")) Then Missing &= " item_list.is_service (Y/N)"
         Next
         If Len(Missing) > 0 Then Return Fail("Required field missing:" & Missing)
         Dim Fy_Start As Integer = If(Doc_Date.Month >= 4, Doc_Date.Year, Doc_Date.Year - 1)
