@@ -187,6 +187,7 @@ Partial Public Class Form1
         Ok_No = CheckToConnect(1)
         If Ok_No = 1 Then
             Save_Host_Button1.Enabled = True
+            Start_After_Connect()
         End If
     End Sub
     Private Sub Save_Host_Button1_Click(sender As Object, e As EventArgs) Handles Save_Host_Button1.Click

@@ -1,6 +1,4 @@
 ' Form1's menu items, colour panel, Go To list, licence labels, timers and set-up panel events.
-' Menu items whose target has no code anywhere keep no handler: OpeningStock (both), Inward
-' (MenuStripCall_Inventory_Main is empty).
 Partial Public Class Form1
 
     ' ---- Vouchers (Book_Accounts TabPage4, Current_Master as Book_Accounts.5.vb compares it)
@@ -30,6 +28,12 @@ Partial Public Class Form1
     End Sub
     Private Sub PaymentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PaymentToolStripMenuItem.Click
         PaymentToolStripMenuItem.ShowDropDown()
+    End Sub
+    Private Sub FinalAccountingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FinalAccountingToolStripMenuItem.Click
+        FinalAccountingToolStripMenuItem.ShowDropDown()
+    End Sub
+    Private Sub InwardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InwardToolStripMenuItem.Click
+        InwardToolStripMenuItem.ShowDropDown()
     End Sub
 
     ' ---- Book_Accounts pages
@@ -108,7 +112,9 @@ Partial Public Class Form1
     Private Sub AutomaticConversionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AutomaticConversionToolStripMenuItem.Click
         Manufacturer_Open("Norms Conversion", 2)
     End Sub
-    Private Sub DirectConversionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DirectConversionToolStripMenuItem.Click
+    ' Opening stock is entered in the stock journal's QUANTITY PLUS grid: its einv_items rows
+    ' (Stock = + quantity) count in the stock the program recomputes from einv_items.
+    Private Sub DirectConversionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DirectConversionToolStripMenuItem.Click, OpeningStockToolStripMenuItem.Click, OpeningStockToolStripMenuItem1.Click
         Manufacturer_Open("Direct Conversion", 2)
     End Sub
     Private Sub ProcessMachiningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProcessMachiningToolStripMenuItem.Click

@@ -10,11 +10,19 @@ Partial Public Class Form1
         Dim Splash As Form = My.Application.SplashScreen
         If Splash IsNot Nothing AndAlso Not Splash.InvokeRequired Then Splash.TopMost = True : Splash.BringToFront() : Splash.Refresh()
         If Start_Database() = 0 Then
-            ' No server: the window stays open on the connection panel so the settings can be fixed.
+            ' No server: the window stays open on the connection panel so the settings can be
+            ' fixed; nothing else can be used until Check Connection reaches the server and the
+            ' rest of the start-up (Start_After_Connect) has passed.
+            Start_Lock(True)
             ServerSettingPanel.Visible = True
             ServerSettingPanel.BringToFront()
             Exit Sub
         End If
+        Start_Demo_Login()
+    End Sub
+
+    ''' <summary>Demo licence check, login and session; the program closes when either fails.</summary>
+    Private Sub Start_Demo_Login()
         ' Demo licence: stops the program once the cut-off date has passed.
         If Check_Demo() = 0 Then
             ' Closed once the message loop runs: a form closed inside its own Load is disposed
@@ -28,8 +36,42 @@ Partial Public Class Form1
             Exit Sub
         End If
         Start_Session()
+        Start_Lock(False)
         RenewalTimer.Enabled = True
         AutoBackupTimer.Enabled = True
+    End Sub
+
+    ' The controls Start_Lock switched off, switched on again once the login has passed.
+    Private Start_Locked As New List(Of Control)
+
+    ''' <summary>
+    ''' While the server is down at start: the menus, the main window's other parts and the
+    ''' panel's tool buttons are off; only the connection settings stay usable.
+    ''' </summary>
+    Private Sub Start_Lock(ByVal Locked As Boolean)
+        If Not Locked Then
+            For Each C As Control In Start_Locked
+                C.Enabled = True
+            Next
+            Start_Locked.Clear()
+            Exit Sub
+        End If
+        Dim Parts As New List(Of Control) From {MenuStrip, TableLayoutPanel1, Button2, Button3, Button4, FTP_Check_Btn, File_Up_Btn, downloadfile_btn}
+        For Each C As Control In ColorPanel.Controls
+            If C IsNot ServerSettingPanel And C IsNot Connect_GroupBox1 Then Parts.Add(C)
+        Next
+        For Each C As Control In Parts
+            If C.Enabled Then C.Enabled = False : Start_Locked.Add(C)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Check Connection after a start with the server down: the database, tables and seeds,
+    ''' then the demo check, login and session, as on a normal start.
+    ''' </summary>
+    Public Sub Start_After_Connect()
+        If Start_Locked.Count = 0 Then Exit Sub
+        If Start_Database_Ready() = 1 Then Start_Demo_Login()
     End Sub
 
     ''' <summary>
@@ -46,7 +88,11 @@ Partial Public Class Form1
             File_Host_Write(3)
         End If
         Show_Licence_Labels()
+        Return Start_Database_Ready()
+    End Function
 
+    ''' <summary>Connection, database, tables and seed rows from the server boxes: 1 when ready.</summary>
+    Private Function Start_Database_Ready() As Integer
         Dim NewDatabase As Boolean = Not Database_Exists()
         ' Prompt 2: test only; Prompt 0 also creates the database.
         If CheckToConnect(If(NewDatabase, 0, 2)) = 0 Then Return 0
@@ -56,6 +102,7 @@ Partial Public Class Form1
         Fill_AccountHeads()
         Seed_Transaction_Main()
         Seed_Company()
+        Seed_Tax_Setting()
         Return 1
     End Function
 
@@ -208,6 +255,32 @@ Partial Public Class Form1
         Vals(Cols.IndexOf("FStr16")) = "IN"
         Cols.AddRange({"UniqueKey", "ClientID"}) : Vals.Add(Key) : Vals.Add(ClientID_Module)
         Param_Insert("invdm_setting01", Cols.ToArray, Vals.ToArray)
+    End Sub
+
+    ''' <summary>
+    ''' The Tax_Main_Setting rows eInvoice's tax loader (Show_SaveTaxSetting) reads for the
+    ''' "Default Tax" method, pointing at the seeded account heads (FStr03 name, FStr04 variable,
+    ''' FStr06 kind, Int01 account, Int02 priority, Dec01 percent): the sales and purchase lines
+    ''' and CGST, SGST, IGST. Like the company row, they came from the online server before.
+    ''' </summary>
+    Public Sub Seed_Tax_Setting()
+        Dim Key As String = "Tax_Main_Setting" & "|-|" & "Default Tax" & "|-|" & ClientID_Module
+        Dim Have As DataTable = Param_Table("SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey=@p0", Key)
+        If Have.Rows.Count = 0 OrElse Val(Have.Rows(0)(0)) > 0 Then Exit Sub
+        For Each T As Object() In {New Object() {"Sales A/c", "Assessable_Value", "Sales", 41101, 0},
+                                   New Object() {"Puchase A/c", "Assessable_Value", "Purchase", 31101, 0},
+                                   New Object() {"CGST", "Assessable_Value", "Cgst_Amount", 11708, 5},
+                                   New Object() {"SGST", "Assessable_Value", "Sgst_Amount", 11709, 5},
+                                   New Object() {"IGST", "Total_Amount", "Igst_Amount", 11710, 5}}
+            Dim Cols As New List(Of String), Vals As New List(Of Object)
+            For i As Integer = 1 To 30
+                Cols.Add("FStr" & i.ToString("00")) : Vals.Add("")
+            Next
+            Vals(0) = "Tax_Main_Setting" : Vals(1) = "Default Tax" : Vals(2) = T(0) : Vals(3) = T(1) : Vals(5) = T(2)
+            Cols.AddRange({"SLNo1", "SLNo2", "FStrText", "Transaction_FStr", "Int01", "Int02", "Int03", "Int04", "Int05", "Dec01", "Dec02", "Dec03", "Dec04", "Dec05", "UniqueKey", "ClientID"})
+            Vals.AddRange({"", "", "", "", T(3), 1, 0, 0, 0, T(4), 0, 0, 0, 0, Key, ClientID_Module})
+            Param_Insert("invdm_setting01", Cols.ToArray, Vals.ToArray)
+        Next
     End Sub
 
     ''' <summary>Licence labels from the saved settings; DateCutoff (yyyyMMdd) is what Check_Demo records.</summary>

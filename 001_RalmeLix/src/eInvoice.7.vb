@@ -630,6 +630,20 @@ Partial Public Class eInvoice
             End If
         Next
 
+        ' No Other Main setting saved yet: party, direction, stock and ledger switches come from
+        ' the document's Transaction menu row (dm_transaction_main) as the start-up seeds it, and
+        ' the tax method is the first one (its accounts are seeded as Tax_Main_Setting rows).
+        If OtherMainSetting_DataGridView.Rows.Count <= 1 Then
+            Dim Doc As DataTable = Param_Table("SELECT To_From, Stock_Validated, LedgerPosting FROM dm_transaction_main WHERE clientID=@p0 AND Title=@p1", ClientID_Module, Current_Master.Text.Replace("Transaction-", ""))
+            If Doc.Rows.Count > 0 Then
+                De_RD_Vendor.Checked = StrComp(Doc.Rows(0)("To_From") & "", "Vendor") = 0 : De_RD_Customer.Checked = Not De_RD_Vendor.Checked
+                De_Document_In_RadioButton.Checked = StrComp(Doc.Rows(0)("Stock_Validated") & "", "In") = 0 : De_Document_Out_RadioButton.Checked = Not De_Document_In_RadioButton.Checked
+                De_StockValidated_Yes_RadioButton.Checked = StrComp(Doc.Rows(0)("Stock_Validated") & "", "None") <> 0 : De_StockValidated_No_RadioButton.Checked = Not De_StockValidated_Yes_RadioButton.Checked
+                De_LedgerPosting_Yes_RadioButton.Checked = StrComp(Doc.Rows(0)("LedgerPosting") & "", "Yes") = 0 : De_LedgerPosting_No_RadioButton.Checked = Not De_LedgerPosting_Yes_RadioButton.Checked
+                TaxMethod_CB.SelectedIndex = 0
+            End If
+        End If
+
         ' The totals grid is rebuilt from the controls just loaded, with one row per line in a
         ' fixed order. V is the index of the row just added. This order only matters until the
         ' sort below.

@@ -213,6 +213,11 @@ Partial Public Class eInvoice
                 VV = Total_Main_ListBox.FindStringExact(Total_help_CB_08.Text)
                 Total_Main_DG.Rows(VV).Cells(TG_AcNo.Name).Value = Val01
 
+            ElseIf StrComp(If(De_RD_Vendor.Checked, "Purchase", "Sales"), Value4, vbBinaryCompare) = 0 Then
+                ' The sales or purchase account of the document's total before tax (its party side).
+                VV = Total_Main_ListBox.FindStringExact(Total_help_CB_04.Text)
+                Total_Main_DG.Rows(VV).Cells(TG_AcNo.Name).Value = Val01
+
             ElseIf StrComp("Tax5", Value4, vbBinaryCompare) = 0 Then
                 Tax5ComboBox.Text = Value1
                 Tax5_Variable.Text = Value2
