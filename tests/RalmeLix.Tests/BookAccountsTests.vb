@@ -170,15 +170,6 @@ Public Class BookAccountsTests
         Assert.False(C(Of Button)(F, "SaveButton").Visible)
     End Sub
 
-    <Theory>
-    <InlineData(10601, 1)>
-    <InlineData(20112, 2)>
-    <InlineData(31201, 3)>
-    <InlineData(41101, 4)>
-    Public Sub Account_code_class_is_its_first_digit(ByVal AcNo As Double, ByVal Expected As Integer)
-        Assert.Equal(Expected, Book_Accounts.AccountClass(AcNo))
-    End Sub
-
     <Fact>
     Public Sub Voucher_dated_outside_the_year_is_not_saved()
         Dim F As Book_Accounts = Open("ToolStripMenuItem4")

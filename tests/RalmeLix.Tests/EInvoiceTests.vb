@@ -6,8 +6,8 @@ Imports Xunit
 ''' <summary>
 ''' Transactions in eInvoice, opened as Form1's Transaction menu opens them
 ''' (MenuStripCall_Transaction_Main), against a database of these tests' own.
-''' Company state 33; customer C1 is in state 33 (CGST + SGST), C2 in state 29 (IGST);
-''' both items have HSN 8471 at 18 %.
+''' The parties and products of TestSupport.Start_Document_Database: company state 33, customer
+''' C1 in state 33 (CGST + SGST), C2 in state 29 (IGST); both items have HSN 8471 at 18 %.
 ''' </summary>
 Public Class EInvoiceTests
     Implements IDisposable
@@ -29,21 +29,7 @@ Public Class EInvoiceTests
                                 End Sub
         Closer.Start()
         If Prepared Then Exit Sub
-        DataBaseName_Module = Db
-        ClientID_Module = 10 : CompanyID_Module = 1
-        ' As Form1 sets it: the financial year of today, which also fixes the year's last date.
-        Financial_Year_Module = Global.RalmeLix.My.MyProject.Forms.Form1.GetFinancialYear(Today) : CompanyFromStateCode_Module = "33"
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";")
-            con.Open()
-            Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db & "; CREATE DATABASE " & Db, con).ExecuteNonQuery()
-        End Using
-        For Each WayNo In {2, 14, 44, 342, 343}
-            UpdateDatabase(WayNo)
-        Next
-        Global.RalmeLix.My.MyProject.Forms.Form1.Start_Folders()
-        ' The QR placeholder picture comes from the program's Images folder (copied beside the build).
-        ImageFileLocation = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images") & IO.Path.DirectorySeparatorChar
-        Fill_Sales_Masters()
+        Start_Document_Database(Db)
         Prepared = True
     End Sub
 
@@ -198,6 +184,41 @@ Public Class EInvoiceTests
         F.Gross_With_Decimal_Cbx.Checked = True
         Run(F, "De_Calculate")
         Assert.Equal(99.94, Total(F, F.De_Tot_Gross_Total))
+    End Sub
+
+    <Fact>
+    Public Sub Digital_signature_writes_the_signed_pdf()
+        Dim F = Open("Sales")
+        Fill(F, "Anna Traders", 0, 1, 400)
+        F.SaveButton.PerformClick()
+        F.DSC_Main_Cbx.Text = "Test Token" : F.DSCID_RTB.Text = "Test Token"
+        F.TCL_RTB.Text = "TCL-0123456789" : F.Authtoken_RTB.Text = "AUTH-0123456789"
+        ' As a token picked from the DSC settings does (Get_Other_Data): the button follows the token.
+        F.Check_print_file_dsc_exist()
+        F.De_OP_1_CheckBox.Checked = True
+        AnswerYes = True
+        Try
+            Run(F, "DSC_Button_Click", F.DSC_Button, EventArgs.Empty)
+            Application.DoEvents()
+        Finally
+            AnswerYes = False
+        End Try
+        Dim Signed As String = F.FileName_Signed.Text.Replace("\", IO.Path.DirectorySeparatorChar)
+        Assert.True(IO.File.Exists(Signed), Signed & " " & Global.RalmeLix.My.MyProject.Forms.DSC_Create.Status_LB.Text)
+        Assert.Contains("DSC Test Token", IO.File.ReadAllText(Signed))
+    End Sub
+
+    <Fact>
+    Public Sub Purchase_from_a_vendor_brings_its_quantity_into_stock()
+        Dim F = Open("Purchase Invoice")
+        ' The document's switches as its Other Main Setting panel sets them: vendor, inward, stock kept.
+        F.De_RD_Vendor.Checked = True : F.De_Document_In_RadioButton.Checked = True : F.De_StockValidated_Yes_RadioButton.Checked = True
+        Dim No As Integer = CInt(Val(F.De_No.Text))
+        Fill(F, "Chitra Metals", 1, 6, 200)
+        F.SaveButton.PerformClick()
+        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Purchase Invoice|-|" & No
+        Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_main WHERE CV_Code='V1' AND CV_Name='Chitra Metals' AND Uniquekey='" & Key & "'"))
+        Assert.Equal(6.0, Scalar(Db, "SELECT Stock FROM einv_items WHERE ItemCode='IT002' AND UniqueKey='" & Key & "'"))
     End Sub
 
 End Class

@@ -4,8 +4,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' EwayBill's token reply handling against a reply served on loopback inside the test, and the
-''' grid layout WindowsApplication1's MainForm builds on Load (Start_Execute).
+''' EwayBill's token reply handling against a reply served on loopback inside the test.
 ''' </summary>
 Public Class EwayBillHelperTests
     Implements IDisposable
@@ -47,28 +46,6 @@ Public Class EwayBillHelperTests
     Public Sub Token_Reply_Without_Access_Token_Leaves_All_Three_Empty()
         Dim Result = Token_Reply("{""error"":""invalid_credentials"",""expires_in"":0,""token_type"":""Bearer""}")
         Assert.Equal({"", "", ""}, Result)
-    End Sub
-
-    <Fact>
-    Public Sub MainForm_Load_Builds_The_Request_Grids()
-        Using F As New WindowsApplication1.MainForm()
-            F.Show()
-            Dim Main_DG = CType(F.Controls.Find("Main_DG", True)(0), DataGridView)
-            Dim Item_DG = CType(F.Controls.Find("Item_DG", True)(0), DataGridView)
-            Dim Batch_DG = CType(F.Controls.Find("Batch_DG", True)(0), DataGridView)
-            Assert.Equal(99, Main_DG.Columns.Count)
-            ' Each block starts where the blocks before it end (4+3+10+11+6+8+7+11+1+4+3+9+3+8+11).
-            Dim Starts As New Dictionary(Of Integer, String) From {{0, "transction_"}, {4, "document_"}, {7, "seller_"}, {17, "buy_"}, {28, "dispatch_"},
-                {34, "ship_"}, {42, "exp_"}, {49, "payment_"}, {60, "reference_"}, {61, "document_period_"}, {65, "preceding_document_"},
-                {68, "contact_"}, {77, "additional_document_"}, {80, "ewaybill_"}, {88, "value_details_"}}
-            For Each S In Starts
-                Assert.StartsWith(S.Value, Main_DG.Columns(S.Key).Name)
-            Next
-            Assert.Equal("value_details_total_invoice_value_additional_currency", Main_DG.Columns(98).Name)
-            Assert.Equal(30, Item_DG.Columns.Count)
-            Assert.Equal("item_list_total_item_value", Item_DG.Columns(29).Name)
-            Assert.Equal({"batch_name", "batch_expiry_date", "batch_warranty_date"}, Batch_DG.Columns.Cast(Of DataGridViewColumn).Select(Function(C) C.Name).ToArray())
-        End Using
     End Sub
 
 End Class

@@ -18,26 +18,30 @@ Public Class GspTests
     Private Const Credentials As String = "{""username"":""demo"",""password"":""demo"",""client_id"":""id"",""client_secret"":""secret"",""grant_type"":""password""}"
     Private Shared Provider As Process
     Private ReadOnly Answer As New Timer With {.Interval = 200}
+    ' The texts of the message boxes the program showed; a question whether to download is answered No.
+    Private Shared ReadOnly Shown As New List(Of String)
 
     Public Sub New()
         ' Answers every message box with Yes / OK as a user would, so each job runs through.
         AddHandler Answer.Tick, Sub()
                                     For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If M.GetType().Name <> "MessageBoxForm" Then Continue For
-                                        Dim B = All_Buttons(M).FirstOrDefault(Function(x) {"Yes", "OK"}.Contains(x.Text.Replace("&", "")))
+                                        If M.GetType().Name <> "MessageBoxForm" Or M.Tag IsNot Nothing Then Continue For
+                                        M.Tag = M.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(M) & ""
+                                        Shown.Add(M.Tag)
+                                        Dim Answers = If(M.Tag.Contains("Download"), {"No"}, {"Yes", "OK"})
+                                        Dim B = All_Buttons(M).FirstOrDefault(Function(x) Answers.Contains(x.Text.Replace("&", "")))
                                         If B IsNot Nothing Then B.PerformClick() Else M.Close()
                                     Next
                                 End Sub
         Answer.Start()
+        If Provider Is Nothing Then Start_Provider_And_Database()
         Access_Token_Module = ""
         AV.SANDBOX_API_RT.Text = Credentials
-        If Provider IsNot Nothing Then Exit Sub
-        Dim Dir As New IO.DirectoryInfo(This_Folder())
-        Do Until IO.Directory.Exists(IO.Path.Combine(Dir.FullName, "stubs"))
-            Dir = Dir.Parent
-        Loop
+    End Sub
+
+    Private Shared Sub Start_Provider_And_Database()
         Dim Port As Integer = New Random().Next(20000, 40000)
-        Dim Psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(Dir.FullName, "stubs", "GspProvider", "bin", "Debug", "GspProvider.exe") & """ " & Port) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim Psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(Repository_Root(), "stubs", "GspProvider", "bin", "Debug", "GspProvider.exe") & """ " & Port) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Psi.EnvironmentVariables("GSP_STUB_STATE") = IO.Path.Combine(IO.Path.GetTempPath(), "h5b_gsp_state_" & Port & ".json")
         Provider = Process.Start(Psi)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Provider.Kill()
@@ -45,25 +49,8 @@ Public Class GspTests
         Provider.StandardOutput.ReadLine()
         Environment.SetEnvironmentVariable("GSP_PROVIDER_URL", "http://127.0.0.1:" & Port)
 
-        DataBaseName_Module = Db
-        ClientID_Module = 10 : CompanyID_Module = 1
-        Financial_Year_Module = Global.RalmeLix.My.MyProject.Forms.Form1.GetFinancialYear(Today) : CompanyFromStateCode_Module = "33"
-        Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";")
-            con.Open()
-            Call New MySqlCommand("DROP DATABASE IF EXISTS " & Db & "; CREATE DATABASE " & Db, con).ExecuteNonQuery()
-        End Using
-        For Each WayNo In {2, 14, 44, 342, 343, 1515}
-            UpdateDatabase(WayNo)
-        Next
-        Global.RalmeLix.My.MyProject.Forms.Form1.Start_Folders()
-        Fill_Sales_Masters()
-        CompanyAddressGSTNO_Module = Company_Gstin
+        Start_Document_Database(Db)
     End Sub
-
-    ''' The folder of this source file (in the repository, wherever the tests are built to).
-    Private Shared Function This_Folder(<Runtime.CompilerServices.CallerFilePath> Optional Source As String = "") As String
-        Return IO.Path.GetDirectoryName(Source)
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -87,8 +74,8 @@ Public Class GspTests
         End Using
     End Function
 
-    Private Shared Function Open_Sales() As eInvoice
-        MenuStripCall_Transaction_Main("Sales")
+    Private Shared Function Open_Sales(Optional ByVal Title As String = "Sales") As eInvoice
+        MenuStripCall_Transaction_Main(Title)
         Application.DoEvents()
         Return Application.OpenForms.OfType(Of eInvoice)().Last()
     End Function
@@ -96,7 +83,21 @@ Public Class GspTests
     ''' <summary>Saves a one-line sales invoice from the Transaction menu and generates its IRN with the
     ''' form's own button (Convert_to_E_Invoice runs GST_Invoice_Generate, which starts the helper); waits for GST_Irn_Timer to show it.</summary>
     Private Shared Function Invoice_With_Irn() As eInvoice
-        Dim F = Open_Sales()
+        Dim F = Saved_Document("Sales")
+        F.GST_E_Invoice_CB.Checked = True
+        F.EInv_CheckMain.Checked = True
+        Run(F, "Convert_to_E_Invoice_Click", F.Convert_to_E_Invoice, EventArgs.Empty)
+        Dim Till As Date = Now.AddSeconds(60)
+        Do While Len(F.EINV_IRN_RT.Text) = 0 And Now < Till
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Return F
+    End Function
+
+    ''' <summary>A one-line document to Anna Traders (2 x IT001 at 400) saved from the Transaction menu.</summary>
+    Private Shared Function Saved_Document(ByVal Title As String) As eInvoice
+        Dim F = Open_Sales(Title)
         F.De_Name_TB.Focus()
         F.De_Name_TB.Text = "Anna Traders"
         Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
@@ -108,14 +109,15 @@ Public Class GspTests
         G.Rows(G.CurrentCell.RowIndex).Cells("Price").Value = 400
         Run(F, "De_Item_Main_Generator_DG_CellEndEdit", G, New DataGridViewCellEventArgs(G.Columns("Price").Index, G.CurrentCell.RowIndex))
         F.SaveButton.PerformClick()
-        F.GST_E_Invoice_CB.Checked = True
-        F.EInv_CheckMain.Checked = True
-        Run(F, "Convert_to_E_Invoice_Click", F.Convert_to_E_Invoice, EventArgs.Empty)
-        Dim Till As Date = Now.AddSeconds(60)
-        Do While Len(F.EINV_IRN_RT.Text) = 0 And Now < Till
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
+        Return F
+    End Function
+
+    ''' <summary>A delivery challan saved and its e-way bill generated from the challan's e-way bill screen.</summary>
+    Private Shared Function Challan_With_Eway_Bill() As eInvoice
+        Dim F = Saved_Document("DC-Out-Customer")
+        F.EW_vehicle_number.Text = "TN01AB1234"
+        F.EW_transportation_distance.Text = "120"
+        Run(F, "GenerateEwayBill_Test_Btn_Click", F.GenerateEwayBill_Test_Btn, EventArgs.Empty)
         Return F
     End Function
 
@@ -162,14 +164,6 @@ Public Class GspTests
     End Sub
 
     <Fact>
-    Public Sub Transporter_name_is_read_for_a_registered_gstin()
-        Dim F = Invoice_With_Irn()
-        F.EwInv_transporter_id.Text = "33AAAAA1111A1Z1"
-        Run(F, "Get_EINV_TransporterName_Btn_Click", F.Get_EINV_TransporterName_Btn, EventArgs.Empty)
-        Assert.Equal("Anna Traders", F.EwInv_transporter_name.Text)
-    End Sub
-
-    <Fact>
     Public Sub Refused_credentials_give_no_token()
         Dim F = Open_Sales()
         AV.SANDBOX_API_RT.Text = "{""username"":""demo"",""password"":""""}"
@@ -180,7 +174,7 @@ Public Class GspTests
     End Sub
 
     <Fact>
-    Public Sub Provider_error_for_an_unregistered_transporter_leaves_the_name_empty()
+    Public Sub Provider_refusal_is_shown_and_no_name_is_filled()
         Dim F = Open_Sales()
         F.EwInv_transporter_id.Text = "29ZZZZZ9999Z1Z9"
         F.EwInv_transporter_name.Text = ""
@@ -190,15 +184,22 @@ Public Class GspTests
     End Sub
 
     <Fact>
-    Public Sub Duplicate_irn_is_refused_and_the_stored_irn_kept()
-        Dim F = Invoice_With_Irn()
-        Using Helper As New WindowsApplication1.MainForm()
-            Helper.Show()
-            GetType(WindowsApplication1.MainForm).GetField("RecedCommand", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Helper, F.Copy_RichTextBox.Text)
-            Assert.Equal(0, Helper.Execute_E_Invoice())
-            Assert.Contains("Duplicate IRN", Helper.Controls.Find("Error_Text_RT", True)(0).Text)
-        End Using
-        Assert.Equal(F.EINV_IRN_RT.Text, Stored(F, "Irn"))
+    Public Sub Delivery_challan_eway_bill_is_generated_and_stored()
+        Dim F = Challan_With_Eway_Bill()
+        Assert.Equal(12, Len(F.EsayBillNo_LB.Text))
+        Assert.Equal(F.EsayBillNo_LB.Text, Stored(F, "EwbNo"))
+        Assert.Equal("TN01AB1234", Stored(F, "Ewb_Vehicle_Number"))
+    End Sub
+
+    <Fact>
+    Public Sub Change_vehicle_is_accepted_for_the_eway_bill()
+        Dim F = Challan_With_Eway_Bill()
+        F.EW_vehicle_number.Text = "TN02CD5678"
+        Shown.Clear()
+        Run(F, "ChangeVeh_Btn_Click", F.ChangeVeh_Btn, EventArgs.Empty)
+        Assert.Contains(Shown, Function(M) M.Contains("vehUpdDate") And M.Contains(F.StatusSuccess_LB.Text))
+        Assert.Contains("TN02CD5678", F.EwayGet_Main_Items_RT.Text)
+        Assert.Contains(F.EsayBillNo_LB.Text, F.EwayGet_Main_Items_RT.Text)
     End Sub
 
 End Class

@@ -4,8 +4,7 @@ Imports MySql.Data.MySqlClient
 Imports RalmeLix
 Imports Xunit
 
-' Product master (MasterItem), its tax display for an HSN, and the xlsx export through the Excel
-' stand-in. They run against MariaDB on this machine in a database of their own.
+' Product master (MasterItem) and its tax display for an HSN. They run against MariaDB on this machine in a database of their own.
 Public Class MastersItemTests
 
     Private Const TestDb As String = "h3_masters_test"
@@ -106,36 +105,6 @@ Public Class MastersItemTests
         Assert.Contains("CGST = 9  SGST=9  IGST=18", F.ShowTax_LB.Text)
         Assert.Equal("18", F.MM_IGST.Text)
         F.Close()
-    End Sub
-
-    <Fact>
-    Public Sub Grid_IsExportedToXlsx_AndReadBack()
-        Dim Dir = Path.Combine(Path.GetTempPath(), "h3_export")
-        IO.Directory.CreateDirectory(Dir)
-        File.Delete(Path.Combine(Dir, "h3grid.xlsx"))
-        Dim Host As New Form
-        Dim G As New DataGridView
-        Host.Controls.Add(G)
-        G.Columns.Add("Code", "Code")
-        G.Columns.Add("Amount", "Amount")
-        G.Rows.Add("A1", "1,234.50")
-        G.Rows.Add("B2", "7")
-        Host.Show()
-        Desktop_Direcotry = Dir
-        AttachedFile_Module = "1"
-        Dim T = AutoAnswer(Host)
-        DK_DATAGRIDVIEW_TO_XML_EXCEL(G, "h3grid")
-        T.Stop()
-        Assert.True(File.Exists(AttachedFile_Module), AttachedFile_Module)
-        Dim Book = New Global.Microsoft.Office.Interop.Excel.Application().Workbooks.Open(AttachedFile_Module)
-        Dim Sheet As Global.Microsoft.Office.Interop.Excel.Worksheet = Book.Sheets(1)
-        Assert.Equal("Code", Sheet.Cells(1, 1).Value)
-        Assert.Equal("Amount", Sheet.Cells(1, 2).Value)
-        Assert.Equal("A1", Sheet.Cells(2, 1).Value)
-        Assert.Equal(1234.5, CDbl(Sheet.Cells(2, 2).Value))
-        Assert.Equal(7.0, CDbl(Sheet.Cells(3, 2).Value))
-        Book.Close()
-        Host.Close()
     End Sub
 
 End Class

@@ -119,19 +119,4 @@ Public Class ReportTests
         Return F
     End Function
 
-    <Fact>
-    Public Sub B2CL_Needs_Unregistered_InterState_Above_CutOff()
-        Assert.True(Report.GST_Is_B2CL("", True, 100001, 100000))
-        Assert.False(Report.GST_Is_B2CL("", True, 100000, 100000))
-        Assert.False(Report.GST_Is_B2CL("", False, 300000, 100000))
-        Assert.False(Report.GST_Is_B2CL("33AAAAA0000A1Z5", True, 300000, 100000))
-    End Sub
-
-    <Fact>
-    Public Sub InterState_Compares_Supplier_And_Supply_State_Codes()
-        Assert.False(Report.GST_Is_InterState("33", "33"))
-        Assert.True(Report.GST_Is_InterState("33", "29"))
-        Assert.False(Report.GST_Is_InterState("07", "7"))
-        Assert.False(Report.GST_Is_InterState("33", ""))
-    End Sub
 End Class

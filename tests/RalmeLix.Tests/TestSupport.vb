@@ -51,36 +51,50 @@ Friend Module TestSupport
         End Using
     End Function
 
-    ''' <summary>The hidden lists eInvoice picks from, as ALLView's preload fills them: customers C1
-    ''' (Anna Traders, state 33) and C2 (Bala Stores, state 29); items IT001 and IT002, HSN 8471 at
-    ''' 18 % (CGST 9 + SGST 9).</summary>
-    Friend Sub Fill_Sales_Masters()
-        Dim AV As ALLView = Global.RalmeLix.My.MyProject.Forms.ALLView
-        Dim Cust As New DataTable()
-        For Each C In {"ID", "Customer_Name", "Tax_No2", "State", "State_Code", "City", "Zip_Code", "Address", "Category"}
-            Cust.Columns.Add(C)
+    ''' <summary>A database for the document tests as a new user makes it: Form1's start-up, the
+    ''' company details set by SQL and config/hsn-seed.sql run as the README says, the parties and
+    ''' products saved through the master screens Form1 opens, then the session's ALLView preload.
+    ''' Company 33ABCDE1234F1Z5 (state 33); customers C1 Anna Traders (33, registered), C2 Bala
+    ''' Stores (29, registered), C3 Cash Buyer (33, unregistered); vendor V1 Chitra Metals (33);
+    ''' items IT001 Keyboard and IT002 Mouse, HSN 8471 at 18 %.</summary>
+    Friend Sub Start_Document_Database(ByVal Db As String)
+        Dim Closer As Timer = Message_Closer()
+        Start_Test_Database(Db)
+        Dim Mysql As New ProcessStartInfo("mysql", "-uroot -p" & _pass & " -h" & _host & " -P" & _port) With {.UseShellExecute = False, .RedirectStandardInput = True}
+        Using P As Process = Process.Start(Mysql)
+            P.StandardInput.Write(IO.File.ReadAllText(IO.Path.Combine(Repository_Root(), "config", "hsn-seed.sql")).Replace("ZalbeVik", Db))
+            P.StandardInput.Close()
+            P.WaitForExit()
+        End Using
+        Scalar(Db, "UPDATE invdm_setting01 SET FStr02='Test Company', FStr04='33ABCDE1234F1Z5', FStr05='1 Mount Road', FStr09='Chennai', FStr11='600001', FStr14='Tamil Nadu', FStr15='33' WHERE UniqueKey='Company_Information|-|1|-|10'")
+        Dim F1 As Form1 = Global.RalmeLix.My.MyProject.Forms.Form1
+        For Each P In {({"Master-Customer", "Anna Traders", "33AAAAA1111A1Z1", "Tamil Nadu", "33", "Chennai", "600001"}),
+                       ({"Master-Customer", "Bala Stores", "29BBBBB2222B1Z2", "Karnataka", "29", "Bengaluru", "560001"}),
+                       ({"Master-Customer", "Cash Buyer", "", "Tamil Nadu", "33", "Chennai", "600002"}),
+                       ({"Master-Vendor", "Chitra Metals", "33CCCCC3333C1Z3", "Tamil Nadu", "33", "Madurai", "625001"})}
+            F1.CustomerOrVendor_Create_Open(P(0), P(0), Drawing.Color.Honeydew)
+            Dim CV As MasterCustomerVendor = Application.OpenForms.OfType(Of MasterCustomerVendor)().Last()
+            CV.New_Entry()
+            CV.Name_TB.Text = P(1) : CV.GSTIN_TB.Text = P(2) : CV.StateTB.Text = P(3) : CV.State_Code.Text = P(4)
+            CV.City_TB.Text = P(5) : CV.Zip_Code_TB.Text = P(6) : CV.Address_TB.Text = "1 " & P(5) & " Road"
+            CV.Save_Button.PerformClick()
+            CV.Close()
         Next
-        Cust.Rows.Add("C1", "Anna Traders", "33AAAAA1111A1Z1", "Tamil Nadu", "33", "Chennai", "600001", "1 Main Road", "Main")
-        Cust.Rows.Add("C2", "Bala Stores", "29BBBBB2222B1Z2", "Karnataka", "29", "Bengaluru", "560001", "2 Park Road", "Main")
-        AV.Cust_DataGridView.DataSource = Cust
-        Dim Item As New DataTable()
-        For Each C In {"ItemCode", "ItemName", "TariffNo", "HSN_Ref", "Field3", "MRP", "SPrice01"}
-            Item.Columns.Add(C)
+        For Each Item In {({"IT001", "Keyboard", "500"}), ({"IT002", "Mouse", "300"})}
+            F1.Product_Create_Open()
+            Dim M As MasterItem = Application.OpenForms.OfType(Of MasterItem)().Last()
+            M.TextBox8.Text = Item(0) : M.TextBox5.Text = Item(1) : M.Field_3_TB.Text = "NOS" : M.TariffNo.Text = "8471" : M.TextBox12.Text = Item(2)
+            M.Button1.PerformClick()
+            M.Close()
         Next
-        Item.Rows.Add("IT001", "Keyboard", "8471", "1", "NOS", "500", "400")
-        Item.Rows.Add("IT002", "Mouse", "8471", "1", "NOS", "300", "250")
-        AV.Item_DataGridView.DataSource = Item
-        With AV
-            For Each C In {.HSN_Code, .HSN_Tax1, .HSN_Tax2, .HSN_Tax3, .HSN_Tax4, .HSN_Tax5, .HSN_RefNo}
-                If Not .HSNDataGridView.Columns.Contains("D_" & C.Name) Then .HSNDataGridView.Columns.Add("D_" & C.Name, C.Name)
-            Next
-            Dim R As Integer = .HSNDataGridView.Rows.Add()
-            For Each Cell In {(.HSN_Code, "8471"), (.HSN_Tax1, "9"), (.HSN_Tax2, "9"), (.HSN_Tax3, "18"), (.HSN_RefNo, "1")}
-                .HSNDataGridView.Rows(R).Cells("D_" & Cell.Item1.Name).Value = Cell.Item2
-            Next
-            .HSN_ListBox.Items.Add("8471-1")
-        End With
+        F1.Start_Session()
+        Closer.Stop()
     End Sub
+
+    ''' <summary>The repository's root (the folder holding config and stubs), found from this source file.</summary>
+    Friend Function Repository_Root(<Runtime.CompilerServices.CallerFilePath> Optional Source As String = "") As String
+        Return IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(Source), "..", ".."))
+    End Function
 
     ''' <summary>Runs a form's private member (an event handler) as its event would.</summary>
     Friend Function Run(ByVal F As Object, ByVal Name As String, ParamArray Args() As Object) As Object
