@@ -50,23 +50,6 @@ Public Class EInvoiceTests
         Return Val(F.De_Total_DataGridView4.Rows(0).Cells(Col.Name).Value & "")
     End Function
 
-    ''' <summary>Picks the customer by typing its name and Enter, then each item from the product list with its quantity and price.</summary>
-    Private Shared Sub Fill(ByVal F As eInvoice, ByVal Customer As String, ParamArray Lines() As Double)
-        F.De_Name_TB.Focus()
-        F.De_Name_TB.Text = Customer
-        Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
-        For L As Integer = 0 To Lines.Length \ 3 - 1
-            Dim G As DataGridView = F.De_Item_Main_Generator_DG
-            G.CurrentCell = G.Rows(G.Rows.Count - 1).Cells("ItemCode")
-            F.De_ProductDataGridView.CurrentCell = F.De_ProductDataGridView.Rows(CInt(Lines(L * 3))).Cells("ItemCode")
-            Run(F, "De_ProductDataGridView_KeyDown", F.De_ProductDataGridView, New KeyEventArgs(Keys.Enter))
-            Dim R As Integer = G.CurrentCell.RowIndex
-            G.Rows(R).Cells("Quantity").Value = Lines(L * 3 + 1)
-            G.Rows(R).Cells("Price").Value = Lines(L * 3 + 2)
-            Run(F, "De_Item_Main_Generator_DG_CellEndEdit", G, New DataGridViewCellEventArgs(G.Columns("Price").Index, R))
-        Next
-    End Sub
-
     <Fact>
     Public Sub Sales_with_two_lines_is_saved_to_main_items_and_ledger()
         Dim F = Open("Sales")

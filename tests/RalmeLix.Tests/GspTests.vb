@@ -98,16 +98,7 @@ Public Class GspTests
     ''' <summary>A one-line document to Anna Traders (2 x IT001 at 400) saved from the Transaction menu.</summary>
     Private Shared Function Saved_Document(ByVal Title As String) As eInvoice
         Dim F = Open_Sales(Title)
-        F.De_Name_TB.Focus()
-        F.De_Name_TB.Text = "Anna Traders"
-        Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
-        Dim G As DataGridView = F.De_Item_Main_Generator_DG
-        G.CurrentCell = G.Rows(G.Rows.Count - 1).Cells("ItemCode")
-        F.De_ProductDataGridView.CurrentCell = F.De_ProductDataGridView.Rows(0).Cells("ItemCode")
-        Run(F, "De_ProductDataGridView_KeyDown", F.De_ProductDataGridView, New KeyEventArgs(Keys.Enter))
-        G.Rows(G.CurrentCell.RowIndex).Cells("Quantity").Value = 2
-        G.Rows(G.CurrentCell.RowIndex).Cells("Price").Value = 400
-        Run(F, "De_Item_Main_Generator_DG_CellEndEdit", G, New DataGridViewCellEventArgs(G.Columns("Price").Index, G.CurrentCell.RowIndex))
+        Fill(F, "Anna Traders", 0, 2, 400)
         F.SaveButton.PerformClick()
         Return F
     End Function

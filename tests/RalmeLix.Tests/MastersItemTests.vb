@@ -4,7 +4,8 @@ Imports MySql.Data.MySqlClient
 Imports RalmeLix
 Imports Xunit
 
-' Product master (MasterItem) and its tax display for an HSN. They run against MariaDB on this machine in a database of their own.
+' Product master (MasterItem) and its tax display for an HSN, against MariaDB on this machine in
+' a database of their own.
 Public Class MastersItemTests
 
     Private Const TestDb As String = "h3_masters_test"
@@ -28,21 +29,6 @@ Public Class MastersItemTests
         End Using
     End Sub
 
-    ''' <summary>Answers every dialog the program opens (message boxes, the save dialog) with its
-    ''' accept / Yes / OK button, as a user would, while the test's own forms stay.</summary>
-    Private Shared Function AutoAnswer(ParamArray Keep() As Form) As Timer
-        Dim T As New Timer With {.Interval = 200}
-        AddHandler T.Tick, Sub()
-                               Dim F = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso Not Keep.Contains(x))
-                               If F Is Nothing Then Return
-                               Dim B = TryCast(F.AcceptButton, Button)
-                               If B Is Nothing Then B = All_Buttons(F).FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
-                               If B IsNot Nothing Then B.PerformClick()
-                           End Sub
-        T.Start()
-        Return T
-    End Function
-
     Private Shared ReadOnly Property AV As ALLView
         Get
             Return Global.RalmeLix.My.MyProject.Forms.ALLView
@@ -61,7 +47,7 @@ Public Class MastersItemTests
     Public Sub Product_IsSaved_Listed_AndDeleted()
         UseTestDatabase()
         Dim F = OpenProductMaster()
-        Dim T = AutoAnswer(F)
+        Dim T = Auto_Answer(F)
         F.TextBox8.Text = "H3P1"
         F.TextBox5.Text = "Laptop 14"
         F.Field_3_TB.Text = "NOS"
@@ -88,7 +74,7 @@ Public Class MastersItemTests
     Public Sub Product_WithoutCode_IsNotSaved()
         UseTestDatabase()
         Dim F = OpenProductMaster()
-        Dim T = AutoAnswer(F)
+        Dim T = Auto_Answer(F)
         F.TextBox8.Text = ""
         F.TextBox5.Text = "No code"
         F.Button1.PerformClick()

@@ -3,45 +3,55 @@ Imports RalmeLix
 
 ''' <summary>
 ''' The Report form as Form1 opens it (Current_Master set, form shown), run through its buttons on
-''' saved invoices of database h7_report_test: two sales (a B2B intra-state and a B2C one), one
-''' sale outside the period and one purchase.
+''' documents saved through eInvoice in database h7_report_test (TestSupport.Start_Document_Database):
+''' in May of the year, a B2B sale (10 x IT001 at 100 to Anna Traders) and a B2C one (5 at 100 to
+''' Cash Buyer) and a purchase (40 at 50 from Chitra Metals); one sale (1 at 100) in April, outside the period.
 ''' </summary>
 Public Class ReportTests
     Implements IDisposable
 
+    Private Const Db As String = "h7_report_test"
+    Private Shared Prepared As Boolean = False
     Private ReadOnly Closer As Timer = Message_Closer()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Closer.Stop()
     End Sub
 
+    Private Shared ReadOnly Property Year As Integer
+        Get
+            Return CInt(Left(Financial_Year_Module, 4))
+        End Get
+    End Property
+
+    ''' <summary>Saves a one-line document of IT001 from the Transaction menu, on its date, stock kept.</summary>
+    Private Shared Sub Save(ByVal Title As String, ByVal Party As String, ByVal Dated As Date, ByVal Quantity As Double, ByVal Price As Double)
+        MenuStripCall_Transaction_Main(Title)
+        Application.DoEvents()
+        Dim F As eInvoice = Application.OpenForms.OfType(Of eInvoice)().Last()
+        ' The purchase's switches as its Other Main Setting panel sets them: vendor, inward.
+        If Title.StartsWith("Purchase") Then F.De_RD_Vendor.Checked = True : F.De_Document_In_RadioButton.Checked = True
+        F.De_StockValidated_Yes_RadioButton.Checked = True
+        F.De_Dated.Value = Dated
+        Fill(F, Party, 0, Quantity, Price)
+        F.SaveButton.PerformClick()
+        F.Close()
+    End Sub
+
     Friend Shared Function OpenReport(Master As String) As Report
-        DataBaseName_Module = "h7_report_test"
+        If Not Prepared Then
+            Start_Document_Database(Db)
+            Save("Sales Invoice", "Anna Traders", New Date(Year, 5, 10), 10, 100)
+            Save("Sales Invoice", "Cash Buyer", New Date(Year, 5, 12), 5, 100)
+            Save("Sales Invoice", "Cash Buyer", New Date(Year, 4, 5), 1, 100)
+            Save("Purchase Invoice", "Chitra Metals", New Date(Year, 5, 2), 40, 50)
+            Prepared = True
+        End If
+        DataBaseName_Module = Db
         ClientID_Module = 10 : CompanyID_Module = 1
-        Financial_Year_Module = "2025-2026" : Start_Financial_Year_Module = "2025-04-01"
-        QueryShowNoPrompt("mysql", "DROP DATABASE IF EXISTS h7_report_test")
-        For Each W In {0, 11, 14, 44, 342, 343}
-            UpdateDatabase(W)
-        Next
-        Dim Ins As String = "INSERT INTO {0} (Dated, Transaction_1, No_, CV_Code, CV_Name, CV_gstin, {1}Total_Amount, Companyid, Financial_Year, Clientid, Uniquekey) VALUES "
-        QueryShowNoPrompt(DataBaseName_Module, "INSERT INTO dm_transaction_main (IDNo, Title, Document, UniqueKey, clientID) VALUES (1,'Sales','Sales Invoice','10|-|Sales',10),(2,'Purchase','Purchase Invoice','10|-|Purchase',10)")
-        QueryShowNoPrompt(DataBaseName_Module, String.Format(Ins, "einv_main", "Co_state_code, Place_Of_Supply_StateCode, Tax1, Tax2, Tax3, Total_Tax, Net_Total, ") &
-            "('2025-05-10','Transaction-Sales',1,'C1','Arun Traders','33AAAAA0000A1Z5','33','33',90,90,0,180,1180,1000,1,'2025-2026',10,'S1')," &
-            "('2025-05-12','Transaction-Sales',2,'C2','Cash Buyer','','33','33',45,45,0,90,590,500,1,'2025-2026',10,'S2')," &
-            "('2025-03-01','Transaction-Sales',3,'C2','Cash Buyer','','33','33',9,9,0,18,118,100,1,'2024-2025',10,'S3')," &
-            "('2025-05-02','Transaction-Purchase',1,'V1','Bala Metals','33BBBBB0000B1Z5','33','33',180,180,0,360,2360,2000,1,'2025-2026',10,'P1')")
-        QueryShowNoPrompt(DataBaseName_Module, String.Format(Ins, "einv_items", "ItemCode, ItemName, Hsn_Code, Unit, Quantity, Gst_Rate, Cgst_Amount, Sgst_Amount, Igst_Amount, Total_Item_Value, Stock, ") &
-            "('2025-05-10','Transaction-Sales',1,'C1','Arun Traders','33AAAAA0000A1Z5','I1','Bolt','7318','NOS',10,18,90,90,0,1180,-10,1000,1,'2025-2026',10,'S1')," &
-            "('2025-05-12','Transaction-Sales',2,'C2','Cash Buyer','','I1','Bolt','7318','NOS',5,18,45,45,0,590,-5,500,1,'2025-2026',10,'S2')," &
-            "('2025-05-02','Transaction-Purchase',1,'V1','Bala Metals','33BBBBB0000B1Z5','I1','Bolt','7318','NOS',40,18,180,180,0,2360,40,2000,1,'2025-2026',10,'P1')")
-        RalmeLix.My.MyProject.Forms.Form1.TransactionToolStripMenuItem.DropDown.Items.Clear()
-        RalmeLix.My.MyProject.Forms.Form1.TransactionToolStripMenuItem.DropDown.Items.Add("Sales")
-        RalmeLix.My.MyProject.Forms.Form1.TransactionToolStripMenuItem.DropDown.Items.Add("Purchase")
-        Dim F As New Report
-        F.Current_Master.Text = Master
-        F.Show()
-        F.RP_From_DateTimePicker.Value = #4/1/2025#
-        F.RP_To_DateTimePicker.Value = #5/31/2025#
+        Dim F As Report = OpenReportKeepData(Master)
+        F.RP_From_DateTimePicker.Value = New Date(Year, 5, 1)
+        F.RP_To_DateTimePicker.Value = New Date(Year, 5, 31)
         Return F
     End Function
 
@@ -55,7 +65,7 @@ Public Class ReportTests
         Assert.Equal("2", G.Rows(1).Cells("No_").Value.ToString)
         Assert.Equal("1,500.00", G.Rows(2).Cells("Total_Amount").Value)
         Assert.Equal("1,770.00", G.Rows(2).Cells("Net_Total").Value)
-        Assert.Equal("May-25", F.MonthListBox.Items(0))
+        Assert.Equal("May-" & Right(CStr(Year), 2), F.MonthListBox.Items(0))
         Assert.Equal(1770.0, F.Chart1.Series(0).Points(0).YValues(0))
         F.Close()
     End Sub
@@ -68,7 +78,7 @@ Public Class ReportTests
         Dim B2B As DataTable = F.b2b_DataGridView.DataSource
         Dim B2CS As DataTable = F.b2cs_DataGridView.DataSource
         Assert.Equal(1, B2B.Rows.Count)
-        Assert.Equal("33AAAAA0000A1Z5", B2B.Rows(0)("GSTIN/UIN of Recipient"))
+        Assert.Equal("33AAAAA1111A1Z1", B2B.Rows(0)("GSTIN/UIN of Recipient"))
         Assert.Equal("1000.00", B2B.Rows(0)("Taxable Value"))
         Assert.Equal(1, B2CS.Rows.Count)
         Assert.Equal("500.00", B2CS.Rows(0)("Taxable Value"))
@@ -83,10 +93,11 @@ Public Class ReportTests
         Dim F As Report = OpenReport("Report | Stock")
         F.RP_GridViewButton.PerformClick()
         Dim R As DataGridViewRow = F.PR_DG_View.Rows(0)
-        Assert.Equal("I1", R.Cells(0).Value)
+        Assert.Equal("IT001", R.Cells(0).Value)
+        Assert.Equal("-1.00", R.Cells(2).Value)
         Assert.Equal("40.00", R.Cells(3).Value)
         Assert.Equal("15.00", R.Cells(4).Value)
-        Assert.Equal("25.00", R.Cells(5).Value)
+        Assert.Equal("24.00", R.Cells(5).Value)
         F.Close()
     End Sub
 
@@ -110,6 +121,25 @@ Public Class ReportTests
         F2.RP_GridViewButton.PerformClick()
         Assert.Contains(F2.PR_DG_View.Columns.Cast(Of DataGridViewColumn), Function(C) C.HeaderText = "GSTIN")
         F2.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Sales_report_is_exported_to_xlsx()
+        Dim F As Report = OpenReport("Report | Sales")
+        F.RP_GridViewButton.PerformClick()
+        Desktop_Direcotry = IO.Path.Combine(IO.Path.GetTempPath(), "h7_export_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Desktop_Direcotry)
+        Dim T As Timer = Auto_Answer(F)
+        F.RP_Exp_XLSX.PerformClick()
+        T.Stop()
+        Assert.True(IO.File.Exists(AttachedFile_Module), AttachedFile_Module)
+        Dim Book = New Global.Microsoft.Office.Interop.Excel.Application().Workbooks.Open(AttachedFile_Module)
+        Dim Sheet As Global.Microsoft.Office.Interop.Excel.Worksheet = Book.Sheets(1)
+        Dim Col As Integer = F.RP_ReportMainDataGridView.Columns("No_").Index + 1
+        Assert.Equal(F.RP_ReportMainDataGridView.Columns("No_").HeaderText, Sheet.Cells(1, Col).Value)
+        Assert.Equal(1.0, Val(Sheet.Cells(2, Col).Value & ""))
+        Book.Close()
+        F.Close()
     End Sub
 
     Friend Shared Function OpenReportKeepData(Master As String) As Report

@@ -96,6 +96,38 @@ Friend Module TestSupport
         Return IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(Source), "..", ".."))
     End Function
 
+    ''' <summary>Picks the customer by typing its name and Enter, then each item from the product list with its quantity and price.</summary>
+    Friend Sub Fill(ByVal F As eInvoice, ByVal Customer As String, ParamArray Lines() As Double)
+        F.De_Name_TB.Focus()
+        F.De_Name_TB.Text = Customer
+        Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
+        For L As Integer = 0 To Lines.Length \ 3 - 1
+            Dim G As DataGridView = F.De_Item_Main_Generator_DG
+            G.CurrentCell = G.Rows(G.Rows.Count - 1).Cells("ItemCode")
+            F.De_ProductDataGridView.CurrentCell = F.De_ProductDataGridView.Rows(CInt(Lines(L * 3))).Cells("ItemCode")
+            Run(F, "De_ProductDataGridView_KeyDown", F.De_ProductDataGridView, New KeyEventArgs(Keys.Enter))
+            Dim R As Integer = G.CurrentCell.RowIndex
+            G.Rows(R).Cells("Quantity").Value = Lines(L * 3 + 1)
+            G.Rows(R).Cells("Price").Value = Lines(L * 3 + 2)
+            Run(F, "De_Item_Main_Generator_DG_CellEndEdit", G, New DataGridViewCellEventArgs(G.Columns("Price").Index, R))
+        Next
+    End Sub
+
+    ''' <summary>Answers every dialog the program opens (message boxes, the save dialog) with its
+    ''' accept / Yes / OK button, as a user would, while the test's own forms stay.</summary>
+    Friend Function Auto_Answer(ParamArray Keep() As Form) As Timer
+        Dim T As New Timer With {.Interval = 200}
+        AddHandler T.Tick, Sub()
+                               Dim F = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso Not Keep.Contains(x))
+                               If F Is Nothing Then Return
+                               Dim B = TryCast(F.AcceptButton, Button)
+                               If B Is Nothing Then B = All_Buttons(F).FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
+                               If B IsNot Nothing Then B.PerformClick()
+                           End Sub
+        T.Start()
+        Return T
+    End Function
+
     ''' <summary>Runs a form's private member (an event handler) as its event would.</summary>
     Friend Function Run(ByVal F As Object, ByVal Name As String, ParamArray Args() As Object) As Object
         Return F.GetType().GetMethod(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(F, Args)
