@@ -142,6 +142,25 @@ Public Class ReportTests
         F.Close()
     End Sub
 
+    <Fact>
+    Public Sub Product_vs_customer_shows_the_month_outward_of_a_customer()
+        OpenReport("Report | Sales").Close()
+        Global.RalmeLix.My.MyProject.Forms.Form1.ProductVsCustomerToolStripMenuItem.PerformClick()
+        Dim F As ProductVsCustomer = Application.OpenForms.OfType(Of ProductVsCustomer)().Last()
+        F.Set_Outward_CheckedListBox.SetItemChecked(F.Set_Outward_CheckedListBox.Items.IndexOf("Sales Invoice"), True)
+        F.De_Name_TB.Text = "Anna"
+        Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
+        Run(F, "Cust_DataGridView_CellDoubleClick", F.Cust_DataGridView, New DataGridViewCellEventArgs(0, 0))
+        F.pv_monthyear_dtp.Value = New Date(Year, 5, 1)
+        F.Refresh_PVS.PerformClick()
+        Dim R As DataGridViewRow = F.Pvc_DG.Rows(0)
+        Assert.Equal("C1", F.Cust_ID.Text)
+        Assert.Equal("IT001", R.Cells(F.pv_product_code.Name).Value)
+        Assert.Equal(10.0, Val(R.Cells(F.pv_outward.Name).Value))
+        Assert.Equal(-10.0, Val(R.Cells(F.pv_closing.Name).Value))
+        F.Close()
+    End Sub
+
     Friend Shared Function OpenReportKeepData(Master As String) As Report
         Dim F As New Report
         F.Current_Master.Text = Master

@@ -136,4 +136,39 @@ Public Class StartTests
             If Kept Is Nothing Then IO.File.Delete(Record) Else IO.File.WriteAllBytes(Record, Kept)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Ftp_upload_and_download_go_through_the_ftp_server()
+        Dim Work As String = IO.Path.Combine(IO.Path.GetTempPath(), "h1_ftp_" & Guid.NewGuid().ToString("N"))
+        Dim Served As String = IO.Path.Combine(Work, "served")
+        IO.Directory.CreateDirectory(Served)
+        ' The port of the tests' app setting FtpServer (App.config).
+        Dim Port As Integer = New Uri(Configuration.ConfigurationManager.AppSettings("FtpServer")).Port
+        Dim Psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(Repository_Root(), "stubs", "FtpServer", "bin", "Debug", "FtpServer.exe") & """ """ & Served & """ " & Port) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim Server As Process = Process.Start(Psi)
+        Server.StandardOutput.ReadLine()
+        IO.File.WriteAllText(IO.Path.Combine(Work, "h1note.txt"), "stock list 42")
+        ' The file dialogs and the name box are filled, in turn, as a user would.
+        Dim Answers As New Queue(Of String)({IO.Path.Combine(Work, "h1note.txt"), "h1note.txt", IO.Path.Combine(Work, "back.txt")})
+        Dim Filler As New Timer With {.Interval = 200}
+        AddHandler Filler.Tick, Sub()
+                                    For Each D As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If Not D.Modal Or D.GetType().Name = "MessageBoxForm" Or Answers.Count = 0 Then Continue For
+                                        Dim Box As Control = D.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(C) C.DropDownStyle <> ComboBoxStyle.DropDownList)
+                                        If Box Is Nothing Then Box = D.Controls.OfType(Of TextBox)().First()
+                                        Box.Text = Answers.Dequeue()
+                                        CType(D.AcceptButton, Button).PerformClick()
+                                    Next
+                                End Sub
+        Filler.Start()
+        Try
+            Click(F.File_Up_Btn)
+            Assert.Equal("stock list 42", IO.File.ReadAllText(IO.Path.Combine(Served, "h1note.txt")))
+            Click(F.downloadfile_btn)
+            Assert.Equal("stock list 42", IO.File.ReadAllText(IO.Path.Combine(Work, "back.txt")))
+        Finally
+            Filler.Stop()
+            Server.Kill()
+        End Try
+    End Sub
 End Class
