@@ -19,14 +19,7 @@ Public Class MastersItemTests
         UpdateDatabase(0)
         UpdateDatabase(2)
         UpdateDatabase(6)
-        Using Conn As New MySqlConnection(ConValue)
-            Conn.Open()
-            Conn.ChangeDatabase(TestDb)
-            Dim Cmd As New MySqlCommand("INSERT INTO dm_setting01 (FStr03,FStr05,Dec01,Dec02,Dec03,FStrText,UniqueKey,ClientID) VALUES ('8471','0',9,9,18,'8471',@K,@C)", Conn)
-            Cmd.Parameters.AddWithValue("@K", "HSN_Item_Setup|-|Master-Tax|-|" & ClientID_Module)
-            Cmd.Parameters.AddWithValue("@C", ClientID_Module)
-            Cmd.ExecuteNonQuery()
-        End Using
+        Load_Hsn_Seed(TestDb)
     End Sub
 
     Private Shared ReadOnly Property AV As ALLView

@@ -60,12 +60,7 @@ Friend Module TestSupport
     Friend Sub Start_Document_Database(ByVal Db As String)
         Dim Closer As Timer = Message_Closer()
         Start_Test_Database(Db)
-        Dim Mysql As New ProcessStartInfo("mysql", "-uroot -p" & _pass & " -h" & _host & " -P" & _port) With {.UseShellExecute = False, .RedirectStandardInput = True}
-        Using P As Process = Process.Start(Mysql)
-            P.StandardInput.Write(IO.File.ReadAllText(IO.Path.Combine(Repository_Root(), "config", "hsn-seed.sql")).Replace("ZalbeVik", Db))
-            P.StandardInput.Close()
-            P.WaitForExit()
-        End Using
+        Load_Hsn_Seed(Db)
         Scalar(Db, "UPDATE invdm_setting01 SET FStr02='Test Company', FStr04='33ABCDE1234F1Z5', FStr05='1 Mount Road', FStr09='Chennai', FStr11='600001', FStr14='Tamil Nadu', FStr15='33' WHERE UniqueKey='Company_Information|-|1|-|10'")
         Dim F1 As Form1 = Global.RalmeLix.My.MyProject.Forms.Form1
         For Each P In {({"Master-Customer", "Anna Traders", "33AAAAA1111A1Z1", "Tamil Nadu", "33", "Chennai", "600001"}),
@@ -89,6 +84,16 @@ Friend Module TestSupport
         Next
         F1.Start_Session()
         Closer.Stop()
+    End Sub
+
+    ''' <summary>Runs config/hsn-seed.sql with the mysql client, as the README has it, into Db.</summary>
+    Friend Sub Load_Hsn_Seed(ByVal Db As String)
+        Dim Mysql As New ProcessStartInfo("mysql", "-u" & _user & " -p" & _pass & " -h" & _host & " -P" & _port) With {.UseShellExecute = False, .RedirectStandardInput = True}
+        Using P As Process = Process.Start(Mysql)
+            P.StandardInput.Write(IO.File.ReadAllText(IO.Path.Combine(Repository_Root(), "config", "hsn-seed.sql")).Replace("ZalbeVik", Db))
+            P.StandardInput.Close()
+            P.WaitForExit()
+        End Using
     End Sub
 
     ''' <summary>The repository's root (the folder holding config and stubs), found from this source file.</summary>
