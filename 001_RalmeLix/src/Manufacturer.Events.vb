@@ -213,7 +213,7 @@ Partial Public Class Manufacturer
             .Cells("Unit").Value = PRow.Cells("Field3").Value & ""
             .Cells("Field2").Value = PRow.Cells("Field2").Value & ""
             .Cells("HSN").Value = PRow.Cells(If(StrComp(CB_MultiHSN.Text, "2nd") = 0, "HSN2nd", "TariffNo")).Value & ""
-            Fill_HSN(If(StrComp(InterStateorLocal_TB.Text, "Inter State Code") = 0, 1, 0), .Cells("HSN").Value & "", 1)
+            Fill_HSN(If(StrComp(InterStateorLocal_TB.Text, "Inter State Code") = 0, 1, 0), .Cells("HSN").Value & "-" & PRow.Cells("HSN_Ref").Value, 1)
             .Cells("Cgst_Rate").Value = Val(Tax01Percent.Text)
             .Cells("Sgst_Rate").Value = Val(Tax02Percent.Text)
             .Cells("Igst_Rate").Value = Val(Tax03Percent.Text)
@@ -301,6 +301,12 @@ Partial Public Class Manufacturer
             For Each Col As DataGridViewColumn In FromGrid.Columns
                 ToGrid.Rows(N).Cells(Col.Name).Value = GR.Cells(Col.Name).Value
             Next
+            ' A copied minus row gets the stock it may consume and the check of a typed quantity.
+            If ToGrid Is SJ_Minus_DG Then
+                Set_Control_Stock(ToGrid, N)
+                ToGrid.CurrentCell = ToGrid.Rows(N).Cells("Quantity")
+                SJ_Minus_DG_CellEndEdit(ToGrid, New DataGridViewCellEventArgs(ToGrid.CurrentCell.ColumnIndex, N))
+            End If
         Next
         PageSave = 1
     End Sub

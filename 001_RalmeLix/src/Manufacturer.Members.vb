@@ -123,6 +123,8 @@ Partial Public Class Manufacturer
         Tax02Percent.Text = 0
         Tax03Percent.Text = 0
         Dim hsnindex As Integer = ALLView.HSN_ListBox.FindStringExact(HSNMA & "")
+        ' HSN_ListBox holds "code-ref": a bare code or an unknown reference takes the first entry of that code.
+        If hsnindex = -1 And Len(Trim(HSNMA & "")) > 0 Then hsnindex = ALLView.HSN_ListBox.FindString(Split(Trim(HSNMA), "-")(0) & "-")
         If hsnindex <> -1 And I0 <> -1 Then
             If IGST_SALE = 0 Then
                 Tax01Percent.Text = Val(ALLView.HSNDataGridView.Rows(hsnindex).Cells("D_" + ALLView.HSN_Tax1.Name).Value & "")

@@ -38,6 +38,9 @@ Partial Public Class MasterItem
         Warranty_TB.Text = ALLView.Item_DataGridView.Rows(i).Cells("Warranty").Value
         StockRemind_TB.Text = ALLView.Item_DataGridView.Rows(i).Cells("StockRemind").Value
         HSN_RefNo_TB.Text = ALLView.Item_DataGridView.Rows(i).Cells("HSN_Ref").Value
+        ' The loaded item's own opening stock, kept unless "Update Open Stock" is ticked again.
+        OpenStock_TB.Text = Val(ALLView.Item_DataGridView.Rows(i).Cells("Stock").Value & "")
+        UpDateOpenStockCheckBox.Checked = False
 
         ' A null HSN2nd is skipped, so the box keeps its previous text.
         If IsDBNull(ALLView.Item_DataGridView.Rows(i).Cells("HSN2nd").Value) Then

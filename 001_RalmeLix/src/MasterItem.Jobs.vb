@@ -12,6 +12,7 @@ Partial Public Class MasterItem
         Fill_Code_List("dm_brandtable", "Brand", ComboBox2, ListBox2)
         Fill_Code_List("dm_producttable", "Product", ComboBox3, ListBox1)
         ClearWay(1)
+        Setting_GroupBox1.Visible = False
     End Sub
 
     ''' <summary>
@@ -90,6 +91,16 @@ Partial Public Class MasterItem
         FillRefresh_ProductDG()
         ProductData_Change_Module = ProductData_Change_Module + 1
         ClearWay(1)
+    End Sub
+
+    Private Sub Setting_Button_Click(sender As Object, e As EventArgs) Handles Setting_Button.Click
+        Setting_GroupBox1.Visible = True
+        Setting_GroupBox1.BringToFront()
+    End Sub
+
+    ''' <summary>The settings take effect as they are set (nothing stores them), so Save keeps them and closes the panel as Close does.</summary>
+    Private Sub CloseSettingButton_Click(sender As Object, e As EventArgs) Handles CloseSettingButton.Click, SaveSettingButton.Click
+        Setting_GroupBox1.Visible = False
     End Sub
 
     Private Sub Delete_Button_Enable_CheckedChanged(sender As Object, e As EventArgs) Handles Delete_Button_Enable.CheckedChanged

@@ -440,7 +440,7 @@ Partial Public Class Report
             End If
             Dim Key As String = If(GST_Is_B2B(R("CV_gstin")), R("CV_gstin").ToString.Trim, "Unregistered")
             If Not Summ.ContainsKey(Key) Then Summ(Key) = New Double(5) {} : SummName(Key) = If(Key = "Unregistered", "B2C", R("CV_Name").ToString)
-            Summ(Key)(1) += RP_Num(I("Igst_Amount")) + RP_Num(I("Cgst_Amount")) + RP_Num(I("Sgst_Amount")) + Cess
+            Summ(Key)(1) += Taxable
             Summ(Key)(2) += RP_Num(I("Igst_Amount")) : Summ(Key)(3) += RP_Num(I("Cgst_Amount")) : Summ(Key)(4) += RP_Num(I("Sgst_Amount")) : Summ(Key)(5) += Cess
         Next
         b2b_DataGridView.DataSource = B2B
@@ -528,7 +528,7 @@ Partial Public Class Report
             Dim K As String = R("CV_gstin").ToString.Trim
             If Not Summ.ContainsKey(K) Then Summ(K) = G2_Summary_DG.Rows.Add(K, R("CV_Name"), 0, 0, 0, 0, 0, 0)
             With G2_Summary_DG.Rows(Summ(K))
-                .Cells(G2Summ_TotalTax.Name).Value = (RP_Num(.Cells(G2Summ_TotalTax.Name).Value) + RP_Num(I("Igst_Amount")) + RP_Num(I("Cgst_Amount")) + RP_Num(I("Sgst_Amount")) + Cess).ToString("0.00")
+                .Cells(G2Summ_TotalTax.Name).Value = (RP_Num(.Cells(G2Summ_TotalTax.Name).Value) + Taxable).ToString("0.00")
                 .Cells(G2Summ_IGST.Name).Value = (RP_Num(.Cells(G2Summ_IGST.Name).Value) + RP_Num(I("Igst_Amount"))).ToString("0.00")
                 .Cells(G2Summ_CGST.Name).Value = (RP_Num(.Cells(G2Summ_CGST.Name).Value) + RP_Num(I("Cgst_Amount"))).ToString("0.00")
                 .Cells(G2Summ_SGST.Name).Value = (RP_Num(.Cells(G2Summ_SGST.Name).Value) + RP_Num(I("Sgst_Amount"))).ToString("0.00")
