@@ -103,7 +103,7 @@ Partial Public Class eInvoice
 
     Private Sub GST_Options_CheckedChanged(sender As Object, e As EventArgs) Handles GST_E_Invoice_CB.CheckedChanged, GST_DC_EWay_Bill.CheckedChanged
         EWayorEInv_Btn.Enabled = GST_E_Invoice_CB.Checked Or GST_DC_EWay_Bill.Checked
-        If GST_E_Invoice_CB.Checked Then EWayorEInv_Btn.Text = "E Inv" Else If GST_DC_EWay_Bill.Checked Then EWayorEInv_Btn.Text = "E Way"
+        If GST_DC_EWay_Bill.Checked Then EWayorEInv_Btn.Text = "E Way" Else If GST_E_Invoice_CB.Checked Then EWayorEInv_Btn.Text = "E Inv"
     End Sub
 
     ' ---- pending list options ----
