@@ -142,7 +142,7 @@ Public Class GspTests
     End Sub
 
     <Fact>
-    Public Sub Cancel_eway_bill_stores_the_cancel_date()
+    Public Sub Cancel_eway_bill_stores_the_cancel_date_and_keeps_the_irn()
         Dim F = Invoice_With_Irn()
         F.EwInv_vehicle_number.Text = "TN01AB1234"
         F.EwInv_vehicle_type.Text = "R"
@@ -150,8 +150,11 @@ Public Class GspTests
         Run(F, "Generate_EwayBill_IRN_Btn_Click", F.Generate_EwayBill_IRN_Btn, EventArgs.Empty)
         F.eway_cancel_No_CBx.Text = "1"
         Run(F, "CancelIRN_Btn_Click", F.CancelIRN_Btn, EventArgs.Empty)
-        Assert.Matches("^[0-9]{2}/[0-9]{2}/[0-9]{4} ", F.EsayBillCancelDt_LB.Text)
-        Assert.Equal(F.EsayBillCancelDt_LB.Text, Stored(F, "CancelDate_Waybill"))
+        ' The e-way bill is cancelled, the IRN stays active on screen and in the table, no CANCELLED stamp.
+        Assert.Matches("^[0-9]{2}/[0-9]{2}/[0-9]{4} ", Stored(F, "CancelDate_Waybill"))
+        Assert.Equal("", Stored(F, "CancelDate"))
+        Assert.True(Len(Trim(F.EINV_IRN_RT.Text)) > 10)
+        Assert.Equal("", F.EsayBillCancelDt_LB.Text)
     End Sub
 
     <Fact>
