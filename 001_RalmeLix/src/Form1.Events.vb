@@ -249,7 +249,7 @@ Partial Public Class Form1
         New_Update_Label.Text = "Version " & My.Application.Info.Version.ToString
     End Sub
     Private Sub New_Update_Label_DoubleClick(sender As Object, e As EventArgs) Handles New_Update_Label.DoubleClick
-        NavigateWebURL("https://vendor.example/", "")
+        NavigateWebURL("https://vendor.example/", System.Configuration.ConfigurationManager.AppSettings("Browser") & "")
     End Sub
     Private Sub RenewalTimer_Tick(sender As Object, e As EventArgs) Handles RenewalTimer.Tick
         ' The demo period is checked again while the program stays open.

@@ -98,7 +98,7 @@ Partial Public Class eInvoice
     End Sub
 
     ''' <summary>
-    ''' Opens a provider link (PDF, QR code, e-way bill) in the program the system gives it.
+    ''' Opens a provider link (PDF, QR code, e-way bill) in the browser of the setting Browser.
     ''' </summary>
     Private Sub OpenWithStartInfo(ByVal URL As String)
         If Len(Trim(URL)) = 0 Then
@@ -106,9 +106,7 @@ Partial Public Class eInvoice
             Exit Sub
         End If
         Try
-            Dim Psi As New ProcessStartInfo(Trim(URL))
-            Psi.UseShellExecute = True
-            Process.Start(Psi)
+            NavigateWebURL(Trim(URL), System.Configuration.ConfigurationManager.AppSettings("Browser") & "")
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & URL)
         End Try
