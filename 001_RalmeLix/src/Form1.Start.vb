@@ -1,5 +1,4 @@
 Imports System.IO
-Imports MySql.Data.MySqlClient
 
 ' Form1's start-up (in the order the code needs it) and the members its callers use.
 Partial Public Class Form1
@@ -194,17 +193,7 @@ Partial Public Class Form1
     ''' <summary>True when DataBaseName_Module already exists on the server in the text boxes.</summary>
     Private Function Database_Exists() As Boolean
         If DBforAllNo <> 0 Then Return True
-        Try
-            Using C As New MySqlConnection("Port=" & _port1_TB.Text & ";Server=" & _host_TB.Text & ";User Id=" & _user_TB.Text & ";Password=" & _pass_TB.Text & ";Character Set=utf8;")
-                C.Open()
-                Using Q As New MySqlCommand("SHOW DATABASES LIKE @db", C)
-                    Q.Parameters.AddWithValue("@db", DataBaseName_Module)
-                    Return Q.ExecuteScalar() IsNot Nothing
-                End Using
-            End Using
-        Catch ex As Exception
-            Return False
-        End Try
+        Return Param_Database_Exists(_port1_TB.Text, _host_TB.Text, _user_TB.Text, _pass_TB.Text, DataBaseName_Module)
     End Function
 
     ''' <summary>Every table the program reads: Start_update's list and the cases it never runs.</summary>

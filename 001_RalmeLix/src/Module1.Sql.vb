@@ -28,6 +28,18 @@ Partial Module Module1
         Return con1
     End Function
 
+    ''' <summary>True when the server given (not yet the program's own settings) holds the database Name.</summary>
+    Friend Function Param_Database_Exists(ByVal Port As String, ByVal Host As String, ByVal User As String, ByVal Pass As String, ByVal Name As String) As Boolean
+        Try
+            Using C As New MySqlConnection("Port=" & Port & ";Server=" & Host & ";User Id=" & User & ";Password=" & Pass & ";Character Set=utf8;"), Q = Param_Command("SHOW DATABASES LIKE @p0", C, {Name})
+                C.Open()
+                Return Q.ExecuteScalar() IsNot Nothing
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
     ''' <summary>Returns the rows affected, or -1 after showing the error. Nothing is stored as NULL.</summary>
     Friend Function Param_Execute(ByVal QuerryText As String, ByVal ParamArray Values() As Object) As Integer
         Try
