@@ -88,6 +88,9 @@ Public Class BookAccountsTests
         Run(F, "LoadJournalPreviousNO")
         Assert.Equal("Salary A/c", G.Rows(1).Cells("Jr_DGMain_ACName").Value)
         Assert.Equal(500.0, Val(G.Rows(0).Cells("Jr_DGMain_CreditAmount").Value))
+        ' The Total column and the balance panel are those of the voucher reloaded.
+        Assert.Equal(500.0, Val(G.Rows(1).Cells("Jr_DGMain_Amount").Value))
+        Assert.Equal("PettyCash", C(Of DataGridView)(F, "Balance_DataGridView").Rows(0).Cells(0).Value)
     End Sub
 
     <Fact>
@@ -106,6 +109,9 @@ Public Class BookAccountsTests
         C(Of Button)(F, "SaveButton").PerformClick()
         Application.DoEvents()
         Assert.Equal(400.0, F.Pending_Bills(True, 20177, CDate("2000-01-01"), CDate("2999-01-01")).Rows(0)("Balance"))
+        ' New leaves no party of the last voucher for the next one's bills.
+        C(Of Button)(F, "NewButton").PerformClick()
+        Assert.Equal("", C(Of Label)(F, "Jr_VC_Code_LB").Text)
     End Sub
 
     <Fact>
@@ -159,6 +165,11 @@ Public Class BookAccountsTests
         C(Of TextBox)(F, "AH_SubAccount_Name_TB").Text = "Bonus A/c"
         C(Of Button)(F, "AH_Save_SubAccount_Button").PerformClick()
         Assert.Equal(1.0, Scalar("SELECT COUNT(*) FROM dm_accountheads WHERE ClientID=10 AND ACID=31202 AND Account_Head='Bonus A/c'"))
+        ' A group picked in the head list to edit shows its main head by name.
+        Dim L As DataGridView = C(Of DataGridView)(F, "AH_DataGridView1")
+        L.CurrentCell = L.Rows.Cast(Of DataGridViewRow).First(Function(R) Val(R.Cells("ACID").Value) = 31200).Cells(0)
+        Run(F, "AH_DataGridView1_DoubleClick", L, EventArgs.Empty)
+        Assert.Equal("P & L Dr", C(Of TextBox)(F, "AH_MainHead_Name_TB").Text)
     End Sub
 
     <Fact>

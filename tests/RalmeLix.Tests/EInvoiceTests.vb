@@ -52,12 +52,12 @@ Public Class EInvoiceTests
 
     <Fact>
     Public Sub Sales_with_two_lines_is_saved_to_main_items_and_ledger()
-        Dim F = Open("Sales")
-        F.De_LedgerPosting_Yes_RadioButton.Checked = True
+        ' A fresh install's Sales Invoice posts to the ledger (its seeded Transaction row).
+        Dim F = Open("Sales Invoice")
         Dim No As Integer = CInt(Val(F.De_No.Text))
         Fill(F, "Anna Traders", 0, 2, 100.2, 1, 1, 50)
         F.SaveButton.PerformClick()
-        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No
+        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales Invoice|-|" & No
         ' 2 x 100.20 + 50 = 250.40, CGST and SGST 22.54 each: 295.48, rounded to 295.
         Assert.Equal(295.0, Scalar(Db, "SELECT Net_Total FROM einv_main WHERE Uniquekey='" & Key & "'"))
         Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_main WHERE CV_Name='Anna Traders' AND CV_Code='C1' AND Uniquekey='" & Key & "'"))
@@ -66,7 +66,17 @@ Public Class EInvoiceTests
         ' The customer's account (C1 -> 2011) is debited the rounded total; debits equal credits.
         Assert.Equal(295.0, Scalar(Db, "SELECT Amount_Dr FROM md_ledger WHERE Dr_No_CP=2011 AND UniqueKey='" & Key & "'"))
         Assert.Equal(Math.Round(Scalar(Db, "SELECT SUM(Amount_Dr) FROM md_ledger WHERE UniqueKey='" & Key & "'"), 2), Math.Round(Scalar(Db, "SELECT SUM(Amount_Cr) FROM md_ledger WHERE UniqueKey='" & Key & "'"), 2))
-        Assert.Equal(CDbl(No + 1), CDbl(F.NewNoGet("Transaction-Sales", 1)))
+        ' The taxable value and the taxes go to the seeded Sales A/c and CGST / SGST heads, none to account 0.
+        Assert.Equal(250.4, Scalar(Db, "SELECT Amount_Cr FROM md_ledger WHERE Dr_No_CP=41101 AND UniqueKey='" & Key & "'"))
+        Assert.Equal(45.08, Scalar(Db, "SELECT SUM(Amount_Cr) FROM md_ledger WHERE Dr_No_CP IN (11708, 11709) AND UniqueKey='" & Key & "'"))
+        Assert.Equal(0.0, Scalar(Db, "SELECT COUNT(*) FROM md_ledger WHERE IFNULL(Dr_No_CP, 0)=0 AND UniqueKey='" & Key & "'"))
+        Assert.Equal(CDbl(No + 1), CDbl(F.NewNoGet("Transaction-Sales Invoice", 1)))
+        ' The balance sheet, as Form1's menu opens it, agrees.
+        Global.RalmeLix.My.MyProject.Forms.Form1.TBPLBSToolStripMenuItem.PerformClick()
+        Dim BS = Application.OpenForms.OfType(Of Book_Accounts)().Last().FA_BS_DataGridView
+        Dim T As DataGridViewRow = BS.Rows.Cast(Of DataGridViewRow).Last(Function(R) "Total".Equals(R.Cells(0).Value))
+        Assert.Equal(T.Cells(3).Value, T.Cells(7).Value)
+        Application.OpenForms.OfType(Of Book_Accounts)().Last().Close()
     End Sub
 
     <Fact>
@@ -175,7 +185,7 @@ Public Class EInvoiceTests
         Fill(F, "Anna Traders", 0, 1, 400)
         F.SaveButton.PerformClick()
         F.DSC_Main_Cbx.Text = "Test Token" : F.DSCID_RTB.Text = "Test Token"
-        F.TCL_RTB.Text = "TCL-0123456789" : F.Authtoken_RTB.Text = "AUTH-0123456789"
+        F.TCL_RTB.Text = "TCL-0123456789" : F.Authtoken_RTB.Text = "AUTH-0123456789" : F.SignXY_TB.Text = "[100:200]"
         ' As a token picked from the DSC settings does (Get_Other_Data): the button follows the token.
         F.Check_print_file_dsc_exist()
         F.De_OP_1_CheckBox.Checked = True
@@ -189,19 +199,53 @@ Public Class EInvoiceTests
         Dim Signed As String = F.FileName_Signed.Text.Replace("\", IO.Path.DirectorySeparatorChar)
         Assert.True(IO.File.Exists(Signed), Signed & " " & Global.RalmeLix.My.MyProject.Forms.DSC_Create.Status_LB.Text)
         Assert.Contains("DSC Test Token", IO.File.ReadAllText(Signed))
+        ' The signature block at [100:200] from the page's top-left: PDF y = 842 - 200 - 48.
+        Dim Content = PdfSharp.Pdf.IO.PdfReader.Open(Signed, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import).Pages(0).Contents.Elements
+        Assert.Contains(Enumerable.Range(0, Content.Count), Function(I) Text.Encoding.ASCII.GetString(Content.GetDictionary(I).Stream.UnfilteredValue).Contains("100 594 190 48 re"))
     End Sub
 
     <Fact>
     Public Sub Purchase_from_a_vendor_brings_its_quantity_into_stock()
+        ' A fresh install's Purchase Invoice lists vendors and takes stock in (its seeded Transaction row).
         Dim F = Open("Purchase Invoice")
-        ' The document's switches as its Other Main Setting panel sets them: vendor, inward, stock kept.
-        F.De_RD_Vendor.Checked = True : F.De_Document_In_RadioButton.Checked = True : F.De_StockValidated_Yes_RadioButton.Checked = True
         Dim No As Integer = CInt(Val(F.De_No.Text))
         Fill(F, "Chitra Metals", 1, 6, 200)
         F.SaveButton.PerformClick()
         Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Purchase Invoice|-|" & No
         Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_main WHERE CV_Code='V1' AND CV_Name='Chitra Metals' AND Uniquekey='" & Key & "'"))
         Assert.Equal(6.0, Scalar(Db, "SELECT Stock FROM einv_items WHERE ItemCode='IT002' AND UniqueKey='" & Key & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub Opening_stock_from_the_menu_stays_in_the_stock_after_a_sale_and_the_recount()
+        Dim Before As Double = Scalar(Db, "SELECT IFNULL(SUM(Stock), 0) FROM einv_items WHERE ItemCode='IT002'")
+        Global.RalmeLix.My.MyProject.Forms.Form1.OpeningStockToolStripMenuItem.PerformClick()
+        Dim M As Manufacturer = Application.OpenForms.OfType(Of Manufacturer)().Last()
+        M.SelectMinusPlus_Cbx.SelectedItem = "QUANTITY PLUS"
+        M.SJ_Plus_DG.Rows.Add()
+        M.SJ_Plus_DG.Rows(0).Cells("ItemCode").Value = "IT002" : M.SJ_Plus_DG.Rows(0).Cells("ItemName").Value = "Mouse" : M.SJ_Plus_DG.Rows(0).Cells("Quantity").Value = 50
+        M.Save_DC_Btn.PerformClick()
+        Wait_Stock_Worker()
+        M.Close()
+        Dim F = Open("Sales Invoice")
+        Fill(F, "Anna Traders", 1, 2, 300)
+        F.SaveButton.PerformClick()
+        ' The recount of dm_itemtable.Stock from the document lines (ALLView's stock worker).
+        Global.RalmeLix.My.MyProject.Forms.ALLView.PubBackgroundWorker1.RunWorkerAsync()
+        Wait_Stock_Worker()
+        Assert.Equal(Before + 48, Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT002'"))
+    End Sub
+
+    <Fact>
+    Public Sub Item_setting_saved_keeps_the_open_lines_and_print_saves_them()
+        Dim F = Open("Sales")
+        Dim No As Integer = CInt(Val(F.De_No.Text))
+        Fill(F, "Anna Traders", 0, 1, 100)
+        F.SaveButton.PerformClick()
+        Run(F, "Save_Button_De_It_Setting_Click", F.Save_Button_De_It_Setting, EventArgs.Empty)
+        Assert.Equal("IT001", F.De_Item_Main_Generator_DG.Rows(0).Cells("ItemCode").Value & "")
+        F.PrintButton.PerformClick()
+        Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No & "'"))
     End Sub
 
 End Class

@@ -17,6 +17,8 @@ Public Class GspTests
     Private Const Company_Gstin As String = "33ABCDE1234F1Z5"
     Private Const Credentials As String = "{""username"":""demo"",""password"":""demo"",""client_id"":""id"",""client_secret"":""secret"",""grant_type"":""password""}"
     Private Shared Provider As Process
+    ' Where the stand-in keeps what it issued, with the seller and items of each IRN request.
+    Private Shared State_File As String
     Private ReadOnly Answer As New Timer With {.Interval = 200}
     ' The texts of the message boxes the program showed; a question whether to download is answered No.
     Private Shared ReadOnly Shown As New List(Of String)
@@ -42,7 +44,8 @@ Public Class GspTests
     Private Shared Sub Start_Provider_And_Database()
         Dim Port As Integer = New Random().Next(20000, 40000)
         Dim Psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(Repository_Root(), "stubs", "GspProvider", "bin", "Debug", "GspProvider.exe") & """ " & Port) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Psi.EnvironmentVariables("GSP_STUB_STATE") = IO.Path.Combine(IO.Path.GetTempPath(), "h5b_gsp_state_" & Port & ".json")
+        State_File = IO.Path.Combine(IO.Path.GetTempPath(), "h5b_gsp_state_" & Port & ".json")
+        Psi.EnvironmentVariables("GSP_STUB_STATE") = State_File
         Provider = Process.Start(Psi)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Provider.Kill()
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Provider.Kill()
@@ -119,6 +122,10 @@ Public Class GspTests
         Assert.Equal(F.EINV_IRN_RT.Text, Stored(F, "Irn"))
         Assert.NotEqual("", Stored(F, "AckNo"))
         Assert.NotNull(F.GST_QrCode_Picture.Image)
+        ' The request carried the company's legal name and the item's description (its name, HSN 8471).
+        Dim Req = Newtonsoft.Json.Linq.JObject.Parse(IO.File.ReadAllText(State_File))("irns")(F.EINV_IRN_RT.Text)
+        Assert.Equal("Test Company", Req("seller_legal_name").ToString)
+        Assert.Equal("Keyboard [8471, service N]", Req("items")(0).ToString)
     End Sub
 
     <Fact>
@@ -180,6 +187,8 @@ Public Class GspTests
         Assert.Equal(12, Len(F.EsayBillNo_LB.Text))
         Assert.Equal(F.EsayBillNo_LB.Text, Stored(F, "EwbNo"))
         Assert.Equal("TN01AB1234", Stored(F, "Ewb_Vehicle_Number"))
+        ' The consignee address sent is the party's (its master's address).
+        Assert.Equal("1 Chennai Road", F.EW_address1_of_consignee.Text)
     End Sub
 
     <Fact>

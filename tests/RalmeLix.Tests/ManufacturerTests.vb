@@ -145,8 +145,12 @@ Public Class ManufacturerTests
         Assert.Equal(4.0, CDbl(O.Pending_Material_DG.Rows(0).Cells("Stock").Value))
         Dim I = Open("InwardToolStripMenuItem1", "Process Vendor - Inward")
         I.Cust_ID.Text = "V001" : I.De_Name_TB.Text = "Vendor One"
-        PutRow(I.SJ_Minus_DG, "VX", 4, 1)
-        I.CopyToPlus.PerformClick()
+        ' Received 5 copied to the minus side: more than the 4 pending at the vendor, refused.
+        PutRow(I.SJ_Plus_DG, "VX", 5, 1)
+        I.CopyToMinus.PerformClick()
+        Assert.Equal(0.0, CDbl(I.SJ_Minus_DG.Rows(0).Cells("Quantity").Value))
+        I.SJ_Plus_DG.Rows(0).Cells("Quantity").Value = 4
+        I.CopyToMinus.PerformClick()
         I.Save_DC_Btn.PerformClick()
         Assert.Equal(0.0, Scalar("SELECT SUM(Stock) FROM md_manufacturer_items WHERE ItemCode='VX' AND Process_At='Vendor'"))
         Assert.Equal(0.0, Scalar("SELECT SUM(Stock) FROM md_manufacturer_items WHERE ItemCode='VX' AND Process_At='Plant-Main'"))

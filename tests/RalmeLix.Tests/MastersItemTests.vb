@@ -55,7 +55,15 @@ Public Class MastersItemTests
         Assert.Equal("8471", Saved("TariffNo"))
         Assert.Equal(55000.0, CDbl(Saved("MRP")))
         Assert.Equal(4.0, CDbl(Saved("Stock")))
+        ' Loaded by its code, the item shows its own open stock, not the last one typed, unticked.
+        F.OpenStock_TB.Text = "9" : F.UpDateOpenStockCheckBox.Checked = True
         F.TextBox8.Text = "H3P1"
+        Run(F, "TextBox8_KeyDown", F.TextBox8, New KeyEventArgs(Keys.Enter))
+        Assert.Equal("4", F.OpenStock_TB.Text)
+        Assert.False(F.UpDateOpenStockCheckBox.Checked)
+        ' Delete is switched on in the settings panel the Setting button shows.
+        F.Setting_Button.PerformClick()
+        Assert.True(F.Setting_GroupBox1.Visible)
         F.Delete_Button_Enable.Checked = True
         F.Delete_Btn.PerformClick()
         Assert.Equal(-1, AV.ListItemCode.FindStringExact("H3P1"))

@@ -24,14 +24,11 @@ Public Class ReportTests
         End Get
     End Property
 
-    ''' <summary>Saves a one-line document of IT001 from the Transaction menu, on its date, stock kept.</summary>
+    ''' <summary>Saves a one-line document of IT001 from the Transaction menu, on its date, with the switches of a fresh install.</summary>
     Private Shared Sub Save(ByVal Title As String, ByVal Party As String, ByVal Dated As Date, ByVal Quantity As Double, ByVal Price As Double)
         MenuStripCall_Transaction_Main(Title)
         Application.DoEvents()
         Dim F As eInvoice = Application.OpenForms.OfType(Of eInvoice)().Last()
-        ' The purchase's switches as its Other Main Setting panel sets them: vendor, inward.
-        If Title.StartsWith("Purchase") Then F.De_RD_Vendor.Checked = True : F.De_Document_In_RadioButton.Checked = True
-        F.De_StockValidated_Yes_RadioButton.Checked = True
         F.De_Dated.Value = Dated
         Fill(F, Party, 0, Quantity, Price)
         F.SaveButton.PerformClick()
@@ -65,6 +62,7 @@ Public Class ReportTests
         Assert.Equal("2", G.Rows(1).Cells("No_").Value.ToString)
         Assert.Equal("1,500.00", G.Rows(2).Cells("Total_Amount").Value)
         Assert.Equal("1,770.00", G.Rows(2).Cells("Net_Total").Value)
+        Assert.Equal("33AAAAA1111A1Z1", G.Rows(0).Cells("Tax2_No").Value & "")
         Assert.Equal("May-" & Right(CStr(Year), 2), F.MonthListBox.Items(0))
         Assert.Equal(1770.0, F.Chart1.Series(0).Points(0).YValues(0))
         F.Close()
@@ -85,6 +83,9 @@ Public Class ReportTests
         Assert.Equal(0, CType(F.b2cl_DataGridView.DataSource, DataTable).Rows.Count)
         Assert.Equal("15.00", CType(F.hsn_DataGridView.DataSource, DataTable).Rows(0)("Total Quantity"))
         Assert.Equal("2000.00", CType(F.G2_B2B_DG.DataSource, DataTable).Rows(0)("Taxable Value"))
+        ' The summaries' "Total Taxable Value": B2B 1000 of GSTR-1, the purchase's 2000 of GSTR-2.
+        Assert.Equal("1000.00", F.GST_SummaryDGView.Rows(0).Cells(3).Value)
+        Assert.Equal("2000.00", F.G2_Summary_DG.Rows(0).Cells(F.G2Summ_TotalTax.Name).Value)
         F.Close()
     End Sub
 

@@ -55,6 +55,31 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Start_with_the_server_down_locks_the_menus_until_Check_Connection_logs_in()
+        ' A first start (no saved settings) on a closed port; the saved settings are put back after.
+        Dim Settings As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "RalmeLix AppData", "Host_DB_File.txt")
+        Dim Kept As Byte() = If(IO.File.Exists(Settings), IO.File.ReadAllBytes(Settings), Nothing)
+        Dim Port As String = _port, G As New Form1
+        UserLoginName = "Tester"
+        Dim Login As Timer = Auto_Answer()
+        Try
+            IO.File.Delete(Settings)
+            _port = "1"
+            Run(G, "Form1_Load", G, EventArgs.Empty)
+            Assert.False(G.MenuStrip.Enabled)
+            ' Check Connection on the right port runs the demo check and the login (answered OK), then the session.
+            G._port1_TB.Text = Port
+            Click(G.CheckConnection_Button)
+            Assert.True(G.MenuStrip.Enabled)
+            Assert.Equal("Tester", G.LoginPersonName.Text)
+        Finally
+            Login.Stop() : G.Dispose()
+            _port = Port
+            If Kept Is Nothing Then IO.File.Delete(Settings) Else IO.File.WriteAllBytes(Settings, Kept)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Second_start_finds_the_database_and_adds_no_rows()
         Dim Heads As Double = Scalar(Db, "SELECT COUNT(*) FROM dm_accountheads")
         Assert.Equal(1, F.Start_Database())
