@@ -14,6 +14,14 @@ Partial Public Class eInvoice
     ''' <summary>A country picked by name gives its two-letter code and, when none is set, its currency.</summary>
     Private Sub CountryName_CB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CountryName_CB.SelectedIndexChanged, CountryName_CB.Leave
         If Len(Trim(CountryName_CB.Text)) = 0 Then Exit Sub
+        Dim RI As Globalization.RegionInfo = Region_Where(Function(R) StrComp(R.EnglishName, Trim(CountryName_CB.Text), CompareMethod.Text) = 0)
+        If RI Is Nothing Then Exit Sub
+        ED_country_code.Text = RI.TwoLetterISORegionName
+        If Len(Trim(ED_foreign_currency.Text)) = 0 Then ED_foreign_currency.Text = RI.ISOCurrencySymbol
+    End Sub
+
+    ''' <summary>The first region (of the specific cultures) that Match accepts, or Nothing.</summary>
+    Private Function Region_Where(ByVal Match As Func(Of Globalization.RegionInfo, Boolean)) As Globalization.RegionInfo
         For Each CI As Globalization.CultureInfo In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures)
             Dim RI As Globalization.RegionInfo
             Try
@@ -21,13 +29,10 @@ Partial Public Class eInvoice
             Catch ex As ArgumentException
                 Continue For
             End Try
-            If StrComp(RI.EnglishName, Trim(CountryName_CB.Text), CompareMethod.Text) = 0 Then
-                ED_country_code.Text = RI.TwoLetterISORegionName
-                If Len(Trim(ED_foreign_currency.Text)) = 0 Then ED_foreign_currency.Text = RI.ISOCurrencySymbol
-                Exit Sub
-            End If
+            If Match(RI) Then Return RI
         Next
-    End Sub
+        Return Nothing
+    End Function
 
     ''' <summary>The country code is upper case and the head-panel copy shows the same code.</summary>
     Private Sub ED_country_code_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ED_country_code.SelectedIndexChanged, ED_country_code.Leave
@@ -270,15 +275,8 @@ Partial Public Class eInvoice
     Private Sub ED_foreign_currency_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ED_foreign_currency.SelectedIndexChanged
         Dim Code As String = UCase(Trim(ED_foreign_currency.Text))
         Get_Exchange_Value.Enabled = Len(Code) > 0 And Code <> "INR"
-        For Each CI As Globalization.CultureInfo In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures)
-            Dim RI As Globalization.RegionInfo
-            Try
-                RI = New Globalization.RegionInfo(CI.Name)
-            Catch ex As ArgumentException
-                Continue For
-            End Try
-            If RI.ISOCurrencySymbol = Code Then CurrencySymbol_TB.Text = RI.CurrencySymbol : Exit For
-        Next
+        Dim RI As Globalization.RegionInfo = Region_Where(Function(R) R.ISOCurrencySymbol = Code)
+        If RI IsNot Nothing Then CurrencySymbol_TB.Text = RI.CurrencySymbol
     End Sub
 
     ''' <summary>The saved currency symbol entry follows the symbol when an entry of its list ends with it.</summary>
