@@ -134,7 +134,7 @@ Partial Public Class eInvoice
             TotalLineSet(RNo_05, Tx(1)) : TotalLineSet(RNo_06, Tx(2)) : TotalLineSet(RNo_07, Tx(3)) : TotalLineSet(RNo_08, Tx(4)) : TotalLineSet(RNo_09, Tx(5))
             TotalLineSet(RNo_10, Gross) : TotalLineSet(RNo_101, Tcs) : TotalLineSet(RNo_15, Rounded - Net) : TotalLineSet(RNo_16, Rounded)
             Dim Fx As Double = Val(ExchangeValue_TB.Text)
-            If Fx > 0 Then TotalLineSet(RNo_031, Net / Fx) : TotalLineSet(RNo_032, (Rounded - Net) / Fx) : TotalLineSet(RNo_033, Rounded / Fx)
+            TotalLineSet(RNo_031, If(Fx > 0, Net / Fx, 0)) : TotalLineSet(RNo_032, If(Fx > 0, (Rounded - Net) / Fx, 0)) : TotalLineSet(RNo_033, If(Fx > 0, Rounded / Fx, 0))
         End With
         TaxRowCalculate()
     End Sub
