@@ -62,12 +62,6 @@ Public Class GspTests
         Answer.Stop()
     End Sub
 
-    Private Shared ReadOnly Property AV As ALLView
-        Get
-            Return Global.RalmeLix.My.MyProject.Forms.ALLView
-        End Get
-    End Property
-
     Private Shared Function Stored(ByVal F As eInvoice, ByVal Column As String) As String
         Using con As New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Database=" & Db)
             con.Open()

@@ -22,12 +22,6 @@ Public Class MastersItemTests
         Load_Hsn_Seed(TestDb)
     End Sub
 
-    Private Shared ReadOnly Property AV As ALLView
-        Get
-            Return Global.RalmeLix.My.MyProject.Forms.ALLView
-        End Get
-    End Property
-
     Private Shared Function OpenProductMaster() As MasterItem
         Dim F As New MasterItem
         F.TabControl1.TabPages.Remove(F.TabPage6)

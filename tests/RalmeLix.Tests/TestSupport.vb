@@ -8,6 +8,13 @@ Imports RalmeLix
 ''' </summary>
 Friend Module TestSupport
 
+    ''' <summary>The program's default ALLView instance (its preloaded lists).</summary>
+    Friend ReadOnly Property AV As ALLView
+        Get
+            Return Global.RalmeLix.My.MyProject.Forms.ALLView
+        End Get
+    End Property
+
     ''' <summary>Drops Db and makes it afresh through Form1's start-up (database, every table, the
     ''' seed rows); the modules then point at it as client 10, company 1.</summary>
     Friend Function Start_Test_Database(ByVal Db As String) As Integer
