@@ -43,7 +43,7 @@ Partial Public Class Book_Accounts
     End Sub
 
     Private Sub De_VideoButton_Click(sender As Object, e As EventArgs) Handles De_VideoButton.Click
-        NavigateWebURL("https://vendor.example/ea_Any_Video.php?uid=YOUR_APP_ID&sname=VOUCHER%20BILL%20RECEIVABLE", "")
+        NavigateWebURL("https://vendor.example/ea_Any_Video.php?uid=YOUR_APP_ID&sname=VOUCHER%20BILL%20RECEIVABLE", System.Configuration.ConfigurationManager.AppSettings("Browser") & "")
     End Sub
     Private Sub Goto_ListBox_DoubleClick(sender As Object, e As EventArgs) Handles Goto_ListBox.DoubleClick
         Form1.SelectdListedMenu(Goto_ListBox.SelectedIndex, Goto_ListBox.Items(Goto_ListBox.SelectedIndex).ToString)

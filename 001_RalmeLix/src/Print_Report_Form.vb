@@ -116,7 +116,7 @@ Public Class Print_Report_Form
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
-        NavigateWebURL(path, "default")
+        NavigateWebURL(Chr(34) & path & Chr(34), System.Configuration.ConfigurationManager.AppSettings("Browser") & "")
     End Sub
 
     Private Sub Print_Report_Form_Resize(sender As Object, e As EventArgs) Handles Me.Resize

@@ -204,9 +204,9 @@ Partial Public Class eInvoice
         If Len(Trim(Location_FileName)) > 0 Then
             Dim filePath As String = Location_FileName
             Try
-                ' The file opens in whatever program is associated with its type. Failures are
+                ' The file is handed to the browser of the setting Browser. Failures are
                 ' shown to the user, not thrown.
-                System.Diagnostics.Process.Start(filePath)
+                NavigateWebURL(Chr(34) & filePath & Chr(34), System.Configuration.ConfigurationManager.AppSettings("Browser") & "")
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

@@ -1,7 +1,8 @@
-' Stands in for the desktop's opener (xdg-open and the browser or viewer it starts). Under Mono,
-' Process.Start of a link or a document (UseShellExecute) runs "xdg-open <link or file>" from the
-' PATH (else gnome-open, else kfmclient), waits for it and fails when it exits non-zero;
-' scripts/start-stubs.sh puts a launcher named xdg-open on the PATH that runs this program.
+' Stands in for the desktop's opener (xdg-open and the browser or viewer it starts). RalmeLix
+' hands it a link, page or file through NavigateWebURL, which starts the program named by the
+' setting Browser (xdg-open) with it as the one argument; Process.Start of a bare link or file
+' under Debian's Mono 6.8 never runs xdg-open. scripts/start-stubs.sh puts a launcher named
+' xdg-open on the PATH that runs this program.
 ' It does the opener's work into one folder, OPENER_FOLDER (default /tmp/ralmelix-stubs/opened):
 '   a web link (http, https) is fetched and saved under the name of its last path part (or its
 '   host); where it can't be reached, the link is written down in links.txt there instead;
