@@ -3,8 +3,8 @@
 #   LicenceServer on 127.0.0.2:3306 (App.config CallavioHost points the program at it; it always refuses)
 #   FtpServer     on 127.0.0.1:2121 (App.config FtpServer), serving /tmp/ralmelix-stubs/ftp-root
 #   GspProvider   on 127.0.0.1:8765 (GSP_PROVIDER_URL points the program and its helper at it)
-#   DesktopOpener as xdg-open on the PATH (the desktop's opener that Mono's Process.Start runs for a
-#                 link or document): saves what it is handed into /tmp/ralmelix-stubs/opened
+#   DesktopOpener as xdg-open on the PATH (the desktop's opener, named by App.config Browser, that
+#                 NavigateWebURL hands a link or document to): saves it into /tmp/ralmelix-stubs/opened
 # Source it (`. scripts/start-stubs.sh`) so that GSP_PROVIDER_URL and PATH stay set for the program.
 here="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
 mkdir -p /tmp/ralmelix-stubs
