@@ -172,6 +172,15 @@ Partial Public Class Manufacturer
                     SJ_Minus_DG.Rows(Found).Cells("ItemNameLocalLanguage").Value = R("ItemNameLocalLanguage") & ""
                     SJ_Minus_DG.Rows(Found).Cells("Unit").Value = R("UOM") & ""
                     SJ_Minus_DG.Rows(Found).Cells("MTD").Value = PR.Cells("MTD").Value
+                    ' HSN and rates as a picked product gets them (ALL_Product_Pick), from the product list.
+                    For Each P As DataGridViewRow In NewDataGridView2.Rows
+                        If StrComp(P.Cells("ItemCode").Value & "", R("ItemCode") & "") <> 0 Then Continue For
+                        SJ_Minus_DG.Rows(Found).Cells("HSN").Value = P.Cells(If(StrComp(CB_MultiHSN.Text, "2nd") = 0, "HSN2nd", "TariffNo")).Value & ""
+                        Fill_HSN(If(StrComp(InterStateorLocal_TB.Text, "Inter State Code") = 0, 1, 0), SJ_Minus_DG.Rows(Found).Cells("HSN").Value & "-" & P.Cells("HSN_Ref").Value, 1)
+                        SJ_Minus_DG.Rows(Found).Cells("Cgst_Rate").Value = Val(Tax01Percent.Text)
+                        SJ_Minus_DG.Rows(Found).Cells("Sgst_Rate").Value = Val(Tax02Percent.Text)
+                        SJ_Minus_DG.Rows(Found).Cells("Igst_Rate").Value = Val(Tax03Percent.Text)
+                    Next
                 End If
                 SJ_Minus_DG.Rows(Found).Cells("Quantity").Value = Val(SJ_Minus_DG.Rows(Found).Cells("Quantity").Value & "") + Need
             Next

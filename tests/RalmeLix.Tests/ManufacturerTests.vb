@@ -97,6 +97,15 @@ Public Class ManufacturerTests
     <Fact>
     Public Sub Norms_conversion_expands_the_recipe_and_moves_stock_of_all_three()
         Save_Norm_FG100()
+        ' The raw materials as products with their HSN, saved through the product master (which loads the HSN rates).
+        Load_Hsn_Seed(Db)
+        For Each P In {("RM1", "3004"), ("RM2", "6109")}
+            Form1Main.Product_Create_Open()
+            Dim M As MasterItem = Application.OpenForms.OfType(Of MasterItem)().Last()
+            M.TextBox8.Text = P.Item1 : M.TextBox5.Text = "Raw " & P.Item1 : M.Field_3_TB.Text = "NOS" : M.TariffNo.Text = P.Item2
+            M.Button1.PerformClick()
+            M.Close()
+        Next
         Dim F = Open("AutomaticConversionToolStripMenuItem", "Norms Conversion")
         Dim Key As String = "Norms Conversion|-|" & Val(F.SJ_No.Text)
         PutRow(F.SJ_Plus_DG, "FG100", 0)
@@ -109,6 +118,8 @@ Public Class ManufacturerTests
         Assert.Equal(3.0, Scalar("SELECT SUM(Stock) FROM einv_items WHERE ItemCode='FG100' AND UniqueKey LIKE '%" & Key & "'"))
         Assert.Equal(-6.0, Scalar("SELECT SUM(Stock) FROM einv_items WHERE ItemCode='RM1' AND UniqueKey LIKE '%" & Key & "'"))
         Assert.Equal(-12.0, Scalar("SELECT SUM(Stock) FROM einv_items WHERE ItemCode='RM2' AND UniqueKey LIKE '%" & Key & "'"))
+        ' The expanded raw-material lines carry their product's HSN and its rates, as a picked product does.
+        Assert.Equal(2.5, Scalar("SELECT Sgst_Rate FROM einv_items WHERE ItemCode='RM2' AND HSN='6109' AND UniqueKey LIKE '%" & Key & "'"))
     End Sub
 
     <Fact>
