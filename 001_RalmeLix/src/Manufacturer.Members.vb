@@ -204,7 +204,7 @@ Partial Public Class Manufacturer
         Next
     End Sub
 
-    ''' <summary>Prints the outward delivery challan of the current entry (vendor, items sent, stage, quantity).</summary>
+    ''' <summary>Prints the outward delivery challan of the current entry (vendor, items sent, stage, quantity); with no printer installed it goes to ReportHtml.html on the print-out page.</summary>
     Private Sub Save_For_Transaction_print_Out()
         Dim Lines As New List(Of String)
         Lines.Add(Form1.CompanyName_LB.Text)
@@ -217,6 +217,19 @@ Partial Public Class Manufacturer
                 Lines.Add(GR.Cells("ItemCode").Value & " | " & GR.Cells("ItemName").Value & " | " & GR.Cells("Process_Name").Value & " " & GR.Cells("Process_No").Value & " | " & Val(GR.Cells("Quantity").Value & "") & " | " & GR.Cells("Unit").Value)
             End If
         Next
+        ' With no printer installed the preview cannot run; the print-out page is shown instead, as the Report screen's Print does.
+        If PrinterSettings.InstalledPrinters.Count = 0 Then
+            Try
+                My.Computer.FileSystem.CreateDirectory(App_PrintOut_FileLocation)
+                My.Computer.FileSystem.WriteAllText(App_PrintOut_FileLocation & "\ReportHtml.html", "<html><body><pre>" & System.Net.WebUtility.HtmlEncode(String.Join(vbCrLf, Lines)) & "</pre></body></html>", False)
+                Dim P As New Print_Report_Form
+                P.Text = "Report"
+                P.Show()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+            Exit Sub
+        End If
         Dim Doc As New PrintDocument
         Doc.DocumentName = "DC " & Val(SJ_No.Text)
         AddHandler Doc.PrintPage, Sub(s As Object, pe As PrintPageEventArgs)

@@ -29,7 +29,7 @@ Public Class ManufacturerTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Wait_Stock_Worker()
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If TypeOf F Is Manufacturer Or TypeOf F Is PrintPreviewDialog Then F.Close()
+            If TypeOf F Is Manufacturer Or TypeOf F Is PrintPreviewDialog Or TypeOf F Is Print_Report_Form Then F.Close()
         Next
         Closer.Stop()
     End Sub
@@ -151,7 +151,11 @@ Public Class ManufacturerTests
         O.Cust_ID.Text = "V001" : O.De_Name_TB.Text = "Vendor One"
         PutRow(O.SJ_Minus_DG, "VX", 4, 1)
         PutRow(O.SJ_Plus_DG, "VX", 4, 1)
+        Dim Slip As String = IO.Path.Combine(App_PrintOut_FileLocation, "ReportHtml.html")
+        IO.File.Delete(Slip)
         O.Save_DC_Btn.PerformClick()
+        ' No printer installed here: the challan is written for the print-out page.
+        Assert.Contains("VX | Item VX", IO.File.ReadAllText(Slip))
         GetType(Manufacturer).GetMethod("GEt_VenderforDATA", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(O, {1, "VX", 1.0})
         Assert.Equal(4.0, CDbl(O.Pending_Material_DG.Rows(0).Cells("Stock").Value))
         Dim I = Open("InwardToolStripMenuItem1", "Process Vendor - Inward")
