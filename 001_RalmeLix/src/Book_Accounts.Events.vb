@@ -278,6 +278,7 @@ Partial Public Class Book_Accounts
         If HeadList2_DG2.Rows.Count = 0 Or HeadPickFor Is Nothing Then Exit Sub
         Dim R As DataGridViewRow = IIf(HeadList2_DG2.CurrentRow Is Nothing, HeadList2_DG2.Rows(0), HeadList2_DG2.CurrentRow)
         If HeadPickFor Is AH_MainHead_Name_TB Then
+            AH_AccountHead_No_TB.Text = "" : AH_AccountHead_Name_TB.Text = ""
             AH_AccountHead_No_TB.Focus()
             AH_MainHead_No_TB.Text = R.Cells("ACID").Value
             AH_MainHead_Name_TB.Text = R.Cells("Account_Head").Value

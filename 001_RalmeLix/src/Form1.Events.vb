@@ -154,6 +154,7 @@ Partial Public Class Form1
 
     ' ---- Colour panel: double-click the main area to open it, drag it by its frame
     Private Sub ColorPanel_DoubleClick(sender As Object, e As EventArgs) Handles ColorPanel.DoubleClick
+        If Start_Locked.Count > 0 Then Exit Sub
         Menu_Color_GroupBox.Visible = True
         Menu_Color_GroupBox.BringToFront()
     End Sub

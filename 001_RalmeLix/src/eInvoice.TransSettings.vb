@@ -100,7 +100,7 @@ Partial Public Class eInvoice
                     If .Columns.Contains(K) Then .Rows(N).Cells(K).Value = V(K)
                 Next
             Next
-            .Rows.Add(1)
+            If Lines.Count = 0 Then .Rows.Add(1)
         End With
         GRow = 0
         If Lines.Count > 0 Then De_Calculate()

@@ -170,6 +170,10 @@ Public Class BookAccountsTests
         L.CurrentCell = L.Rows.Cast(Of DataGridViewRow).First(Function(R) Val(R.Cells("ACID").Value) = 31200).Cells(0)
         Run(F, "AH_DataGridView1_DoubleClick", L, EventArgs.Empty)
         Assert.Equal("P & L Dr", C(Of TextBox)(F, "AH_MainHead_Name_TB").Text)
+        ' A main head then picked from the list starts the account number and name fresh.
+        Run(F, "AH_HeadName_Enter", C(Of TextBox)(F, "AH_MainHead_Name_TB"), EventArgs.Empty)
+        Run(F, "Pick_Head")
+        Assert.Equal("", C(Of TextBox)(F, "AH_AccountHead_No_TB").Text)
     End Sub
 
     <Fact>

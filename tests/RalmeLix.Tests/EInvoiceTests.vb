@@ -244,6 +244,8 @@ Public Class EInvoiceTests
         F.SaveButton.PerformClick()
         Run(F, "Save_Button_De_It_Setting_Click", F.Save_Button_De_It_Setting, EventArgs.Empty)
         Assert.Equal("IT001", F.De_Item_Main_Generator_DG.Rows(0).Cells("ItemCode").Value & "")
+        ' The line and the new-row entry only: no blank line to print.
+        Assert.Equal(2, F.De_Item_Main_Generator_DG.Rows.Count)
         F.PrintButton.PerformClick()
         Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No & "'"))
     End Sub

@@ -52,6 +52,7 @@ Public Class StartTests
         Assert.Equal(13.0, Scalar(Db, "SELECT COUNT(*) FROM dm_transaction_main WHERE clientID=10"))
         Assert.True(Scalar(Db, "SELECT COUNT(*) FROM dm_accountheads WHERE ClientID=10") > 0)
         Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey='Company_Information|-|1|-|10'"))
+        Assert.DoesNotContain("Duplicate column", F.ErrorTextbox.Text)
     End Sub
 
     <Fact>
@@ -67,6 +68,9 @@ Public Class StartTests
             _port = "1"
             Run(G, "Form1_Load", G, EventArgs.Empty)
             Assert.False(G.MenuStrip.Enabled)
+            ' A double-click on the free area opens nothing over the connection panel.
+            Run(G, "ColorPanel_DoubleClick", G.ColorPanel, EventArgs.Empty)
+            Assert.Same(G.ServerSettingPanel, G.ColorPanel.Controls(0))
             ' Check Connection on the right port runs the demo check and the login (answered OK), then the session.
             G._port1_TB.Text = Port
             Click(G.CheckConnection_Button)
