@@ -94,6 +94,8 @@ Partial Public Class Manufacturer
 
 
     Private Sub Show_RM_SettingSave()
+        ' The products' GST rates come from ALLView's HSN lists (Fill_HSN); read them once.
+        If ALLView.HSN_ListBox.Items.Count = 0 Then HSN_SAC_Refresh()
         ' After binding, the grid holds no blank new-row line, so row loops over NewDataGridView2
         ' see data rows only.
         Me.NewDataGridView2.AllowUserToAddRows = True
