@@ -285,6 +285,8 @@ Partial Public Class Manufacturer
                 If StrComp("Process Vendor - Outward", Current_Master.Text, CompareMethod.Binary) = 0 Then
                     Save_For_Transaction_print_Out()
                 End If
+                ' As the stock journal below: saved items have ALLView's worker recount dm_itemtable.Stock.
+                If Len(Trim(For_Stock_Update_ItemCode_ListBox)) > 0 And Not ALLView.PubBackgroundWorker1.IsBusy Then ALLView.PubBackgroundWorker1.RunWorkerAsync()
                 If Len(return_msg) > 0 Then
                     MsgBox(return_msg)
                 Else

@@ -400,6 +400,7 @@ Partial Public Class eInvoice
                 De_Calculate()
                 De_Name_TB.Text = "CANCELLED"
                 PrintView_or_Save(2)
+                If De_StockValidated_Yes_RadioButton.Checked And Not ALLView.PubBackgroundWorker1.IsBusy Then ALLView.PubBackgroundWorker1.RunWorkerAsync()
             End If
         End If
 

@@ -245,6 +245,8 @@ Partial Public Class eInvoice
 
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
         If SAVE_CHECK() = 0 Then Exit Sub
+        ' As the stock journal save: a document that moves stock has ALLView's worker recount dm_itemtable.Stock.
+        If De_StockValidated_Yes_RadioButton.Checked And Not ALLView.PubBackgroundWorker1.IsBusy Then ALLView.PubBackgroundWorker1.RunWorkerAsync()
         MsgBox(Current_Master.Text.Replace("Transaction-", "") & " " & PPTrn_TextBox.Text & " Saved")
         ' "Save & Generate E-Invoice" (EinvoiceforCheckBox, copied to EInv_CheckMain for each new document) generates on Save.
         If EInv_CheckMain.Checked Then GST_Invoice_Generate()

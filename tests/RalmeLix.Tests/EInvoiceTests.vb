@@ -229,11 +229,32 @@ Public Class EInvoiceTests
         M.Close()
         Dim F = Open("Sales Invoice")
         Fill(F, "Anna Traders", 1, 2, 300)
+        ' The save itself starts the recount of dm_itemtable.Stock from the document lines.
         F.SaveButton.PerformClick()
-        ' The recount of dm_itemtable.Stock from the document lines (ALLView's stock worker).
-        Global.RalmeLix.My.MyProject.Forms.ALLView.PubBackgroundWorker1.RunWorkerAsync()
         Wait_Stock_Worker()
         Assert.Equal(Before + 48, Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT002'"))
+    End Sub
+
+    <Fact>
+    Public Sub Cancel_of_a_sale_brings_the_stock_figure_back()
+        Dim F = Open("Sales Invoice")
+        Fill(F, "Anna Traders", 0, 1, 100)
+        F.SaveButton.PerformClick()
+        Wait_Stock_Worker()
+        Dim Before As Double = Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT001'")
+        F.Close()
+        F = Open("Sales Invoice")
+        Fill(F, "Anna Traders", 0, 3, 100)
+        F.SaveButton.PerformClick()
+        Wait_Stock_Worker()
+        AnswerYes = True
+        Try
+            F.Inv_Cancel_Btn.PerformClick()
+        Finally
+            AnswerYes = False
+        End Try
+        Wait_Stock_Worker()
+        Assert.Equal(Before, Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT001'"))
     End Sub
 
     <Fact>
