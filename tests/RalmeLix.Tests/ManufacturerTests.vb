@@ -135,12 +135,20 @@ Public Class ManufacturerTests
 
     <Fact>
     Public Sub Process_machining_books_raw_material_out_and_process_stock_in()
+        ' The raw material as a product, whose stock figure the save has recounted.
+        Form1Main.Product_Create_Open()
+        Dim M As MasterItem = Application.OpenForms.OfType(Of MasterItem)().Last()
+        M.TextBox8.Text = "PM-RM" : M.TextBox5.Text = "Item PM-RM" : M.Field_3_TB.Text = "NOS"
+        M.Button1.PerformClick()
+        M.Close()
         Dim F = Open("ProcessMachiningToolStripMenuItem", "Process Machining")
         F.Mat_Manipulate_CB.Text = "RM TO PROCESS"
         PutRow(F.SJ_Minus_DG, "PM-RM", 2)
         PutRow(F.SJ_Plus_DG, "PM-X", 2, 1)
         F.Save_DC_Btn.PerformClick()
+        Wait_Stock_Worker()
         Assert.Equal(-2.0, Scalar("SELECT SUM(Stock) FROM einv_items WHERE ItemCode='PM-RM'"))
+        Assert.Equal(-2.0, Scalar("SELECT Stock FROM dm_itemtable WHERE ItemCode='PM-RM'"))
         Assert.Equal(2.0, Scalar("SELECT SUM(Stock) FROM md_manufacturer_items WHERE ItemCode='PM-X' AND Process_At='Plant-Main' AND Process=1"))
         Assert.Equal(0.0, Scalar("SELECT COUNT(*) FROM md_manufacturer_items WHERE ItemCode='PM-RM'"))
     End Sub
