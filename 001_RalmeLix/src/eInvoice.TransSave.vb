@@ -259,6 +259,8 @@ Partial Public Class eInvoice
 
     Private Sub PrintButton_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
         If SAVE_CHECK() <> 0 Then PrintPreview_PDF_Execute(2)
+        ' The print saved the document first: recount as its Save does, once the print is written.
+        If De_StockValidated_Yes_RadioButton.Checked And Not ALLView.PubBackgroundWorker1.IsBusy Then ALLView.PubBackgroundWorker1.RunWorkerAsync()
     End Sub
 
     ' ---- document number: reopen, next, previous ----
