@@ -114,21 +114,31 @@ Public Class EInvoiceTests
     End Sub
 
     <Fact>
-    Public Sub Cancelled_document_keeps_its_number_with_no_lines()
-        Dim F = Open("Sales")
-        Dim No As Integer = CInt(Val(F.De_No.Text))
+    Public Sub Cancelled_document_keeps_its_number_with_no_lines_and_its_stock_comes_back()
+        ' A first sale gives the item an entry, so the recount after the cancel has a sum to set.
+        Dim F = Open("Sales Invoice")
         Fill(F, "Anna Traders", 0, 1, 100)
         F.SaveButton.PerformClick()
-        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No
+        Wait_Stock_Worker()
+        Dim Before As Double = Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT001'")
+        F.Close()
+        F = Open("Sales Invoice")
+        Dim No As Integer = CInt(Val(F.De_No.Text))
+        Fill(F, "Anna Traders", 0, 3, 100)
+        F.SaveButton.PerformClick()
+        Wait_Stock_Worker()
+        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales Invoice|-|" & No
         AnswerYes = True
         Try
             F.Inv_Cancel_Btn.PerformClick()
         Finally
             AnswerYes = False
         End Try
+        Wait_Stock_Worker()
         Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_main WHERE CV_Name='CANCELLED' AND Net_Total=0 AND Uniquekey='" & Key & "'"))
         Assert.Equal(0.0, Scalar(Db, "SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Key & "'"))
         Assert.Equal(CStr(No), F.De_No.Text)
+        Assert.Equal(Before, Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT001'"))
     End Sub
 
     <Fact>
@@ -233,28 +243,6 @@ Public Class EInvoiceTests
         F.SaveButton.PerformClick()
         Wait_Stock_Worker()
         Assert.Equal(Before + 48, Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT002'"))
-    End Sub
-
-    <Fact>
-    Public Sub Cancel_of_a_sale_brings_the_stock_figure_back()
-        Dim F = Open("Sales Invoice")
-        Fill(F, "Anna Traders", 0, 1, 100)
-        F.SaveButton.PerformClick()
-        Wait_Stock_Worker()
-        Dim Before As Double = Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT001'")
-        F.Close()
-        F = Open("Sales Invoice")
-        Fill(F, "Anna Traders", 0, 3, 100)
-        F.SaveButton.PerformClick()
-        Wait_Stock_Worker()
-        AnswerYes = True
-        Try
-            F.Inv_Cancel_Btn.PerformClick()
-        Finally
-            AnswerYes = False
-        End Try
-        Wait_Stock_Worker()
-        Assert.Equal(Before, Scalar(Db, "SELECT Stock FROM dm_itemtable WHERE ItemCode='IT001'"))
     End Sub
 
     <Fact>
