@@ -219,15 +219,7 @@ Partial Public Class Manufacturer
         Next
         ' With no printer installed the preview cannot run; the print-out page is shown instead, as the Report screen's Print does.
         If PrinterSettings.InstalledPrinters.Count = 0 Then
-            Try
-                My.Computer.FileSystem.CreateDirectory(App_PrintOut_FileLocation)
-                My.Computer.FileSystem.WriteAllText(App_PrintOut_FileLocation & "\ReportHtml.html", "<html><body><pre>" & System.Net.WebUtility.HtmlEncode(String.Join(vbCrLf, Lines)) & "</pre></body></html>", False)
-                Dim P As New Print_Report_Form
-                P.Text = "Report"
-                P.Show()
-            Catch ex As Exception
-                MsgBox(ex.Message)
-            End Try
+            Report.Show_PrintOut_Html("<html><body><pre>" & System.Net.WebUtility.HtmlEncode(String.Join(vbCrLf, Lines)) & "</pre></body></html>")
             Exit Sub
         End If
         Dim Doc As New PrintDocument

@@ -83,7 +83,6 @@ Partial Public Class Report
     Private Sub PrintingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintingToolStripMenuItem.Click
         Dim G As DataGridView = TryCast(ContextMenuStrip1.SourceControl, DataGridView)
         If G Is Nothing Then G = RP_Current_Grid()
-        If Len(App_PrintOut_FileLocation) = 0 Then App_PrintOut_FileLocation = CurDir() & "\PrintOut"
         Dim H As New System.Text.StringBuilder("<html><body><h3>" & System.Net.WebUtility.HtmlEncode(Me.Text) & "</h3><table border=""1"" cellspacing=""0""><tr>")
         For Each C As DataGridViewColumn In G.Columns
             If C.Visible Then H.Append("<th>" & System.Net.WebUtility.HtmlEncode(C.HeaderText) & "</th>")
@@ -98,9 +97,15 @@ Partial Public Class Report
             H.Append("</tr>")
         Next
         H.Append("</table></body></html>")
+        Show_PrintOut_Html(H.ToString)
+    End Sub
+
+    ''' <summary>Writes the page as ReportHtml.html in the print-out folder and shows it in Print_Report_Form.</summary>
+    Friend Shared Sub Show_PrintOut_Html(ByVal Html As String)
+        If Len(App_PrintOut_FileLocation) = 0 Then App_PrintOut_FileLocation = CurDir() & "\PrintOut"
         Try
             My.Computer.FileSystem.CreateDirectory(App_PrintOut_FileLocation)
-            My.Computer.FileSystem.WriteAllText(App_PrintOut_FileLocation & "\ReportHtml.html", H.ToString, False)
+            My.Computer.FileSystem.WriteAllText(App_PrintOut_FileLocation & "\ReportHtml.html", Html, False)
             Dim P As New Print_Report_Form
             P.Text = "Report"
             P.Show()
