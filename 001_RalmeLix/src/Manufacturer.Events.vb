@@ -346,6 +346,8 @@ Partial Public Class Manufacturer
         For Each TableName As String In {" md_Manufacturer_Main ", emd_transaction_items_Module, " md_manufacturer_items "}
             DeleteRecord(TableName)
         Next
+        ' As the save: ALLView's worker recounts dm_itemtable.Stock from the entries left.
+        If Not ALLView.PubBackgroundWorker1.IsBusy Then ALLView.PubBackgroundWorker1.RunWorkerAsync()
         New_DC_Btn.PerformClick()
     End Sub
 

@@ -107,7 +107,12 @@ Public Class Print_Report_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        WebBrowser1.ShowPrintPreviewDialog()
+        ' Where the browser control has no print preview (Mono), the page goes to the desktop to print.
+        Try
+            WebBrowser1.ShowPrintPreviewDialog()
+        Catch ex As NotImplementedException
+            Button2_Click(sender, e)
+        End Try
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted

@@ -125,12 +125,24 @@ Partial Public Class eInvoice
         CellMa.Visible = False
     End Sub
 
-    Private Sub Cust_DataGridView_Main_Enter(sender As Object, e As EventArgs) Handles Cust_DataGridView_Main.Enter
+    Private Sub Cust_DataGridView_Main_Enter(sender As Object, e As EventArgs) Handles Cust_DataGridView_Main.Enter, Cust_DataGridView.Enter
+        CustListGroupBox2.Visible = True
         CustListGroupBox2.BringToFront()
     End Sub
 
+    ''' <summary>The list title shows the party under the cursor, as on Manufacturer.</summary>
+    Private Sub Cust_DataGridView_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles Cust_DataGridView.CellEnter, Cust_DataGridView.CellContentClick, Cust_DataGridView_Main.CellContentClick, HelpCVDataGridView.CellContentClick
+        Dim G As DataGridView = CType(sender, DataGridView)
+        If e.RowIndex < 0 Or Not G.Columns.Contains("ID") Then Exit Sub
+        CustListGroupBox2.Text = "       >>>CV  List - " & G.Rows(e.RowIndex).Cells("ID").Value & " " & If(G.Columns.Contains(VCName), G.Rows(e.RowIndex).Cells(VCName).Value, "")
+    End Sub
+
+    Private Sub Goto_ListBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Goto_ListBox.SelectedIndexChanged
+        ListMenuItemSelected = Goto_ListBox.SelectedIndex
+    End Sub
+
     ''' <summary>Leaving the party list for anywhere but the name boxes closes it.</summary>
-    Private Sub Cust_DataGridView_Main_Leave(sender As Object, e As EventArgs) Handles Cust_DataGridView_Main.Leave
+    Private Sub Cust_DataGridView_Main_Leave(sender As Object, e As EventArgs) Handles Cust_DataGridView_Main.Leave, Cust_DataGridView.Leave
         If IsHandleCreated Then BeginInvoke(Sub() If Not (CustListGroupBox2.ContainsFocus Or De_Name_TB.Focused Or De_Ship_Name_TB.Focused) Then CustListGroupBox2.Visible = False)
     End Sub
 

@@ -349,10 +349,17 @@ Partial Public Class eInvoice
         Other_Reference_GBx.Visible = False
     End Sub
 
-    ''' <summary>Keeps the intra/inter-state mark and the number text current while the form is open.</summary>
+    ''' <summary>
+    ''' Keeps the intra/inter-state mark, the number text and, when the shared change counter has
+    ''' moved (a stock recount, a product save), the product list current while the form is open.
+    ''' </summary>
     Private Sub ChangeTimer1_Tick(sender As Object, e As EventArgs) Handles ChangeTimer1.Tick
         Trans_IsInterState()
         If Val(De_No.Text) > 0 And PPTrn_TextBox.Text = "" Then PPTrn_TextBox.Text = Trans_DocNumberText()
+        If ProductData_Change_Transaction <> ProductData_Change_Module Then
+            LoadMainItemData()
+            ProductData_Change_Transaction = ProductData_Change_Module
+        End If
     End Sub
 
     ''' <summary>A drilled-down document (opened from the books) shows its number until the form closes.</summary>
