@@ -66,21 +66,13 @@ Public Class ReportTests
         Assert.Equal("May-" & Right(CStr(Year), 2), F.MonthListBox.Items(0))
         Assert.Equal(1770.0, F.Chart1.Series(0).Points(0).YValues(0))
         ' Print (no printer here) shows the print-out page; its Print, with no preview under Mono,
-        ' hands the page to the desktop opener: the setting Browser names the opener stand-in
-        ' (stubs/DesktopOpener), which copies it into a folder of this test's own. The tests' App.config
-        ' has no Browser, so it is added for this click to the settings Mono's ConfigurationManager holds.
-        Dim Held As Object = GetType(Configuration.ConfigurationManager).GetProperty("ConfigurationSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        Dim Settings As Configuration.KeyValueConfigurationCollection = CType(Held.GetType().GetProperty("Configuration", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Held), Configuration.Configuration).AppSettings.Settings
-        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "h3_opened_" & Guid.NewGuid().ToString("N"))
+        ' hands the page to the desktop opener: the tests' setting Browser names the opener stand-in
+        ' (stubs/DesktopOpener), which copies it into a folder of this test's own.
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "opened_" & Guid.NewGuid().ToString("N"))
         Environment.SetEnvironmentVariable("OPENER_FOLDER", Folder)
         F.Print_Btn.PerformClick()
         Dim P As Print_Report_Form = Application.OpenForms.OfType(Of Print_Report_Form)().Last()
-        Settings.Add("Browser", IO.Path.Combine(Repository_Root(), "stubs", "DesktopOpener", "bin", "Debug", "DesktopOpener.exe"))
-        Try
-            P.Button1.PerformClick()
-        Finally
-            Settings.Remove("Browser")
-        End Try
+        P.Button1.PerformClick()
         Dim Opened As String = IO.Path.Combine(Folder, "ReportHtml.html")
         Dim Till As Date = Now.AddSeconds(20)
         Do Until IO.File.Exists(Opened) Or Now > Till
