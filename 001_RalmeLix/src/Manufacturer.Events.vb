@@ -346,9 +346,10 @@ Partial Public Class Manufacturer
         For Each TableName As String In {" md_Manufacturer_Main ", emd_transaction_items_Module, " md_manufacturer_items "}
             DeleteRecord(TableName)
         Next
-        ' As the save: ALLView's worker recounts dm_itemtable.Stock from the entries left.
-        If Not ALLView.PubBackgroundWorker1.IsBusy Then ALLView.PubBackgroundWorker1.RunWorkerAsync()
         New_DC_Btn.PerformClick()
+        ' As the save: ALLView's worker recounts dm_itemtable.Stock from the entries left; started after
+        ' the new entry's queries, which share Module1's connection and result table with the worker.
+        If Not ALLView.PubBackgroundWorker1.IsBusy Then ALLView.PubBackgroundWorker1.RunWorkerAsync()
     End Sub
 
     Private Sub VC_Mat_Manipulate_CB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles VC_Mat_Manipulate_CB.SelectedIndexChanged

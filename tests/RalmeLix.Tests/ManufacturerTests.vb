@@ -141,6 +141,8 @@ Public Class ManufacturerTests
         M.TextBox8.Text = "PM-RM" : M.TextBox5.Text = "Item PM-RM" : M.Field_3_TB.Text = "NOS"
         M.Button1.PerformClick()
         M.Close()
+        ' Logged in as admin: the only login the form shows its Cancel button to.
+        UserLoginName = "admin"
         Dim F = Open("ProcessMachiningToolStripMenuItem", "Process Machining")
         F.Mat_Manipulate_CB.Text = "RM TO PROCESS"
         PutRow(F.SJ_Minus_DG, "PM-RM", 2)
@@ -151,6 +153,25 @@ Public Class ManufacturerTests
         Assert.Equal(-2.0, Scalar("SELECT Stock FROM dm_itemtable WHERE ItemCode='PM-RM'"))
         Assert.Equal(2.0, Scalar("SELECT SUM(Stock) FROM md_manufacturer_items WHERE ItemCode='PM-X' AND Process_At='Plant-Main' AND Process=1"))
         Assert.Equal(0.0, Scalar("SELECT COUNT(*) FROM md_manufacturer_items WHERE ItemCode='PM-RM'"))
+        ' A second entry of 3, cancelled by the admin (answer Yes): the figure is recounted to the first entry's -2.
+        F.New_DC_Btn.PerformClick()
+        F.Mat_Manipulate_CB.Text = "RM TO PROCESS"
+        PutRow(F.SJ_Minus_DG, "PM-RM", 3)
+        PutRow(F.SJ_Plus_DG, "PM-X", 3, 1)
+        F.Save_DC_Btn.PerformClick()
+        Wait_Stock_Worker()
+        Dim Yes As New Timer With {.Interval = 100}
+        AddHandler Yes.Tick, Sub()
+                                 For Each Q As Form In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToList()
+                                     Dim B As Button = Q.Controls.OfType(Of Button)().FirstOrDefault(Function(C) C.Text.Replace("&", "") = "Yes")
+                                     If B IsNot Nothing Then B.PerformClick() Else Q.Close()
+                                 Next
+                             End Sub
+        Closer.Stop() : Yes.Start()
+        F.Cancel_DC_Btn.PerformClick()
+        Yes.Stop() : Closer.Start()
+        Wait_Stock_Worker()
+        Assert.Equal(-2.0, Scalar("SELECT Stock FROM dm_itemtable WHERE ItemCode='PM-RM'"))
     End Sub
 
     <Fact>
