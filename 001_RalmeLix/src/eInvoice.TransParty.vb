@@ -121,7 +121,7 @@ Partial Public Class eInvoice
         De_ProductDataGridView.AllowUserToAddRows = False
         De_ProductDataGridView.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         For Each C As DataGridViewColumn In De_ProductDataGridView.Columns
-            C.Visible = New String() {"ItemCode", "ItemName", "ItemNameLocalLanguage", "TariffNo", "MRP", "SPrice01", "Field3"}.Contains(C.Name)
+            C.Visible = New String() {"ItemCode", "ItemName", "ItemNameLocalLanguage", "TariffNo", "MRP", "SPrice01", "Field3", "Stock"}.Contains(C.Name)
         Next
         If De_ProductDataGridView.Columns.Contains("ItemName") Then De_ProductDataGridView.Columns("ItemName").Width = 250
     End Sub

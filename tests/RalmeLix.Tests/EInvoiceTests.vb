@@ -127,6 +127,10 @@ Public Class EInvoiceTests
         Fill(F, "Anna Traders", 0, 3, 100)
         F.SaveButton.PerformClick()
         Wait_Stock_Worker()
+        ' The window kept open shows the recounted stock in its product list after its timer's tick.
+        Run(F, "ChangeTimer1_Tick", F.ChangeTimer1, EventArgs.Empty)
+        Assert.Equal(Before - 3, Val(F.De_ProductDataGridView.Rows(0).Cells("Stock").Value & ""))
+        Assert.True(F.De_ProductDataGridView.Columns("Stock").Visible)
         Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales Invoice|-|" & No
         AnswerYes = True
         Try
@@ -149,6 +153,8 @@ Public Class EInvoiceTests
         Assert.Equal(180.0, Total(F, F.De_Tot_Igst))
         Assert.Equal(0.0, Total(F, F.De_Tot_Cgst))
         F.De_Name_TB.Text = "Anna Traders"
+        ' The party list's title names the row moved to.
+        Assert.EndsWith("C1 Anna Traders", F.CustListGroupBox2.Text)
         Run(F, "De_Name_TB_KeyDown", F.De_Name_TB, New KeyEventArgs(Keys.Enter))
         Assert.Equal(90.0, Total(F, F.De_Tot_Cgst))
         Assert.Equal(90.0, Total(F, F.De_Tot_Sgst))
