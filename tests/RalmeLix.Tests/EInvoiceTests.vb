@@ -14,20 +14,9 @@ Public Class EInvoiceTests
 
     Private Const Db As String = "h4_einv_tests"
     Private Shared Prepared As Boolean = False
-    ' While set, a Yes/No question is answered Yes instead of being closed.
-    Private Shared AnswerYes As Boolean = False
-    Private ReadOnly Closer As New Timer With {.Interval = 200}
+    Private ReadOnly Closer As Timer = Message_Closer()
 
     Public Sub New()
-        ' Message boxes are modal: close each one as it appears so a job runs through.
-        AddHandler Closer.Tick, Sub()
-                                    For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If M.GetType().Name <> "MessageBoxForm" Then Continue For
-                                        Dim Yes = M.Controls.OfType(Of Button)().FirstOrDefault(Function(B) B.Text.Replace("&", "") = "Yes")
-                                        If AnswerYes And Yes IsNot Nothing Then Yes.PerformClick() Else M.Close()
-                                    Next
-                                End Sub
-        Closer.Start()
         If Prepared Then Exit Sub
         Start_Document_Database(Db)
         Prepared = True

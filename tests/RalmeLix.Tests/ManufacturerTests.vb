@@ -160,16 +160,12 @@ Public Class ManufacturerTests
         PutRow(F.SJ_Plus_DG, "PM-X", 3, 1)
         F.Save_DC_Btn.PerformClick()
         Wait_Stock_Worker()
-        Dim Yes As New Timer With {.Interval = 100}
-        AddHandler Yes.Tick, Sub()
-                                 For Each Q As Form In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToList()
-                                     Dim B As Button = Q.Controls.OfType(Of Button)().FirstOrDefault(Function(C) C.Text.Replace("&", "") = "Yes")
-                                     If B IsNot Nothing Then B.PerformClick() Else Q.Close()
-                                 Next
-                             End Sub
-        Closer.Stop() : Yes.Start()
-        F.Cancel_DC_Btn.PerformClick()
-        Yes.Stop() : Closer.Start()
+        AnswerYes = True
+        Try
+            F.Cancel_DC_Btn.PerformClick()
+        Finally
+            AnswerYes = False
+        End Try
         Wait_Stock_Worker()
         Assert.Equal(-2.0, Scalar("SELECT Stock FROM dm_itemtable WHERE ItemCode='PM-RM'"))
     End Sub

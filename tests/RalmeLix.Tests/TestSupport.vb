@@ -29,12 +29,17 @@ Friend Module TestSupport
         ClientID_Module = 10 : CompanyID_Module = 1
     End Function
 
+    ''' <summary>While set, a Yes/No question is answered Yes instead of being closed.</summary>
+    Friend AnswerYes As Boolean = False
+
     ''' <summary>Message boxes are modal: closes each one as it appears so a job runs through.</summary>
     Friend Function Message_Closer() As Timer
         Dim Closer As New Timer With {.Interval = 200}
         AddHandler Closer.Tick, Sub()
                                     For Each M As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If M.GetType().Name = "MessageBoxForm" Then M.Close()
+                                        If M.GetType().Name <> "MessageBoxForm" Then Continue For
+                                        Dim Yes = M.Controls.OfType(Of Button)().FirstOrDefault(Function(B) B.Text.Replace("&", "") = "Yes")
+                                        If AnswerYes And Yes IsNot Nothing Then Yes.PerformClick() Else M.Close()
                                     Next
                                 End Sub
         Closer.Start()
