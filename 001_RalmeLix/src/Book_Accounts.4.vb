@@ -28,10 +28,12 @@ Partial Public Class Book_Accounts
         ' a 10-pixel margin. Example: a 60 x 50 button gets a 40 x 30 image. The later buttons use
         ' -7 and -5 for a tighter fit.
         Dim bm1 As New Bitmap(bm, NewButton.Width - 20, NewButton.Height - 20)
+        bm.Dispose()
         NewButton.Image = bm1
         With OB_SaveButton
             bm = New Bitmap(ImageFileLocation & "SaveButton.png")
             bm1 = New Bitmap(bm, OB_SaveButton.Width - 20, OB_SaveButton.Height - 20)
+            bm.Dispose()
             OB_SaveButton.Image = bm1
         End With
 
@@ -40,21 +42,23 @@ Partial Public Class Book_Accounts
         With RP_Jr_ViewButton5
             bm = New Bitmap(ImageFileLocation & "GridView.png")
             bm1 = New Bitmap(bm, RP_Jr_ViewButton5.Width - 7, RP_Jr_ViewButton5.Height - 5)
+            bm.Dispose()
             RP_Jr_ViewButton5.Image = bm1
             .Text = ""
         End With
 
         'Developer setting GOTO button
         Try
-        Catch ex As Exception
             With GoTo_Button
                 bm = New Bitmap(ImageFileLocation & "go.png")
                 bm1 = New Bitmap(bm, GoTo_Button.Width - 4, GoTo_Button.Height - 4)
+                bm.Dispose()
                 GoTo_Button.Image = bm1
                 .Text = ""
                 ToolMessage = "Go To =>"
                 ToolTip_ALL.SetToolTip(GoTo_Button, ToolMessage)
             End With
+        Catch ex As Exception
         End Try
 
         'Developer-Tab-1 Ledger
@@ -134,6 +138,7 @@ Partial Public Class Book_Accounts
             With PrintReportView
                 bm = New Bitmap(ImageFileLocation & "PrintButton.png")
                 bm1 = New Bitmap(bm, PrintReportView.Width - 7, PrintReportView.Height - 5)
+                bm.Dispose()
                 PrintReportView.Image = bm1
                 .Text = ""
             End With
@@ -142,6 +147,7 @@ Partial Public Class Book_Accounts
             With Led_Stmt_Print_Btn
                 bm = New Bitmap(ImageFileLocation & "PrintButton.png")
                 bm1 = New Bitmap(bm, Led_Stmt_Print_Btn.Width - 7, Led_Stmt_Print_Btn.Height - 5)
+                bm.Dispose()
                 Led_Stmt_Print_Btn.Image = bm1
                 .Text = ""
             End With
@@ -149,6 +155,7 @@ Partial Public Class Book_Accounts
             With Led_Stmt_PV_Btn
                 bm = New Bitmap(ImageFileLocation & "PreviewButton.png")
                 bm1 = New Bitmap(bm, Led_Stmt_PV_Btn.Width - 7, Led_Stmt_PV_Btn.Height - 5)
+                bm.Dispose()
                 Led_Stmt_PV_Btn.Image = bm1
                 .Text = ""
             End With
@@ -156,6 +163,7 @@ Partial Public Class Book_Accounts
             With Print_FA_Btn
                 bm = New Bitmap(ImageFileLocation & "PrintButton.png")
                 bm1 = New Bitmap(bm, Print_FA_Btn.Width - 7, Print_FA_Btn.Height - 5)
+                bm.Dispose()
                 Print_FA_Btn.Image = bm1
                 .Text = ""
             End With
@@ -163,6 +171,7 @@ Partial Public Class Book_Accounts
             With Led_Stmt_PrtSetup_Btn
                 bm = New Bitmap(ImageFileLocation & "PrintOutSetting.png")
                 bm1 = New Bitmap(bm, Led_Stmt_PrtSetup_Btn.Width - 7, Led_Stmt_PrtSetup_Btn.Height - 5)
+                bm.Dispose()
                 Led_Stmt_PrtSetup_Btn.Image = bm1
                 .Text = ""
             End With
@@ -171,6 +180,7 @@ Partial Public Class Book_Accounts
             With FA_Xlsx_Button
                 bm = New Bitmap(ImageFileLocation & "Excel.png")
                 bm1 = New Bitmap(bm, FA_Xlsx_Button.Width - 7, FA_Xlsx_Button.Height - 5)
+                bm.Dispose()
                 FA_Xlsx_Button.Image = bm1
                 .Text = ""
             End With
@@ -179,6 +189,7 @@ Partial Public Class Book_Accounts
             With Ld_XlsxButton2
                 bm = New Bitmap(ImageFileLocation & "Excel.png")
                 bm1 = New Bitmap(bm, Ld_XlsxButton2.Width - 7, Ld_XlsxButton2.Height - 5)
+                bm.Dispose()
                 Ld_XlsxButton2.Image = bm1
                 .Text = ""
             End With
@@ -187,6 +198,7 @@ Partial Public Class Book_Accounts
             With Ledger_Preview_Btn
                 bm = New Bitmap(ImageFileLocation & "PreviewButton.png")
                 bm1 = New Bitmap(bm, Ledger_Preview_Btn.Width - 7, Ledger_Preview_Btn.Height - 5)
+                bm.Dispose()
                 Ledger_Preview_Btn.Image = bm1
                 .Text = ""
             End With
@@ -195,6 +207,7 @@ Partial Public Class Book_Accounts
             With Ledge_Print_Btn
                 bm = New Bitmap(ImageFileLocation & "PrintButton.png")
                 bm1 = New Bitmap(bm, Ledge_Print_Btn.Width - 7, Ledge_Print_Btn.Height - 5)
+                bm.Dispose()
                 Ledge_Print_Btn.Image = bm1
                 .Text = ""
             End With
@@ -202,6 +215,7 @@ Partial Public Class Book_Accounts
             With Ledger_Print_Setup_Btn
                 bm = New Bitmap(ImageFileLocation & "PrintOutSetting.png")
                 bm1 = New Bitmap(bm, Ledger_Print_Setup_Btn.Width - 7, Ledger_Print_Setup_Btn.Height - 5)
+                bm.Dispose()
                 Ledger_Print_Setup_Btn.Image = bm1
                 .Text = ""
             End With
@@ -284,6 +298,7 @@ Partial Public Class Book_Accounts
             With Ld_ViewButton1
                 bm = New Bitmap(ImageFileLocation & "GridView.png")
                 bm1 = New Bitmap(bm, Ld_ViewButton1.Width - 7, Ld_ViewButton1.Height - 5)
+                bm.Dispose()
                 Ld_ViewButton1.Image = bm1
                 .Text = ""
             End With
@@ -291,6 +306,7 @@ Partial Public Class Book_Accounts
             With Ld_CopyButton2
                 bm = New Bitmap(ImageFileLocation & "copy_icon.png")
                 bm1 = New Bitmap(bm, Ld_CopyButton2.Width - 7, Ld_CopyButton2.Height - 5)
+                bm.Dispose()
                 Ld_CopyButton2.Image = bm1
                 .Text = ""
             End With
@@ -314,6 +330,7 @@ Partial Public Class Book_Accounts
             With Copy_FN_Button10
                 bm = New Bitmap(ImageFileLocation & "copy_icon.png")
                 bm1 = New Bitmap(bm, Copy_FN_Button10.Width - 7, Copy_FN_Button10.Height - 5)
+                bm.Dispose()
                 Copy_FN_Button10.Image = bm1
                 .Text = ""
             End With
@@ -323,6 +340,7 @@ Partial Public Class Book_Accounts
             With PrintView_FA_Btn
                 bm = New Bitmap(ImageFileLocation & "PreviewButton.png")
                 bm1 = New Bitmap(bm, PrintView_FA_Btn.Width - 7, PrintView_FA_Btn.Height - 5)
+                bm.Dispose()
                 PrintView_FA_Btn.Image = bm1
                 .Text = ""
 
@@ -330,12 +348,14 @@ Partial Public Class Book_Accounts
             With Print_FA_Btn
                 bm = New Bitmap(ImageFileLocation & "PrintButton.png")
                 bm1 = New Bitmap(bm, Print_FA_Btn.Width - 7, Print_FA_Btn.Height - 5)
+                bm.Dispose()
                 Print_FA_Btn.Image = bm1
                 .Text = ""
             End With
             With Prt_Setup_FA_Btn
                 bm = New Bitmap(ImageFileLocation & "PrintOutSetting.png")
                 bm1 = New Bitmap(bm, Prt_Setup_FA_Btn.Width - 7, Prt_Setup_FA_Btn.Height - 5)
+                bm.Dispose()
                 Prt_Setup_FA_Btn.Image = bm1
                 .Text = ""
             End With
@@ -343,6 +363,7 @@ Partial Public Class Book_Accounts
             With FA_Xlsx_Button
                 bm = New Bitmap(ImageFileLocation & "Excel.png")
                 bm1 = New Bitmap(bm, FA_Xlsx_Button.Width - 7, FA_Xlsx_Button.Height - 5)
+                bm.Dispose()
                 FA_Xlsx_Button.Image = bm1
                 .Text = ""
             End With
@@ -396,50 +417,59 @@ Partial Public Class Book_Accounts
 
             bm = New Bitmap(ImageFileLocation & "ModifyButton.png")
             bm1 = New Bitmap(bm, ModifyButton.Width - 20, ModifyButton.Height - 20)
+            bm.Dispose()
             ModifyButton.Image = bm1
 
             bm = New Bitmap(ImageFileLocation & "SaveButton.png")
             bm1 = New Bitmap(bm, SaveButton.Width - 20, SaveButton.Height - 20)
+            bm.Dispose()
             SaveButton.Image = bm1
 
             With PrintPreviewButton
                 bm = New Bitmap(ImageFileLocation & "PreviewButton.png")
                 bm1 = New Bitmap(bm, PrintPreviewButton.Width - 20, PrintPreviewButton.Height - 20)
+                bm.Dispose()
                 PrintPreviewButton.Image = bm1
             End With
 
             With De_ReportButton
                 bm = New Bitmap(ImageFileLocation & "Reports.png")
                 bm1 = New Bitmap(bm, De_ReportButton.Width - 20, De_ReportButton.Height - 20)
+                bm.Dispose()
                 De_ReportButton.Image = bm1
             End With
 
             With Vr_Print_Setup_Btn
                 bm = New Bitmap(ImageFileLocation & "PrintOutSetting.png")
                 bm1 = New Bitmap(bm, Vr_Print_Setup_Btn.Width - 20, Vr_Print_Setup_Btn.Height - 20)
+                bm.Dispose()
                 Vr_Print_Setup_Btn.Image = bm1
             End With
 
             With PrintButton
                 bm = New Bitmap(ImageFileLocation & "PrintButton.png")
                 bm1 = New Bitmap(bm, PrintButton.Width - 20, PrintButton.Height - 20)
+                bm.Dispose()
                 PrintButton.Image = bm1
             End With
 
             With NewDocumentButton
                 bm = New Bitmap(ImageFileLocation & "NewDocument.png")
                 bm1 = New Bitmap(bm, NewDocumentButton.Width - 20, NewDocumentButton.Height - 20)
+                bm.Dispose()
                 NewDocumentButton.Image = bm1
             End With
 
             With De_CancelButton
                 bm = New Bitmap(ImageFileLocation & "CancelButton.png")
                 bm1 = New Bitmap(bm, De_CancelButton.Width - 20, De_CancelButton.Height - 20)
+                bm.Dispose()
                 De_CancelButton.Image = bm1
             End With
             With De_VideoButton
                 bm = New Bitmap(ImageFileLocation & "youTube.png")
                 bm1 = New Bitmap(bm, De_VideoButton.Width - 20, De_VideoButton.Height - 20)
+                bm.Dispose()
                 De_VideoButton.Image = bm1
                 ToolMessage = "Help! YouTube Video"
                 ToolTip_ALL.SetToolTip(De_VideoButton, ToolMessage)
@@ -447,6 +477,7 @@ Partial Public Class Book_Accounts
             With Jr_Show_Payment_button
                 bm = New Bitmap(ImageFileLocation & "Search3.png")
                 bm1 = New Bitmap(bm, Jr_Show_Payment_button.Width - 10, Jr_Show_Payment_button.Height - 20)
+                bm.Dispose()
                 Jr_Show_Payment_button.Image = bm1
 
             End With
@@ -455,6 +486,7 @@ Partial Public Class Book_Accounts
             With SaveSettingButton
                 bm = New Bitmap(ImageFileLocation & "SaveButtonGreen.png")
                 bm1 = New Bitmap(bm, SaveSettingButton.Width - 7, SaveSettingButton.Height - 5)
+                bm.Dispose()
                 SaveSettingButton.Image = bm1
                 .Text = ""
             End With
@@ -462,12 +494,14 @@ Partial Public Class Book_Accounts
             With ChequePrintPreview_Button
                 bm = New Bitmap(ImageFileLocation & "PreviewButton.png")
                 bm1 = New Bitmap(bm, ChequePrintPreview_Button.Width - 7, ChequePrintPreview_Button.Height - 5)
+                bm.Dispose()
                 ChequePrintPreview_Button.Image = bm1
                 .Text = ""
             End With
             With CheqPrint_Button
                 bm = New Bitmap(ImageFileLocation & "PrintButton.png")
                 bm1 = New Bitmap(bm, CheqPrint_Button.Width - 7, CheqPrint_Button.Height - 5)
+                bm.Dispose()
                 CheqPrint_Button.Image = bm1
                 .Text = ""
             End With
@@ -475,6 +509,7 @@ Partial Public Class Book_Accounts
             With ClosePanel2Button
                 bm = New Bitmap(ImageFileLocation & "redpower.png")
                 bm1 = New Bitmap(bm, ClosePanel2Button.Width - 7, ClosePanel2Button.Height - 5)
+                bm.Dispose()
                 ClosePanel2Button.Image = bm1
                 .Text = ""
             End With
@@ -602,7 +637,7 @@ Partial Public Class Book_Accounts
                 ' is open.
                 Dim ToolMessage1 As String = "Trail View -> New button - Disabled"
                 tip.SetToolTip(NewButton, ToolMessage1)
-                MenuGroupBox.Text = " TB View - Control only for this -> " & DrillNo_Module
+                MenuGroupBox.Text = " TB View - Control only for this -> " & Trans_DrillNo_Module
                 Drill_Timer.Enabled = True
 
             End If
@@ -673,6 +708,7 @@ Partial Public Class Book_Accounts
             With De_ControlButton
                 bm = New Bitmap(ImageFileLocation & "Control.png")
                 bm1 = New Bitmap(bm, De_ControlButton.Width - 7, De_ControlButton.Height - 5)
+                bm.Dispose()
                 De_ControlButton.Image = bm1
                 .Text = ""
             End With
@@ -680,6 +716,7 @@ Partial Public Class Book_Accounts
             With BB_Copy_Button
                 bm = New Bitmap(ImageFileLocation & "copy_icon.png")
                 bm1 = New Bitmap(bm, BB_Copy_Button.Width - 7, BB_Copy_Button.Height - 5)
+                bm.Dispose()
                 BB_Copy_Button.Image = bm1
                 .Text = ""
             End With
@@ -688,6 +725,7 @@ Partial Public Class Book_Accounts
             With RP_Exp_XLSX
                 bm = New Bitmap(ImageFileLocation & "Excel.png")
                 bm1 = New Bitmap(bm, RP_Exp_XLSX.Width - 7, RP_Exp_XLSX.Height - 5)
+                bm.Dispose()
                 RP_Exp_XLSX.Image = bm1
                 .Text = ""
             End With
@@ -696,6 +734,7 @@ Partial Public Class Book_Accounts
             With BB_PrintView
                 bm = New Bitmap(ImageFileLocation & "PreviewButton.png")
                 bm1 = New Bitmap(bm, BB_PrintView.Width - 7, BB_PrintView.Height - 5)
+                bm.Dispose()
                 BB_PrintView.Image = bm1
                 .Text = ""
             End With
@@ -705,6 +744,7 @@ Partial Public Class Book_Accounts
             With BB_Prt_Setting
                 bm = New Bitmap(ImageFileLocation & "PrintOutSetting.png")
                 bm1 = New Bitmap(bm, BB_Prt_Setting.Width - 7, BB_Prt_Setting.Height - 5)
+                bm.Dispose()
                 BB_Prt_Setting.Image = bm1
                 .Text = ""
             End With
@@ -714,6 +754,7 @@ Partial Public Class Book_Accounts
             With BB_Print_Button
                 bm = New Bitmap(ImageFileLocation & "PrintButton.png")
                 bm1 = New Bitmap(bm, BB_Print_Button.Width - 7, BB_Print_Button.Height - 5)
+                bm.Dispose()
                 BB_Print_Button.Image = bm1
                 .Text = ""
             End With
@@ -722,6 +763,7 @@ Partial Public Class Book_Accounts
             With FA_Xlsx_Button
                 bm = New Bitmap(ImageFileLocation & "Excel.png")
                 bm1 = New Bitmap(bm, FA_Xlsx_Button.Width - 7, FA_Xlsx_Button.Height - 5)
+                bm.Dispose()
                 FA_Xlsx_Button.Image = bm1
                 .Text = ""
             End With
