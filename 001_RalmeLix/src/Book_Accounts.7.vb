@@ -32,6 +32,7 @@ Partial Public Class Book_Accounts
         ' The Bitmap is built on this stream, so the stream must stay open while the bitmap is in
         ' use.
         Chart1.SaveImage(i, System.Drawing.Imaging.ImageFormat.Png)
+        i.Position = 0
         Dim bmp As New System.Drawing.Bitmap(i)
         Clipboard.SetDataObject(bmp)
         MsgBox("Graph Image Copied")
@@ -225,14 +226,14 @@ Partial Public Class Book_Accounts
     End Sub
     Private Sub AH_AccountHead_No_TB_Leave(sender As Object, e As EventArgs) Handles AH_AccountHead_No_TB.Leave
         ' Integer assignment rounds Val()/100 to the nearest whole number rather than truncating.
-        ' For example, main head 12000 gives headB 120, so account 12300 (headA 123) passes, while
-        ' 12100 (headA 121) is cleared.
+        ' For example, main head 12000 gives headB 120, so account 12100 (headA 121) passes, while
+        ' 12000 (headA 120) is cleared.
         Dim headA As Integer = Val(AH_AccountHead_No_TB.Text) / 100
         Dim headB As Integer = Val(AH_MainHead_No_TB.Text) / 100
         ' Main heads below 10000 or from 50000 upward take neither branch, so the account number
         ' is neither checked, cleared nor looked up.
         If Val(AH_MainHead_No_TB.Text) >= 10000 And Val(AH_MainHead_No_TB.Text) < 30000 Then
-            If headA > headB + 1 And headA < headB + 100 Then
+            If headA >= headB + 1 And headA < headB + 100 Then
                 Label3.Text = "New"
                 Availabledatahead()
             Else
@@ -241,8 +242,8 @@ Partial Public Class Book_Accounts
             End If
         ElseIf Val(AH_MainHead_No_TB.Text) >= 30000 And Val(AH_MainHead_No_TB.Text) < 50000 Then
             ' This band starts 12 hundreds above the main head instead of 1. With main head 30000,
-            ' headA must be 313 to 399.
-            If headA > headB + 12 And headA < headB + 100 Then
+            ' headA must be 312 to 399.
+            If headA >= headB + 12 And headA < headB + 100 Then
                 Label3.Text = "New"
                 Availabledatahead()
             Else
@@ -273,15 +274,18 @@ Partial Public Class Book_Accounts
         With Jr_Pay_Main_DataGridView2
             Dim MsgString As String = ""
             Dim MsgBoxUserAnswered As Integer
+            Dim OldPay As New System.Collections.Generic.Dictionary(Of Integer, Object)
             ' The new-row placeholder at the end is skipped. Each selected row's pay amount is set
             ' to its balance before it is listed, so the message shows the balance amount.
             For i = 0 To .Rows.Count - 2
                 If .Rows(i).Selected = True Then
                     If StrComp(TabPage4.Text, "Voucher") = 0 Then
+                        OldPay(i) = .Rows(i).Cells(Jr_Pay_M_PayAmt.Name).Value
                         .Rows(i).Cells(Jr_Pay_M_PayAmt.Name).Value = Val(.Rows(i).Cells(Jr_Pay_M_BalAmt.Name).Value)
                         Calculate_BalPay()
                         MsgString = MsgString & vbNewLine & "Delete Data " & .Rows(i).Cells(Jr_Pay_M_Transaction.Name).Value & "  : " & .Rows(i).Cells(Jr_Pay_M_No.Name).Value & "  Dt: " & .Rows(i).Cells(Jr_Pay_M_Dated.Name).Value & "  Amount: " & .Rows(i).Cells(Jr_Pay_M_PayAmt.Name).Value
                     Else
+                        OldPay(i) = .Rows(i).Cells(Jr_Pay_M_PayAmt.Name).Value
                         .Rows(i).Cells(Jr_Pay_M_PayAmt.Name).Value = Val(.Rows(i).Cells(Jr_Pay_M_BalAmt.Name).Value)
                         Calculate_BalPay()
                         MsgString = MsgString & vbNewLine & "Delete Data " & .Rows(i).Cells(Jr_Pay_M_Transaction.Name).Value & "  : " & .Rows(i).Cells(Jr_Pay_M_No.Name).Value & "  Dt: " & .Rows(i).Cells(Jr_Pay_M_Dated.Name).Value & "  Amount: " & .Rows(i).Cells(Jr_Pay_M_PayAmt.Name).Value
@@ -293,6 +297,11 @@ Partial Public Class Book_Accounts
             MsgBoxUserAnswered = MsgBox(MsgString, MsgBoxStyle.YesNo)
             If MsgBoxUserAnswered = DialogResult.Yes Then
                 RemoveSelected_DATA()
+            Else
+                For Each kv As System.Collections.Generic.KeyValuePair(Of Integer, Object) In OldPay
+                    .Rows(kv.Key).Cells(Jr_Pay_M_PayAmt.Name).Value = kv.Value
+                Next
+                Calculate_BalPay()
             End If
 
         End With
