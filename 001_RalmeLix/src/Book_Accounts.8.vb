@@ -280,9 +280,9 @@ Partial Public Class Book_Accounts
         Dim Values$ = "*"
 
         If Way = 1 Then
-            WHRE = "SELECT Dr_No,Dr_No_CP,sum(Amount_Dr) as Total    FROM " & Tbl & "   Where  ClientID='" & ClientID_Module & "' and  CompanyID=" & Val(CompanyID_Module) & " and Financial_Year='" & Financial_Year_Module & "'  "
+            WHRE = "SELECT max(Dr_No) as Dr_No,Dr_No_CP,sum(Amount_Dr) as Total    FROM " & Tbl & "   Where  ClientID='" & ClientID_Module & "' and  CompanyID=" & Val(CompanyID_Module) & " and Financial_Year='" & Financial_Year_Module & "'  "
         Else
-            WHRE = "SELECT Dr_No,Dr_No_CP,sum(Amount_Cr) as Total      FROM " & Tbl & "   Where  ClientID='" & ClientID_Module & "' and  CompanyID=" & Val(CompanyID_Module) & " and Financial_Year='" & Financial_Year_Module & "'  "
+            WHRE = "SELECT max(Dr_No) as Dr_No,Dr_No_CP,sum(Amount_Cr) as Total      FROM " & Tbl & "   Where  ClientID='" & ClientID_Module & "' and  CompanyID=" & Val(CompanyID_Module) & " and Financial_Year='" & Financial_Year_Module & "'  "
         End If
 
         Dim Querry$ = WHRE & GRPBy
@@ -306,10 +306,8 @@ Partial Public Class Book_Accounts
         For i As Integer = 0 To Bal_Cr_DataGridView.Rows.Count - 2
             If Val(Bal_Cr_DataGridView.Rows(i).Cells("Dr_No").Value) = 20101 Or Val(Bal_Cr_DataGridView.Rows(i).Cells("Dr_No").Value) = 10101 Then
 
-                Closing_Bal_DataGridView.Rows.Add(1)
 
-
-                Row_index_From_Dg = Bal_Dr_ListBox.FindString(Trim(Bal_Cr_DataGridView.Rows(i).Cells("Dr_No_CP").Value))
+                Row_index_From_Dg = Bal_Dr_ListBox.FindStringExact(Trim(Bal_Cr_DataGridView.Rows(i).Cells("Dr_No_CP").Value))
                 Found = 0
                 If Not Row_index_From_Dg = -1 Then
                     If Val(Bal_Dr_DataGridView.Rows(Row_index_From_Dg).Cells("Total").Value) > Val(Bal_Cr_DataGridView.Rows(i).Cells("Total").Value) Then
@@ -321,7 +319,7 @@ Partial Public Class Book_Accounts
                     End If
                 End If
                 If Found = 1 Then
-                    Row_index_From_ldams = Ld_Ledger_ListBox.FindString(Trim(Bal_Cr_DataGridView.Rows(i).Cells("Dr_No_CP").Value))
+                    Row_index_From_ldams = Ld_Ledger_ListBox.FindStringExact(Trim(Bal_Cr_DataGridView.Rows(i).Cells("Dr_No_CP").Value))
                     If Not Row_index_From_ldams = -1 Then
                         Closing_Bal_DataGridView(0, RowCount).Value = ListAccount_DG.Rows(Row_index_From_ldams).Cells(Ld_Name.Name).Value.ToString.Replace("Transaction-", "")
                         Closing_Bal_DataGridView(2, RowCount).Value = Trim(Bal_Cr_DataGridView.Rows(i).Cells("Dr_No").Value)
