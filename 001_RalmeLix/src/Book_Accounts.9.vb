@@ -46,10 +46,10 @@ Partial Public Class Book_Accounts
         NavigateWebURL("https://vendor.example/ea_Any_Video.php?uid=YOUR_APP_ID&sname=VOUCHER%20BILL%20RECEIVABLE", System.Configuration.ConfigurationManager.AppSettings("Browser") & "")
     End Sub
     Private Sub Goto_ListBox_DoubleClick(sender As Object, e As EventArgs) Handles Goto_ListBox.DoubleClick
-        Form1.SelectdListedMenu(Goto_ListBox.SelectedIndex, Goto_ListBox.Items(Goto_ListBox.SelectedIndex).ToString)
+        If Goto_ListBox.SelectedIndex >= 0 Then Form1.SelectdListedMenu(Goto_ListBox.SelectedIndex, Goto_ListBox.Items(Goto_ListBox.SelectedIndex).ToString)
     End Sub
     Private Sub Goto_ListBox_KeyDown(sender As Object, e As KeyEventArgs) Handles Goto_ListBox.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso Goto_ListBox.SelectedIndex >= 0 Then
             Form1.SelectdListedMenu(Goto_ListBox.SelectedIndex, Goto_ListBox.Items(Goto_ListBox.SelectedIndex).ToString)
         End If
     End Sub
