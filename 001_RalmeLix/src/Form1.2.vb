@@ -399,7 +399,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Returns "YYYY-YYYY" and sets Start_Date_Module and End_Date_Module. With StartMonth_Module =
     ''' 4, 15 Feb 2024 gives "2023-2024" (2023-04-01 to 2024-03-31), and 10 May 2024 gives
-    ''' "2024-2025". The end date is always 31 March, whatever the start month.
+    ''' "2024-2025". The end date is the day before the start month of the following year.
     ''' </summary>
     Function GetFinancialYear(ByVal TDated As DateTime)
         Dim Temp_FY As Object = ""
@@ -411,7 +411,7 @@ Partial Public Class Form1
             Temp_FY = Trim((Str(Year1 - 1))) & "-" & Trim(Str(Year1))
             Temp_DTP.Value = (Year1 - 1) & "-" & Val(StartMonth_Module) & "-" & "01"
             Start_Date_Module = Temp_DTP.Value
-            Temp_DTP.Value = Year1 & "-03-31"
+            Temp_DTP.Value = Temp_DTP.Value.AddMonths(12).AddDays(-1)
             End_Date_Module = Temp_DTP.Value
         End If
         ' Month1 is 1 to 12, so this test and the one above never both hold. If StartMonth_Module
@@ -420,7 +420,7 @@ Partial Public Class Form1
             Temp_FY = Trim((Str(Year1))) & "-" & Trim(Str(Year1 + 1))
             Temp_DTP.Value = Year1 & "-" & Val(StartMonth_Module) & "-" & "01"
             Start_Date_Module = Temp_DTP.Value
-            Temp_DTP.Value = Year1 + 1 & "-03-31"
+            Temp_DTP.Value = Temp_DTP.Value.AddMonths(12).AddDays(-1)
             End_Date_Module = Temp_DTP.Value
         End If
         Return Temp_FY
