@@ -33,7 +33,7 @@ Partial Class Job_First_Form
         Me.TextBox5.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox5.Location = New System.Drawing.Point(350, 230)
         Me.TextBox5.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.TextBox5.MaxLength = 10
+        Me.TextBox5.MaxLength = 50
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(213, 25)
         Me.TextBox5.TabIndex = 503
@@ -299,7 +299,7 @@ Partial Class Job_First_Form
         Me.J_GSTNo.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.J_GSTNo.Location = New System.Drawing.Point(110, 37)
         Me.J_GSTNo.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.J_GSTNo.MaxLength = 10
+        Me.J_GSTNo.MaxLength = 15
         Me.J_GSTNo.Name = "J_GSTNo"
         Me.J_GSTNo.Size = New System.Drawing.Size(248, 25)
         Me.J_GSTNo.TabIndex = 8
@@ -471,7 +471,7 @@ Partial Class Job_First_Form
         Me.TextBox6.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox6.Location = New System.Drawing.Point(343, 230)
         Me.TextBox6.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.TextBox6.MaxLength = 10
+        Me.TextBox6.MaxLength = 50
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(213, 25)
         Me.TextBox6.TabIndex = 522
@@ -550,7 +550,7 @@ Partial Class Job_First_Form
         Me.TextBox8.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox8.Location = New System.Drawing.Point(103, 37)
         Me.TextBox8.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.TextBox8.MaxLength = 10
+        Me.TextBox8.MaxLength = 15
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(248, 25)
         Me.TextBox8.TabIndex = 512
@@ -816,7 +816,7 @@ Partial Class Job_First_Form
         Me.TextBox11.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox11.Location = New System.Drawing.Point(355, 233)
         Me.TextBox11.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.TextBox11.MaxLength = 10
+        Me.TextBox11.MaxLength = 50
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(213, 25)
         Me.TextBox11.TabIndex = 528
@@ -938,7 +938,7 @@ Partial Class Job_First_Form
         Me.TextBox16.Font = New System.Drawing.Font("Trebuchet MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox16.Location = New System.Drawing.Point(115, 40)
         Me.TextBox16.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.TextBox16.MaxLength = 10
+        Me.TextBox16.MaxLength = 15
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(248, 25)
         Me.TextBox16.TabIndex = 513
