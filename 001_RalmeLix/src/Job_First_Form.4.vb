@@ -139,6 +139,7 @@ Partial Public Class Job_First_Form
             Dim totalPercentorg = Val(Tax1Percent.Text) + Val(De_Rev_Ext_Tax_TextBox.Text)
             If GST_CheckBox.Checked Then totalPercentorg = totalPercent
             Try
+                AmtToTaking = Val(De_Item_Main_Generator_DG.Rows(GRow).Cells("Price").Value)
                 If Not Qty_Tax_CheckBox.Checked Then
                     ' The base price is worked back as amount / (100 + rate) * 100, rounded to
                     ' 2 places. For example, 118 at 18% gives 100.00.
