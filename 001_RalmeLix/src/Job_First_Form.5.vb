@@ -21,6 +21,7 @@ Partial Public Class Job_First_Form
 
         Dim priceColumn As String = Trim(De_PriceDefault_ComboBox.Text)
         Dim inclusivePrice As Double = 0
+        Dim priceRead As Boolean = False
         ' "Nothing" or a blank price column skips the price and quantity steps. The unit is still
         ' filled below.
         If StrComp("Nothing", priceColumn) = 0 Or Len(Trim(priceColumn)) = 0 Then
@@ -37,8 +38,9 @@ Partial Public Class Job_First_Form
                             De_Item_Main_Generator_DG.Rows(GRow).Cells("Price").Value = De_Stock_DataGridView.Rows(De_Stock_DataGridView.CurrentCell.RowIndex).Cells(priceColumn).Value
                         Else
                             ' The inclusive price is held here and converted to a net price after
-                            ' the tax rates are known. When this branch does not run it stays 0.
+                            ' the tax rates are known. When no price is read, the line keeps its price.
                             inclusivePrice = Val(De_Stock_DataGridView.Rows(De_Stock_DataGridView.CurrentCell.RowIndex).Cells(priceColumn).Value)
+                            priceRead = True
                         End If
                     End If
                 Catch ex As Exception
@@ -50,6 +52,7 @@ Partial Public Class Job_First_Form
                         De_Item_Main_Generator_DG.Rows(GRow).Cells("Price").Value = De_Item_Main_Generator_DG.Rows(GRow).Cells(priceColumn).Value
                     Else
                         inclusivePrice = Val(De_Item_Main_Generator_DG.Rows(GRow).Cells(priceColumn).Value)
+                        priceRead = True
                     End If
                 Catch ex As Exception
                     MsgBox("Price Fix Error - Open Coloumn -" & priceColumn)
@@ -68,9 +71,8 @@ Partial Public Class Job_First_Form
         End If
 
         Try
-            ' Val reads only leading digits, so any unit not starting with a number is replaced by
-            ' UnitComboBox.Text.
-            If Val(De_Item_Main_Generator_DG.Rows(GRow).Cells("Unit").Value) = 0 Then
+            ' A blank unit is replaced by UnitComboBox.Text.
+            If Len(Trim(Convert.ToString(De_Item_Main_Generator_DG.Rows(GRow).Cells("Unit").Value))) = 0 Then
                 De_Item_Main_Generator_DG.Rows(GRow).Cells("Unit").Value = UnitComboBox.Text
             End If
         Catch ex As Exception
@@ -401,7 +403,7 @@ Partial Public Class Job_First_Form
             End If
 
 
-            If De_PriceIncludedTax_CB.Checked Then
+            If De_PriceIncludedTax_CB.Checked And priceRead Then
                 ' Without GST the inclusive rate is Tax1 plus the value in De_Rev_Ext_Tax_TextBox.
                 ' With GST it is the full total from the HSN rates.
                 Dim taxPercent = Val(Tax1Percent.Text) + Val(De_Rev_Ext_Tax_TextBox.Text)
@@ -440,7 +442,7 @@ Partial Public Class Job_First_Form
 
             ' Short item codes get no HSN lookup, so the inclusive price is divided by Tax1 plus
             ' the value in De_Rev_Ext_Tax_TextBox even when GST is on.
-            If De_PriceIncludedTax_CB.Checked Then
+            If De_PriceIncludedTax_CB.Checked And priceRead Then
                 Dim taxPercent = Val(Tax1Percent.Text) + Val(De_Rev_Ext_Tax_TextBox.Text)
                 Try
                     De_Item_Main_Generator_DG.Rows(GRow).Cells("Price").Value = Math.Round((inclusivePrice / (100 + (taxPercent))) * 100, 2)
