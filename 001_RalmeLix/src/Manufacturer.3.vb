@@ -17,6 +17,7 @@ Partial Public Class Manufacturer
         ' The image is scaled to the button size minus a margin; an 80 x 40 button gets a 73 x 35
         ' image. In Material Norms mode this image is replaced below.
         Dim bmp As New Bitmap(CType(imgGridView, Image), (SJ_Report_Button.Width - 7), (SJ_Report_Button.Height - 5))
+        imgGridView.Dispose()
         SJ_Report_Button.Image = CType(bmp, Image)
 
         Mat_Status_Btn.Text = ""
@@ -28,6 +29,7 @@ Partial Public Class Manufacturer
                     filepath1 = ImageFileLocation + "Show.png"
                     img1 = New Bitmap(filepath1)
                     Dim bmp1 As New Bitmap(CType(img1, Image), (.Width - 5), (.Height - 7))
+                    img1.Dispose()
                     .Image = CType(bmp1, Image)
                     .Text = ""
                 End With
@@ -35,11 +37,13 @@ Partial Public Class Manufacturer
                 filepath1 = ImageFileLocation + "NewButton.png"
                 img1 = New Bitmap(filepath1)
                 bmp = New Bitmap(CType(img1, Image), (New_RMSS.Width - 20), (New_RMSS.Height - 20))
+                img1.Dispose()
                 New_RMSS.Image = CType(bmp, Image)
 
                 filepath1 = ImageFileLocation + "SaveButton.png"
                 img1 = New Bitmap(filepath1)
                 bmp = New Bitmap(CType(img1, Image), (Save_RMSS.Width - 20), (Save_RMSS.Height - 20))
+                img1.Dispose()
                 Save_RMSS.Image = CType(bmp, Image)
 
             Catch ex As Exception
@@ -65,6 +69,7 @@ Partial Public Class Manufacturer
             filepath1 = ImageFileLocation + "process.png"
             img1 = New Bitmap(filepath1)
             bmp = New Bitmap(CType(img1, Image), (Process_DC_btn.Width - 20), (Process_DC_btn.Height - 20))
+            img1.Dispose()
             Process_DC_btn.Image = CType(bmp, Image)
 
 
@@ -93,6 +98,7 @@ Partial Public Class Manufacturer
             filepath1 = ImageFileLocation + "process.png"
             img1 = New Bitmap(filepath1)
             bmp = New Bitmap(CType(img1, Image), (Process_DC_btn.Width - 20), (Process_DC_btn.Height - 20))
+            img1.Dispose()
             Process_DC_btn.Image = CType(bmp, Image)
 
 
@@ -142,11 +148,13 @@ Partial Public Class Manufacturer
             filepath1 = ImageFileLocation + "NewButton.png"
             img1 = New Bitmap(filepath1)
             bmp = New Bitmap(CType(img1, Image), (New_DC_Btn.Width - 20), (New_DC_Btn.Height - 20))
+            img1.Dispose()
             New_DC_Btn.Image = CType(bmp, Image)
 
             filepath1 = ImageFileLocation + "SaveButton.png"
             img1 = New Bitmap(filepath1)
             bmp = New Bitmap(CType(img1, Image), (Save_DC_Btn.Width - 20), (Save_DC_Btn.Height - 20))
+            img1.Dispose()
             Save_DC_Btn.Image = CType(bmp, Image)
 
 
