@@ -244,7 +244,7 @@ Partial Public Class Manufacturer
                 ' VIS", which "T V" matches. An empty search matches every row, because
                 ' IndexOf("") returns 0.
                 WrdCount = AllowCharcoat.IndexOf(WrdStrings)
-                If Not WrdCount = -1 Then
+                If Not WrdCount = -1 AndAlso StkLetter < 26 Then
                     If StkLetter = 0 Then
                         .Rows(i).Visible = True
                         ' CurrentCell must be a visible cell. Column 0 may have been hidden by
@@ -259,9 +259,7 @@ Partial Public Class Manufacturer
                     End If
                     StkLetter = StkLetter + 1
 
-                    ' Only the first 26 matches are walked. The loop stops there, so rows after
-                    ' that keep the Visible state left by the previous search.
-                    If StkLetter > 25 Then Exit For
+                    ' Only the first 26 matches are shown. Rows after that are hidden.
                 Else
                     If i = 0 Then
                         ' Row 0 holds the current cell after binding, and a bound row that holds
@@ -358,13 +356,14 @@ Partial Public Class Manufacturer
     Private Sub EditRow_RMSS_Click(sender As Object, e As EventArgs) Handles EditRow_RMSS.Click
 
         With Me.RM_RawMat_DG
-            ' Every selected data row gets the entered code, names, quantity and waste.
+            ' Every selected data row gets the entered code, names, quantity, unit and waste.
             For ik = 0 To .RowCount - 2
                 If .Rows(ik).Selected = True Then
                     .Rows(ik).Cells(RMSS_Code.Name).Value = RM_RMCode_TB.Text
                     .Rows(ik).Cells(RMSS_ItemName.Name).Value = RM_RMName_TB.Text
                     .Rows(ik).Cells(RMSS_ItemNameLocalLanguage.Name).Value = RM_RMName2_LB.Text
                     .Rows(ik).Cells(RMSS_Qty.Name).Value = Val(RM_RM_Qty_TB.Text)
+                    .Rows(ik).Cells(RMSS_UOM.Name).Value = RM_RM_UOM_TB.Text
                     .Rows(ik).Cells(RMSS_WasteQty.Name).Value = Val(RM_RM_WasteQty_TB.Text)
 
                 End If
@@ -382,12 +381,16 @@ Partial Public Class Manufacturer
             If e.KeyCode = Keys.I Then
                 Dim currRow As Integer = .CurrentCell.RowIndex
                 .Rows.Add(1)
-                ' From the last data row up to currRow, each row takes the trimmed values of the
-                ' row above it, so values move down one row. Trim also turns numbers into strings.
-                For i = .Rows.Count - 2 To currRow Step -1
+                ' From the last data row up to the row below currRow, each row takes the trimmed
+                ' values of the row above it, so values move down one row. Trim also turns numbers
+                ' into strings. currRow is then cleared.
+                For i = .Rows.Count - 2 To currRow + 1 Step -1
                     For ir = 0 To .Columns.Count - 1
                         .Rows(i).Cells(ir).Value = Trim(.Rows(i - 1).Cells(ir).Value)
                     Next
+                Next
+                For ir = 0 To .Columns.Count - 1
+                    .Rows(currRow).Cells(ir).Value = Nothing
                 Next
 
 
@@ -406,6 +409,8 @@ Partial Public Class Manufacturer
             Me.RM_RM_Qty_TB.Text = .Rows(currRow).Cells(RMSS_Qty.Name).Value
             Me.RM_RM_WasteQty_TB.Text = .Rows(currRow).Cells(RMSS_WasteQty.Name).Value
             Me.RM_RMCode_TB.Text = .Rows(currRow).Cells(RMSS_Code.Name).Value
+            Me.RM_RMName2_LB.Text = .Rows(currRow).Cells(RMSS_ItemNameLocalLanguage.Name).Value
+            Me.RM_RM_UOM_TB.Text = .Rows(currRow).Cells(RMSS_UOM.Name).Value
         End With
     End Sub
 
