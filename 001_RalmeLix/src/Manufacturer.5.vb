@@ -612,7 +612,7 @@ Partial Public Class Manufacturer
                 ' Typing on the last row adds a row below, so a spare row always follows. The
                 ' current cell is then set back to the saved dGCol and dGRow.
                 If SJ_Minus_DG.CurrentCell.RowIndex = SJ_Minus_DG.RowCount - 1 Then
-                    Copy_Val = CellMa2.Text
+                    Copy_Val = .Text
                     SJ_Minus_DG.Rows.Add(1)
                     SJ_Minus_DG.CurrentCell = SJ_Minus_DG.Item(dGCol, dGRow)
                     ' Assigning Text raises this handler again. By then the current row is dGRow,
@@ -680,7 +680,7 @@ Partial Public Class Manufacturer
                     ' Follows the same spare-row rule as the minus overlay. Any exception raised
                     ' in this handler is caught and ignored.
                     If SJ_Plus_DG.CurrentCell.RowIndex = SJ_Plus_DG.RowCount - 1 Then
-                        Copy_Val = CellMa2.Text
+                        Copy_Val = .Text
                         SJ_Plus_DG.Rows.Add(1)
                         SJ_Plus_DG.CurrentCell = SJ_Plus_DG.Item(dGCol, dGRow)
                         .Text = Copy_Val
