@@ -973,7 +973,7 @@ Partial Class Manufacturer
         Me.J_Mail_ID.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.J_Mail_ID.Location = New System.Drawing.Point(369, 187)
         Me.J_Mail_ID.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.J_Mail_ID.MaxLength = 10
+        Me.J_Mail_ID.MaxLength = 32767
         Me.J_Mail_ID.Name = "J_Mail_ID"
         Me.J_Mail_ID.Size = New System.Drawing.Size(213, 22)
         Me.J_Mail_ID.TabIndex = 530
@@ -1107,7 +1107,7 @@ Partial Class Manufacturer
         Me.J_GSTNo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.J_GSTNo.Location = New System.Drawing.Point(129, 32)
         Me.J_GSTNo.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.J_GSTNo.MaxLength = 10
+        Me.J_GSTNo.MaxLength = 15
         Me.J_GSTNo.Name = "J_GSTNo"
         Me.J_GSTNo.Size = New System.Drawing.Size(230, 22)
         Me.J_GSTNo.TabIndex = 515
