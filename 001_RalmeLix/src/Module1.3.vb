@@ -143,7 +143,7 @@ Partial Module Module1
         Dim STR_SCR_Key As String = ""
         Dim I As Integer = 0
 
-        Form1.InwardToolStripMenuItem.DropDown.Items.Clear()
+        Form1.TransactionToolStripMenuItem.DropDown.Items.Clear()
         ALLView.Document_Usage_Lbx.Items.Clear()
         ALLView.Transaction_Menu_Lbx.Items.Clear()
 
@@ -364,7 +364,7 @@ Partial Module Module1
                 ' and a MAX column as "(-1)".
                 Dim ThisSqlDa As New SqlClient.SqlDataAdapter("SELECT c.name AS 'Field', t.name + " &
                  "'(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case  " &
-                    "WHEN  c.is_nullable = 0 then 'null' else 'not null' END " &
+                    "WHEN  c.is_nullable = 0 then 'not null' else 'null' END " &
                     "AS 'Constraint'   FROM sys.columns c   JOIN sys.types t  " &
                     "ON c.user_type_id = t.user_type_id WHERE c.object_id    " &
                     "= Object_id(@TableName)", ThisSqlConn)
@@ -460,7 +460,7 @@ Partial Module Module1
 
                 Dim ThisSqlDa As New SqlClient.SqlDataAdapter("SELECT c.name AS 'Field', t.name + " &
                  "'(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case  " &
-                    "WHEN  c.is_nullable = 0 then 'null' else 'not null' END " &
+                    "WHEN  c.is_nullable = 0 then 'not null' else 'null' END " &
                     "AS 'Constraint'   FROM sys.columns c   JOIN sys.types t  " &
                     "ON c.user_type_id = t.user_type_id WHERE c.object_id    " &
                     "= Object_id(" & Chr(39) & Tbl_Name & Chr(39) & ")", ThisSqlConn)
