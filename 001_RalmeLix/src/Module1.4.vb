@@ -96,11 +96,12 @@ Partial Module Module1
                 Dim dt As New DataTable
                 adp.Fill(dt)
                 ALLView.Cust_DataGridView.DataSource = dt
-                con1.Close()
             Catch ex As Exception
                 ' SQL Server failures show in a MessageBox that adds a fixed first line. MySQL
                 ' failures show only the exception text.
                 MessageBox.Show("My Database Connection Problem" & vbNewLine & ex.Message)
+            Finally
+                con1.Close()
             End Try
 
             '' ============================================ To read The all the data of DataGridView 
@@ -187,7 +188,7 @@ Partial Module Module1
                 ' give the grid column names like those MySQL returns. Type is name plus
                 ' max_length in bytes, so nvarchar(50) shows as "nvarchar(100)" and a max-length
                 ' column shows "(-1)".
-                Dim SDA5 As SqlDataAdapter = New SqlDataAdapter("SELECT c.name AS 'Field', t.name + '(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case  WHEN  c.is_nullable = 0 then 'null' else 'not null' END AS 'Constraint'   FROM sys.columns c   JOIN sys.types t  ON c.user_type_id = t.user_type_id WHERE c.object_id    = Object_id('" & table & "')", CN)
+                Dim SDA5 As SqlDataAdapter = New SqlDataAdapter("SELECT c.name AS 'Field', t.name + '(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case  WHEN  c.is_nullable = 0 then 'not null' else 'null' END AS 'Constraint'   FROM sys.columns c   JOIN sys.types t  ON c.user_type_id = t.user_type_id WHERE c.object_id    = Object_id('" & table & "')", CN)
                 Dim DT5 As New DataTable
                 SDA5.Fill(DT5)
                 ALLView.Vend_FType.DataSource = DT5
@@ -448,7 +449,7 @@ Partial Module Module1
             Dim CN As SqlConnection = New SqlConnection("Data Source=" & _host & "; Initial Catalog=" & DataBaseName_Module & "; User ID=" & _user & "; Password=" & _pass & ";")
             Dim table As String = emd_transaction_main_Module
             Try
-                Dim SDA5 As SqlDataAdapter = New SqlDataAdapter("SELECT c.name AS 'Field', t.name + '(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case  WHEN  c.is_nullable = 0 then 'null' else 'not null' END AS 'Constraint'   FROM sys.columns c   JOIN sys.types t  ON c.user_type_id = t.user_type_id WHERE c.object_id    = Object_id(@table)", CN)
+                Dim SDA5 As SqlDataAdapter = New SqlDataAdapter("SELECT c.name AS 'Field', t.name + '(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case  WHEN  c.is_nullable = 0 then 'not null' else 'null' END AS 'Constraint'   FROM sys.columns c   JOIN sys.types t  ON c.user_type_id = t.user_type_id WHERE c.object_id    = Object_id(@table)", CN)
                 ' A Nothing table name is sent as an empty string, because a parameter whose value
                 ' is Nothing is reported as not supplied. Object_id('') is NULL, so the grid comes
                 ' back empty.
@@ -513,7 +514,7 @@ Partial Module Module1
             Dim CN As SqlConnection = New SqlConnection("Data Source=" & _host & "; Initial Catalog=" & DataBaseName_Module & "; User ID=" & _user & "; Password=" & _pass & ";")
             Dim table As String = emd_transaction_items_Module
             Try
-                Dim SDA5 As SqlDataAdapter = New SqlDataAdapter("SELECT c.name AS 'Field', t.name + '(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case  WHEN  c.is_nullable = 0 then 'null' else 'not null' END AS 'Constraint'   FROM sys.columns c   JOIN sys.types t  ON c.user_type_id = t.user_type_id WHERE c.object_id    = Object_id(@table)", CN)
+                Dim SDA5 As SqlDataAdapter = New SqlDataAdapter("SELECT c.name AS 'Field', t.name + '(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case  WHEN  c.is_nullable = 0 then 'not null' else 'null' END AS 'Constraint'   FROM sys.columns c   JOIN sys.types t  ON c.user_type_id = t.user_type_id WHERE c.object_id    = Object_id(@table)", CN)
                 SDA5.SelectCommand.Parameters.AddWithValue("@table", If(table, ""))
                 Dim DT5 As New DataTable
                 SDA5.Fill(DT5)
