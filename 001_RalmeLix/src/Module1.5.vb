@@ -182,7 +182,7 @@ Partial Module Module1
                 ' Builds the same Field/Type shape that SHOW COLUMNS gives MySQL. max_length is in
                 ' bytes, and -1 marks max-length types.
                 Dim adapter = New SqlDataAdapter("SELECT c.name AS 'Field', t.name + '(' + cast(c.max_length as varchar(50)) + ')' As 'Type', case " & _
-                          " WHEN  c.is_nullable = 0 then 'null' else 'not null' END AS 'Constraint' " & _
+                          " WHEN  c.is_nullable = 1 then 'null' else 'not null' END AS 'Constraint' " & _
                           "  FROM sys.columns c  " & _
                           " JOIN sys.types t  ON c.user_type_id = t.user_type_id" & _
                           " WHERE c.object_id    = Object_id(@TableName)", con)
@@ -302,11 +302,13 @@ Partial Module Module1
         ' Sends the current Windows user's credentials. GetResponse throws WebException on error
         ' status codes.
         request.Credentials = CredentialCache.DefaultCredentials
-        Dim response As WebResponse = request.GetResponse
-        Dim dataStream As Stream = response.GetResponseStream
-        Dim reader As New StreamReader(dataStream)
-        Dim HtmlStr As String = reader.ReadToEnd
-        Return HtmlStr
+        Using response As WebResponse = request.GetResponse
+            Dim dataStream As Stream = response.GetResponseStream
+            Using reader As New StreamReader(dataStream)
+                Dim HtmlStr As String = reader.ReadToEnd
+                Return HtmlStr
+            End Using
+        End Using
     End Function
     Public Sub Fill_AccountHeads()
         QueryShowNoPrompt(DataBaseName_Module, "select * from dm_accountheads  where ClientID='" & ClientID_Module & "'")
