@@ -238,7 +238,7 @@ Partial Module Module1
 
         PVT_DataGrid.Rows.Clear()
         ' One row is added per index, so grid row J holds array entries J.
-        For J = 0 To 91
+        For J = 0 To 92
             PVT_DataGrid.Rows.Add(1)
             PVT_DataGrid(0, J).Value = Val(Array_ID(J))
             PVT_DataGrid(1, J).Value = Array_Account_Head(J)
@@ -373,7 +373,8 @@ Partial Module Module1
             Dim sqlConn As New SqlConnection("Data Source=" & _host & "; Database=" & DataBaseName_Module & "; User ID=" & _user & "; Password=" & _pass & ";")
 
 
-            ' The SQL Server branch has no Try, so connection or query errors reach the caller.
+            ' The SQL Server branch does not catch errors, so connection or query errors reach the caller.
+            Try
             sqlConn.Open()
             Dim sSQL As String
             Dim cmdSQL As SqlCommand
@@ -392,7 +393,9 @@ Partial Module Module1
             End While
             drSQL.Close()
             cmdSQL.Dispose()
-            sqlConn.Close()
+            Finally
+                sqlConn.Close()
+            End Try
 
 
         Else
@@ -616,6 +619,7 @@ Partial Module Module1
         ElseIf (DBforAllNo = 10) Then
             Dim sqlConn As New SqlConnection("Data Source=" & _host & "; Database=" & DataBaseName_Module & "; User ID=" & _user & "; Password=" & _pass & ";")
 
+            Try
             sqlConn.Open()
             Dim sSQL As String
             Dim cmdSQL As SqlCommand
@@ -633,7 +637,9 @@ Partial Module Module1
             End While
             drSQL.Close()
             cmdSQL.Dispose()
-            sqlConn.Close()
+            Finally
+                sqlConn.Close()
+            End Try
 
         Else
 
