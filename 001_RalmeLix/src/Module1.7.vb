@@ -41,7 +41,7 @@ Partial Module Module1
             End Try
             con.Close()
         ElseIf DBforAllNo = 10 Then
-            Dim Sqlcon = New SqlClient.SqlConnection("Data Source=" & _host & "; Database=" & DataBaseName_Module & "; User ID=" & _user & "; Password=" & _pass & ";")
+            Dim Sqlcon = New SqlClient.SqlConnection("Data Source=" & _host & "; Database=" & DataBaseName & "; User ID=" & _user & "; Password=" & _pass & ";")
             Sqlcon.Open()
             Dim Sqlcmd As SqlClient.SqlCommand
             Dim Sqldr As SqlClient.SqlDataReader
@@ -60,6 +60,8 @@ Partial Module Module1
                 Sqlcon.Close()
             Catch ex As Exception
                 MsgBox(" " + ex.Message)
+            Finally
+                Sqlcon.Close()
             End Try
         End If
     End Function
@@ -110,10 +112,9 @@ Partial Module Module1
             Dim Querry As String = QuerryText
             MsgBox(QuerryText)
             Sqlcmd = New SqlClient.SqlCommand(Querry, Sqlcon)
-            dr_10_Module = Sqlcmd.ExecuteReader
+            dr_10_Module = Sqlcmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             Sqlcmd.Dispose()
-            Sqlcon.Close()
         End If
     End Function
     Public Sub Execute_Querry_With_Error(ByVal DataBaseName As String, ByVal QuerryText As String, ByVal way As Integer)
