@@ -278,7 +278,7 @@ Partial Module Module1
         WhereString = " "
         WhereString = " GROUP BY Dr_No_CP "
         QuerryString = "*"
-        QuerryString = "SELECT Dr_No,Dr_No_CP,sum(Amount_Dr) as DrTotal, sum(Amount_Cr) as CrTotal" & "      FROM " & TableName & "   Where Dr_No_CP='" & Val(AccountNoMa) & "' and ClientID='" & ClientID_Module & "' and  CompanyID=" & Val(CompanyID_Module) & " and Financial_Year=@Financial_Year  "
+        QuerryString = "SELECT max(Dr_No) as Dr_No,Dr_No_CP,sum(Amount_Dr) as DrTotal, sum(Amount_Cr) as CrTotal" & "      FROM " & TableName & "   Where Dr_No_CP='" & Val(AccountNoMa) & "' and ClientID='" & ClientID_Module & "' and  CompanyID=" & Val(CompanyID_Module) & " and Financial_Year=@Financial_Year  "
         If DBforAllNo = 0 Then
             con = New MySqlConnection(ConValue)
             Dim sdr As MySqlDataReader
@@ -304,10 +304,11 @@ Partial Module Module1
             End Try
             con.Close()
         ElseIf DBforAllNo = 10 Then
-            Dim sdr As SqlClient.SqlDataReader
-            Dim Sqlcmd As SqlClient.SqlCommand
+            Dim sdr As SqlClient.SqlDataReader = Nothing
+            Dim Sqlcmd As SqlClient.SqlCommand = Nothing
             Dim ConnectionToSQL As New SqlConnection(("Data Source=" & _host & "; Database=" & DataBaseName_Module & "; User ID=" & _user & "; Password=" & _pass & ";"))
 
+            Try
             ConnectionToSQL.Open()
             WhereString = QuerryString & WhereString
             Sqlcmd = New SqlCommand(WhereString, ConnectionToSQL)
@@ -318,9 +319,11 @@ Partial Module Module1
                 DrString = Val(sdr("DrTotal").ToString)
                 CrString = Val(sdr("CrTotal").ToString)
             End While
-            sdr.Close()
-            Sqlcmd.Dispose()
+            Finally
+            If sdr IsNot Nothing Then sdr.Close()
+            If Sqlcmd IsNot Nothing Then Sqlcmd.Dispose()
             ConnectionToSQL.Close()
+            End Try
         End If
 
         If DrString > CrString Then
