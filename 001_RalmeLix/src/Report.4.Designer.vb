@@ -373,7 +373,7 @@ Partial Class Report
         Me.Setting_GroupBox2.Controls.Add(Me.Label18)
         Me.Setting_GroupBox2.Location = New System.Drawing.Point(99, 92)
         Me.Setting_GroupBox2.Name = "Setting_GroupBox2"
-        Me.Setting_GroupBox2.Size = New System.Drawing.Size(407, 572)
+        Me.Setting_GroupBox2.Size = New System.Drawing.Size(712, 572)
         Me.Setting_GroupBox2.TabIndex = 486
         Me.Setting_GroupBox2.TabStop = False
         Me.Setting_GroupBox2.Text = "Setting"
