@@ -60,8 +60,8 @@ Partial Public Class Report
                     ' keys; the .NET format string actually applied is written out in each branch.
                     If StrComp(RP_Pre_DBNameDataGridView.Rows(PosString).Cells(RP_1_Format.Name).Value, "IN_#,##0.00") = 0 Then
                         For RCount As Integer = 0 To RP_2_ReportMainDataGridView.Rows.Count - 2
-                            ' Only this format skips DBNull cells, which stay empty and add
-                            ' nothing to the total. The other formats pass every cell to Val.
+                            ' DBNull cells are skipped; they stay empty and add
+                            ' nothing to the total.
                             If Not IsDBNull(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value) Then
                                 RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value).ToString("#,##0.00")
                                 ' Sums the source value, not the formatted text, because Val stops
@@ -75,8 +75,10 @@ Partial Public Class Report
                         RP_ReportMainDataGridView.Item(RCol, CurRow - 1).Value = Val(Total).ToString("#,##0.00")
                     ElseIf StrComp(RP_Pre_DBNameDataGridView.Rows(PosString).Cells(RP_1_Format.Name).Value, "#,##0") = 0 Then
                         For RCount As Integer = 0 To RP_2_ReportMainDataGridView.Rows.Count - 2
-                            RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value).ToString("#,##0")
-                            Total = Total + (Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value))
+                            If Not IsDBNull(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value) Then
+                                RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value).ToString("#,##0")
+                                Total = Total + (Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value))
+                            End If
                         Next
                         RP_ReportMainDataGridView.Item(RCol, CurRow - 1).Value = Total
                         RP_ReportMainDataGridView.Item(RCol, CurRow - 1).Value = Val(Total).ToString("#,##0")
@@ -85,8 +87,10 @@ Partial Public Class Report
                             ' "Standard" gives thousands separators and two decimals. Removing the
                             ' commas leaves plain two-decimal text, so 1234.5 becomes "1,234.50"
                             ' and then "1234.50".
-                            RP_ReportMainDataGridView.Item(RCol, RCount).Value = Format(Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value), "Standard").ToString.Replace(",", "")
-                            Total = Total + (Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value))
+                            If Not IsDBNull(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value) Then
+                                RP_ReportMainDataGridView.Item(RCol, RCount).Value = Format(Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value), "Standard").ToString.Replace(",", "")
+                                Total = Total + (Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value))
+                            End If
                         Next
                         RP_ReportMainDataGridView.Item(RCol, CurRow - 1).Value = Total
                         RP_ReportMainDataGridView.Item(RCol, CurRow - 1).Value = Format(Total, "Standard").ToString.Replace(",", "")
@@ -94,8 +98,10 @@ Partial Public Class Report
                         For RCount As Integer = 0 To RP_2_ReportMainDataGridView.Rows.Count - 2
                             ' Cells keep the Double returned by Val with no formatting. Only the
                             ' total below is turned into two-decimal text.
-                            RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value)
-                            Total = Total + (Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value))
+                            If Not IsDBNull(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value) Then
+                                RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value)
+                                Total = Total + (Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value))
+                            End If
                         Next
                         RP_ReportMainDataGridView.Item(RCol, CurRow - 1).Value = Total
                         RP_ReportMainDataGridView.Item(RCol, CurRow - 1).Value = Format(Total, "Standard").ToString.Replace(",", "")
@@ -257,15 +263,21 @@ Partial Public Class Report
                     If PosString <> -1 Then
                         If StrComp(RP_Pre_DBNameDataGridView.Rows(PosString).Cells(RP_1_Format.Name).Value, "IN_#,##0.00") = 0 Then
                             For RCount As Integer = 0 To RP_2_ReportMainDataGridView.Rows.Count - 2
-                                RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value).ToString("#,##0.00")
+                                If Not IsDBNull(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value) Then
+                                    RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value).ToString("#,##0.00")
+                                End If
                             Next
                         ElseIf StrComp(RP_Pre_DBNameDataGridView.Rows(PosString).Cells(RP_1_Format.Name).Value, "#,##0") = 0 Then
                             For RCount As Integer = 0 To RP_2_ReportMainDataGridView.Rows.Count - 2
-                                RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value).ToString("#,##0")
+                                If Not IsDBNull(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value) Then
+                                    RP_ReportMainDataGridView.Item(RCol, RCount).Value = Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value).ToString("#,##0")
+                                End If
                             Next
                         ElseIf StrComp(RP_Pre_DBNameDataGridView.Rows(PosString).Cells(RP_1_Format.Name).Value, "Rd-#####.##") = 0 Then
                             For RCount As Integer = 0 To RP_2_ReportMainDataGridView.Rows.Count - 2
-                                RP_ReportMainDataGridView.Item(RCol, RCount).Value = Format(Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value), "Standard").ToString.Replace(",", "")
+                                If Not IsDBNull(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value) Then
+                                    RP_ReportMainDataGridView.Item(RCol, RCount).Value = Format(Val(RP_2_ReportMainDataGridView.Item(RCol, RCount).Value), "Standard").ToString.Replace(",", "")
+                                End If
                             Next
                         Else
                             For RCount As Integer = 0 To RP_2_ReportMainDataGridView.Rows.Count - 2
