@@ -30,6 +30,7 @@ Partial Public Class Report
         Dim sForCnt As Integer
         Dim sFlg As Integer
         Dim sCSD As Integer
+        Dim sGrp As Integer
 
         sFlg = 0
         sRowCnt = 0
@@ -130,14 +131,14 @@ Partial Public Class Report
                         End If
                     Next
                     ' Items 0 to 5 are cleared, but only 0 to 4 are restored from this row. Item 5
-                    ' is set by the PRS_Group row, so whichever of the two rows comes later
-                    ' decides its state. The list must hold at least six items.
+                    ' is set by the PRS_Group row, so it is cleared here only when that row has
+                    ' not been read yet. The list must hold at least six items.
                     PRS_Group_CheckedListBox.SetItemChecked((0), False)
                     PRS_Group_CheckedListBox.SetItemChecked((1), False)
                     PRS_Group_CheckedListBox.SetItemChecked((2), False)
                     PRS_Group_CheckedListBox.SetItemChecked((3), False)
                     PRS_Group_CheckedListBox.SetItemChecked((4), False)
-                    PRS_Group_CheckedListBox.SetItemChecked((5), False)
+                    If sGrp = 0 Then PRS_Group_CheckedListBox.SetItemChecked((5), False)
                     If Val(Temp_ALL_DG.Rows(sRowCnt).Cells("Int02").Value) = 1 Then PRS_Group_CheckedListBox.SetItemChecked((0), True)
                     If Val(Temp_ALL_DG.Rows(sRowCnt).Cells("Int03").Value) = 1 Then PRS_Group_CheckedListBox.SetItemChecked((1), True)
                     If Val(Temp_ALL_DG.Rows(sRowCnt).Cells("Int04").Value) = 1 Then PRS_Group_CheckedListBox.SetItemChecked((2), True)
@@ -187,6 +188,7 @@ Partial Public Class Report
                 ElseIf StrComp(Trim(Temp_ALL_DG.Rows(sRowCnt).Cells("FStr01").Value), PRS_Group_CheckedListBox.Name & "|-|" & Current_Master.Text, vbBinaryCompare) = 0 Then
                     ' Items 5 to 7 belong to this row, so the list must hold at least eight items.
                     PRS_Group_CheckedListBox.SetItemChecked(5, False)
+                    sGrp = 1
                     PRS_Group_CheckedListBox.SetItemChecked(6, False)
                     PRS_Group_CheckedListBox.SetItemChecked(7, False)
                     Custom_Conditon_CB.Checked = False
