@@ -21,11 +21,15 @@ Partial Public Class eInvoice
                         If MsgResult = vbYes Then
                             Dim Y As Integer = 0
                             If My.Computer.Network.IsAvailable Then
-                                If My.Computer.Network.Ping(Gsp_Host("www.Google.com")) Then
-                                    Y = 1
-                                Else
+                                Try
+                                    If My.Computer.Network.Ping(Gsp_Host("www.Google.com")) Then
+                                        Y = 1
+                                    Else
+                                        MsgBox("\\ Computer is not connected with Internet //")
+                                    End If
+                                Catch ex As Exception
                                     MsgBox("\\ Computer is not connected with Internet //")
-                                End If
+                                End Try
                             Else
                                 MsgBox("Computer is not connected with Internet")
                             End If
@@ -61,7 +65,7 @@ Partial Public Class eInvoice
                         End If
                     End If
                 Else 'Not executeable
-                    If BSSorEED = 456 And EInv_CheckMain.Checked = True Then
+                    If BSSorEED = 456 And EInv_CheckMain.Checked = True And Len(Trim(ED_country_code.Text)) <= 1 Then
                         MessageBox.Show(" Country Code is mandatory for export transactions ", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End If
 
