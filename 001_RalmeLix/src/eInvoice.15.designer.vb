@@ -402,7 +402,7 @@ Partial Class eInvoice
         'EW_auto_print
         '
         Me.EW_auto_print.FormattingEnabled = True
-        Me.EW_auto_print.Items.AddRange(New Object() {"O", "R"})
+        Me.EW_auto_print.Items.AddRange(New Object() {"N", "Y"})
         Me.EW_auto_print.Location = New System.Drawing.Point(79, 153)
         Me.EW_auto_print.Name = "EW_auto_print"
         Me.EW_auto_print.Size = New System.Drawing.Size(51, 23)
