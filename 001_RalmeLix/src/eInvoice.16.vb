@@ -150,8 +150,8 @@ Partial Public Class eInvoice
 
         'Step-1: Do Total Page Escapade
         PrintPageNo = PrintPageNo + 1
-        ' PrintPageNo_LB is set only here in this method. Every Print_PageNo element, on every
-        ' page and copy, prints this value.
+        ' PrintPageNo_LB is set here and again at the start of every page, so each
+        ' Print_PageNo element prints the number of the page it is on.
         Me.PrintPageNo_LB.Text = PrintPageNo
         Dim V_str1 As String = ""
         Dim Challan_Fr_X_Pos As Integer = X_pos + 100
@@ -215,7 +215,7 @@ Partial Public Class eInvoice
                     ' 0. Their Print_PageNo shows PrintMaxPage as 1.
                     PrintMaxPage = 1
                     PrintTotalRow = De_Item_Main_Generator_DG.Rows.Count - 2
-                    PrintPageNo = 0
+                    PrintPageNo = 1
                     AutoSlNo = 0
                     ' A new page must get its own size and orientation. gfx and tf are
                     ' recreated because they draw only onto the page they were made from.
@@ -236,6 +236,7 @@ Partial Public Class eInvoice
             ' to 1 at the top of each pass. Only the page-break branch in the item loop sets
             ' it back to 0 to ask for another page.
             Do While BodyRowAdjust = 0
+                Me.PrintPageNo_LB.Text = PrintPageNo
                 ' Preview watermark, drawn only when Way = 1. Rotation turns the axes by -60
                 ' degrees about the page origin. That is why X starts at -350: the four lines
                 ' at Y 250, 400, 550 and 700 land across the page. The watermark is drawn
@@ -431,7 +432,7 @@ Partial Public Class eInvoice
                                             ' trailing zeros. 1234.567 prints "1,234.57", 12.5
                                             ' prints "12.5", and 0 prints an empty string.
                                             StringMasterDataValue = Format(Math.Round(Val(StringMasterDataValue), 2), "#####,###.##")
-                                        ElseIf De_Itm_Pr_DataGridView.Rows(j).Cells(De_Itm_Pr_DataCalculate.Name).Value.ToString.Contains("IF-IGST-ELSE") Then
+                                        ElseIf Convert.ToString(De_Itm_Pr_DataGridView.Rows(j).Cells(De_Itm_Pr_DataCalculate.Name).Value).Contains("IF-IGST-ELSE") Then
                                             If Val(StringMasterDataValue) > 99999 Then
                                                 StringMasterDataValue = Math.Round((Val(StringMasterDataValue)))
                                             Else
@@ -486,7 +487,7 @@ Partial Public Class eInvoice
                                                         If StrComp(De_PrintSetup_Main_DataGridView1.Rows(l).Cells(De_Print_M_DG_Alignment.Name).Value, "Center") = 0 Then
                                                             tf.Alignment = XParagraphAlignment.Center
                                                         ElseIf StrComp(De_PrintSetup_Main_DataGridView1.Rows(l).Cells(De_Print_M_DG_Alignment.Name).Value, "Far") = 0 Then
-                                                            tf.Alignment = XParagraphAlignment.Left
+                                                            tf.Alignment = XParagraphAlignment.Right
                                                         ElseIf StrComp(De_PrintSetup_Main_DataGridView1.Rows(l).Cells(De_Print_M_DG_Alignment.Name).Value, "Near") = 0 Then
                                                             MyCellCenterStringFormat.Alignment = StringAlignment.Near
                                                         End If
@@ -676,7 +677,7 @@ Partial Public Class eInvoice
                                 If StrComp("All Pages", Trim(De_PrintSetup_Main_DataGridView1.Rows(j).Cells(De_Print_M_DG_All_Page_LastPage.Name).Value)) = 0 Then
                                     PrintY_Flag = 1
                                 ElseIf StrComp("First Page", Trim(De_PrintSetup_Main_DataGridView1.Rows(j).Cells(De_Print_M_DG_All_Page_LastPage.Name).Value)) = 0 Then
-                                    PrintY_Flag = 1
+                                    If MaxVal = 0 Then PrintY_Flag = 1
                                 ElseIf StrComp("All Pages-EndRowControl", Trim(De_PrintSetup_Main_DataGridView1.Rows(j).Cells(De_Print_M_DG_All_Page_LastPage.Name).Value)) = 0 Then
                                     PrintY_Flag = 1
                                     RowNoAdd_Flag = 1
@@ -863,6 +864,7 @@ Partial Public Class eInvoice
                                         Pdf_W = XUnit.FromPresentation(PrintW)
                                         Pdf_H = XUnit.FromPresentation(PrintH)
                                         gfx.DrawImage(image, Pdf_X, Pdf_Y, Pdf_W, Pdf_H)
+                                        image.Dispose()
                                     End If
 
                                 Catch ex As Exception
@@ -881,6 +883,7 @@ Partial Public Class eInvoice
                                 Try
                                     Dim cntQrFile As String
                                     cntQrFile = App_ImageFileLocation & "R_EInv_QrImage.jpg"
+                                    System.IO.File.Delete(cntQrFile)
                                     GST_QrCode_Picture.Image.Save(cntQrFile, Imaging.ImageFormat.Jpeg)
 
                                 Catch ex As Exception
@@ -914,6 +917,7 @@ Partial Public Class eInvoice
                                 Try
                                     Dim cntQrFile As String
                                     cntQrFile = App_ImageFileLocation & "R_B2C_QrImage.jpg"
+                                    System.IO.File.Delete(cntQrFile)
                                     QrCode_B2cs.Image.Save(cntQrFile, Imaging.ImageFormat.Jpeg)
 
                                 Catch ex As Exception
@@ -1440,11 +1444,11 @@ Partial Public Class eInvoice
                                     End If
                                 ElseIf StrComp("Gst_Rate", Trim(.Rows(j).Cells(De_Print_M_DG_Type.Name).Value)) = 0 Then
                                     StringMasterDataValue = ""
-                                    ' Val of a blank box is 0, and 0 >= 0 holds, so this
-                                    ' branch is taken unless both CGST and SGST are negative.
-                                    ' In that case IGST is used instead. + binds tighter than
+                                    ' Val of a blank box is 0, so this branch is taken only
+                                    ' when CGST or SGST is above 0.
+                                    ' Otherwise IGST is used instead. + binds tighter than
                                     ' &, so rates 9 and 9 print as "18%", not "99%".
-                                    If Val(TextCommPer1.Text) >= 0 Or Val(TextCommPer2.Text) >= 0 Then
+                                    If Val(TextCommPer1.Text) > 0 Or Val(TextCommPer2.Text) > 0 Then
                                         StringMasterDataValue = Trim(.Rows(j).Cells(De_Print_M_DG_TextName.Name).Value)
                                         StringMasterDataValue = StringMasterDataValue & Chr(32) & Val(TextCommPer1.Text) + Val(TextCommPer2.Text) & "%"
                                     ElseIf Val(TextCommPer3.Text) >= 0 Then
@@ -1561,7 +1565,8 @@ Partial Public Class eInvoice
                 End If
 
                 ' A continuation page repeats the A4 size and orientation. AutoSlNo is left as
-                ' is, so item rows carry on from where the last page stopped.
+                ' is, so item rows carry on from where the last page stopped; the page number goes on.
+                PrintPageNo = PrintPageNo + 1
                 pdfPage = document.AddPage()
                 pdfPage.Size = PageSize.A4
                 If LandScape2_CheckBox.Checked = True Then
