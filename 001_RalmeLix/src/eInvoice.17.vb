@@ -143,7 +143,10 @@ Partial Public Class eInvoice
                 Try
                     If StrComp(C_Image_1, "Null", vbBinaryCompare) = 0 Or IsDBNull(C_Image_1) Or Len(Trim(C_Image_1)) = 0 Then
                     Else
-                        Temp3_DateTimePicker.Value = CDate(C_Image_1)
+                        ' The print's copy of a saved date is dd/MM/yyyy text, read in that pattern whatever the culture.
+                        Dim Saved_Date As Date
+                        If Not Date.TryParseExact(C_Image_1, "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, Saved_Date) Then Saved_Date = CDate(C_Image_1)
+                        Temp3_DateTimePicker.Value = Saved_Date
                         Dim ABC3 As String
                         ABC3 = Trim((De_PrintSetup_Main_DataGridView1.Rows(i).Cells(De_Print_M_DG_RsW_Data.Name).Value))
                         C_Image_1 = Temp3_DateTimePicker.Value.ToString(ABC3)
@@ -204,9 +207,9 @@ Partial Public Class eInvoice
             If MainY.Contains(HX) = True Then
                 If Len(Trim(VC_OR_DOC_FIELDDATA_VALUE)) <> 0 And IsDBNull(VC_OR_DOC_FIELDDATA_VALUE) = False Then
                     If StrComp("dd-MM-yyyy", Trim(De_PrintSetup_Main_DataGridView1.Rows(i).Cells(De_Print_M_DG_RsW_Data.Name).Value), vbBinaryCompare) = 0 Or StrComp("dd/MM/yyyy", Trim(De_PrintSetup_Main_DataGridView1.Rows(i).Cells(De_Print_M_DG_RsW_Data.Name).Value), vbBinaryCompare) = 0 Or StrComp("MM-yyyy", Trim(De_PrintSetup_Main_DataGridView1.Rows(i).Cells(De_Print_M_DG_RsW_Data.Name).Value), vbBinaryCompare) = 0 Then
-                        Temp3_DateTimePicker.Value = CDate(VC_OR_DOC_FIELDDATA_VALUE)
                         Dim ABC3 As String
                         ABC3 = Trim((De_PrintSetup_Main_DataGridView1.Rows(i).Cells(De_Print_M_DG_RsW_Data.Name).Value))
+                        Temp3_DateTimePicker.Value = DateTime.ParseExact(VC_OR_DOC_FIELDDATA_VALUE, ABC3, Globalization.CultureInfo.CurrentCulture)
                         VC_OR_DOC_FIELDDATA_VALUE = Temp3_DateTimePicker.Value.ToString(ABC3)
                     Else
                         Temp3_DateTimePicker.Value = CDate(VC_OR_DOC_FIELDDATA_VALUE)
