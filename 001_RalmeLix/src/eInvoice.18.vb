@@ -221,6 +221,7 @@ Partial Public Class eInvoice
                     FieldName = Math.Round(Val(FieldName) / TempQuntity, 2)
                     FieldName = Format(Val(FieldName), "Standard").ToString.Replace(",", "")
                 End If
+                If TempQuntity = 0 Then FieldName = ""
             ElseIf StrComp(Trim(De_Itm_Pr_DataGridView.Rows(SRow).Cells(De_Itm_Pr_DataCalculate.Name).Value), "SumTax123") = 0 Then
 
                 'Tax1_Per + Tax2_Per+Tax3_Per
@@ -256,16 +257,15 @@ Partial Public Class eInvoice
                             If CalDec = 1 Then
                                 ' The label is the column header text followed by the Priority
                                 ' cell text of this layout row.
-                                PrintColName = Trim(De_Item_Main_Generator_DG.Columns(Field).HeaderText) + Trim(De_Itm_Pr_DataGridView.Rows(SRow).Cells(De_Itm_Pr_Priority.Name).Value)
+                                PrintColName = Trim(De_Item_Main_Generator_DG.Columns(Trim(Field)).HeaderText) + Trim(De_Itm_Pr_DataGridView.Rows(SRow).Cells(De_Itm_Pr_Priority.Name).Value)
                             End If
                             If (Len(Trim(FieldName)) = 0) Then
 
-                                ' Both branches put a line break before every value, so the text
-                                ' starts with an empty line. That extra line is counted in the gap
-                                ' below.
-                                FieldName = FieldName + vbCrLf + PrintColName & De_Item_Main_Generator_DG.Rows(irow).Cells(Field).Value
+                                ' The first value starts the text; each later value is put on a
+                                ' new line.
+                                FieldName = PrintColName & De_Item_Main_Generator_DG.Rows(irow).Cells(Trim(Field)).Value
                             Else
-                                FieldName = FieldName + vbCrLf + PrintColName & De_Item_Main_Generator_DG.Rows(irow).Cells(Field).Value
+                                FieldName = FieldName + vbCrLf + PrintColName & De_Item_Main_Generator_DG.Rows(irow).Cells(Trim(Field)).Value
 
                             End If
                         End If
@@ -530,6 +530,7 @@ Partial Public Class eInvoice
                         TextInLine = TextInLine + vbCrLf + TextToPutBeforeLine
                     End If
                     AD_Label_LB.Text = Unit
+                    TextToPutBeforeLine = Unit
                 End If
 
 
@@ -546,9 +547,9 @@ Partial Public Class eInvoice
             End If
             GetValueforItemRow = TextInLine
             SplitData = Split(GetValueforItemRow, vbCrLf)
-            ' For Aligned DATA the gap is reset to 1 and then set to this cell's wrapped line
-            ' count. This replaces the running maximum raised above for this same call.
-            De_Add_Gap_LB.Text = 1
+            ' For Aligned DATA the gap is kept at least 1 and raised to this cell's wrapped line
+            ' count when that is larger, keeping the running maximum.
+            If Val(De_Add_Gap_LB.Text) < 1 Then De_Add_Gap_LB.Text = 1
             If UBound(SplitData) >= Val(De_Add_Gap_LB.Text) Then
                 De_Add_Gap_LB.Text = UBound(SplitData) + 1
             End If
