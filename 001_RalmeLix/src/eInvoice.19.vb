@@ -106,9 +106,9 @@ Partial Public Class eInvoice
                 End If
             End If
         Next
-        ' OprCode counts the rows visited in this pass. The method calls itself again whenever
-        ' more than one row was visited.
-        If OprCode > 1 Then
+        ' OprCode counts the rows visited in this pass. The method calls itself again when more
+        ' than one row was visited and a triple was folded in this pass.
+        If OprCode > 1 And STK = 3 Then
             ArithmeticwithBracket()
         End If
     End Function
@@ -177,6 +177,8 @@ Partial Public Class eInvoice
         Dim image As XImage = XImage.FromFile(ImFullPath)
 
         gfx.DrawImage(image, 60, 37, 40, 19)
+        image.Dispose()
+        gfx.Dispose()
 
         ' create a new Page
         page = doc.AddPage()
@@ -192,13 +194,16 @@ Partial Public Class eInvoice
 
         image = XImage.FromFile(ImFullPath)
         gfx.DrawImage(image, 100, 37, 40, 19)
+        image.Dispose()
+        gfx.Dispose()
 
         Dim FullPath As String = "HelloWorld.pdf"
         ' A relative file name saves into the process working directory.
         doc.Save(FullPath)
+        doc.Dispose()
 
 
-        VBrowser.Navigate("D:\EMAS\Morgan_First\bin\Debug\HelloWorld.pdf")
+        VBrowser.Navigate(Path.GetFullPath(FullPath))
         PrintView_Panel.BringToFront()
         Me.PrintPreviewButton.Enabled = False
         Me.PrintButton.Enabled = False
@@ -299,7 +304,7 @@ Partial Public Class eInvoice
             If e.KeyCode = Keys.I Then
                 i = .CurrentCell.RowIndex
                 .Rows.Add(1)
-                For j As Integer = .Rows.Count - 2 To i Step -1
+                For j As Integer = .Rows.Count - 2 To Math.Max(i, 1) Step -1
                     For k As Integer = 0 To .Columns.Count - 1
                         .Rows(j).Cells(k).Value = .Rows(j - 1).Cells(k).Value
                     Next
@@ -369,7 +374,7 @@ Partial Public Class eInvoice
     End Sub
 
     Private Sub Branches_List_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Branches_List.DoubleClick
-        De_PrintSetup_Main_DataGridView1.CurrentCell.Value = Branches_List.Items(Branches_List.SelectedIndex).ToString()
+        If Branches_List.SelectedIndex >= 0 Then De_PrintSetup_Main_DataGridView1.CurrentCell.Value = Branches_List.Items(Branches_List.SelectedIndex).ToString()
     End Sub
     ''' <summary>
     ''' Returns the AAA column of the first OtherBranch_DG row whose BrName equals the branch in
@@ -544,11 +549,13 @@ Partial Public Class eInvoice
     End Sub
 
     Private Sub Goto_ListBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Goto_ListBox.DoubleClick
-        Form1.SelectdListedMenu(Goto_ListBox.SelectedIndex, Goto_ListBox.Items(Goto_ListBox.SelectedIndex).ToString())
+        If Goto_ListBox.SelectedIndex >= 0 Then
+            Form1.SelectdListedMenu(Goto_ListBox.SelectedIndex, Goto_ListBox.Items(Goto_ListBox.SelectedIndex).ToString())
+        End If
     End Sub
 
     Private Sub Goto_ListBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Goto_ListBox.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso Goto_ListBox.SelectedIndex >= 0 Then
             Form1.SelectdListedMenu(Goto_ListBox.SelectedIndex, Goto_ListBox.Items(Goto_ListBox.SelectedIndex).ToString())
         End If
     End Sub
