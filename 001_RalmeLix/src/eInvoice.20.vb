@@ -129,9 +129,6 @@ Partial Public Class eInvoice
 
             EwayBill_Agt_IRN_RT.Text = EwayBill_Agt_IRN_RT.Text.Replace("ewaybill_transporter_name", EwInv_transporter_name.Text)
 
-            EwayBill_Agt_IRN_RT.Text = EwayBill_Agt_IRN_RT.Text.Replace("ewaybill_transporter_document_number", "")   'No Need
-            EwayBill_Agt_IRN_RT.Text = EwayBill_Agt_IRN_RT.Text.Replace("ewaybill_transporter_document_date", "")    'No Need
-
             If Len(Trim(EwInv_transporter_document_number.Text)) > 0 Then
                 EwayBill_Agt_IRN_RT.Text = EwayBill_Agt_IRN_RT.Text.Replace("ewaybill_transporter_document_number", EwInv_transporter_document_number.Text)
 
@@ -144,6 +141,9 @@ Partial Public Class eInvoice
                 Eway_Inv_transporter_document_date = Eway_Inv_transporter_document_date.Replace("#", "/")
                 EwayBill_Agt_IRN_RT.Text = EwayBill_Agt_IRN_RT.Text.Replace("ewaybill_transporter_document_date", Eway_Inv_transporter_document_date)
             End If
+
+            EwayBill_Agt_IRN_RT.Text = EwayBill_Agt_IRN_RT.Text.Replace("ewaybill_transporter_document_number", "")   'No Need
+            EwayBill_Agt_IRN_RT.Text = EwayBill_Agt_IRN_RT.Text.Replace("ewaybill_transporter_document_date", "")    'No Need
 
         End If
 
@@ -264,7 +264,7 @@ Partial Public Class eInvoice
                 index17 = item__.IndexOf(Find_)
                 If index17 <> -1 Then
                     Ew_Inv_Way_RT.Text = item__.Replace(Find_ & ":", "").Replace("\/", "/")
-                    QRCodeUrl_Available = 1
+                    EinvoicePdf_Available = 1
                 End If
             End If
 
@@ -274,7 +274,7 @@ Partial Public Class eInvoice
                 index17 = item__.IndexOf(Find_)
                 If index17 <> -1 Then
                     Ew_EWay_RT.Text = item__.Replace(Find_ & ":", "").Replace("\/", "/")
-                    QRCodeUrl_Available = 1
+                    EwaybillPdf_Available = 1
                 End If
 
             End If
@@ -368,7 +368,7 @@ Partial Public Class eInvoice
         If StrComp(Way_Program, "Cancel-E-WayBill") = 0 Then
             Action_Perform = "CancelDate_Waybill" & "|=|" & "'" & MySqlHelper.EscapeString(IRN_Cancelled_DateTime_TB.Text) & "'"
         ElseIf StrComp(Way_Program, "Cancel-E-Invoice_and_E-WayBill") = 0 Then
-            Action_Perform = "Way_Program" & "|=|" & "'" & MySqlHelper.EscapeString(Way_Program) & "'" + "|\n|" + "CancelDate_Waybill" & "|=|" & "'" & MySqlHelper.EscapeString(IRN_Cancelled_DateTime_TB.Text) & "'" + "|\n|" + "Json_CancelInvoiceIrn_File" & "|=|" & "'" & MySqlHelper.EscapeString(IRN_Cancelled_DateTime_TB.Text) & "'" + "|\n|" + "CancelDate" & "|=|" & "'" & MySqlHelper.EscapeString(IRN_Cancelled_DateTime_TB.Text) & "'"
+            Action_Perform = "Way_Program" & "|=|" & "'" & MySqlHelper.EscapeString(Way_Program) & "'" + "|\n|" + "CancelDate_Waybill" & "|=|" & "'" & MySqlHelper.EscapeString(IRN_Cancelled_DateTime_TB.Text) & "'" + "|\n|" + "Json_CancelInvoiceIrn_File" & "|=|" & "'" & MySqlHelper.EscapeString(Cancel_Irn_RT.Text) & "'" + "|\n|" + "CancelDate" & "|=|" & "'" & MySqlHelper.EscapeString(IRN_Cancelled_DateTime_TB.Text) & "'"
 
         End If
 
