@@ -141,7 +141,7 @@ Partial Public Class eInvoice
         ' LIMIT 10, which is MySQL syntax.
         VIEW_DG_SC = " TOP(10) A_No_ "
         If DBforAllNo = 0 Then
-            VIEW_DG_WC = " Where  CV_Code='" & Replace(Cust_ID.Text, "'", "''") & "' order by Dated Desc LIMIT 10 "
+            VIEW_DG_WC = " Where  CV_Code='" & SqlText(Cust_ID.Text) & "' order by Dated Desc LIMIT 10 "
             VIEW_DG_SC = " A_No_ "
         ElseIf DBforAllNo = 10 Then
 
@@ -345,6 +345,7 @@ Partial Public Class eInvoice
 
     Private Sub Prn_Method_List_DoubleClick(sender As Object, e As EventArgs) Handles Prn_Method_List.DoubleClick
         ' Needs a selected item; SelectedIndex is -1 when none is selected.
+        If Prn_Method_List.SelectedIndex < 0 Then Exit Sub
         Dim VariableXQ As String = Prn_Method_List.Items(Prn_Method_List.SelectedIndex).ToString
 
         With De_Item_Setting_DataGridView
@@ -374,7 +375,7 @@ Partial Public Class eInvoice
             Dim DbasenameowName As String = DataBaseName_Module
             ' Matches rows the same way as the delete in Save_DSC_Setting: on the trimmed token id
             ' and the bare master name. The two must stay in step.
-            Dim Wherecondition As String = " Where FStr03='" & Replace(Trim(DSCID_RTB.Text), "'", "''") & "' and  FStr01='" & Replace(Current_Master.Text, "'", "''") & "' "
+            Dim Wherecondition As String = " Where FStr03='" & SqlText(Trim(DSCID_RTB.Text)) & "' and  FStr01='" & SqlText(Current_Master.Text) & "' "
             QueryShowErrorMsg(DbasenameowName, "Delete  from  " & Tbname & Wherecondition)
             MsgBox("Data Removed")
             Show_DSC_Setting()
@@ -431,7 +432,7 @@ Partial Public Class eInvoice
             Dim DbasenameowName As String = DataBaseName_Module
             ' The delete matches on FStr03 and FStr01, not on UniqueKey, so changing the token
             ' name for the same id still replaces the old row.
-            Dim Wherecondition As String = " Where FStr03='" & Replace(Trim(DSCID_RTB.Text), "'", "''") & "' and FStr01='" & Replace(Current_Master.Text, "'", "''") & "' "
+            Dim Wherecondition As String = " Where FStr03='" & SqlText(Trim(DSCID_RTB.Text)) & "' and FStr01='" & SqlText(Current_Master.Text) & "' "
             QueryShowErrorMsg(DbasenameowName, "Delete  from  " & Tbname & Wherecondition)
 
             Dim InsertSQL = "INSERT INTO " & LCase(Tbname) & " (" & SVFldrName & ") VALUES " & SVFldrVal & ""
