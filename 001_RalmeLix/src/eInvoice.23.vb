@@ -120,15 +120,16 @@ Partial Public Class eInvoice
         ColCntr = 0
         For I = 0 To DeTotal_SetupShowDataGridView.Rows.Count - 2
             DeTotal_SetupDataGridView.Rows(I).Cells(De_Total_Set_Hide.Name).Value = DeTotal_SetupShowDataGridView.Rows(I).Cells("Int01").Value
-            ' ColCntr1 is a position in the saved list, yet it indexes both the setup rows and the
-            ' totals columns. This assumes the saved order still matches the current column order.
+            ' ColCntr1 is a position in the saved list, yet it indexes the setup rows. This assumes
+            ' the saved order still matches the current column order.
             ColCntr1 = DeTotal_SetupShow_ListBox.FindStringExact(DeTotal_SetupShowDataGridView.Rows(I).Cells("FStr03").Value)
 
             If ColCntr1 <> -1 Then
                 ' A Hide value of 2 means hidden; the same code is used in
                 ' DeTotal_SetupDataGridView_CellEndEdit.
+                ColCntr = DeTotal_Show_ListBox.FindStringExact(DeTotal_SetupShowDataGridView.Rows(I).Cells("FStr03").Value)
                 If Val(DeTotal_SetupDataGridView.Rows(I).Cells(De_Total_Set_Hide.Name).Value) = 2 Then
-                    De_Total_DataGridView4.Columns(ColCntr1).Visible = False
+                    If ColCntr <> -1 Then De_Total_DataGridView4.Columns(ColCntr).Visible = False
                 Else
                     ' ColCntr is the real column index, because DeTotal_Show_ListBox is filled in
                     ' column order by Show_TotalSetup. Show_TotalSetup must run before this
@@ -166,7 +167,7 @@ Partial Public Class eInvoice
     Private Sub Show_TotalSetup()
         DeTotal_SetupDataGridView.Rows.Clear()
         DeTotal_Show_ListBox.Items.Clear()
-        DeTotal_SetupDataGridView.Rows.Add(De_Total_DataGridView4.Columns.Count - 1)
+        DeTotal_SetupDataGridView.Rows.Add(De_Total_DataGridView4.Columns.Count)
         For I = 0 To De_Total_DataGridView4.Columns.Count - 1
             DeTotal_SetupDataGridView.Rows(I).Cells(De_Total_Set_DBName.Name).Value = De_Total_DataGridView4.Columns(I).Name
             DeTotal_SetupDataGridView.Rows(I).Cells(De_Total_Set_Display.Name).Value = De_Total_DataGridView4.Columns(I).HeaderText
