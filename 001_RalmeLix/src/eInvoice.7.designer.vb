@@ -619,7 +619,7 @@ Partial Class eInvoice
         Me.De_Ship_Mail_TB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.De_Ship_Mail_TB.Location = New System.Drawing.Point(343, 182)
         Me.De_Ship_Mail_TB.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.De_Ship_Mail_TB.MaxLength = 10
+        Me.De_Ship_Mail_TB.MaxLength = 50
         Me.De_Ship_Mail_TB.Name = "De_Ship_Mail_TB"
         Me.De_Ship_Mail_TB.Size = New System.Drawing.Size(213, 22)
         Me.De_Ship_Mail_TB.TabIndex = 522
@@ -743,7 +743,7 @@ Partial Class eInvoice
         Me.De_Ship_GSTNo_TB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.De_Ship_GSTNo_TB.Location = New System.Drawing.Point(103, 33)
         Me.De_Ship_GSTNo_TB.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.De_Ship_GSTNo_TB.MaxLength = 10
+        Me.De_Ship_GSTNo_TB.MaxLength = 15
         Me.De_Ship_GSTNo_TB.Name = "De_Ship_GSTNo_TB"
         Me.De_Ship_GSTNo_TB.Size = New System.Drawing.Size(174, 22)
         Me.De_Ship_GSTNo_TB.TabIndex = 512
