@@ -660,7 +660,7 @@ Partial Class eInvoice
         Me.TextBox11.Font = New System.Drawing.Font("Trebuchet MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox11.Location = New System.Drawing.Point(349, 180)
         Me.TextBox11.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.TextBox11.MaxLength = 10
+        Me.TextBox11.MaxLength = 50
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(213, 23)
         Me.TextBox11.TabIndex = 528
@@ -782,7 +782,7 @@ Partial Class eInvoice
         Me.TextBox16.Font = New System.Drawing.Font("Trebuchet MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox16.Location = New System.Drawing.Point(109, 32)
         Me.TextBox16.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.TextBox16.MaxLength = 10
+        Me.TextBox16.MaxLength = 15
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(227, 23)
         Me.TextBox16.TabIndex = 513
