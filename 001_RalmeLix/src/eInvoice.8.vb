@@ -26,7 +26,7 @@ Partial Public Class eInvoice
             NewRow_for_Excel_Export = DT_for_Excel_Export.NewRow
             For DT_Column_No = 0 To DGV.ColumnCount - 1
                 If Not IsDBNull(DGV.Rows(DT_ROW_No).Cells(DT_Column_No).Value) Then
-                    If DGV.Rows(DT_ROW_No).Cells(DT_Column_No).Value = Nothing Then
+                    If DGV.Rows(DT_ROW_No).Cells(DT_Column_No).Value Is Nothing Then
                         NewRow_for_Excel_Export(DT_for_Excel_Export.Columns(DT_Column_No).ColumnName.ToString) = ""
                     Else
                         NewRow_for_Excel_Export(DT_for_Excel_Export.Columns(DT_Column_No).ColumnName.ToString) = DGV.Rows(DT_ROW_No).Cells(DT_Column_No).Value.ToString
@@ -54,7 +54,7 @@ Partial Public Class eInvoice
             FILE_NAME = InputBox("Enter the File Name :PrintFormat_", "Save File Name", "")
             FILE_NAME = FILE_NAME.Replace(" ", "")
 
-            xmlFile = System.Environment.CurrentDirectory.ToString & " \PrintFormat_" & FILE_NAME & ".xml"
+            xmlFile = System.Environment.CurrentDirectory.ToString & "\PrintFormat_" & FILE_NAME & ".xml"
         End If
 
         DT_for_Excel_Export.WriteXml(xmlFile)
@@ -72,16 +72,16 @@ Partial Public Class eInvoice
         Dim SubParameter_Menu_Master As String
         Dim RecordExistYesNo As String
 
-        SubParameter_Menu_Master = " Uniquekey='Save_Other_Setting|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
-        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='SALES_OR_PURCHASE|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
-        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='Print_01_Setting|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
-        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='Item_Setting|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
-        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='MasterItem_Setting|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
+        SubParameter_Menu_Master = " Uniquekey='Save_Other_Setting|-|" & SqlText(Current_Master.Text) & "|-|" & ClientID_Module & "' "
+        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='SALES_OR_PURCHASE|-|" & SqlText(Current_Master.Text) & "|-|" & ClientID_Module & "' "
+        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='Print_01_Setting|-|" & SqlText(Current_Master.Text) & "|-|" & ClientID_Module & "' "
+        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='Item_Setting|-|" & SqlText(Current_Master.Text) & "|-|" & ClientID_Module & "' "
+        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='MasterItem_Setting|-|" & SqlText(Current_Master.Text) & "|-|" & ClientID_Module & "' "
 
-        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='" & Trans_md_transaction_main_Form & "|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
-        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='TRANPREPOSTNO|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
+        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='" & Trans_md_transaction_main_Form & "|-|" & SqlText(Current_Master.Text) & "|-|" & ClientID_Module & "' "
+        SubParameter_Menu_Master = SubParameter_Menu_Master & " or Uniquekey='TRANPREPOSTNO|-|" & SqlText(Current_Master.Text) & "|-|" & ClientID_Module & "' "
         If De_Save_Printer_TextFile_CheckBox.Checked = True Then
-            SubParameter_Menu_Master = "  Uniquekey='Print_01_Setting|-|" & Current_Master.Text & "|-|" & ClientID_Module & "' "
+            SubParameter_Menu_Master = "  Uniquekey='Print_01_Setting|-|" & SqlText(Current_Master.Text) & "|-|" & ClientID_Module & "' "
         End If
         Parameter_Menu_Master = "SELECT " & FeildtoShow_Menu_Master & "    FROM " & Table_Menu_Master & "   Where " & SubParameter_Menu_Master
         Execute_Querry_With_Error(DataBaseName_Module, Parameter_Menu_Master & Sub_Condition_Menu_Master, 1)
@@ -141,17 +141,17 @@ Partial Public Class eInvoice
         ' here tran preprinte ends 
 
 
-        QRY = " FStr01|=|'" & Uniquekey_Notclient & "'|\n|" &
+        QRY = " FStr01|=|'" & SqlText(Uniquekey_Notclient) & "'|\n|" &
                " FStr02|=|'" & FORM_NAME & "'|\n|" &
-               " FStr03|=|'" & CompName & "'|\n|" &
+               " FStr03|=|'" & SqlText(CompName) & "'|\n|" &
                " FStr04|=|'" & FormName & "'|\n|" &
-               " FStr05|=|'" & HeadName & "'|\n|" &
+               " FStr05|=|'" & SqlText(HeadName) & "'|\n|" &
                " FStr06|=|'" & HeadName2 & "'|\n|" &
                " Int01|=|'" & HeadStatus & "'|\n|" &
                " Int02|=|'" & HeadStatOther & "'|\n|" &
                " Int03|=|'" & HeadStatus_bank & "'|\n|" &
                " Int04|=|'" & HeadStatus_cash & "'|\n|" &
-               " UniqueKey|=|'" & Uniquekey & "'|\n|" &
+               " UniqueKey|=|'" & SqlText(Uniquekey) & "'|\n|" &
                " ClientID|=|'" & ClientID_Module & "'"
 
         value = GetVariableName(QRY)
@@ -161,7 +161,7 @@ Partial Public Class eInvoice
 
         Dim CompTable As String = "invdm_setting01"
         Dim CompDBname = DataBaseName_Module
-        Dim CompWhrCond As String = " Where Uniquekey='" & Uniquekey & "'"
+        Dim CompWhrCond As String = " Where Uniquekey='" & SqlText(Uniquekey) & "'"
 
         QueryShowErrorMsg(CompDBname, "Delete  from  " & CompTable & CompWhrCond)
         Dim SQlQuerycomp As String
