@@ -34,13 +34,13 @@ Public Module EwayBillModule
                 ' The reply is split as a flat object: braces and quotes are dropped, pairs are
                 ' split on commas and key from value on the first colon. A value holding a comma
                 ' or colon is cut short. A piece with no colon, such as an error message returned
-                ' by Post_request, throws here, outside the Try.
+                ' by Post_request, is skipped.
                 Response_Parts = ResponseJSON.Replace("{", "").Replace("}", "").Replace("""", "").Split(",")
 
                 For Each value In Response_Parts
                     ' Dictionary.Add throws on a repeated key, so a reply with the same key twice
                     ' fails before any field is read.
-                    Str_Dictionary.Add(value.Split(":")(0), value.Split(":")(1))
+                    If value.Contains(":") Then Str_Dictionary.Add(value.Split(":")(0), value.Split(":")(1))
                 Next
 
                 Dim Eway_auth_key_result(2) As String
@@ -224,11 +224,15 @@ Public Module EwayBillModule
         Internet_GoogleWork = 0
 
         If My.Computer.Network.IsAvailable = True Then
-            If My.Computer.Network.Ping("www.google.com") Then
-                Internet_GoogleWork = 1
-            Else
+            Try
+                If My.Computer.Network.Ping("www.google.com") Then
+                    Internet_GoogleWork = 1
+                Else
+                    MsgBox("\\ Computer is not connected with Internet //")
+                End If
+            Catch ex As Exception
                 MsgBox("\\ Computer is not connected with Internet //")
-            End If
+            End Try
         Else
             MsgBox("Computer is not connected with Internet")
         End If
@@ -331,9 +335,13 @@ Public Module EwayBillModule
 
         Dim newStream As Stream = req.GetRequestStream
         newStream.Write(bytes, 0, bytes.Length)
+        newStream.Close()
 
-        Dim sr As New IO.StreamReader(req.GetResponse.GetResponseStream)
+        Dim resp As WebResponse = req.GetResponse
+        Dim sr As New IO.StreamReader(resp.GetResponseStream)
         Console.WriteLine(sr.ReadToEnd)
+        sr.Close()
+        resp.Close()
 
     End Function
 
