@@ -391,6 +391,7 @@ Partial Public Class MainForm
         ' folder must already exist, or the FileStream throws.
         Dim filename As String = My.Computer.FileSystem.CurrentDirectory & "\QRCode_File\QRImage.jpg"
         Dim newbmp As New Bitmap(img)
+        img.Dispose()
 
         Using ms As New IO.MemoryStream()
             ' FileMode.Create replaces any existing file of that name.
@@ -403,6 +404,7 @@ Partial Public Class MainForm
                 fsTemp.Write(data, 0, data.Length)
             End Using
         End Using
+        newbmp.Dispose()
 
     End Sub
     ''' <summary>
@@ -429,7 +431,9 @@ Partial Public Class MainForm
                 ' The generator gets one argument string holding both the output file name and the
                 ' text, separated by "  |  ".
                 strParam = "FileName=" & "Q" & FileName & ".png" & "  |  " & "QrWords=" & TEXTSTRING
-                Process.Start(My.Computer.FileSystem.CurrentDirectory & "\QrArguGen.exe", strParam).WaitForExit()
+                Using proc As Process = Process.Start(My.Computer.FileSystem.CurrentDirectory & "\QrArguGen.exe", strParam)
+                    If proc IsNot Nothing Then proc.WaitForExit()
+                End Using
 
                 ' This path must match the name given to the generator. For example, FileName
                 ' "INV1" is read back from QRCode_File\QINV1.png.
@@ -442,6 +446,7 @@ Partial Public Class MainForm
                 ' The image is drawn at (10, 30) and stretched to the form's current width and
                 ' height, not its own size.
                 gr.DrawImage(QrImg, X, Y, Me.Width, Me.Height)
+                QrImg.Dispose()
 
             End If
 
@@ -450,6 +455,9 @@ Partial Public Class MainForm
             ' it failed.
             MsgBox(ex.Message)
         End Try
+
+        gr.Dispose()
+        bmp.Dispose()
 
     End Sub
 
