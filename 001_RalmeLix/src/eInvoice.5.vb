@@ -21,6 +21,7 @@ Partial Public Class eInvoice
     Private Sub De_FillPriceandOtherSettingoLD()
         Dim CurrentRateColName As String = Trim(De_PriceDefault_ComboBox.Text)
         Dim IncludedTAXPrice As Double = 0
+        Dim PriceRead As Boolean = False
         ' A price list named "Nothing" or left blank skips the price fill and the quantity
         ' default.
         If StrComp("Nothing", CurrentRateColName) = 0 Or Len(Trim(CurrentRateColName)) = 0 Then
@@ -33,6 +34,7 @@ Partial Public Class eInvoice
                     ' With tax-included prices the list value is held here and turned into a
                     ' pre-tax Price only after the tax rates are known.
                     IncludedTAXPrice = Val(De_Item_Main_Generator_DG.Rows(GRow).Cells(CurrentRateColName).Value)
+                    PriceRead = True
                 End If
             Catch ex As Exception
                 MsgBox("Price Fix Error - Open Coloumn -" & CurrentRateColName)
@@ -47,7 +49,7 @@ Partial Public Class eInvoice
             End Try
         End If
         Try
-            If Val(De_Item_Main_Generator_DG.Rows(GRow).Cells("Unit").Value) = 0 Then
+            If Len(Trim(Convert.ToString(De_Item_Main_Generator_DG.Rows(GRow).Cells("Unit").Value))) = 0 Then
                 De_Item_Main_Generator_DG.Rows(GRow).Cells("Unit").Value = UnitComboBox.Text
             End If
         Catch ex As Exception
@@ -341,7 +343,7 @@ Partial Public Class eInvoice
             End If
             ' Tax-included price back to pre-tax price, e.g. 118 at 18 percent gives 118 / 118 *
             ' 100 = 100.00.
-            If De_PriceIncludedTax_CB.Checked Then
+            If De_PriceIncludedTax_CB.Checked And PriceRead Then
                 Dim LoopData1 As Double = Val(Tax1Percent.Text)
                 ' Without GST only Tax1 is treated as included in the price.
                 If GST_CheckBox.Checked Then
@@ -374,7 +376,7 @@ Partial Public Class eInvoice
         Else
             ' Short item codes always convert with Tax1 alone, using whatever rate is already in
             ' the box.
-            If De_PriceIncludedTax_CB.Checked Then
+            If De_PriceIncludedTax_CB.Checked And PriceRead Then
                 Dim LoopData1 As Double = Val(Tax1Percent.Text)
                 Try
                     De_Item_Main_Generator_DG.Rows(GRow).Cells("Price").Value = Math.Round(IncludedTAXPrice / (100 + LoopData1) * 100, 2)
