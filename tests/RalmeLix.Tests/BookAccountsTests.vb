@@ -196,4 +196,47 @@ Public Class BookAccountsTests
         Application.DoEvents()
         Assert.Equal(Before, Scalar("SELECT COUNT(*) FROM md_ledger"))
     End Sub
+
+    <Fact>
+    Public Sub Account_number_at_the_range_start_is_kept()
+        Dim F As Book_Accounts = Open("AccountHeadToolStripMenuItem")
+        ' The seeded groups Sundry Creditor (10100) and Salary (31200) are the first numbers the range messages name.
+        For Each P In {({"10000", "10100", "Sundry Creditor"}), ({"30000", "31200", "Salary"})}
+            C(Of TextBox)(F, "AH_MainHead_No_TB").Text = P(0)
+            C(Of TextBox)(F, "AH_AccountHead_No_TB").Text = P(1)
+            Run(F, "AH_AccountHead_No_TB_Leave", C(Of TextBox)(F, "AH_AccountHead_No_TB"), EventArgs.Empty)
+            Assert.Equal(P(1), C(Of TextBox)(F, "AH_AccountHead_No_TB").Text)
+            Assert.Equal(P(2), C(Of TextBox)(F, "AH_AccountHead_Name_TB").Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Declined_bill_removal_keeps_the_pay_amounts()
+        Scalar("INSERT INTO md_ledger (Dated, Transaction_1, No_, DRCR, Dr_No, Dr_No_CP, DR_Name, Amount_Dr, Amount_Cr, Amount, CompanyID, Financial_Year, UniqueKey, ClientID) VALUES (CURDATE(), 'Transaction-Sales', 8, 'Dr', 20101, 20178, 'Cust Eight', 1000, 0, 1000, 1, '" & Financial_Year_Module & "', 'inv8', 10), (CURDATE(), 'Transaction-Sales', 8, 'Cr', 41101, 41101, 'Sales A/c', 0, 1000, 1000, 1, '" & Financial_Year_Module & "', 'inv8', 10)")
+        Dim F As Book_Accounts = Open("BILL_R_ToolStripMenuItem3")
+        Line(F, 0, "Cust Eight", 20178, 20101, 600)
+        Line(F, 1, "PettyCash", 21301, 21301, 600)
+        C(Of Button)(F, "Jr_Show_Payment_button").PerformClick()
+        Dim P As DataGridView = C(Of DataGridView)(F, "Jr_Pay_Main_DataGridView2")
+        P.CurrentCell = P.Rows(0).Cells("Jr_Pay_M_Select")
+        Run(F, "Jr_Pay_Main_DataGridView2_CellContentClick", P, New DataGridViewCellEventArgs(6, 0))
+        P.Rows(0).Selected = True
+        ' The question is answered No (closed).
+        C(Of Button)(F, "Remove_Selected_Button").PerformClick()
+        Assert.Equal(600.0, Val(P.Rows(0).Cells("Jr_Pay_M_PayAmt").Value))
+        Assert.Equal("0", C(Of Label)(F, "Jr_BalValue_LB").Text)
+    End Sub
+
+    <Fact>
+    Public Sub Last_year_closing_lists_one_row_per_balance()
+        Dim Last As String = (Now.Year - 1) & "-" & Now.Year
+        Scalar("DELETE FROM md_ledger WHERE UniqueKey='close1'")
+        Scalar("INSERT INTO md_ledger (Dated, Dr_No, Dr_No_CP, Amount_Dr, Amount_Cr, CompanyID, Financial_Year, UniqueKey, ClientID) VALUES (CURDATE(), 20101, 20191, 1000, 0, 1, '" & Last & "', 'close1', 10), (CURDATE(), 20101, 20192, 0, 300, 1, '" & Last & "', 'close1', 10)")
+        Dim F As Book_Accounts = Open("OpeningBalanceToolStripMenuItem")
+        C(Of Button)(F, "LastYearClosing").PerformClick()
+        Dim Rows = C(Of DataGridView)(F, "Closing_Bal_DataGridView").Rows.Cast(Of DataGridViewRow).Where(Function(R) Not R.IsNewRow)
+        Assert.Equal(2, Rows.Count(Function(R) Val(R.Cells(3).Value) + Val(R.Cells(4).Value) > 0))
+        ' Only the row the next balance would go into stays blank.
+        Assert.Equal(1, Rows.Count(Function(R) R.Cells(3).Value Is Nothing And R.Cells(4).Value Is Nothing))
+    End Sub
 End Class
