@@ -206,6 +206,29 @@ Public Class ManufacturerTests
     End Sub
 
     <Fact>
+    Public Sub First_letter_typed_in_the_item_name_box_on_the_last_row_stays()
+        Dim F = Open("ProcessMachiningToolStripMenuItem", "Process Machining")
+        For Each Side In {(F.SJ_Minus_DG, F.CellMa_Minus), (F.SJ_Plus_DG, F.CellMa_Plus)}
+            Side.Item1.CurrentCell = Side.Item1.Rows(Side.Item1.RowCount - 1).Cells("ItemName")
+            Side.Item2.Text = "R"
+            Assert.Equal("R", Side.Item2.Text)
+            Assert.Equal(2, Side.Item1.RowCount)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Key_I_on_the_first_norm_row_inserts_a_blank_row_above_it()
+        Dim F = Open("NormsToolStripMenuItem", "Material Norms")
+        F.New_RMSS.PerformClick()
+        F.RM_RMCode_TB.Text = "RM1" : F.RM_RMName_TB.Text = "Raw RM1" : F.RM_RM_Qty_TB.Text = "2"
+        F.Add_RMSS.PerformClick()
+        F.RM_RawMat_DG.CurrentCell = F.RM_RawMat_DG.Rows(0).Cells("RMSS_Code")
+        Raise(F.RM_RawMat_DG, "OnKeyDown", New KeyEventArgs(Keys.I))
+        Assert.Null(F.RM_RawMat_DG.Rows(0).Cells("RMSS_Code").Value)
+        Assert.Equal("RM1", F.RM_RawMat_DG.Rows(1).Cells("RMSS_Code").Value)
+    End Sub
+
+    <Fact>
     Public Sub Plus_or_minus_choice_shows_only_that_side()
         Dim F = Open("DirectConversionToolStripMenuItem", "Direct Conversion")
         F.SelectMinusPlus_Cbx.SelectedItem = "QUANTITY PLUS"
