@@ -51,6 +51,7 @@ Public Class StartTests
         Next
         Assert.Equal(13.0, Scalar(Db, "SELECT COUNT(*) FROM dm_transaction_main WHERE clientID=10"))
         Assert.True(Scalar(Db, "SELECT COUNT(*) FROM dm_accountheads WHERE ClientID=10") > 0)
+        Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM dm_accountheads WHERE ClientID=10 AND ACID=10700 AND Account_Head='Short Term Loans and Advances'"))
         Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey='Company_Information|-|1|-|10'"))
         Assert.DoesNotContain("Duplicate column", F.ErrorTextbox.Text)
     End Sub
