@@ -161,6 +161,32 @@ Public Class EInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub Each_printed_page_shows_its_own_page_number()
+        Dim F = Open("Sales")
+        Fill(F, "Anna Traders", 0, 1, 400, 1, 1, 50)
+        ' A cutoff just below the first item row puts each line on a page of its own.
+        F.De_Corp_PageCutoffRow.Text = "270"
+        Dim R As Integer = F.De_PrintSetup_Main_DataGridView1.Rows.Add()
+        With F.De_PrintSetup_Main_DataGridView1.Rows(R)
+            .Cells(F.De_Print_M_DG_Type.Name).Value = "Print_PageNo" : .Cells(F.De_Print_M_DG_TextName.Name).Value = "Page_No_" : .Cells(F.De_Print_M_DG_PostFix.Name).Value = "/"
+            .Cells(F.De_Print_M_DG_All_Page_LastPage.Name).Value = "All Pages" : .Cells(F.De_Print_M_DG_RsW_Data.Name).Value = "DATA"
+            .Cells(F.De_Print_M_DG_X.Name).Value = 20 : .Cells(F.De_Print_M_DG_Y.Name).Value = 900 : .Cells(F.De_Print_M_DG_Width.Name).Value = 200 : .Cells(F.De_Print_M_DG_Height.Name).Value = 20
+            .Cells(F.De_Print_M_DG_FontSize.Name).Value = 10 : .Cells(F.De_Print_M_DG_Font.Name).Value = "Verdana" : .Cells(F.De_Print_M_DG_FontStyle.Name).Value = "Regular"
+            .Cells(F.De_Print_M_DG_FontColor.Name).Value = "#000000" : .Cells(F.De_Print_M_DG_BG_Color.Name).Value = "#FFFFFF" : .Cells(F.De_Print_M_DG_Alignment.Name).Value = "Near"
+            .Cells(F.De_Print_M_DG_RowAdj.Name).Value = 0 : .Cells(F.De_Print_M_DG_Method.Name).Value = "ALL"
+        End With
+        F.PrintPreviewButton.PerformClick()
+        Dim Pdf = PdfSharp.Pdf.IO.PdfReader.Open(F.FileName_LB.Text.Replace("\", IO.Path.DirectorySeparatorChar), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+        Assert.True(Pdf.PageCount >= 2)
+        For P As Integer = 0 To Pdf.PageCount - 1
+            Dim Content = Pdf.Pages(P).Contents.Elements
+            Dim Body As String = String.Concat(Enumerable.Range(0, Content.Count).Select(Function(I) Text.Encoding.ASCII.GetString(Content.GetDictionary(I).Stream.UnfilteredValue)))
+            ' "Page No 2/..." on the second page.
+            Assert.Contains("(" & (P + 1) & "/", Body)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Other_main_setting_saved_shows_on_the_next_window()
         Dim F = Open("Purchase")
         F.De_Prn_Duplicate.Checked = True
