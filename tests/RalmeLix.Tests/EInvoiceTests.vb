@@ -187,6 +187,28 @@ Public Class EInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub Document_date_prints_in_its_day_first_pattern()
+        ' The tests run in the invariant culture, which puts the month first.
+        Dim F = Open("Sales")
+        Fill(F, "Anna Traders", 0, 1, 400)
+        F.De_Dated.Value = New Date(Today.Year, Today.Month, 25)
+        Dim R As Integer = F.De_PrintSetup_Main_DataGridView1.Rows.Add()
+        With F.De_PrintSetup_Main_DataGridView1.Rows(R)
+            .Cells(F.De_Print_M_DG_Type.Name).Value = "Doc_Details" : .Cells(F.De_Print_M_DG_TextName.Name).Value = "Dated"
+            .Cells(F.De_Print_M_DG_All_Page_LastPage.Name).Value = "All Pages" : .Cells(F.De_Print_M_DG_RsW_Data.Name).Value = "dd-MM-yyyy"
+            .Cells(F.De_Print_M_DG_X.Name).Value = 20 : .Cells(F.De_Print_M_DG_Y.Name).Value = 900 : .Cells(F.De_Print_M_DG_Width.Name).Value = 200 : .Cells(F.De_Print_M_DG_Height.Name).Value = 20
+            .Cells(F.De_Print_M_DG_FontSize.Name).Value = 10 : .Cells(F.De_Print_M_DG_Font.Name).Value = "Verdana" : .Cells(F.De_Print_M_DG_FontStyle.Name).Value = "Regular"
+            .Cells(F.De_Print_M_DG_FontColor.Name).Value = "#000000" : .Cells(F.De_Print_M_DG_BG_Color.Name).Value = "#FFFFFF" : .Cells(F.De_Print_M_DG_Alignment.Name).Value = "Near"
+            .Cells(F.De_Print_M_DG_RowAdj.Name).Value = 0 : .Cells(F.De_Print_M_DG_Method.Name).Value = "ALL"
+        End With
+        F.PrintPreviewButton.PerformClick()
+        Dim Pdf = PdfSharp.Pdf.IO.PdfReader.Open(F.FileName_LB.Text.Replace("\", IO.Path.DirectorySeparatorChar), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+        Dim Content = Pdf.Pages(0).Contents.Elements
+        Dim Body As String = String.Concat(Enumerable.Range(0, Content.Count).Select(Function(I) Text.Encoding.ASCII.GetString(Content.GetDictionary(I).Stream.UnfilteredValue)))
+        Assert.Contains("(" & F.De_Dated.Value.ToString("dd-MM-yyyy") & ")", Body)
+    End Sub
+
+    <Fact>
     Public Sub Other_main_setting_saved_shows_on_the_next_window()
         Dim F = Open("Purchase")
         F.De_Prn_Duplicate.Checked = True
