@@ -143,6 +143,36 @@ Public Class GspTests
     End Sub
 
     <Fact>
+    Public Sub Eway_bill_by_irn_sends_the_transport_document()
+        Dim F = Invoice_With_Irn()
+        F.EwInv_vehicle_number.Text = "TN01AB1234"
+        F.EwInv_vehicle_type.Text = "R"
+        F.EwInv_transportation_distance.Text = "120"
+        F.EwInv_transporter_id.Text = "33AAAAA1111A1Z1"
+        F.EwInv_transporter_name.Text = "Anna Traders"
+        F.EwInv_transporter_document_number.Text = "LR1001"
+        F.EwInv_transporter_document_date_DTP.Value = Today
+        Run(F, "Generate_EwayBill_IRN_Btn_Click", F.Generate_EwayBill_IRN_Btn, EventArgs.Empty)
+        Assert.Equal(12, Len(F.EINV_EwbNo.Text))
+        Assert.Contains("""transporter_document_number"":""LR1001""", F.EwayBill_Agt_IRN_RT.Text)
+        Assert.Contains("""transporter_document_date"":""" & Today.ToString("dd/MM/yyyy") & """", F.EwayBill_Agt_IRN_RT.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Cancel_irn_with_its_eway_bill_stores_the_provider_reply()
+        Dim F = Invoice_With_Irn()
+        F.EwInv_vehicle_number.Text = "TN01AB1234"
+        F.EwInv_vehicle_type.Text = "R"
+        F.EwInv_transportation_distance.Text = "120"
+        Run(F, "Generate_EwayBill_IRN_Btn_Click", F.Generate_EwayBill_IRN_Btn, EventArgs.Empty)
+        F.eway_cancel_No_CBx.Text = "2"
+        Run(F, "CancelIRN_Btn_Click", F.CancelIRN_Btn, EventArgs.Empty)
+        Assert.Equal(F.IRN_Cancelled_DateTime_TB.Text, Stored(F, "CancelDate"))
+        Assert.Contains(F.EINV_IRN_RT.Text, Stored(F, "Json_CancelInvoiceIrn_File"))
+        Assert.Equal(F.Cancel_Irn_RT.Text, Stored(F, "Json_CancelInvoiceIrn_File"))
+    End Sub
+
+    <Fact>
     Public Sub Cancel_eway_bill_stores_the_cancel_date_and_keeps_the_irn()
         Dim F = Invoice_With_Irn()
         F.EwInv_vehicle_number.Text = "TN01AB1234"
