@@ -302,4 +302,20 @@ Public Class EInvoiceTests
         Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No & "'"))
     End Sub
 
+    <Fact>
+    Public Sub Totals_layout_save_stores_every_totals_column()
+        Dim F = Open("Sales Invoice")
+        Run(F, "SaveButton_DeTotal_Setup_Click", F.SaveButton_DeTotal_Setup, EventArgs.Empty)
+        Assert.Equal(CDbl(F.De_Total_DataGridView4.Columns.Count), Scalar(Db, "SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey='Total_Setting|-|" & F.Current_Master.Text & "|-|10'"))
+    End Sub
+
+    <Fact>
+    Public Sub Sales_or_purchase_setting_of_a_name_with_an_apostrophe_is_kept()
+        Dim F = Open("Sales Invoice")
+        F.Current_Master.Text = "Transaction-Customer's Order"
+        Run(F, "SaveforSALESORPPURCHASE")
+        Run(F, "SaveforSALESORPPURCHASE")
+        Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM invdm_setting01 WHERE FStr03='Transaction-Customer''s Order' AND UniqueKey='SALES_OR_PURCHASE|-|Transaction-Customer''s Order|-|10'"))
+    End Sub
+
 End Class
