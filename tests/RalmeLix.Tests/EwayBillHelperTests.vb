@@ -43,6 +43,12 @@ Public Class EwayBillHelperTests
     End Sub
 
     <Fact>
+    Public Sub Token_Reply_With_A_Comma_In_A_Value_Gives_The_Token()
+        Dim Result = Token_Reply("{""access_token"":""a1b2c3d4e5f6"",""expires_in"":21600,""token_type"":""Bearer"",""scope"":""einvoice, ewaybill""}")
+        Assert.Equal({"a1b2c3d4e5f6", "21600", "Bearer"}, Result)
+    End Sub
+
+    <Fact>
     Public Sub Token_Reply_Without_Access_Token_Leaves_All_Three_Empty()
         Dim Result = Token_Reply("{""error"":""invalid_credentials"",""expires_in"":0,""token_type"":""Bearer""}")
         Assert.Equal({"", "", ""}, Result)

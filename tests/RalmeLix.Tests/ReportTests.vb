@@ -84,6 +84,20 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub Sales_Report_Is_Built_With_An_Empty_Discount_Column()
+        Dim F As Report = OpenReport("Report | Sales")
+        ' Discount_1 stays NULL on these invoices; shown (not totalled) in the two-decimal format.
+        For Each R As DataGridViewRow In F.RP_Pre_DBNameDataGridView.Rows
+            If StrComp("Discount_1", R.Cells(F.RP_1_DBName.Name).Value & "") = 0 Then R.Cells(F.RP_1_Priority.Name).Value = 50 : R.Cells(F.RP_1_Format.Name).Value = "IN_#,##0.00"
+        Next
+        F.RP_GridViewButton.PerformClick()
+        Dim G As DataGridView = F.RP_ReportMainDataGridView
+        Assert.Equal("", G.Rows(0).Cells("Discount_1").Value & "")
+        Assert.Equal("1,770.00", G.Rows(2).Cells("Net_Total").Value)
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub GSTR1_Puts_B2B_And_B2C_Invoices_In_Their_Sections()
         Dim F As Report = OpenReport("Statutory Report")
         F.RP_Report_Select_ComboBox.Text = "GST Report"
