@@ -161,6 +161,54 @@ Public Class EInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub Each_printed_page_shows_its_own_page_number()
+        Dim F = Open("Sales")
+        Fill(F, "Anna Traders", 0, 1, 400, 1, 1, 50)
+        ' A cutoff just below the first item row puts each line on a page of its own.
+        F.De_Corp_PageCutoffRow.Text = "270"
+        Dim R As Integer = F.De_PrintSetup_Main_DataGridView1.Rows.Add()
+        With F.De_PrintSetup_Main_DataGridView1.Rows(R)
+            .Cells(F.De_Print_M_DG_Type.Name).Value = "Print_PageNo" : .Cells(F.De_Print_M_DG_TextName.Name).Value = "Page_No_" : .Cells(F.De_Print_M_DG_PostFix.Name).Value = "/"
+            .Cells(F.De_Print_M_DG_All_Page_LastPage.Name).Value = "All Pages" : .Cells(F.De_Print_M_DG_RsW_Data.Name).Value = "DATA"
+            .Cells(F.De_Print_M_DG_X.Name).Value = 20 : .Cells(F.De_Print_M_DG_Y.Name).Value = 900 : .Cells(F.De_Print_M_DG_Width.Name).Value = 200 : .Cells(F.De_Print_M_DG_Height.Name).Value = 20
+            .Cells(F.De_Print_M_DG_FontSize.Name).Value = 10 : .Cells(F.De_Print_M_DG_Font.Name).Value = "Verdana" : .Cells(F.De_Print_M_DG_FontStyle.Name).Value = "Regular"
+            .Cells(F.De_Print_M_DG_FontColor.Name).Value = "#000000" : .Cells(F.De_Print_M_DG_BG_Color.Name).Value = "#FFFFFF" : .Cells(F.De_Print_M_DG_Alignment.Name).Value = "Near"
+            .Cells(F.De_Print_M_DG_RowAdj.Name).Value = 0 : .Cells(F.De_Print_M_DG_Method.Name).Value = "ALL"
+        End With
+        F.PrintPreviewButton.PerformClick()
+        Dim Pdf = PdfSharp.Pdf.IO.PdfReader.Open(F.FileName_LB.Text.Replace("\", IO.Path.DirectorySeparatorChar), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+        Assert.True(Pdf.PageCount >= 2)
+        For P As Integer = 0 To Pdf.PageCount - 1
+            Dim Content = Pdf.Pages(P).Contents.Elements
+            Dim Body As String = String.Concat(Enumerable.Range(0, Content.Count).Select(Function(I) Text.Encoding.ASCII.GetString(Content.GetDictionary(I).Stream.UnfilteredValue)))
+            ' "Page No 2/..." on the second page.
+            Assert.Contains("(" & (P + 1) & "/", Body)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Document_date_prints_in_its_day_first_pattern()
+        ' The tests run in the invariant culture, which puts the month first.
+        Dim F = Open("Sales")
+        Fill(F, "Anna Traders", 0, 1, 400)
+        F.De_Dated.Value = New Date(Today.Year, Today.Month, 25)
+        Dim R As Integer = F.De_PrintSetup_Main_DataGridView1.Rows.Add()
+        With F.De_PrintSetup_Main_DataGridView1.Rows(R)
+            .Cells(F.De_Print_M_DG_Type.Name).Value = "Doc_Details" : .Cells(F.De_Print_M_DG_TextName.Name).Value = "Dated"
+            .Cells(F.De_Print_M_DG_All_Page_LastPage.Name).Value = "All Pages" : .Cells(F.De_Print_M_DG_RsW_Data.Name).Value = "dd-MM-yyyy"
+            .Cells(F.De_Print_M_DG_X.Name).Value = 20 : .Cells(F.De_Print_M_DG_Y.Name).Value = 900 : .Cells(F.De_Print_M_DG_Width.Name).Value = 200 : .Cells(F.De_Print_M_DG_Height.Name).Value = 20
+            .Cells(F.De_Print_M_DG_FontSize.Name).Value = 10 : .Cells(F.De_Print_M_DG_Font.Name).Value = "Verdana" : .Cells(F.De_Print_M_DG_FontStyle.Name).Value = "Regular"
+            .Cells(F.De_Print_M_DG_FontColor.Name).Value = "#000000" : .Cells(F.De_Print_M_DG_BG_Color.Name).Value = "#FFFFFF" : .Cells(F.De_Print_M_DG_Alignment.Name).Value = "Near"
+            .Cells(F.De_Print_M_DG_RowAdj.Name).Value = 0 : .Cells(F.De_Print_M_DG_Method.Name).Value = "ALL"
+        End With
+        F.PrintPreviewButton.PerformClick()
+        Dim Pdf = PdfSharp.Pdf.IO.PdfReader.Open(F.FileName_LB.Text.Replace("\", IO.Path.DirectorySeparatorChar), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+        Dim Content = Pdf.Pages(0).Contents.Elements
+        Dim Body As String = String.Concat(Enumerable.Range(0, Content.Count).Select(Function(I) Text.Encoding.ASCII.GetString(Content.GetDictionary(I).Stream.UnfilteredValue)))
+        Assert.Contains("(" & F.De_Dated.Value.ToString("dd-MM-yyyy") & ")", Body)
+    End Sub
+
+    <Fact>
     Public Sub Other_main_setting_saved_shows_on_the_next_window()
         Dim F = Open("Purchase")
         F.De_Prn_Duplicate.Checked = True
@@ -252,6 +300,22 @@ Public Class EInvoiceTests
         Assert.Equal(2, F.De_Item_Main_Generator_DG.Rows.Count)
         F.PrintButton.PerformClick()
         Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM einv_items WHERE UniqueKey='" & Financial_Year_Module & "|-|10|-|1|-|Transaction-Sales|-|" & No & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub Totals_layout_save_stores_every_totals_column()
+        Dim F = Open("Sales Invoice")
+        Run(F, "SaveButton_DeTotal_Setup_Click", F.SaveButton_DeTotal_Setup, EventArgs.Empty)
+        Assert.Equal(CDbl(F.De_Total_DataGridView4.Columns.Count), Scalar(Db, "SELECT COUNT(*) FROM invdm_setting01 WHERE UniqueKey='Total_Setting|-|" & F.Current_Master.Text & "|-|10'"))
+    End Sub
+
+    <Fact>
+    Public Sub Sales_or_purchase_setting_of_a_name_with_an_apostrophe_is_kept()
+        Dim F = Open("Sales Invoice")
+        F.Current_Master.Text = "Transaction-Customer's Order"
+        Run(F, "SaveforSALESORPPURCHASE")
+        Run(F, "SaveforSALESORPPURCHASE")
+        Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM invdm_setting01 WHERE FStr03='Transaction-Customer''s Order' AND UniqueKey='SALES_OR_PURCHASE|-|Transaction-Customer''s Order|-|10'"))
     End Sub
 
 End Class
