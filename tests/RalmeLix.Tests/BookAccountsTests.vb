@@ -11,7 +11,7 @@ Imports Xunit
 Public Class BookAccountsTests
     Implements IDisposable
 
-    Private Const Db As String = "h8_book_tests"
+    Private Const Db As String = "book_tests"
     Private Shared Prepared As Boolean = False
     Private Shared ReadOnly Property Form1Main As Form1
         Get

@@ -12,7 +12,7 @@ Imports Xunit
 Public Class EInvoiceTests
     Implements IDisposable
 
-    Private Const Db As String = "h4_einv_tests"
+    Private Const Db As String = "einv_tests"
     Private Shared Prepared As Boolean = False
     Private ReadOnly Closer As Timer = Message_Closer()
 

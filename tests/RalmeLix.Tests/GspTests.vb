@@ -13,7 +13,7 @@ Imports Xunit
 Public Class GspTests
     Implements IDisposable
 
-    Private Const Db As String = "h5b_gsp_tests"
+    Private Const Db As String = "gsp_tests"
     Private Const Company_Gstin As String = "33ABCDE1234F1Z5"
     Private Const Credentials As String = "{""username"":""demo"",""password"":""demo"",""client_id"":""id"",""client_secret"":""secret"",""grant_type"":""password""}"
     Private Shared Provider As Process
@@ -44,7 +44,7 @@ Public Class GspTests
     Private Shared Sub Start_Provider_And_Database()
         Dim Port As Integer = New Random().Next(20000, 40000)
         Dim Psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(Repository_Root(), "stubs", "GspProvider", "bin", "Debug", "GspProvider.exe") & """ " & Port) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        State_File = IO.Path.Combine(IO.Path.GetTempPath(), "h5b_gsp_state_" & Port & ".json")
+        State_File = IO.Path.Combine(IO.Path.GetTempPath(), "gsp_state_" & Port & ".json")
         Psi.EnvironmentVariables("GSP_STUB_STATE") = State_File
         Provider = Process.Start(Psi)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Provider.Kill()

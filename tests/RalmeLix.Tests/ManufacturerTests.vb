@@ -10,7 +10,7 @@ Imports Xunit
 Public Class ManufacturerTests
     Implements IDisposable
 
-    Private Const Db As String = "h6_mfg_tests"
+    Private Const Db As String = "mfg_tests"
     Private Shared Prepared As Boolean = False
     Private ReadOnly Closer As Timer = Message_Closer()
 

@@ -8,7 +8,7 @@ Imports Xunit
 ' a database of their own.
 Public Class MastersItemTests
 
-    Private Const TestDb As String = "h3_masters_test"
+    Private Const TestDb As String = "masters_test"
 
     Private Shared Sub UseTestDatabase()
         DataBaseName_Module = TestDb

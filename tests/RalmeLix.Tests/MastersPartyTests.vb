@@ -3,7 +3,7 @@ Imports RalmeLix
 
 ''' <summary>
 ''' Customer and vendor master (MasterCustomerVendor) as Form1 opens it, read back by eInvoice's
-''' FillData and the module's loader. Runs on the MariaDB of this machine, database h2_party_test.
+''' FillData and the module's loader. Runs on the MariaDB of this machine, database party_test.
 ''' </summary>
 Public Class MastersPartyTests
 
@@ -15,8 +15,8 @@ Public Class MastersPartyTests
 
     ''' <summary>A fresh database with the party tables, made by the program's UpdateDatabase.</summary>
     Private Shared Function NewPartyForm(Master As String) As MasterCustomerVendor
-        DataBaseName_Module = "h2_party_test"
-        QueryShowNoPrompt("mysql", "DROP DATABASE IF EXISTS h2_party_test")
+        DataBaseName_Module = "party_test"
+        QueryShowNoPrompt("mysql", "DROP DATABASE IF EXISTS party_test")
         UpdateDatabase(0)
         UpdateDatabase(3)
         UpdateDatabase(5)

@@ -3,14 +3,14 @@ Imports RalmeLix
 
 ''' <summary>
 ''' The Report form as Form1 opens it (Current_Master set, form shown), run through its buttons on
-''' documents saved through eInvoice in database h7_report_test (TestSupport.Start_Document_Database):
+''' documents saved through eInvoice in database report_test (TestSupport.Start_Document_Database):
 ''' in May of the year, a B2B sale (10 x IT001 at 100 to Anna Traders) and a B2C one (5 at 100 to
 ''' Cash Buyer) and a purchase (40 at 50 from Chitra Metals); one sale (1 at 100) in April, outside the period.
 ''' </summary>
 Public Class ReportTests
     Implements IDisposable
 
-    Private Const Db As String = "h7_report_test"
+    Private Const Db As String = "report_test"
     Private Shared Prepared As Boolean = False
     Private ReadOnly Closer As Timer = Message_Closer()
 
@@ -157,7 +157,7 @@ Public Class ReportTests
     Public Sub Sales_report_is_exported_to_xlsx()
         Dim F As Report = OpenReport("Report | Sales")
         F.RP_GridViewButton.PerformClick()
-        Desktop_Direcotry = IO.Path.Combine(IO.Path.GetTempPath(), "h7_export_" & Guid.NewGuid().ToString("N"))
+        Desktop_Direcotry = IO.Path.Combine(IO.Path.GetTempPath(), "export_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(Desktop_Direcotry)
         Dim T As Timer = Auto_Answer(F)
         F.RP_Exp_XLSX.PerformClick()

@@ -10,7 +10,7 @@ Imports Xunit
 Public Class StartTests
     Implements IDisposable
 
-    Private Const Db As String = "h1_start_tests"
+    Private Const Db As String = "start_tests"
     Private Shared Started As Integer = -1
     Private Shared StartedOn As Form1
     Private ReadOnly Closer As Timer = Message_Closer()
@@ -97,7 +97,7 @@ Public Class StartTests
     Public Sub Saved_settings_are_read_back_as_written()
         ' The settings file goes to a folder of the test's own: the user's file under Root_Directory stays as it is.
         Dim Kept As String = Root_Directory
-        Root_Directory = IO.Path.Combine(IO.Path.GetTempPath(), "h1_start_tests_" & Guid.NewGuid().ToString("N"))
+        Root_Directory = IO.Path.Combine(IO.Path.GetTempPath(), "start_tests_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(Root_Directory)
         Try
             F._host_TB.Text = _host : F._user_TB.Text = _user : F._pass_TB.Text = _pass : F._port1_TB.Text = _port
@@ -169,7 +169,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Ftp_upload_and_download_go_through_the_ftp_server()
-        Dim Work As String = IO.Path.Combine(IO.Path.GetTempPath(), "h1_ftp_" & Guid.NewGuid().ToString("N"))
+        Dim Work As String = IO.Path.Combine(IO.Path.GetTempPath(), "ftp_" & Guid.NewGuid().ToString("N"))
         Dim Served As String = IO.Path.Combine(Work, "served")
         IO.Directory.CreateDirectory(Served)
         ' The port of the tests' app setting FtpServer (App.config).
