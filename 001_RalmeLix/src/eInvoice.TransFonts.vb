@@ -61,7 +61,7 @@ Partial Public Class eInvoice
 
     ''' <summary>Button pictures from ImageFileLocation, scaled to the button, where the file is there.</summary>
     Private Sub ButtonImage()
-        For Each P In {New With {.B = CType(NewButton, Button), .F = "NewButton.png"}, New With {.B = CType(SaveButton, Button), .F = "SaveButton.png"}, New With {.B = CType(PrintButton, Button), .F = "PrintButton.png"}, New With {.B = CType(PrintPreviewButton, Button), .F = "PreviewButton.png"}, New With {.B = CType(De_ControlButton, Button), .F = "PrintOutSetting.png"}}
+        For Each P In {New With {.B = NewButton, .F = "NewButton.png"}, New With {.B = SaveButton, .F = "SaveButton.png"}, New With {.B = PrintButton, .F = "PrintButton.png"}, New With {.B = PrintPreviewButton, .F = "PreviewButton.png"}, New With {.B = De_ControlButton, .F = "PrintOutSetting.png"}}
             If Len(ImageFileLocation) > 0 AndAlso IO.File.Exists(ImageFileLocation & P.F) AndAlso P.B.Width > 20 And P.B.Height > 20 Then
                 ' Read through a stream: the Windows-style path is mapped for managed file access only.
                 Using fs As IO.FileStream = IO.File.OpenRead(ImageFileLocation & P.F), bm As New Bitmap(fs)

@@ -290,8 +290,8 @@ Partial Public Class eInvoice
     ''' <summary>Transporter master (GSTIN, name) kept under "Transporter_Master|-|master|-|client".</summary>
     Private Sub Transporter_Master_Click(sender As Object, e As EventArgs) Handles Transporter_Master.Click
         Dim OnEInv As Boolean = Ewb_Inv_Group.Contains(CType(sender, Control))
-        TM_Id_Box = If(OnEInv, CType(EwInv_transporter_id, Control), EW_Transporter_id)
-        TM_Name_Box = If(OnEInv, CType(EwInv_transporter_name, Control), EW_Transporter_name)
+        TM_Id_Box = If(OnEInv, EwInv_transporter_id, EW_Transporter_id)
+        TM_Name_Box = If(OnEInv, EwInv_transporter_name, EW_Transporter_name)
         TM_DG.Rows.Clear()
         For Each R As DataRow In SettingRows(SettingKey("Transporter_Master")).Rows
             TM_DG.Rows.Add(Cs(R("FStr02")), Cs(R("FStr03")))
