@@ -67,24 +67,24 @@ Partial Public Class eInvoice
         Dim Lines As Integer = 0
         For Each R As DataGridViewRow In De_Item_Main_Generator_DG.Rows
             If R.IsNewRow OrElse (Cs(ItemCellObj(R.Index, "ItemCode")) = "" And ItemVal(R.Index, "Quantity") = 0) Then Continue For
-            Dim IN2 As New List(Of String), IV As New List(Of Object)
+            Dim ItemNames As New List(Of String), ItemValues As New List(Of Object)
             For Each H In {"Dated", "A_Dated", "Document_Date"}
-                Trans_Put(IC, IN2, IV, H, Dt)
+                Trans_Put(IC, ItemNames, ItemValues, H, Dt)
             Next
-            Trans_Put(IC, IN2, IV, "Transaction_1", Current_Master.Text) : Trans_Put(IC, IN2, IV, "Transaction_2", App_Document_ComboBox.Text)
-            Trans_Put(IC, IN2, IV, "No_", Val(De_No.Text)) : Trans_Put(IC, IN2, IV, "A_No_", PPTrn_TextBox.Text)
-            Trans_Put(IC, IN2, IV, "Supply_Type", Trn_SupplyType_Cbx.Text) : Trans_Put(IC, IN2, IV, "Document_Type", DocumentType_CB.Text)
-            Trans_Put(IC, IN2, IV, "Document_Number", PPTrn_TextBox.Text) : Trans_Put(IC, IN2, IV, "Co_gstin", CompanyAddressGSTNO_Module)
-            Trans_Put(IC, IN2, IV, "CV_Code", Cust_ID.Text) : Trans_Put(IC, IN2, IV, "CV_gstin", J_GSTNo.Text) : Trans_Put(IC, IN2, IV, "CV_Name", De_Name_TB.Text)
-            Trans_Put(IC, IN2, IV, "CompanyID", CompanyID_Module) : Trans_Put(IC, IN2, IV, "Financial_Year", Financial_Year_Module)
-            Trans_Put(IC, IN2, IV, "Clientid", ClientID_Module) : Trans_Put(IC, IN2, IV, "UniqueKey", Key)
+            Trans_Put(IC, ItemNames, ItemValues, "Transaction_1", Current_Master.Text) : Trans_Put(IC, ItemNames, ItemValues, "Transaction_2", App_Document_ComboBox.Text)
+            Trans_Put(IC, ItemNames, ItemValues, "No_", Val(De_No.Text)) : Trans_Put(IC, ItemNames, ItemValues, "A_No_", PPTrn_TextBox.Text)
+            Trans_Put(IC, ItemNames, ItemValues, "Supply_Type", Trn_SupplyType_Cbx.Text) : Trans_Put(IC, ItemNames, ItemValues, "Document_Type", DocumentType_CB.Text)
+            Trans_Put(IC, ItemNames, ItemValues, "Document_Number", PPTrn_TextBox.Text) : Trans_Put(IC, ItemNames, ItemValues, "Co_gstin", CompanyAddressGSTNO_Module)
+            Trans_Put(IC, ItemNames, ItemValues, "CV_Code", Cust_ID.Text) : Trans_Put(IC, ItemNames, ItemValues, "CV_gstin", J_GSTNo.Text) : Trans_Put(IC, ItemNames, ItemValues, "CV_Name", De_Name_TB.Text)
+            Trans_Put(IC, ItemNames, ItemValues, "CompanyID", CompanyID_Module) : Trans_Put(IC, ItemNames, ItemValues, "Financial_Year", Financial_Year_Module)
+            Trans_Put(IC, ItemNames, ItemValues, "Clientid", ClientID_Module) : Trans_Put(IC, ItemNames, ItemValues, "UniqueKey", Key)
             ' Signed quantity the stock sums read: + in, - out, when the document moves stock (Stock Validated).
-            Trans_Put(IC, IN2, IV, "Stock", If(De_StockValidated_Yes_RadioButton.Checked, If(De_Document_In_RadioButton.Checked, 1, -1) * ItemVal(R.Index, "Quantity"), 0))
+            Trans_Put(IC, ItemNames, ItemValues, "Stock", If(De_StockValidated_Yes_RadioButton.Checked, If(De_Document_In_RadioButton.Checked, 1, -1) * ItemVal(R.Index, "Quantity"), 0))
             ' The document's own values first: a line's cells cannot override its key or header.
             For Each C As DataGridViewColumn In De_Item_Main_Generator_DG.Columns
-                If Cs(R.Cells(C.Index).Value) <> "" Then Trans_Put(IC, IN2, IV, C.Name, R.Cells(C.Index).Value)
+                If Cs(R.Cells(C.Index).Value) <> "" Then Trans_Put(IC, ItemNames, ItemValues, C.Name, R.Cells(C.Index).Value)
             Next
-            Param_Insert(ItemT, IN2.ToArray(), IV.ToArray())
+            Param_Insert(ItemT, ItemNames.ToArray(), ItemValues.ToArray())
             Lines += 1
         Next
         If De_LedgerPosting_Yes_RadioButton.Checked Then Save_Ledger_Postings(Key)
