@@ -166,10 +166,20 @@ Public Class EInvoiceTests
         Fill(F, "Anna Traders", 0, 1, 400, 1, 1, 50)
         ' A cutoff just below the first item row puts each line on a page of its own.
         F.De_Corp_PageCutoffRow.Text = "270"
+        Dim Pdf = Print_With_Row(F, "Print_PageNo", "Page_No_", "DATA", "/")
+        Assert.True(Pdf.PageCount >= 2)
+        For P As Integer = 0 To Pdf.PageCount - 1
+            ' "Page No 2/..." on the second page.
+            Assert.Contains("(" & (P + 1) & "/", Page_Text(Pdf, P))
+        Next
+    End Sub
+
+    ''' <summary>Adds one print-layout row (at 20,900, Verdana 10) and prints the document to its PDF.</summary>
+    Private Shared Function Print_With_Row(F As eInvoice, Type As String, TextName As String, Data As String, PostFix As String) As PdfSharp.Pdf.PdfDocument
         Dim R As Integer = F.De_PrintSetup_Main_DataGridView1.Rows.Add()
         With F.De_PrintSetup_Main_DataGridView1.Rows(R)
-            .Cells(F.De_Print_M_DG_Type.Name).Value = "Print_PageNo" : .Cells(F.De_Print_M_DG_TextName.Name).Value = "Page_No_" : .Cells(F.De_Print_M_DG_PostFix.Name).Value = "/"
-            .Cells(F.De_Print_M_DG_All_Page_LastPage.Name).Value = "All Pages" : .Cells(F.De_Print_M_DG_RsW_Data.Name).Value = "DATA"
+            .Cells(F.De_Print_M_DG_Type.Name).Value = Type : .Cells(F.De_Print_M_DG_TextName.Name).Value = TextName : .Cells(F.De_Print_M_DG_PostFix.Name).Value = PostFix
+            .Cells(F.De_Print_M_DG_All_Page_LastPage.Name).Value = "All Pages" : .Cells(F.De_Print_M_DG_RsW_Data.Name).Value = Data
             .Cells(F.De_Print_M_DG_X.Name).Value = 20 : .Cells(F.De_Print_M_DG_Y.Name).Value = 900 : .Cells(F.De_Print_M_DG_Width.Name).Value = 200 : .Cells(F.De_Print_M_DG_Height.Name).Value = 20
             .Cells(F.De_Print_M_DG_FontSize.Name).Value = 10 : .Cells(F.De_Print_M_DG_Font.Name).Value = "Verdana" : .Cells(F.De_Print_M_DG_FontStyle.Name).Value = "Regular"
             .Cells(F.De_Print_M_DG_FontColor.Name).Value = "#000000" : .Cells(F.De_Print_M_DG_BG_Color.Name).Value = "#FFFFFF" : .Cells(F.De_Print_M_DG_Alignment.Name).Value = "Near"
@@ -177,14 +187,13 @@ Public Class EInvoiceTests
         End With
         F.PrintPreviewButton.PerformClick()
         Dim Pdf = PdfSharp.Pdf.IO.PdfReader.Open(F.FileName_LB.Text.Replace("\", IO.Path.DirectorySeparatorChar), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
-        Assert.True(Pdf.PageCount >= 2)
-        For P As Integer = 0 To Pdf.PageCount - 1
-            Dim Content = Pdf.Pages(P).Contents.Elements
-            Dim Body As String = String.Concat(Enumerable.Range(0, Content.Count).Select(Function(I) Text.Encoding.ASCII.GetString(Content.GetDictionary(I).Stream.UnfilteredValue)))
-            ' "Page No 2/..." on the second page.
-            Assert.Contains("(" & (P + 1) & "/", Body)
-        Next
-    End Sub
+        Return Pdf
+    End Function
+
+    Private Shared Function Page_Text(Pdf As PdfSharp.Pdf.PdfDocument, P As Integer) As String
+        Dim Content = Pdf.Pages(P).Contents.Elements
+        Return String.Concat(Enumerable.Range(0, Content.Count).Select(Function(I) Text.Encoding.ASCII.GetString(Content.GetDictionary(I).Stream.UnfilteredValue)))
+    End Function
 
     <Fact>
     Public Sub Document_date_prints_in_its_day_first_pattern()
@@ -192,20 +201,8 @@ Public Class EInvoiceTests
         Dim F = Open("Sales")
         Fill(F, "Anna Traders", 0, 1, 400)
         F.De_Dated.Value = New Date(Today.Year, Today.Month, 25)
-        Dim R As Integer = F.De_PrintSetup_Main_DataGridView1.Rows.Add()
-        With F.De_PrintSetup_Main_DataGridView1.Rows(R)
-            .Cells(F.De_Print_M_DG_Type.Name).Value = "Doc_Details" : .Cells(F.De_Print_M_DG_TextName.Name).Value = "Dated"
-            .Cells(F.De_Print_M_DG_All_Page_LastPage.Name).Value = "All Pages" : .Cells(F.De_Print_M_DG_RsW_Data.Name).Value = "dd-MM-yyyy"
-            .Cells(F.De_Print_M_DG_X.Name).Value = 20 : .Cells(F.De_Print_M_DG_Y.Name).Value = 900 : .Cells(F.De_Print_M_DG_Width.Name).Value = 200 : .Cells(F.De_Print_M_DG_Height.Name).Value = 20
-            .Cells(F.De_Print_M_DG_FontSize.Name).Value = 10 : .Cells(F.De_Print_M_DG_Font.Name).Value = "Verdana" : .Cells(F.De_Print_M_DG_FontStyle.Name).Value = "Regular"
-            .Cells(F.De_Print_M_DG_FontColor.Name).Value = "#000000" : .Cells(F.De_Print_M_DG_BG_Color.Name).Value = "#FFFFFF" : .Cells(F.De_Print_M_DG_Alignment.Name).Value = "Near"
-            .Cells(F.De_Print_M_DG_RowAdj.Name).Value = 0 : .Cells(F.De_Print_M_DG_Method.Name).Value = "ALL"
-        End With
-        F.PrintPreviewButton.PerformClick()
-        Dim Pdf = PdfSharp.Pdf.IO.PdfReader.Open(F.FileName_LB.Text.Replace("\", IO.Path.DirectorySeparatorChar), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
-        Dim Content = Pdf.Pages(0).Contents.Elements
-        Dim Body As String = String.Concat(Enumerable.Range(0, Content.Count).Select(Function(I) Text.Encoding.ASCII.GetString(Content.GetDictionary(I).Stream.UnfilteredValue)))
-        Assert.Contains("(" & F.De_Dated.Value.ToString("dd-MM-yyyy") & ")", Body)
+        Dim Pdf = Print_With_Row(F, "Doc_Details", "Dated", "dd-MM-yyyy", Nothing)
+        Assert.Contains("(" & F.De_Dated.Value.ToString("dd-MM-yyyy") & ")", Page_Text(Pdf, 0))
     End Sub
 
     <Fact>
