@@ -93,6 +93,12 @@ Public Class GspTests
     End Function
 
     ''' <summary>A one-line document to Anna Traders (2 x IT001 at 400) saved from the Transaction menu.</summary>
+    Private Shared Sub Fill_Eway_Vehicle(ByVal F As eInvoice)
+        F.EwInv_vehicle_number.Text = "TN01AB1234"
+        F.EwInv_vehicle_type.Text = "R"
+        F.EwInv_transportation_distance.Text = "120"
+    End Sub
+
     Private Shared Function Saved_Document(ByVal Title As String) As eInvoice
         Dim F = Open_Sales(Title)
         Fill(F, "Anna Traders", 0, 2, 400)
@@ -133,9 +139,7 @@ Public Class GspTests
     <Fact>
     Public Sub Eway_bill_by_irn_is_stored()
         Dim F = Invoice_With_Irn()
-        F.EwInv_vehicle_number.Text = "TN01AB1234"
-        F.EwInv_vehicle_type.Text = "R"
-        F.EwInv_transportation_distance.Text = "120"
+        Fill_Eway_Vehicle(F)
         Run(F, "Generate_EwayBill_IRN_Btn_Click", F.Generate_EwayBill_IRN_Btn, EventArgs.Empty)
         Assert.Equal(12, Len(F.EINV_EwbNo.Text))
         Assert.Equal(F.EINV_EwbNo.Text, Stored(F, "EwbNo"))
@@ -145,9 +149,7 @@ Public Class GspTests
     <Fact>
     Public Sub Eway_bill_by_irn_sends_the_transport_document()
         Dim F = Invoice_With_Irn()
-        F.EwInv_vehicle_number.Text = "TN01AB1234"
-        F.EwInv_vehicle_type.Text = "R"
-        F.EwInv_transportation_distance.Text = "120"
+        Fill_Eway_Vehicle(F)
         F.EwInv_transporter_id.Text = "33AAAAA1111A1Z1"
         F.EwInv_transporter_name.Text = "Anna Traders"
         F.EwInv_transporter_document_number.Text = "LR1001"
@@ -161,9 +163,7 @@ Public Class GspTests
     <Fact>
     Public Sub Cancel_irn_with_its_eway_bill_stores_the_provider_reply()
         Dim F = Invoice_With_Irn()
-        F.EwInv_vehicle_number.Text = "TN01AB1234"
-        F.EwInv_vehicle_type.Text = "R"
-        F.EwInv_transportation_distance.Text = "120"
+        Fill_Eway_Vehicle(F)
         Run(F, "Generate_EwayBill_IRN_Btn_Click", F.Generate_EwayBill_IRN_Btn, EventArgs.Empty)
         F.eway_cancel_No_CBx.Text = "2"
         Run(F, "CancelIRN_Btn_Click", F.CancelIRN_Btn, EventArgs.Empty)
@@ -175,9 +175,7 @@ Public Class GspTests
     <Fact>
     Public Sub Cancel_eway_bill_stores_the_cancel_date_and_keeps_the_irn()
         Dim F = Invoice_With_Irn()
-        F.EwInv_vehicle_number.Text = "TN01AB1234"
-        F.EwInv_vehicle_type.Text = "R"
-        F.EwInv_transportation_distance.Text = "120"
+        Fill_Eway_Vehicle(F)
         Run(F, "Generate_EwayBill_IRN_Btn_Click", F.Generate_EwayBill_IRN_Btn, EventArgs.Empty)
         F.eway_cancel_No_CBx.Text = "1"
         Run(F, "CancelIRN_Btn_Click", F.CancelIRN_Btn, EventArgs.Empty)
