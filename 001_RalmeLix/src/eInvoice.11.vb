@@ -48,15 +48,20 @@ Partial Public Class eInvoice
                                     End If
                                     Try
                                         Dim uniqueid As String = Financial_Year_Module & "|-|" & ClientID_Module & "|-|" & CompanyID_Module & "|-|" & Current_Master.Text & "|-|" & Val(De_No.Text)
-                                        Dim Argu As String = "E-INvoice" & "|*|" & "Sandbox" & "|*|" & Access_Token_Module & "|*|" & "Data2" & "|*|" & DataBaseName_Module & "|*|" & _host & "|*|" & _pass & "|*|" & _port & "|*|" & _user & "|*|" & ClientID_Module & "|*|" & CompanyID_Module & "|*|" & uniqueid & "|*|" &
+                                        Dim Argu As String = "E-INvoice" & "|*|" & "Sandbox" & "|*|" & Access_Token_Module & "|*|" & "Data2" & "|*|" & DataBaseName_Module & "|*|" & _host & "|*|" & "|*|" & _port & "|*|" & _user & "|*|" & ClientID_Module & "|*|" & CompanyID_Module & "|*|" & uniqueid & "|*|" &
                                        Td_document_type.Text & "|*|" & Td_supply_type.Text & "|*|" & Td_charge_type.Text & "|*|" & Td_Igst_on_intra.Text & "|*|" & Trim(CompanyAddressGSTNO_Module) & "|*|" & Trim(Field_for_Einvoice_RTB.Text)
                                         If GSP_Production_Enable_Cbx.Checked = True Then
-                                            Argu = "E-INvoice" & "|*|" & "Production" & "|*|" & Access_Token_Module & "|*|" & "Data2" & "|*|" & DataBaseName_Module & "|*|" & _host & "|*|" & _pass & "|*|" & _port & "|*|" & _user & "|*|" & ClientID_Module & "|*|" & CompanyID_Module & "|*|" & uniqueid & "|*|" &
+                                            Argu = "E-INvoice" & "|*|" & "Production" & "|*|" & Access_Token_Module & "|*|" & "Data2" & "|*|" & DataBaseName_Module & "|*|" & _host & "|*|" & "|*|" & _port & "|*|" & _user & "|*|" & ClientID_Module & "|*|" & CompanyID_Module & "|*|" & uniqueid & "|*|" &
                                       Td_document_type.Text & "|*|" & Td_supply_type.Text & "|*|" & Td_charge_type.Text & "|*|" & Td_Igst_on_intra.Text & "|*|" & Trim(CompanyAddressGSTNO_Module) & "|*|" & Trim(Field_for_Einvoice_RTB.Text)
                                         End If
                                         Argu = Argu & "|*|" & Trim(Other_Data_RT.Text)
                                         Copy_RichTextBox.Text = Argu
-                                        Process.Start(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "GST_E_Invoice_MI_EMas.exe"), Argu)
+                                        ' The database password goes to the helper in its environment (MYSQL_PWD), not on
+                                        ' its command line: its place in the arguments stays empty.
+                                        Dim Helper As New ProcessStartInfo(IO.Path.Combine(My.Computer.FileSystem.CurrentDirectory, "GST_E_Invoice_MI_EMas.exe"), Argu)
+                                        Helper.EnvironmentVariables("MYSQL_PWD") = _pass
+                                        Helper.UseShellExecute = False
+                                        Process.Start(Helper)
                                     Catch ex As Exception
                                         MsgBox(ex.Message)
                                     End Try

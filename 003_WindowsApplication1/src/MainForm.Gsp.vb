@@ -49,7 +49,7 @@ Partial Public Class MainForm
     End Function
 
     Private Function Doc_Connection() As MySqlConnection
-        Dim Cn As New MySqlConnection("Port=" & Arg_Fields(7) & ";Server=" & Arg_Fields(5) & ";User Id=" & Arg_Fields(8) & ";Password=" & Arg_Fields(6) & ";Character Set=utf8;")
+        Dim Cn As New MySqlConnection("Port=" & Arg_Fields(7) & ";Server=" & Arg_Fields(5) & ";User Id=" & Arg_Fields(8) & ";Password=" & Environment.GetEnvironmentVariable("MYSQL_PWD") & ";Character Set=utf8;")
         Cn.Open()
         Cn.ChangeDatabase(Arg_Fields(4))
         Return Cn

@@ -122,6 +122,8 @@ Public Class GspTests
         Assert.Equal(F.EINV_IRN_RT.Text, Stored(F, "Irn"))
         Assert.NotEqual("", Stored(F, "AckNo"))
         Assert.NotNull(F.GST_QrCode_Picture.Image)
+        ' The helper's arguments (shown on the form) do not carry the database password.
+        Assert.DoesNotContain("|*|" & _pass & "|*|", F.Copy_RichTextBox.Text)
         ' The request carried the company's legal name and the item's description (its name, HSN 8471).
         Dim Req = Newtonsoft.Json.Linq.JObject.Parse(IO.File.ReadAllText(State_File))("irns")(F.EINV_IRN_RT.Text)
         Assert.Equal("Test Company", Req("seller_legal_name").ToString)
