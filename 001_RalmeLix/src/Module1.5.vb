@@ -88,7 +88,8 @@ Partial Module Module1
             ' database|host|pass|port|user|clientid|companyid|AllorSep. Reordering them breaks the
             ' reader.
             Dim Para As String = DataBaseName_Module & "|" & _host & "|" & _pass & "|" & _port & "|" & _user & "|" & ClientID_Module & "|" & CompanyID_Module & "|" & AllorSep
-            Form1.Out_TextBox.Text = Para
+            ' The text box only starts the stock recalculation; it shows the fields without the password.
+            Form1.Out_TextBox.Text = Replace(Para, "|" & _pass & "|", "||", 1, 1)
             File_New_Text_Write(Para, "ExecuteStockFile_EMas_2025.txt")
             ' Only counted when the write did not throw.
             ProductData_Change_Module = ProductData_Change_Module + 1
