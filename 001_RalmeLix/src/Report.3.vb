@@ -232,21 +232,21 @@ Partial Public Class Report
             InFilter_3_Cobox.Items.Clear()
             With PR_DG_View
                 For i As Integer = 0 To .RowCount - 3
-                    If F1 > -1 Then
+                    If F1 > -1 AndAlso Not IsDBNull(.Rows(i).Cells(F1).Value) Then
                         VC_Index = InFilter_1_Cobox.FindStringExact(.Rows(i).Cells(F1).Value)
                         If VC_Index = -1 Then
                             InFilter_1_Cobox.Items.Add(.Rows(i).Cells(F1).Value)
                         End If
                     End If
 
-                    If F2 > -1 Then
+                    If F2 > -1 AndAlso Not IsDBNull(.Rows(i).Cells(F2).Value) Then
                         VC_Index = InFilter_2_Cobox.FindStringExact(.Rows(i).Cells(F2).Value)
                         If VC_Index = -1 Then
                             InFilter_2_Cobox.Items.Add(.Rows(i).Cells(F2).Value)
                         End If
                     End If
 
-                    If F3 > -1 Then
+                    If F3 > -1 AndAlso Not IsDBNull(.Rows(i).Cells(F3).Value) Then
                         VC_Index = InFilter_3_Cobox.FindStringExact(.Rows(i).Cells(F3).Value)
                         If VC_Index = -1 Then
                             InFilter_3_Cobox.Items.Add(.Rows(i).Cells(F3).Value)

@@ -204,15 +204,15 @@ Partial Public Class Report
             InFilter_1_Cobox.Items.Clear() : InFilter_2_Cobox.Items.Clear() : InFilter_3_Cobox.Items.Clear()
             With PR_DG_View
                 For Q = 0 To .RowCount - 3
-                    If Filter_01 > -1 Then
+                    If Filter_01 > -1 AndAlso Not IsDBNull(.Rows(Q).Cells(Filter_01).Value) Then
                         I = InFilter_1_Cobox.FindStringExact(.Rows(Q).Cells(Filter_01).Value)
                         If I = -1 Then InFilter_1_Cobox.Items.Add(.Rows(Q).Cells(Filter_01).Value)
                     End If
-                    If Filter_02 > -1 Then
+                    If Filter_02 > -1 AndAlso Not IsDBNull(.Rows(Q).Cells(Filter_02).Value) Then
                         I = InFilter_2_Cobox.FindStringExact(.Rows(Q).Cells(Filter_02).Value)
                         If I = -1 Then InFilter_2_Cobox.Items.Add(.Rows(Q).Cells(Filter_02).Value)
                     End If
-                    If Filter_03 > -1 Then
+                    If Filter_03 > -1 AndAlso Not IsDBNull(.Rows(Q).Cells(Filter_03).Value) Then
                         I = InFilter_3_Cobox.FindStringExact(.Rows(Q).Cells(Filter_03).Value)
                         If I = -1 Then InFilter_3_Cobox.Items.Add(.Rows(Q).Cells(Filter_03).Value)
                     End If
