@@ -191,6 +191,23 @@ Public Class ReportTests
         F.Close()
     End Sub
 
+    <Theory>
+    <InlineData("Report | Transaction", "einv_main.Discount_1")>
+    <InlineData("Report | Products", "einv_items.Brand")>
+    Public Sub Report_Is_Built_With_An_Empty_Column_As_Filter(Master As String, Field As String)
+        Dim F As Report = OpenReport(Master)
+        ' The column stays NULL on these documents; it is shown and offered as the first filter.
+        Dim Row As Integer = F.PRSetting_LBox.FindStringExact(Field)
+        F.PRSetting_DG.Rows(Row).Cells(F.RPS_Priority.Name).Value = 20
+        F.PRSetting_DG.Rows(Row).Cells(F.RPS_Visible.Name).Value = 1
+        F.PRSetting_DG.Rows(Row).Cells(F.RPS_Filter.Name).Value = "Filter_01"
+        F.RP_GridViewButton.PerformClick()
+        Assert.Equal("2,000.00", F.PR_DG_View.Rows(0).Cells(F.PR_DG_View.Columns.Count - 4).Value)
+        Assert.Equal(3500.0, F.PR_DG_View.Rows(3).Cells(F.PR_DG_View.Columns.Count - 4).Value)
+        Assert.Equal(0, F.InFilter_1_Cobox.Items.Count)
+        F.Close()
+    End Sub
+
     Friend Shared Function OpenReportKeepData(Master As String) As Report
         Dim F As New Report
         F.Current_Master.Text = Master
