@@ -55,9 +55,10 @@ Partial Module Module1
             End If
             Flag = 0
             For j = 1 To FNLbox.Items.Count - 1
-                ' There is no -1 check here, so this relies on every expected column existing
-                ' after the adds.
+                ' A column whose ADD failed is still absent (-1) and is skipped, as in the SQL
+                ' Server path.
                 counter = SFNLbox.FindStringExact(Trim(FNLbox.Items(j).ToString))
+                If counter = -1 Then Continue For
                 Flag = 0
                 ' The expected type is lowercased and then compared case-sensitively. For example,
                 ' VARCHAR(20) matches varchar(20) as SHOW COLUMNS reports it.
