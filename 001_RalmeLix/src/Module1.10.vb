@@ -156,7 +156,7 @@ Partial Module Module1
                     End If
                     If Flag = 1 Then
                         fld = FNLbox.Items(j).ToString
-                        sz = SZLbox.Items(j).ToString
+                        sz = LCase(SZLbox.Items(j).ToString)
                         df = DFLbox.Items(j).ToString
                         aftr = FNLbox.Items(j - 1).ToString
                         If Len(Trim(df)) = 0 Then
