@@ -171,11 +171,11 @@ Partial Module Module1
                 ' name and the server rejects the statement. MySQL's unique index admits any
                 ' number of NULL UniqueKey values.
                 QueryShowNoPrompt(DataBaseName_Module, "CREATE UNIQUE index UniqueKey_INDEX ON " & Customer_Table & " (UniqueKey)")
-                ' Overwrites TimeStamp on every row, because there is no WHERE clause. The format
-                ' gives only a date, so the time part becomes midnight. In .NET the "-" separators
+                ' Sets TimeStamp only on rows that have none (NULL); the others keep their own.
+                ' The format gives only a date, so the time part becomes midnight. The "-" separators
                 ' in "yyyy-MM-dd" are literal, so the text keeps the same form under any culture.
                 ' This must follow CheckTable, since the seed table has no TimeStamp column.
-                QueryShowNoPrompt(DataBaseName_Module, "UPDATE " & Customer_Table & "  SET TimeStamp = '" & Now.ToString("yyyy-MM-dd") & "' ")
+                QueryShowNoPrompt(DataBaseName_Module, "UPDATE " & Customer_Table & "  SET TimeStamp = '" & Now.ToString("yyyy-MM-dd") & "' WHERE TimeStamp IS NULL ")
             ElseIf DBforAllNo = 10 Then
                 Change_Mysql_Field_TypeTo_Sql()
                 CheckTable(Customer_Table)
@@ -185,7 +185,7 @@ Partial Module Module1
                 ' as equal. It cannot be added while two or more rows hold NULL in UniqueKey,
                 ' which is the state of existing rows right after the column is added.
                 QueryShowNoPrompt(DataBaseName_Module, "ALTER TABLE " & Customer_Table & " ADD CONSTRAINT " & Trim(Customer_Table) & "_UC_UniqueKey UNIQUE (UniqueKey)")
-                QueryShowNoPrompt(DataBaseName_Module, "UPDATE " & Customer_Table & "  SET TimeStamp = '" & Now.ToString("yyyy-MM-dd") & "' ")
+                QueryShowNoPrompt(DataBaseName_Module, "UPDATE " & Customer_Table & "  SET TimeStamp = '" & Now.ToString("yyyy-MM-dd") & "' WHERE TimeStamp IS NULL ")
 
             End If
 
@@ -265,16 +265,16 @@ Partial Module Module1
             If DBforAllNo = 0 Then
                 CheckTable(Vendor_Table)
                 QueryShowNoPrompt(DataBaseName_Module, "CREATE UNIQUE index UniqueKey_INDEX ON " & Vendor_Table & " (UniqueKey)")
-                ' Like the customer branch, this sets every vendor row's TimeStamp to today's date
-                ' with the time at midnight, on each run.
-                QueryShowNoPrompt(DataBaseName_Module, "UPDATE " & Vendor_Table & "  SET TimeStamp = '" & Now.ToString("yyyy-MM-dd") & "' ")
+                ' Like the customer branch, this sets today's date, at midnight, only on vendor
+                ' rows that have no TimeStamp.
+                QueryShowNoPrompt(DataBaseName_Module, "UPDATE " & Vendor_Table & "  SET TimeStamp = '" & Now.ToString("yyyy-MM-dd") & "' WHERE TimeStamp IS NULL ")
             ElseIf DBforAllNo = 10 Then
                 Change_Mysql_Field_TypeTo_Sql()
                 CheckTable(Vendor_Table)
                 ' The constraint name becomes "dm_vendortable_UC_UniqueKey". NULL UniqueKey values
                 ' on more than one row block it on SQL Server.
                 QueryShowNoPrompt(DataBaseName_Module, "ALTER TABLE " & Vendor_Table & " ADD CONSTRAINT " & Trim(Vendor_Table) & "_UC_UniqueKey UNIQUE (UniqueKey)")
-                QueryShowNoPrompt(DataBaseName_Module, "UPDATE " & Vendor_Table & "  SET TimeStamp = '" & Now.ToString("yyyy-MM-dd") & "' ")
+                QueryShowNoPrompt(DataBaseName_Module, "UPDATE " & Vendor_Table & "  SET TimeStamp = '" & Now.ToString("yyyy-MM-dd") & "' WHERE TimeStamp IS NULL ")
             End If
 
         ElseIf WayNo = 6 Then
