@@ -717,13 +717,15 @@ Partial Module Module1
         ElseIf WayNo = 1515 Then
             'GST_E_InvEWB
             Dim TransactionMains_Table As String
-            ' This branch does not test DBforAllNo. The CREATE carries the MySQL ENGINE/CHARSET
-            ' clause and the unique key uses CREATE UNIQUE INDEX, and both run for any dialect.
             TransactionMains_Table = "GST_E_InvEWB"
             Dim Chal As Int32
             Chal = Table_Available(DataBaseName_Module, TransactionMains_Table)
             If Chal = 0 Then
-                QueryShowNoPrompt(DataBaseName_Module, "Create Table " & TransactionMains_Table & " (  ID	varchar(50)  )ENGINE=InnoDB DEFAULT CHARSET=utf8;")
+                If DBforAllNo = 0 Then
+                    QueryShowNoPrompt(DataBaseName_Module, "Create Table " & TransactionMains_Table & " (  ID	varchar(50)  )ENGINE=InnoDB DEFAULT CHARSET=utf8;")
+                ElseIf DBforAllNo = 10 Then
+                    QueryShowNoPrompt(DataBaseName_Module, "Create Table " & TransactionMains_Table & " (  ID	varchar(50)  );")
+                End If
             End If
             FNLbox.Items.Clear()
             SZLbox.Items.Clear()
@@ -740,10 +742,14 @@ Partial Module Module1
                 DFLbox.Items.Add(" " & Collectheaders1(2).ToString & " ")
                 DFLWODbox.Items.Add(Trim(Replace(Collectheaders1(2).ToString, "not null default", "")))
             Next i
-            ' CheckTable runs here without the Change_Mysql_Field_TypeTo_Sql step the other
-            ' branches use on SQL Server.
-            CheckTable(TransactionMains_Table)
-            QueryShowNoPrompt(DataBaseName_Module, "CREATE UNIQUE index UniqueKey_INDEX ON " & TransactionMains_Table & " (UniqueKey)")
+            If DBforAllNo = 0 Then
+                CheckTable(TransactionMains_Table)
+                QueryShowNoPrompt(DataBaseName_Module, "CREATE UNIQUE index UniqueKey_INDEX ON " & TransactionMains_Table & " (UniqueKey)")
+            ElseIf DBforAllNo = 10 Then
+                Change_Mysql_Field_TypeTo_Sql()
+                CheckTable(TransactionMains_Table)
+                QueryShowNoPrompt(DataBaseName_Module, "ALTER TABLE " & TransactionMains_Table & " ADD CONSTRAINT " & Trim(TransactionMains_Table) & "_UC_UniqueKey UNIQUE (UniqueKey)")
+            End If
 
         ElseIf WayNo = 342 Then
             '   Database GST E INV Table transaction_main
