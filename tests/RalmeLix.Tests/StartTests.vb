@@ -94,6 +94,38 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Update_tables_keeps_the_timestamps_of_customers_and_vendors()
+        Scalar(Db, "INSERT INTO dm_customertable (ID, Customer_Name, UniqueKey, ClientID, TimeStamp) VALUES ('C901', 'Old Customer', 'C901|-|10', 10, '2024-05-06 07:08:09')")
+        Scalar(Db, "INSERT INTO dm_vendortable (ID, Vendor_Name, UniqueKey, ClientID, TimeStamp) VALUES ('V901', 'Old Vendor', 'V901|-|10', 10, '2024-05-06 07:08:09')")
+        Try
+            DBforAllNo = 0
+            Click(F.Button3)
+            Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM dm_customertable WHERE ID='C901' AND TimeStamp='2024-05-06 07:08:09'"))
+            Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM dm_vendortable WHERE ID='V901' AND TimeStamp='2024-05-06 07:08:09'"))
+        Finally
+            Scalar(Db, "DELETE FROM dm_customertable WHERE ID='C901'")
+            Scalar(Db, "DELETE FROM dm_vendortable WHERE ID='V901'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Update_tables_goes_on_past_a_table_whose_columns_cannot_be_added()
+        ' An old dm_setting00 without Field0: each ADD ... AFTER the column before it fails.
+        Scalar(Db, "RENAME TABLE dm_setting00 TO kept_setting00")
+        Scalar(Db, "CREATE TABLE dm_setting00 (Setting varchar(50))")
+        Scalar(Db, "ALTER TABLE dm_vendortable DROP COLUMN Field13")
+        Try
+            DBforAllNo = 0
+            Click(F.Button3)
+            ' The vendor table, checked after it, gets its missing column back.
+            Assert.Equal(1.0, Scalar(Db, "SELECT COUNT(*) FROM information_schema.columns WHERE table_schema='" & Db & "' AND table_name='dm_vendortable' AND column_name='Field13'"))
+        Finally
+            Scalar(Db, "DROP TABLE dm_setting00")
+            Scalar(Db, "RENAME TABLE kept_setting00 TO dm_setting00")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Saved_settings_are_read_back_as_written()
         ' The settings file goes to a folder of the test's own: the user's file under Root_Directory stays as it is.
         Dim Kept As String = Root_Directory
