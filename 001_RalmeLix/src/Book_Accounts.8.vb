@@ -42,7 +42,7 @@ Partial Public Class Book_Accounts
         End If
         For i As Integer = 0 To Jr_Journal_DataGridView.Rows.Count - 2
             If StrComp(Trim(Jr_Journal_DataGridView.Rows(i).Cells(Jr_DGMain_DrCr.Name).Value), Sel_DRCR) = 0 Then
-                Sel_DR_ID = Val(Jr_Journal_DataGridView.Rows(i).Cells(Jr_DGMain_DrCr.Name).Value)
+                Sel_DR_ID = Val(Jr_Journal_DataGridView.Rows(i).Cells(Jr_DGMain_ACNo.Name).Value)
                 Sel_ACName = Trim(Jr_Journal_DataGridView.Rows(i).Cells(Jr_DGMain_ACName.Name).Value)
                 Sel_Dr_No = Val(Jr_Journal_DataGridView.Rows(i).Cells(Jr_DGMain_ACNo2.Name).Value)
                 Sel_Cr_No = Val(Jr_Journal_DataGridView.Rows(i).Cells(Jr_DGMain_ACNo.Name).Value)
