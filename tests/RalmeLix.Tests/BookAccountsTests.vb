@@ -228,6 +228,27 @@ Public Class BookAccountsTests
     End Sub
 
     <Fact>
+    Public Sub Removed_bill_row_carries_the_party_account()
+        Scalar("INSERT INTO md_ledger (Dated, Transaction_1, No_, DRCR, Dr_No, Dr_No_CP, DR_Name, Amount_Dr, Amount_Cr, Amount, CompanyID, Financial_Year, UniqueKey, ClientID) VALUES (CURDATE(), 'Transaction-Purchase', 9, 'Cr', 10101, 10179, 'Vendor Nine', 0, 1000, -1000, 1, '" & Financial_Year_Module & "', 'pur9', 10)")
+        Dim F As Book_Accounts = Open("Bill_Pay_ToolStripMenuItem3")
+        Line(F, 0, "Vendor Nine", 10179, 10101, 600)
+        Line(F, 1, "PettyCash", 21301, 21301, 600)
+        C(Of Button)(F, "Jr_Show_Payment_button").PerformClick()
+        Dim P As DataGridView = C(Of DataGridView)(F, "Jr_Pay_Main_DataGridView2")
+        P.Rows(0).Selected = True
+        ' The question is answered Yes: the bill's balance goes out as a 'BB' row under the voucher's party.
+        AnswerYes = True
+        Try
+            C(Of Button)(F, "Remove_Selected_Button").PerformClick()
+        Finally
+            AnswerYes = False
+        End Try
+        Dim Key As String = Financial_Year_Module & "|-|10|-|1|-|Voucher-Bill-Payable|-|" & Val(C(Of TextBox)(F, "JournalNo").Text) & "|-|Remove_Data"
+        Assert.Equal(1000.0, -Scalar("SELECT SUM(Amount) FROM md_ledger WHERE DRCR='BB' AND Dr_No_CP=10179 AND UniqueKey='" & Key & "'"))
+        Assert.Equal(10179.0, Scalar("SELECT DR_ID FROM md_ledger WHERE DRCR='BB' AND UniqueKey='" & Key & "'"))
+    End Sub
+
+    <Fact>
     Public Sub Last_year_closing_lists_one_row_per_balance()
         Dim Last As String = (Now.Year - 1) & "-" & Now.Year
         Scalar("DELETE FROM md_ledger WHERE UniqueKey='close1'")
