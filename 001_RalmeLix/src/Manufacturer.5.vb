@@ -169,13 +169,13 @@ Partial Public Class Manufacturer
         Dim DataBaseName As String = DataBaseName_Module
         Dim WhereCondition As String = " Where Uniquekey='" & MySqlHelper.EscapeString(UniqueKey) & "'"
         ' Deleting every row with this key before the insert makes a re-save replace the recipe
-        ' instead of duplicating its rows. These two statements must stay in this order.
-        QueryShowErrorMsg(DataBaseName, "Delete  from  " & TableName & WhereCondition)
+        ' instead of duplicating its rows. These two statements must stay in this order, in one
+        ' transaction: an insert that fails leaves the old recipe and shows no saved message.
+        Dim QuerryDelete As String = If(DBforAllNo = 10, "SET XACT_ABORT ON; BEGIN TRANSACTION; ", "START TRANSACTION; ") & "Delete  from  " & TableName & WhereCondition
 
         Dim QuerryOK As String = "INSERT INTO " & LCase(TableName) & " (" & K_string1 & ") VALUES " & K_string2 & ""
 
-        QueryShowErrorMsg(DataBaseName, QuerryOK)
-        MsgBox(" DATA Saved  " & UniqueKey)
+        If QueryShowErrorMsg(DataBaseName, QuerryDelete & "; " & QuerryOK & "; COMMIT") Then MsgBox(" DATA Saved  " & UniqueKey)
 
 
     End Sub

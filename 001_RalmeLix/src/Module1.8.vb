@@ -183,7 +183,8 @@ Partial Module Module1
         End With
     End Sub
 
-    Public Sub QueryShowErrorMsg(DataBaseName As String, QuerryText As String)
+    ''' <summary>Runs the statement(s), showing any error; True when they ran without one.</summary>
+    Public Function QueryShowErrorMsg(DataBaseName As String, QuerryText As String) As Boolean
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
 
@@ -201,7 +202,10 @@ Partial Module Module1
                     EdgeLicence.QueryDataGridView.DataSource = dts
                 End If
                 con.Close()
+                QueryShowErrorMsg = True
             Catch myerror As Exception
+                ' Closing rolls back a transaction the failed statements opened.
+                con.Close()
                 MsgBox(myerror.Message + vbCrLf + QuerryText)
             End Try
         ElseIf DBforAllNo = 10 Then
@@ -212,12 +216,13 @@ Partial Module Module1
                 adp.Fill(dt)
                 EdgeLicence.MDGV02.DataSource = dt
                 SqlConn.Close()
+                QueryShowErrorMsg = True
             Catch ex As Exception
                 MsgBox(ex.Message)
                 EdgeLicence.ErrorTextbox.Text = ex.Message
             End Try
         End If
-    End Sub
+    End Function
     Public Sub QueryShowNoPrompt_MDGV02(DataBaseName As String, QuerryText As String)
         If DBforAllNo = 0 Then
             con = New MySqlConnection("Port=" & _port & ";Server=" & _host & ";User Id=" & _user & ";Password=" & _pass & ";Character Set=utf8;")
