@@ -95,6 +95,26 @@ Public Class ManufacturerTests
     End Sub
 
     <Fact>
+    Public Sub Norm_resave_the_server_refuses_keeps_the_old_recipe()
+        Save_Norm_FG100()
+        Dim Count As String = "SELECT COUNT(*) FROM md_manufacturer_normitem WHERE UniqueKey='FG100|M01|-|" & ClientID_Module & "'"
+        Assert.Equal(3.0, Scalar(Count))
+        Dim F = Open("NormsToolStripMenuItem", "Material Norms")
+        F.RM_CompStkCode_TB.Text = "FG100"
+        Raise(F.RM_Method_TB, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        ' A raw material whose unit is longer than the 12 characters its column holds: the insert is refused.
+        F.RM_RMCode_TB.Text = "RM3" : F.RM_RMName_TB.Text = "Raw RM3" : F.RM_RM_Qty_TB.Text = "1" : F.RM_RM_UOM_TB.Text = "PACKETS OF TEN"
+        F.Add_RMSS.PerformClick()
+        F.Save_RMSS.PerformClick()
+        Assert.Equal(3.0, Scalar(Count))
+        ' With a unit that fits, the same save replaces the recipe.
+        F.RM_RM_UOM_TB.Text = "PKT"
+        F.Add_RMSS.PerformClick()
+        F.Save_RMSS.PerformClick()
+        Assert.Equal(4.0, Scalar(Count))
+    End Sub
+
+    <Fact>
     Public Sub Norms_conversion_expands_the_recipe_and_moves_stock_of_all_three()
         Save_Norm_FG100()
         ' The raw materials as products with their HSN, saved through the product master (which loads the HSN rates).
