@@ -34,7 +34,7 @@ Partial Module Module1
             If N = 0 Then
                 qrr0 = "(" & MaxDGV.Rows(N).Cells(SDBName).Value
                 If qrrType.Contains("VARCHAR") Or qrrType.Contains("TEXT") Or qrrType.Contains("CHAR") Then
-                    qrrvalues = "('" & EscapeTextLiteral(MaxDGV.Rows(N).Cells(SValue).Value.ToString)
+                    qrrvalues = "('" & EscapeTextLiteral(MaxDGV.Rows(N).Cells(SValue).Value & "")
                 ElseIf qrrType.Contains("INT") Or qrrType.Contains("DOUBLE") Or qrrType.Contains("FLOAT") Or qrrType.Contains("DECIMAL") Then
                     qrrvalues = "('" & Val(MaxDGV.Rows(N).Cells(SValue).Value)
                 ElseIf qrrType.Contains("DATE") Or qrrType.Contains("TIMESTAMP") Or qrrType.Contains("DATETIME") Then
