@@ -229,7 +229,7 @@ Public Class BookAccountsTests
 
     <Fact>
     Public Sub Removed_bill_row_carries_the_party_account()
-        Scalar("INSERT INTO md_ledger (Dated, Transaction_1, No_, DRCR, Dr_No, Dr_No_CP, DR_Name, Amount_Dr, Amount_Cr, Amount, CompanyID, Financial_Year, UniqueKey, ClientID) VALUES (CURDATE(), 'Transaction-Purchase', 9, 'Cr', 10101, 10179, 'Vendor Nine', 0, 1000, -1000, 1, '" & Financial_Year_Module & "', 'pur9', 10)")
+        Scalar("INSERT INTO md_ledger (Dated, Transaction_1, No_, DRCR, Dr_No, Dr_No_CP, DR_Name, Amount_Dr, Amount_Cr, Amount, CompanyID, Financial_Year, UniqueKey, ClientID) VALUES (CURDATE(), 'Transaction-Purchase', 9, 'Cr', 10101, 10179, 'Vendor Nine', 0, 1000, -1000, 1, '" & Financial_Year_Module & "', 'pur9', 10), (CURDATE(), 'Transaction-Purchase', 9, 'Dr', 31101, 31101, 'Purchase A/c', 1000, 0, 1000, 1, '" & Financial_Year_Module & "', 'pur9', 10)")
         Dim F As Book_Accounts = Open("Bill_Pay_ToolStripMenuItem3")
         Line(F, 0, "Vendor Nine", 10179, 10101, 600)
         Line(F, 1, "PettyCash", 21301, 21301, 600)
